@@ -22,7 +22,7 @@ Namespace My
         
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = My.Forms.ARP_GUI_MDIParent
+            Me.MainForm = My.Forms.EvdeRa_00001
         End Sub
         
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
