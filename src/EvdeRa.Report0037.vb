@@ -1,4 +1,5 @@
 Imports EvdeRa.ARP_KeyFigure
+Imports EvdeRa.ARP_KeyFigure.keyfigure
 
 Partial Class EvdeRa_00037
 

@@ -665,7 +665,7 @@ Friend Class keyfigure
         Dim myValue As Object = Nothing
 
         Try
-            myValue = yARP_ModuleObject.GetKeyFigureValue(yKeyKigureKey, yCalcDetails, yCalcConstraints, yCostUnitKeyFigureKey)
+            myValue = yARP_ModuleObject.GetKeyFigureValue(yKeyKigureKey, yCalcDetails, yCalcConstraints, yCostUnitKeyFigureKey, String.Empty)
             If myValue Is Nothing Then
                 xreturn = False
             Else
@@ -739,7 +739,7 @@ Friend Class keyfigure
                     End With
 
                     'Wertabfrage incl Bewertung
-                    xMyValue = yARP_ModuleObject.GetKeyFigureValue(yKeyKigureKey, yCalcDetails, xCalcConstraints, yCostUnitKeyFigureKey)
+                    xMyValue = yARP_ModuleObject.GetKeyFigureValue(yKeyKigureKey, yCalcDetails, xCalcConstraints, yCostUnitKeyFigureKey, String.Empty)
                     If xMyValue IsNot Nothing Then
                         Dim xReadedValueParsed As Double = 0.0
                         If Double.TryParse(xMyValue.ToString, xReadedValueParsed) = True Then
@@ -768,7 +768,7 @@ Friend Class keyfigure
                 ' Stored comparison values are read without farm or year constraints. The result
                 ' is written even when it is Nothing, so the return value then only tells whether
                 ' the column exists.
-                xMyValue = yARP_ModuleObject.GetKeyFigureValue(yKeyKigureKey, yCalcDetails, New keyfigureConstraintList, yCostUnitKeyFigureKey)
+                xMyValue = yARP_ModuleObject.GetKeyFigureValue(yKeyKigureKey, yCalcDetails, New keyfigureConstraintList, yCostUnitKeyFigureKey, String.Empty)
                 xreturn = Aktion_FillReportDataTable_byValue(yReportDataColumnName, yValueArray, yDT_Report, xMyValue)
             End If
 
@@ -894,7 +894,7 @@ Friend Class keyfigure
     ''' parameter together with an empty-string detail gives the plain white spacer. ("", Nothing)
     ''' shows "-" in the flat style. yHeaderRow is ignored for the spacer case.
     ''' </summary>
-    Friend Shared Sub GetBeschreibung_ToDGV_Add_And_Format_DataGridViewRow(ByVal yParameter As String, ByVal yDetail As Object, ByRef yDGV As DataGridView, ByVal yHeaderRow As Boolean)
+    Friend Shared Sub GetBeschreibung_ToDGV_Add_And_Format_DataGridViewRow(ByVal yParameter As String, ByVal yDetail As Object, ByRef yDGV As DataGridView, Optional ByVal yHeaderRow As Boolean = False)
         Dim xDetail As String = "-"
         Dim xNeueZeileIndex As Integer
 

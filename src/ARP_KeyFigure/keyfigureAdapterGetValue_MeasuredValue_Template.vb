@@ -1044,9 +1044,9 @@ Namespace ARP_KeyFigure
                                     Dim xValue_DatenSatz As Object = xGLIR_Ergebnisse_Individuelle_DataRowFunctionsMitErgbnisstand(xkeyfigure_colname)
                                     If Not xValue_DatenSatz Is Nothing Then
                                         ' Column placeholder: a column qty is written as
-                                        ' ###ilb_qty_ilb###. A missing or NULL column leaves its
+                                        ' ###ixsatra_qty_ixsatra###. A missing or NULL column leaves its
                                         ' placeholder unreplaced.
-                                        Dim xFind As String = "###ilb_" & xkeyfigure_colname & "_ilb###"
+                                        Dim xFind As String = "###ixsatra_" & xkeyfigure_colname & "_ixsatra###"
                                         If xRowCalcFormel.Contains(xFind) Then
                                             xRowCalcFormel = xRowCalcFormel.Replace(xFind, xValue_DatenSatz.ToString)
                                         End If

@@ -110,7 +110,7 @@ Partial Friend MustInherit Class ARP_Module
             ' use the other overload to supply a prepared key figure.
             Dim NewkeyFigure As New ARP_KeyFigure.keyfigure(yKey, yName, yUnit, yDataTypeName _
                                                             , yDefinition _
-                                                            , New ARP_KeyFigure.keyfigureAdapterBewertung)
+                                                            , New ARP_KeyFigure.keyfigureAdapterBewertung, Nothing, Nothing)
             ' Errors inside the called overload are reported there and return Nothing, so no
             ' second message box appears.
             xKeyFigure = Add_KeyFigure(NewkeyFigure, yOverrideOldEntry)

@@ -1,4 +1,4 @@
-Namespace EVLAREL_Math
+Namespace ARP_Math
 'Parser
 Friend Class Parser
 #Region "Term"
