@@ -7,6 +7,12 @@ Partial Public Class DataSet_BriteLor_LORREFEN
         Private tableDataTable10010 As DataTable10010DataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableDataTable10010 = CType(Me.Table,DataTable10010DataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property k2007() As Double
             Get
                 Try 

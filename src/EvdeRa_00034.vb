@@ -373,7 +373,7 @@ Public Class EvdeRa_00034
                 ' The single-farm column is appended right after the defaults and writes into the
                 ' internal farm-value column. The statistics columns below all read the plain
                 ' value column instead.
-                xReportMatrix.Add_Matrixcolumn(New ARP_Report.MatrixColumnSingleFarm(-1, GetFarmKey, GetBezugsjahr, ARP_Report.Matrix.xDT_Intern_ColName_Value_FarmValue, "-1"))
+                xReportMatrix.Add_Matrixcolumn(New ARP_Report.MatrixColumnSingleFarm(-1, GetFarmKey, GetBezugsjahr, ARP_Report.Matrix.xDT_Intern_ColName_Value_FarmValue, "-1", True))
 
                 With xReportMatrix
                     ' The individual list has 47 rows (002 to 048). The "d" list has 43 because it
@@ -483,29 +483,29 @@ Public Class EvdeRa_00034
                     ' Statistics columns are added in this sequence: sum, minimum, maximum, count,
                     ' standard deviation, variance, the three deviation columns, average, lower
                     ' quartile, median, upper quartile.
-                    If Getcalc_agg_sum = True Then .Add_Matrixcolumn(New ARP_Report.MatrixColumnAggregat.MatrixColumnSumme(-1, xDT_Intern_ColName_Value, "0"))
-                    If Getcalc_agg_minimum = True Then .Add_Matrixcolumn(New ARP_Report.MatrixColumnAggregat.MatrixColumnMinimum(-1, xDT_Intern_ColName_Value, "0"))
-                    If Getcalc_agg_maximum = True Then .Add_Matrixcolumn(New ARP_Report.MatrixColumnAggregat.MatrixColumnMaximum(-1, xDT_Intern_ColName_Value, "0"))
+                    If Getcalc_agg_sum = True Then .Add_Matrixcolumn(New ARP_Report.MatrixColumnAggregat.MatrixColumnSumme(-1, xDT_Intern_ColName_Value, "0", False))
+                    If Getcalc_agg_minimum = True Then .Add_Matrixcolumn(New ARP_Report.MatrixColumnAggregat.MatrixColumnMinimum(-1, xDT_Intern_ColName_Value, "0", False))
+                    If Getcalc_agg_maximum = True Then .Add_Matrixcolumn(New ARP_Report.MatrixColumnAggregat.MatrixColumnMaximum(-1, xDT_Intern_ColName_Value, "0", False))
 
-                    If Getcalc_agg_count = True Then .Add_Matrixcolumn(New ARP_Report.MatrixColumnAggregat.MatrixColumnAnzahl(-1, xDT_Intern_ColName_Value, "0"))
-                    If Getcalc_agg_stdev = True Then .Add_Matrixcolumn(New ARP_Report.MatrixColumnAggregat.MatrixColumnStandardabweichung(-1, xDT_Intern_ColName_Value, "0"))
-                    If Getcalc_agg_variance = True Then .Add_Matrixcolumn(New ARP_Report.MatrixColumnAggregat.MatrixColumnStatistische_Varianz(-1, xDT_Intern_ColName_Value, "0"))
+                    If Getcalc_agg_count = True Then .Add_Matrixcolumn(New ARP_Report.MatrixColumnAggregat.MatrixColumnAnzahl(-1, xDT_Intern_ColName_Value, "0", False))
+                    If Getcalc_agg_stdev = True Then .Add_Matrixcolumn(New ARP_Report.MatrixColumnAggregat.MatrixColumnStandardabweichung(-1, xDT_Intern_ColName_Value, "0", False))
+                    If Getcalc_agg_variance = True Then .Add_Matrixcolumn(New ARP_Report.MatrixColumnAggregat.MatrixColumnStatistische_Varianz(-1, xDT_Intern_ColName_Value, "0", False))
 
-                    If Getcalc_agg_average_abw_abs = True Then .Add_Matrixcolumn(New ARP_Report.MatrixColumnAggregat.MatrixColumnAbweichung_Mittelwert_arith_abs(-1, xDT_Intern_ColName_Value, "0"))
-                    If Getcalc_agg_average_abw_rel = True Then .Add_Matrixcolumn(New ARP_Report.MatrixColumnAggregat.MatrixColumnAbweichung_Mittelwert_arith_rel(-1, xDT_Intern_ColName_Value, "0"))
-                    If Getcalc_agg_average_abw_ampel = True Then .Add_Matrixcolumn(New ARP_Report.MatrixColumnAggregat.MatrixColumnAbweichung_Mittelwert_arith_ampel(-1, xDT_Intern_ColName_Value, "0"))
+                    If Getcalc_agg_average_abw_abs = True Then .Add_Matrixcolumn(New ARP_Report.MatrixColumnAggregat.MatrixColumnAbweichung_Mittelwert_arith_abs(-1, xDT_Intern_ColName_Value, "0", False))
+                    If Getcalc_agg_average_abw_rel = True Then .Add_Matrixcolumn(New ARP_Report.MatrixColumnAggregat.MatrixColumnAbweichung_Mittelwert_arith_rel(-1, xDT_Intern_ColName_Value, "0", False))
+                    If Getcalc_agg_average_abw_ampel = True Then .Add_Matrixcolumn(New ARP_Report.MatrixColumnAggregat.MatrixColumnAbweichung_Mittelwert_arith_ampel(-1, xDT_Intern_ColName_Value, "0", False))
 
-                    If Getcalc_agg_average = True Then .Add_Matrixcolumn(New ARP_Report.MatrixColumnAggregat.MatrixColumnMittelwert_arithmetrisch(-1, xDT_Intern_ColName_Value, "0"))
+                    If Getcalc_agg_average = True Then .Add_Matrixcolumn(New ARP_Report.MatrixColumnAggregat.MatrixColumnMittelwert_arithmetrisch(-1, xDT_Intern_ColName_Value, "0", False))
 
                     ' The lower and upper quartile columns have no flag and are always added. So
                     ' the matrix carries at least these two statistics columns even when every
                     ' calc_agg flag is False.
-                    .Add_Matrixcolumn(New ARP_Report.MatrixColumnAggregat.MatrixColumnQuartil_unteres(-1, xDT_Intern_ColName_Value, "0"))
+                    .Add_Matrixcolumn(New ARP_Report.MatrixColumnAggregat.MatrixColumnQuartil_unteres(-1, xDT_Intern_ColName_Value, "0", False))
 
                     ' When enabled, the median is added between the two quartiles.
-                    If Getcalc_agg_median = True Then .Add_Matrixcolumn(New ARP_Report.MatrixColumnAggregat.MatrixColumnMedian(-1, xDT_Intern_ColName_Value, "0"))
+                    If Getcalc_agg_median = True Then .Add_Matrixcolumn(New ARP_Report.MatrixColumnAggregat.MatrixColumnMedian(-1, xDT_Intern_ColName_Value, "0", False))
 
-                    .Add_Matrixcolumn(New ARP_Report.MatrixColumnAggregat.MatrixColumnQuartil_oberes(-1, xDT_Intern_ColName_Value, "0"))
+                    .Add_Matrixcolumn(New ARP_Report.MatrixColumnAggregat.MatrixColumnQuartil_oberes(-1, xDT_Intern_ColName_Value, "0", False))
                 End With
 
                 '   schließlich die Matrix zu den Reporting-Elementen hinzufügen:
@@ -679,7 +679,7 @@ Public Class EvdeRa_00034
             '       Marker EvdeRa_00034_ReportFieldSet1
 
             ' Nun den Report füllen:
-            xReport.FillReportDataTable(DataSet_BriteLor_LORREFEN, xARP_ModuleObject, ARP_CalcDetails)
+            xReport.FillReportDataTable(DataSet_BriteLor_LORREFEN, xARP_ModuleObject, ARP_CalcDetails, Nothing)
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Hinweis")

@@ -464,7 +464,7 @@ Partial Public Class EvdeRa_00701
             ' -- speichern
             ldsExportData.WriteXml(lFilePath)
 
-            MsgBox("Die Kennwerte wurden erfolgreich unter folgendem Dateinamen gespeichert: " & lfilename, _
+            MsgBox("Die Kennwerte wurden erfolgreich unter folgendem Dateinamen gespeichert: " & lFilePath, _
                    vbInformation Or vbOKOnly, "Export abgeschlossen")
 
             Me.Cursor = System.Windows.Forms.Cursors.Default
