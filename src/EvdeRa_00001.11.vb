@@ -273,7 +273,7 @@ Partial Public Class EvdeRa_00001
             ' all of them succeed, so an exception keeps the unsaved-data prompt active.
             SaveData_Load_DataSet_by_GUI_Spezialbehandlung()
             SaveData_Load_DataSet_by_GUI(ARP_ModuleObject.GetDataTableDefinition, ARP_ModuleObject.GetDataSet, ARP_ModuleObject.GetCurrentSqlParamCollection)
-            SaveData_byMDBFile(ARP_ModuleObject.GetDataSet, ARP_ModuleObject.GetDataTableDefinition, ARP_ModuleObject.GetDataConnection_MDB, ARP_ModuleObject.GetCurrentSqlParamCollection, ARP_ModuleObject.GetGV_CurrentBezugsjahr, ARP_ModuleObject.GetCurrentFarmKey, ARP_CurrentUser.GetMandantenEinschraenkung, ARP_ModuleObject.GetDataTableSQl(ARP_ModuleObject.GetGV_CurrentBezugsjahr))
+            SaveData_byMDBFile(ARP_ModuleObject.GetDataSet, ARP_ModuleObject.GetDataTableDefinition, ARP_ModuleObject.GetDataConnection_MDB, ARP_ModuleObject.GetCurrentSqlParamCollection, ARP_ModuleObject.GetGV_CurrentBezugsjahr, ARP_ModuleObject.GetCurrentFarmKey, ARP_CurrentUser.GetMandantenEinschraenkung, ARP_ModuleObject.GetCurrentBezugsjahr_Startdatum(ARP_ModuleObject.GetGV_CurrentBezugsjahr))
             ARP_ModuleObject.GetFarm_Update_bySQL(ARP_ModuleObject.GetCurrentFarmKey)
             ARP_ModuleObject.SetGV_CurrentFarmKey = ARP_ModuleObject.GetCurrentFarmKey
             myGUIChangedValues = False
@@ -381,7 +381,7 @@ Partial Public Class EvdeRa_00001
                     xNewBilanzjahr = myForm.GetMandant_Auswahl_Bilanzjahr
 
                     'damit wird die Fehlmeldung "Die Datenverbindung ist geschlossen." verhindert, kompliziert, aber notwendig, da function neu verbinden kann. Unbedingt so lassen!!!
-                    SaveData_byMDBFile(ARP_ModuleObject.GetDataSet, ARP_ModuleObject.GetDataTableDefinition, ARP_ModuleObject.GetDataConnection_MDB, ARP_ModuleObject.GetCurrentSqlParamCollection, xNewBilanzjahr, xNewFarmKey, ARP_CurrentUser.GetMandantenEinschraenkung, ARP_ModuleObject.GetDataTableSQl(ARP_ModuleObject.GetGV_CurrentBezugsjahr))
+                    SaveData_byMDBFile(ARP_ModuleObject.GetDataSet, ARP_ModuleObject.GetDataTableDefinition, ARP_ModuleObject.GetDataConnection_MDB, ARP_ModuleObject.GetCurrentSqlParamCollection, xNewBilanzjahr, xNewFarmKey, ARP_CurrentUser.GetMandantenEinschraenkung, ARP_ModuleObject.GetCurrentBezugsjahr_Startdatum(ARP_ModuleObject.GetGV_CurrentBezugsjahr))
                     ' The SQL set above was taken for the year still current, because the new year
                     ' is set only after the save.
                     ARP_ModuleObject.GetFarm_Update_bySQL(xNewFarmKey)

@@ -108,7 +108,7 @@ Partial Public Class EvdeRa_00001
             ' The target year is the current reference year + 1, while the start date is computed
             ' from the current reference year. The farm number is checked inside
             ' SaveData_byMDBFile.
-            SaveData_byMDBFile(ARP_ModuleObject.GetDataSet, ARP_ModuleObject.GetDataTableDefinition, ARP_ModuleObject.GetDataConnection_MDB, ARP_ModuleObject.GetCurrentSqlParamCollection, ARP_ModuleObject.GetGV_CurrentBezugsjahr + 1, ARP_ModuleObject.GetCurrentFarmKey, ARP_CurrentUser.GetMandantenEinschraenkung, ARP_ModuleObject.Bilanzjahr_Startdatum(ARP_ModuleObject.GetGV_CurrentBezugsjahr))
+            SaveData_byMDBFile(ARP_ModuleObject.GetDataSet, ARP_ModuleObject.GetDataTableDefinition, ARP_ModuleObject.GetDataConnection_MDB, ARP_ModuleObject.GetCurrentSqlParamCollection, ARP_ModuleObject.GetGV_CurrentBezugsjahr + 1, ARP_ModuleObject.GetCurrentFarmKey, ARP_CurrentUser.GetMandantenEinschraenkung, ARP_ModuleObject.GetCurrentBezugsjahr_Startdatum(ARP_ModuleObject.GetGV_CurrentBezugsjahr))
 
             ' This is cleared regardless of the outcome, because SaveData_byMDBFile reports its
             ' own errors and returns no result.
@@ -309,7 +309,7 @@ Partial Public Class EvdeRa_00001
                 myColName = "bilanzjahrstartdatum"
                 If myDT.Columns.Contains(myColName) Then
                     For Each myRow As DataRow In myDT.Rows
-                        myRow.Item(myColName) = Format(ARP_ModuleObject.Bilanzjahr_Startdatum(yIndividuellesBilanzjahr), "yyyyMMdd")
+                        myRow.Item(myColName) = Format(ARP_ModuleObject.GetCurrentBezugsjahr_Startdatum(yIndividuellesBilanzjahr), "yyyyMMdd")
                     Next
                 End If
             Next

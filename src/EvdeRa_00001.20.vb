@@ -1,4 +1,5 @@
 Imports EvdeRa.ARP_Data
+Imports EvdeRa.ARP_Data.functions
 
 Partial Public Class EvdeRa_00001
     Inherits Form

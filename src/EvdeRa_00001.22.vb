@@ -447,7 +447,7 @@ Partial Public Class EvdeRa_00001
             Dim mac As DataModelUpdateAction = New DataModelUpdateActionPersonaleintraegeZuPersonalListe_KostenUndZeiten
             Dim description As String = String.Empty
             ' The description starts empty and is shown in both outcome messages.
-            If mac.TryUpdateAction(description, ARP_ModuleObject.GetDataConnection_MDB, Nothing) = False Then
+            If mac.TryUpdateAction(description, ARP_ModuleObject.GetDataConnection_MDB, ARP_ModuleObject.GetVersion_DataModel) = False Then
                 MsgBox("Der Vorgang scheint fehlgeschlagen zu sein!" & vbNewLine & vbNewLine & description, MsgBoxStyle.Exclamation, "Hinweis")
             Else
                 MsgBox("Der Vorgang scheint erfolgreich gewesen zu sein!" & vbNewLine & vbNewLine & description, MsgBoxStyle.Information, "Hinweis")

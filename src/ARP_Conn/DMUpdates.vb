@@ -83,7 +83,7 @@ Namespace ARP_Conn
                         ' cannot cancel. The update runs as soon as the dialog is closed.
                         MsgBox(myMsg, MsgBoxStyle.Information, "Update-Aktion " & GetInfoDialogTitle)
 
-                        DoUpdateAction(yResultMessage, yDCO)
+                        retvalue = DoUpdateAction(yResultMessage, yDCO)
                     End If
 
 
@@ -95,7 +95,7 @@ Namespace ARP_Conn
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Hinweis")
             End Try
 
-
+            Return retvalue
         End Function
 
     End Class

@@ -85,7 +85,7 @@ Namespace ARP_Data
                     ' The DVO subclass constructors pass String.Empty as the key to the base
                     ' class. The list key is handed to SetDVOKey here, and only when the entry is
                     ' actually added.
-                    SetDVOKey(yDVO, yKey)
+                    functions.SetDVOKey(yDVO, yKey)
                 End If
 
                 ' This runs whether or not the entry above was added or replaced. Each column is

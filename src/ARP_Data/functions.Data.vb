@@ -1175,9 +1175,10 @@ Partial Class functions
     ''' <param name="myDS_data"></param>
     ''' <param name="myDGV"></param>
     ''' <remarks></remarks>
-    Friend Shared Sub Load_DGV_Schema(ByRef mySL_DataDefinition As SortedList(Of String, DataTableDefinition), ByVal myDataTableKey As String, ByRef myDS_List As DataSet, ByRef myDS_data As DataSet, ByRef myDGV As DataGridView)
+    Friend Shared Sub Load_DGV_Schema(ByRef mySL_DataDefinition As SortedList(Of String, DataTableDefinition), ByVal myDataTableKey As String, ByRef myDS_List As DataSet, ByRef myDS_data As DataSet, Optional ByRef myDGV As DataGridView = Nothing)
         Try
             Dim xDataTableDefinition As DataTableDefinition = mySL_DataDefinition.Item(myDataTableKey)
+            If myDGV Is Nothing Then myDGV = xDataTableDefinition.DGV
             'First generate sortedlist of column-index and datavalueobjecht-field-name; display order of columns is defined by xml-order, so order has to be changed
             'determine ordinal for sorting columns
             With myDGV

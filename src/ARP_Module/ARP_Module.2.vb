@@ -591,7 +591,7 @@ Partial Friend MustInherit Class ARP_Module
                 xRow.SetValue("Beginn " _
                               & .GetBilanzZeitraum_StartDatum_Tag & "." _
                               & .GetBilanzZeitraum_StartDatum_Monat & ". (" _
-                              & Me.GetFarm_GetBilanzZeitraumTage_byCurrentKey(yIndividuellesBezugsjahr).ToString _
+                              & .GetBilanzZeitraum_Dauer_Tage(yIndividuellesBezugsjahr).ToString _
                               & " d)" _
                               , yDGV.Columns("wert").Index)
                 xRowNumber = yDGV.Rows.Add(xRow)
