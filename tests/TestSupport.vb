@@ -20,6 +20,34 @@ Friend Module TestSupport
         Thread.CurrentThread.CurrentUICulture = Thread.CurrentThread.CurrentCulture
     End Sub
 
+    ''' <summary>Runs xAktion and answers each modal box that opens meanwhile (Mono's WinForms): a message box with
+    ''' xAntwort, a file dialog with the file xDatei (Cancel when Nothing). Returns "caption: text" of each box.</summary>
+    Friend Function Antworten(xAntwort As DialogResult, xAktion As Action, Optional xDatei As String = Nothing) As List(Of String)
+        Const yBF = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Dim yTexte As New List(Of String)
+        Dim yTimer As New Windows.Forms.Timer With {.Interval = 100}
+        AddHandler yTimer.Tick,
+            Sub()
+                For Each yForm In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
+                    Dim yDialog = TryCast(yForm.GetType().GetField("owner", yBF)?.GetValue(yForm), FileDialog)
+                    yTexte.Add(yForm.Text & ": " & If(yForm.GetType().GetField("msgbox_text", yBF)?.GetValue(yForm), xDatei))
+                    If yDialog IsNot Nothing AndAlso xDatei IsNot Nothing Then
+                        CType(GetType(FileDialog).GetField("fileNameComboBox", yBF).GetValue(yDialog), ComboBox).Text = xDatei
+                        CType(GetType(FileDialog).GetField("openSaveButton", yBF).GetValue(yDialog), Button).PerformClick()
+                    Else
+                        yForm.DialogResult = If(yDialog Is Nothing, xAntwort, DialogResult.Cancel)
+                    End If
+                Next
+            End Sub
+        yTimer.Start()
+        Try
+            xAktion()
+        Finally
+            yTimer.Dispose()
+        End Try
+        Return yTexte
+    End Function
+
 End Module
 
 ''' <summary>A new empty folder under the temp path, deleted with Dispose.</summary>
