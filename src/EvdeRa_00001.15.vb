@@ -63,7 +63,7 @@ Partial Public Class EvdeRa_00001
                             ' file therefore carries a snapshot, including the preselection values
                             ' just updated.
                             myDataSet_Substratliste.Tables.Add(myTable_Substratliste.Copy)
-                            Dim myTableName As String = "list_substrat"
+                            Dim myTableName As String = "lflbja_list_substrat"
                             Dim myComplete_FileName As String = Me.GetWorkingPathList & "\" & "lflbja_list_substrat.xml"
 
                             ' The case strings must match the module's value exactly, character

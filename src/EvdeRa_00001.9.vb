@@ -354,19 +354,19 @@ Partial Public Class EvdeRa_00001
                 Else
                 End If
 
-                If ARP_CurrentUser.GetUserRight.Length = 0 Then
+                If yUserNew.GetUserRight.Length = 0 Then
                     xExitApplication = True
                 End If
-                If ARP_CurrentUser.GetUserName.Length = 0 Then
+                If yUserNew.GetUserName.Length = 0 Then
                     xExitApplication = True
                 End If
-                If ARP_CurrentUser.GetUserPW.Length = 0 Then
+                If yUserNew.GetUserPW.Length = 0 Then
                     xExitApplication = True
                 End If
 
                 If Not ExitApplication Then
                     yAbbruch = False
-                    If yDefUserName = ARP_CurrentUser.GetUserName And yDefUserPW = ARP_CurrentUser.GetUserPW And yDefUserName.Length > 0 And yDefUserPW.Length > 0 Then
+                    If yDefUserName = yUserNew.GetUserName And yDefUserPW = yUserNew.GetUserPW And yDefUserName.Length > 0 And yDefUserPW.Length > 0 Then
                         xExitApplication = False
                         yAbbruch = True
                     Else

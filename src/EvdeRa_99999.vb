@@ -66,6 +66,7 @@ Public Class EvdeRa_99999
         If InputBox("Sicherheitscode: ", "Admin-Bereich") = "<ADMIN_SECURITY_CODE>" Then
             InitializeComponent()
 
+            xWorkingPathData = WorkingPath_data
             xUserRight = UserRight
             xUserName = UserName
             xMandantenEinschraenkung = MandantenEinschraenkung
@@ -142,7 +143,7 @@ Public Class EvdeRa_99999
                         Dim xBerater As String = String.Empty
                         Dim xCreateDateKeyFile As String = String.Empty
                         Dim xAussteller As String = String.Empty
-                        Dim xLoadPath As String = My.Computer.FileSystem.SpecialDirectories.ProgramFiles & "\EvdeRa"
+                        Dim xLoadPath As String = xOpenFileDIalog.FileName
                         Dim xErrorMsg As String = String.Empty
                         Dim xDataConnType_String As String = String.Empty
 
@@ -152,7 +153,7 @@ Public Class EvdeRa_99999
                         End If
 
 
-                        Select Case xUserRight
+                        Select Case xBenutzerrecht
                             Case "0"
                                 RadioButton_Benutzerrecht_Mandant.Checked = True
                                 RadioButton_Benutzerrecht_Berater.Checked = False

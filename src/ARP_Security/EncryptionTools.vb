@@ -77,7 +77,7 @@ Namespace ARP_Security
         End Function
 
         ''' <summary>
-        ''' Liest die Schlüsseldatei im Ordner yPath; sie muss im Format Konstanten.mySecurityKeyFileEncoding vorliegen und die
+        ''' Liest die Schlüsseldatei yPath (Datei oder Ordner mit Konstanten.myConstFileName_KeyFile_dlgbja); sie muss im Format Konstanten.mySecurityKeyFileEncoding vorliegen und die
         ''' Sicherheitscodes tragen.
         ''' </summary>
         Friend Shared Function Load_KeyFile_DLGBJA(ByRef yErrorMessage As String, ByVal yPath As String, ByRef yUserRight As String,
@@ -86,7 +86,7 @@ Namespace ARP_Security
                                                    ByRef yAussteller As String, ByRef yDataConnTypes As String) As Boolean
             yErrorMessage = String.Empty
             Try
-                Dim xFile As String = Path.Combine(yPath, Konstanten.myConstFileName_KeyFile_dlgbja)
+                Dim xFile As String = If(File.Exists(yPath), yPath, Path.Combine(yPath, Konstanten.myConstFileName_KeyFile_dlgbja))
                 If Not File.Exists(xFile) Then
                     yErrorMessage = "Die Schlüsseldatei wurde nicht gefunden: " & xFile
                     Return False
