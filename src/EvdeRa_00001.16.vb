@@ -191,31 +191,27 @@ Partial Public Class EvdeRa_00001
                     Dim DataModule As String = String.Empty
                     Dim DataSource As String = String.Empty
                     Dim DataConnection As String = String.Empty
-                    Dim yDataConnectionOLE As OleDbConnection = Nothing
-                    Dim yOleDbCommand_mandant As OleDbCommand = Nothing
-                    Dim yOleDbCommand_bearbeitungsstatus As OleDbCommand = Nothing
+                    Dim yDataConnectionOLE As System.Data.Common.DbConnection = Nothing
+                    Dim yOleDbCommand_mandant As System.Data.Common.DbCommand = Nothing
+                    Dim yOleDbCommand_bearbeitungsstatus As System.Data.Common.DbCommand = Nothing
                     Try
-                        ' The Jet 4.0 provider exists only for 32-bit processes, so this step
-                        ' needs the application to run as x86.
+                        ' The connection uses the provider and connection pattern of App.config, as
+                        ' DCO_access_mdb does (Jet on Windows needs an x86 process).
                         DataModule = "Microsoft.Jet.OLEDB.4.0"
                         DataSource = ypath & "\Daten\" & fName
                         DataConnection = "Provider=" & DataModule & ";Data Source=" & DataSource & ";"
-                        yDataConnectionOLE = New OleDbConnection(DataConnection)
-                        ' OleDb ignores parameter names and binds the ? placeholders by position.
-                        ' The AddWithValue calls below must stay in the same order as the column
+                        yDataConnectionOLE = ARP_Conn.DCO_access_mdb.CreateConnection(DataSource)
+                        ' The ? placeholders are bound by position, so the values passed to
+                        ' CreateCommand must stay in the same order as the column
                         ' lists.
                         Dim SQLCommand_mandant As String = "INSERT INTO mandant (idfarm, bilanzjahrstartdatum) VALUES (?, ?);"
                         Dim SQLCommand_bearbeitungsstatus As String = "INSERT INTO bearbeitungstatus (fkfarm, bezugsjahr) VALUES (?, ?);"
 
-                        yOleDbCommand_mandant = New OleDbCommand(SQLCommand_mandant, yDataConnectionOLE)
-                        yOleDbCommand_mandant.Parameters.AddWithValue("@idfarm", new_MandantenNr)
+                        yOleDbCommand_mandant = ARP_Conn.DCO_access_mdb.CreateCommand(SQLCommand_mandant, yDataConnectionOLE, new_MandantenNr, Now.AddYears(-1).Year.ToString & "0101")
                         ' Both rows are dated to the year before the current one. For a current
                         ' year Y, the start date is the text (Y-1) & "0101" and the reference year
                         ' is the text Y-1.
-                        yOleDbCommand_mandant.Parameters.AddWithValue("@bilanzjahrstartdatum", Now.AddYears(-1).Year.ToString & "0101")
-                        yOleDbCommand_bearbeitungsstatus = New OleDbCommand(SQLCommand_bearbeitungsstatus, yDataConnectionOLE)
-                        yOleDbCommand_bearbeitungsstatus.Parameters.AddWithValue("@fkfarm", new_MandantenNr)
-                        yOleDbCommand_bearbeitungsstatus.Parameters.AddWithValue("@bezugsjahr", Now.AddYears(-1).Year.ToString)
+                        yOleDbCommand_bearbeitungsstatus = ARP_Conn.DCO_access_mdb.CreateCommand(SQLCommand_bearbeitungsstatus, yDataConnectionOLE, new_MandantenNr, Now.AddYears(-1).Year.ToString)
 
 
                         yDataConnectionOLE.Open()
