@@ -35,6 +35,53 @@ Public Class ReportTests
         End Using
     End Sub
 
+    'J29: der horizontale Vergleich über eine Betriebsliste lässt Betriebe ohne Wert für lorrefen10021 weg (nach Rückfrage);
+    'der Vergleichsbericht (EvdeRa_00020) mittelt dann über die übrigen
+    <Fact>
+    Public Sub Vergleich_laesst_Betriebe_ohne_eingespeisten_Strom_weg()
+        Deutsch()
+        Using xOrdner As New TempFolder, xMaske As New EvdeRa.EvdeRa_00001
+            Dim xModul As EvdeRa.ARP_Module.ARP_Module = xMaske.ARP_ModuleObject
+            File.Copy(Path.Combine(ExeFolder, "Daten", "LfLBJA.mdb"), xOrdner.Datei("LfLBJA.mdb"))
+            Dim xDB As New EvdeRa.ARP_Conn.DCO_access_mdb(xOrdner.Datei("LfLBJA.mdb"), xModul.GetVersion_DataModel)
+            xModul.ChangeCurrentUser(Berater(xOrdner))
+            xModul.ChangeDataConnection_MDB = xDB
+            For Each xBetrieb In {"DE-000000000001|Hof Eins|400000", "DE-000000000002|Hof Zwei|200000", "DE-000000000003|Hof Drei|"}
+                Dim x() As String = xBetrieb.Split("|"c)
+                xDB.ExecuteNonQuery("INSERT INTO mandant (idfarm, bilanzjahrstartdatum, bga_firma) VALUES ('" & x(0) & "', '01.01.2014', '" & x(1) & "')")
+                If x(2) <> "" Then xDB.ExecuteNonQuery("INSERT INTO ergaenzungsdaten (fkfarm, bezugsjahr, kg10021) VALUES ('" & x(0) & "', '2014', '" & x(2) & "')")
+            Next
+            xModul.GetFarms.Add("DE-000000000001", New EvdeRa.ARP_Farm.Farm("DE-000000000001", "Hof Eins", #1/1/2014#, #1/1/2010#))
+            xModul.SetGV_CurrentFarmKey = "DE-000000000001"
+            xModul.SetGV_CurrentBezugsjahr = 2014
+
+            Using xDialog As New EvdeRa.EvdeRa_00011(xModul, xModul.GetCurrentUser)
+                xDialog.Show()
+                xDialog.RadioButton_Betriebsvergleich_horizontal_IndividuelleListe.Checked = True
+                xDialog.RadioButton_Betriebsvergleich_horizontal.Checked = True
+                xDialog.DataGridView_Vergleichsgruppe_Details.SelectAll()
+                Dim xMeldungen = Antworten(DialogResult.Yes, Sub() xDialog.ToolStripButton_BerichteLaden.PerformClick())
+                Assert.Contains("Von den gewünschten 3 Betrieben können lediglich 2 Betriebe geladen werden.", xMeldungen.Single)
+                Dim xBericht = Application.OpenForms.OfType(Of EvdeRa.EvdeRa_00020).Single
+                Dim xZeile As DataRow = xBericht.DataSet_BriteLor_LORREFEN.DataTable10009.Rows(0)
+                Assert.Equal(400000.0, CDbl(xZeile("kwh")))
+                Assert.Equal(300000.0, CDbl(xZeile("avg_kwh_neu")))
+                Assert.Equal(2, CInt(xZeile("count_farms")))
+                xBericht.Close()
+            End Using
+        End Using
+    End Sub
+
+    ''' <summary>Berater mit Recht 10, gelesen aus einer Schlüsseldatei, die der Programmcode im Ordner schreibt.</summary>
+    Private Shared Function Berater(xOrdner As TempFolder) As EvdeRa.ARP_User.User
+        Dim xFehler As String = ""
+        Dim xDatei As String = EvdeRa.ARP_Security.EncryptionTools.CreateKeyFile_DLGBJA(EvdeRa.ARP_Security.Konstanten.mySecurityKeyFileEncoding, xFehler, "", "", xOrdner.Pfad,
+            "10", "berater", "pw", "B1", "DE-", "01.01.2015", "test", "XML,MDB")
+        Dim xUser As New EvdeRa.ARP_User.User
+        Assert.True(EvdeRa.ARP_Security.EncryptionTools.Load_KeyFile_DLGBJA(xFehler, xDatei, xUser, xDatei), xFehler)
+        Return xUser
+    End Function
+
     ''' <summary>Rows "fkfarm|bezugsjahr|values..." into a table of the module's DataSet, columns as text like the entry tables.</summary>
     Private Shared Sub Zeilen(xDS As DataSet, xTabelle As String, xSpalten As String, ParamArray xZeilen() As String)
         If Not xDS.Tables.Contains(xTabelle) Then xDS.Tables.Add(xTabelle)
