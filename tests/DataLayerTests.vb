@@ -3,7 +3,10 @@ Imports Xunit
 
 Public Class DataLayerTests
 
-    Private Const Betrieb As String = "DE-123456789012"
+    ''' <summary>Betriebsnummer je Test (die Betriebe im Speicher des Moduls bleiben über die Tests hinweg)</summary>
+    Private Shared Function Nr(yTest As Integer) As String
+        Return "DE-1234567890" & yTest.ToString("00")
+    End Function
 
     ''' <summary>Hauptfenster, wie das Programm startet (Standardinstanz, Load läuft den Start), mit einer frischen Kopie
     ''' der mitgelieferten Datenbank als MDB-Verbindung. Liefert die Datenbank.</summary>
@@ -91,17 +94,18 @@ Public Class DataLayerTests
     Public Sub J06_Betrieb_anlegen()
         Dim xForm As EvdeRa.EvdeRa_00001 = Nothing
         Dim xDCO = Start(xForm)
+        Dim xBetrieb As String = Nr(6)
         Dim xM = Betriebsverwaltung(xForm, Sub(d) d.ToolStripButton_MandantAnfuegen.PerformClick(),
                                     Function(f)
                                         If Not TypeOf f Is EvdeRa.EvdeRa_00027 Then Return False
-                                        CType(f, EvdeRa.EvdeRa_00027).TextBox_Betriebsnummer.Text = Betrieb
+                                        CType(f, EvdeRa.EvdeRa_00027).TextBox_Betriebsnummer.Text = xBetrieb
                                         CType(f, EvdeRa.EvdeRa_00027).Button_OK.PerformClick()
                                         Return True
                                     End Function)
         Assert.Empty(xM)
         Dim xJahr As String = (Now.Year - 1).ToString
-        Assert.Equal(xJahr & "0101", Tabelle(xDCO, "SELECT bilanzjahrstartdatum FROM mandant WHERE idfarm='" & Betrieb & "'").Rows(0)(0))
-        Assert.Equal(xJahr, Tabelle(xDCO, "SELECT bezugsjahr FROM bearbeitungstatus WHERE fkfarm='" & Betrieb & "'").Rows(0)(0))
+        Assert.Equal(xJahr & "0101", Tabelle(xDCO, "SELECT bilanzjahrstartdatum FROM mandant WHERE idfarm='" & xBetrieb & "'").Rows(0)(0))
+        Assert.Equal(xJahr, Tabelle(xDCO, "SELECT bezugsjahr FROM bearbeitungstatus WHERE fkfarm='" & xBetrieb & "'").Rows(0)(0))
     End Sub
 
     'J5: Betrieb und Jahr öffnen lädt die Tabellen des Jahres in das DataSet und füllt die Maske
@@ -109,16 +113,110 @@ Public Class DataLayerTests
     Public Sub J05_Betrieb_oeffnen()
         Dim xForm As EvdeRa.EvdeRa_00001 = Nothing
         Dim xDCO = Start(xForm)
-        Anlegen(xDCO, Betrieb, "2014")
+        Dim xBetrieb As String = Nr(5)
+        Anlegen(xDCO, xBetrieb, "2014")
         Dim xM = Betriebsverwaltung(xForm, Sub(d)
-                                               Waehlen(d, Betrieb, "2014")
+                                               Waehlen(d, xBetrieb, "2014")
                                                d.ToolStripButton_Laden_MDB.PerformClick()
                                            End Sub)
         Assert.Empty(xM)
-        Assert.Equal(Betrieb, xForm.ARP_ModuleObject.GetCurrentFarmKey)
+        Assert.Equal(xBetrieb, xForm.ARP_ModuleObject.GetCurrentFarmKey)
         Assert.Equal(2014, xForm.ARP_ModuleObject.GetCurrentBezugsjahr)
         Assert.Equal("Hof Alt", xForm.TextBox_Allgemein_BGA_Firma.Text)
         Assert.Equal("250", xForm.ARP_ModuleObject.GetDataSet.Tables("bhkw").Rows(0)("leistungelektrisch").ToString)
+    End Sub
+
+    'J7: Neues Abrechnungsjahr anfügen schlägt das Jahr nach dem letzten vor und legt es in bearbeitungstatus an
+    <Fact>
+    Public Sub J07_Jahr_anfuegen()
+        Dim xForm As EvdeRa.EvdeRa_00001 = Nothing
+        Dim xDCO = Start(xForm)
+        Dim xBetrieb As String = Nr(7)
+        Anlegen(xDCO, xBetrieb, "2014")
+        Dim xM = Betriebsverwaltung(xForm, Sub(d)
+                                               Waehlen(d, xBetrieb)
+                                               d.ToolStripButton_Mandant_NeuesJahrAnfuegen.PerformClick()
+                                           End Sub, AddressOf Eingabe_bestaetigen)
+        Assert.Empty(xM)
+        Assert.Equal(1, Tabelle(xDCO, "SELECT * FROM bearbeitungstatus WHERE fkfarm='" & xBetrieb & "' AND bezugsjahr='2015'").Rows.Count)
+    End Sub
+
+    ''' <summary>Eingabefeld (InputBox) mit dem Vorschlag bestätigen</summary>
+    Private Shared Function Eingabe_bestaetigen(f As Form) As Boolean
+        If f.AcceptButton Is Nothing OrElse Not f.Controls.OfType(Of TextBox).Any Then Return False
+        f.AcceptButton.PerformClick()
+        Return True
+    End Function
+
+    'J8: Betrieb entfernen löscht ihn aus allen Tabellen
+    <Fact>
+    Public Sub J08_Betrieb_entfernen()
+        Dim xForm As EvdeRa.EvdeRa_00001 = Nothing
+        Dim xDCO = Start(xForm)
+        Dim xBetrieb As String = Nr(8)
+        Anlegen(xDCO, xBetrieb, "2014")
+        Dim xM = Betriebsverwaltung(xForm, Sub(d)
+                                               Waehlen(d, xBetrieb)
+                                               d.ToolStripButton_MandantEntfernen.PerformClick()
+                                           End Sub)
+        Assert.Equal("Hinweis: Der Mandant wurde gelöscht. Es waren davon 3 Datensätze betroffen.", xM.Last)
+        For Each xTab In {"mandant", "bearbeitungstatus", "bhkw"}
+            Assert.Equal(0, Tabelle(xDCO, "SELECT * FROM " & xTab).Rows.Count)
+        Next
+    End Sub
+
+    'J9: Stammdaten und Beginn des Abrechnungsjahres ändern schreibt mandant und den Betrieb im Speicher
+    <Fact>
+    Public Sub J09_Stammdaten_aendern()
+        Dim xForm As EvdeRa.EvdeRa_00001 = Nothing
+        Dim xDCO = Start(xForm)
+        Dim xBetrieb As String = Nr(9)
+        Anlegen(xDCO, xBetrieb, "2014")
+        xForm.ARP_ModuleObject.SetGV_CurrentFarmKey = xBetrieb 'der geöffnete Betrieb
+        Dim xM = Betriebsverwaltung(xForm, Sub(d)
+                                               Waehlen(d, xBetrieb)
+                                               d.TextBox_Allgemein_BGA_Firma.Text = "Hof O'Neu"
+                                               d.Button1.PerformClick()
+                                               d.DateTimePicker_Startdatum_Bewertung.Value = #1/1/2014#
+                                               d.Button1.PerformClick()
+                                           End Sub)
+        Assert.Empty(xM)
+        Dim xRow = Tabelle(xDCO, "SELECT * FROM mandant WHERE idfarm='" & xBetrieb & "'").Rows(0)
+        Assert.Equal("Hof O'Neu", xRow("bga_firma"))
+        Assert.Equal("20140101", xRow("bilanzjahrstartdatum"))
+        Assert.Equal(1, xForm.ARP_ModuleObject.GetCurrentFarm.GetBilanzZeitraum_StartDatum_Monat)
+    End Sub
+
+    'J10: Gruppenzuordnung speichern (Berater, Recht 10) ersetzt die Zuordnungen des Betriebs
+    <Fact>
+    Public Sub J10_Gruppenzuordnung()
+        Dim xForm As EvdeRa.EvdeRa_00001 = Nothing
+        Dim xDCO = Start(xForm)
+        Dim xBetrieb As String = Nr(10)
+        Using xOrdner As New TempFolder
+            Dim xFehler As String = String.Empty
+            Dim xDatei = ARP_Security.EncryptionTools.CreateKeyFile_DLGBJA(ARP_Security.EncryptionKey.myEncryption_AES, xFehler, xOrdner.Pfad, "", "", "10", "Berater1", "pw", "B1", "DE-", Now.ToString, "Test", "XML,MDB")
+            Dim xBerater As New ARP_User.User
+            Assert.True(ARP_Security.EncryptionTools.Load_KeyFile_DLGBJA(xFehler, xDatei, xBerater, xDatei), xFehler)
+            xForm.ARP_ModuleObject.ChangeCurrentUser(xBerater)
+        End Using
+        Try
+            Anlegen(xDCO, xBetrieb, "2014")
+            xDCO.ExecuteNonQuery("INSERT INTO gruppe (id, bezeichnung, grouptype, sys_insertuser) VALUES ('G1', 'Gruppe 1', 'grouptype_individuell', 'Berater1')")
+            xDCO.ExecuteNonQuery("INSERT INTO gruppe (id, bezeichnung, grouptype, sys_insertuser) VALUES ('G2', 'Gruppe 2', 'grouptype_individuell', 'Berater1')")
+            xDCO.ExecuteNonQuery("INSERT INTO gruppenzuordnung (fkfarm, fkgruppe) VALUES ('" & xBetrieb & "', 'G1')")
+            Dim xM = Betriebsverwaltung(xForm, Sub(d)
+                                                   Waehlen(d, xBetrieb)
+                                                   For Each xRow As DataGridViewRow In d.DataGridView_Gruppenzuordnung.Rows
+                                                       xRow.Cells("DgvColumnCheckbox").Value = If(CStr(xRow.Cells("id").Value) = "G2", "-1", "0")
+                                                   Next
+                                                   d.ToolStripButton_Gruppierung_Speichern.PerformClick()
+                                               End Sub)
+            Assert.Equal({"Hinweis: Neue Gruppenzuordnung erfolgreich gespeichert."}, xM)
+            Assert.Equal("G2", Tabelle(xDCO, "SELECT fkgruppe FROM gruppenzuordnung WHERE fkfarm='" & xBetrieb & "'").Rows.Cast(Of DataRow).Single()(0))
+        Finally
+            xForm.ARP_ModuleObject.ChangeCurrentUser(New ARP_User.User)
+        End Try
     End Sub
 
 End Class
