@@ -219,4 +219,45 @@ Public Class DataLayerTests
         End Try
     End Sub
 
+    ''' <summary>Betrieb und Jahr über die Betriebsverwaltung öffnen (wie J5)</summary>
+    Private Shared Function Oeffnen(yForm As EvdeRa.EvdeRa_00001, yBetrieb As String, yJahr As String) As List(Of String)
+        Return Betriebsverwaltung(yForm, Sub(d)
+                                             Waehlen(d, yBetrieb, yJahr)
+                                             d.ToolStripButton_Laden_MDB.PerformClick()
+                                         End Sub)
+    End Function
+
+    'J12, J24: Eingaben in der Maske in der Datenbank speichern und wieder öffnen
+    <Fact>
+    Public Sub J24_Speichern_und_wieder_oeffnen()
+        Dim xForm As EvdeRa.EvdeRa_00001 = Nothing
+        Dim xDCO = Start(xForm)
+        Dim xBetrieb As String = Nr(24)
+        Anlegen(xDCO, xBetrieb, "2014")
+        Assert.Empty(Oeffnen(xForm, xBetrieb, "2014"))
+        xForm.TextBox_Allgemein_BGA_Firma.Text = "Hof Neu"
+        xForm.DGV_BHKW.Rows(0).Cells("DGV_BHKW_leistungelektrisch").Value = 300
+        Dim xM = Bedienen(Sub() xForm.ToolStripSplitButton_Speichern_MDB.PerformButtonClick())
+        Assert.Equal({"Hinweis: Daten erfolgreich in der Datenbank gespeichert!"}, xM)
+        xForm.TextBox_Allgemein_BGA_Firma.Text = String.Empty
+        Assert.Empty(Oeffnen(xForm, xBetrieb, "2014"))
+        Assert.Equal("Hof Neu", xForm.TextBox_Allgemein_BGA_Firma.Text)
+        Assert.Equal("300", Tabelle(xDCO, "SELECT leistungelektrisch FROM bhkw WHERE fkfarm='" & xBetrieb & "' AND bezugsjahr='2014'").Rows(0)(0).ToString)
+    End Sub
+
+    'J25: Daten auf Folgejahr speichern legt die Zeilen des Jahres unter dem nächsten Jahr ab
+    <Fact>
+    Public Sub J25_Folgejahr_speichern()
+        Dim xForm As EvdeRa.EvdeRa_00001 = Nothing
+        Dim xDCO = Start(xForm)
+        Dim xBetrieb As String = Nr(25)
+        Anlegen(xDCO, xBetrieb, "2014")
+        Assert.Empty(Oeffnen(xForm, xBetrieb, "2014"))
+        Dim xM = Bedienen(Sub() xForm.ToolStripMenuItem_MDB_Daten_Folgejahr_Speichern.PerformClick())
+        Assert.Equal({"Hinweis: Daten erfolgreich in der Datenbank gespeichert!"}, xM)
+        Assert.Equal(1, Tabelle(xDCO, "SELECT * FROM bhkw WHERE fkfarm='" & xBetrieb & "' AND bezugsjahr='2015'").Rows.Count)
+        Assert.Equal(1, Tabelle(xDCO, "SELECT * FROM bhkw WHERE fkfarm='" & xBetrieb & "' AND bezugsjahr='2014'").Rows.Count)
+        Assert.Equal(2014, xForm.ARP_ModuleObject.GetCurrentBezugsjahr)
+    End Sub
+
 End Class

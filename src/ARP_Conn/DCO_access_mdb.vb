@@ -213,12 +213,15 @@ Namespace ARP_Conn
             Return True
         End Function
 
-        ''' <summary> Fügt eine Zeile ein; Nullwerte bleiben weg (Autowerte setzt die Datenbank) </summary>
-        Private Sub InsertRow(ByVal myDataTableKey As String, ByVal myRow As DataRow, ByVal myColumns As IEnumerable(Of String))
+        ''' <summary> Fügt eine Zeile ein; Nullwerte bleiben weg (Autowerte setzt die Datenbank). yFixedValues ersetzt Spaltenwerte. </summary>
+        Private Sub InsertRow(ByVal myDataTableKey As String, ByVal myRow As DataRow, ByVal myColumns As IEnumerable(Of String), Optional ByVal yFixedValues As Dictionary(Of String, String) = Nothing)
             Dim xFields As New List(Of String)
             Dim xValues As New List(Of Object)
             For Each xCol As String In myColumns
-                If myRow.Table.Columns.Contains(xCol) AndAlso Not myRow.IsNull(xCol) Then
+                If yFixedValues IsNot Nothing AndAlso yFixedValues.ContainsKey(xCol) Then
+                    xFields.Add(xCol)
+                    xValues.Add(yFixedValues(xCol))
+                ElseIf myRow.Table.Columns.Contains(xCol) AndAlso Not myRow.IsNull(xCol) Then
                     xFields.Add(xCol)
                     xValues.Add(myRow(xCol))
                 End If
@@ -261,7 +264,8 @@ Namespace ARP_Conn
 
         ''' <summary>
         ''' Speichert die Tabellen (ActiveDataSaving) des DataSets für Betrieb und Bezugsjahr aus ySqlParam: erst die
-        ''' bisherigen Zeilen löschen (Tabellen aus yDTD_Delete), dann die Zeilen einfügen (Spalten aus yDTD_Insert).
+        ''' bisherigen Zeilen löschen (Tabellen aus yDTD_Delete), dann die Zeilen einfügen (Spalten aus yDTD_Insert; die
+        ''' Spalten mit Sql-Parameter erhalten dessen Wert, so landen die Zeilen unter dem Ziel-Betrieb und -Jahr).
         ''' Mit yUseTransaction geschieht alles in einer Transaktion, die bei einem Fehler zurückgesetzt wird.
         ''' </summary>
         Friend Overloads Sub SaveFarm(ByRef yDTD_Delete As SortedList(Of String, ARP_Data.DataTableDefinition), ByRef yDS As DataSet, ByRef yDTD_Insert As SortedList(Of String, ARP_Data.DataTableDefinition), ByRef ySqlParam As ARP_SQL.SqlParamColl, ByRef yErrorText As String, ByRef yErrorCount As Integer, ByVal yUseTransaction As Boolean)
@@ -277,10 +281,16 @@ Namespace ARP_Conn
             Next
             For Each xDTD As ARP_Data.DataTableDefinition In yDTD_Insert.Values
                 If xDTD.ActiveDataSaving AndAlso yDS.Tables.Contains(xDTD.Key) Then
+                    Dim xFixedValues As New Dictionary(Of String, String)
+                    For Each xDVO As ARP_Data.DataValueObject In xDTD.DataValueObjects.Values
+                        If TypeOf xDVO Is ARP_Data.DVO_SqlParam AndAlso ySqlParam.ContainsKey(CType(xDVO, ARP_Data.DVO_SqlParam).SqlParamKey) Then
+                            xFixedValues.Add(xDVO.Key, ySqlParam(CType(xDVO, ARP_Data.DVO_SqlParam).SqlParamKey).ValueString)
+                        End If
+                    Next
                     For Each xRow As DataRow In yDS.Tables(xDTD.Key).Rows
                         If xRow.RowState = DataRowState.Deleted Then Continue For
                         Try
-                            InsertRow(xDTD.Key, xRow, xDTD.DataValueObjects.Keys)
+                            InsertRow(xDTD.Key, xRow, xDTD.DataValueObjects.Keys, xFixedValues)
                         Catch ex As Exception
                             yErrorCount += 1 : yErrorText &= "[" & xDTD.Key & "] " & ex.Message & vbNewLine
                         End Try
