@@ -13,10 +13,15 @@ Public Class ReportTests
             xModul.SetGV_CurrentFarmKey = "DE-1"
             xModul.SetGV_CurrentBezugsjahr = 2014
             xModul.ChangeCurrentUser(New EvdeRa.ARP_User.User)
-            Dim xDS As DataSet = xModul.GetDataSet
-            Zeilen(xDS, "leistungen", "k1001_sum", "DE-1|2014|1000,5", "DE-1|2013|3", "DE-2|2014|7")
-            Zeilen(xDS, "betriebskosten", "k2002_sum", "DE-1|2014|200", "DE-1|2014|50")
-            Zeilen(xDS, "ergaenzungsdaten", "kg10021", "DE-1|2014|400000")
+            'Tabelle|Spalte|Wert|Betrieb|Jahr; Tabellen nach ihrer Definition, Zahlen als Text wie in den Eingabetabellen
+            For Each xEintrag In {"leistungen|k1001_sum|1000,5|DE-1|2014", "leistungen|k1001_sum|3|DE-1|2013", "leistungen|k1001_sum|7|DE-2|2014",
+                                  "betriebskosten|k2002_sum|200|DE-1|2014", "betriebskosten|k2002_sum|50|DE-1|2014", "ergaenzungsdaten|kg10021|400000|DE-1|2014"}
+                Dim x() As String = xEintrag.Split("|"c)
+                EvdeRa.ARP_Data.functions.Add_DataTable(xModul, x(0), False, False, False)
+                Dim xZeile As DataRow = xModul.GetDataSet.Tables(x(0)).NewRow()
+                xZeile("fkfarm") = x(3) : xZeile("bezugsjahr") = x(4) : xZeile(x(1)) = x(2)
+                xModul.GetDataSet.Tables(x(0)).Rows.Add(xZeile)
+            Next
 
             Dim xDetails As New keyfigure_CalculationDetails
             xDetails.SetBewertungsAnsatzKey = Bewertungsansatz.Bewertungsansatz_Standard.vKey
@@ -81,25 +86,5 @@ Public Class ReportTests
         Assert.True(EvdeRa.ARP_Security.EncryptionTools.Load_KeyFile_DLGBJA(xFehler, xDatei, xUser, xDatei), xFehler)
         Return xUser
     End Function
-
-    ''' <summary>Rows "fkfarm|bezugsjahr|values..." into a table of the module's DataSet, columns as text like the entry tables.</summary>
-    Private Shared Sub Zeilen(xDS As DataSet, xTabelle As String, xSpalten As String, ParamArray xZeilen() As String)
-        If Not xDS.Tables.Contains(xTabelle) Then xDS.Tables.Add(xTabelle)
-        Dim xDT As DataTable = xDS.Tables(xTabelle)
-        Dim xNamen As New List(Of String) From {"fkfarm", "bezugsjahr"}
-        xNamen.AddRange(xSpalten.Split(","c))
-        For Each xName In xNamen
-            If Not xDT.Columns.Contains(xName) Then xDT.Columns.Add(xName, GetType(String))
-        Next
-        xDT.Rows.Clear()
-        For Each xZeile In xZeilen
-            Dim xRow As DataRow = xDT.NewRow()
-            Dim xW() As String = xZeile.Split("|"c)
-            For i = 0 To xW.Length - 1
-                xRow(xNamen(i)) = xW(i)
-            Next
-            xDT.Rows.Add(xRow)
-        Next
-    End Sub
 
 End Class
