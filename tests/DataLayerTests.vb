@@ -260,4 +260,80 @@ Public Class DataLayerTests
         Assert.Equal(2014, xForm.ARP_ModuleObject.GetCurrentBezugsjahr)
     End Sub
 
+    'J18: F5 in einem Feld öffnet den Anmerkungs-Assistenten; die Anmerkung wird in anmerkung gespeichert und angezeigt
+    <Fact>
+    Public Sub J18_Anmerkung()
+        Dim xForm As EvdeRa.EvdeRa_00001 = Nothing
+        Dim xDCO = Start(xForm)
+        Dim xBetrieb As String = Nr(18)
+        Anlegen(xDCO, xBetrieb, "2014")
+        Assert.Empty(Oeffnen(xForm, xBetrieb, "2014"))
+        Dim xFeld = xForm.TextBox_Allgemein_BGA_Firma
+        Dim xTaste = GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Dim xM = Bedienen(Sub() xTaste.Invoke(xFeld, {New KeyEventArgs(Keys.F5)}),
+                          Function(f)
+                              If Not TypeOf f Is EvdeRa.EvdeRa_00022 Then Return False
+                              Dim x = CType(f, EvdeRa.EvdeRa_00022)
+                              x.BeginInvoke(Sub()
+                                                x.TextBox_Anmerkung.Text = "Firma seit 2010"
+                                                x.ToolStripButton_Exit.PerformClick()
+                                            End Sub)
+                              Return True
+                          End Function)
+        Assert.Empty(xM)
+        Assert.Equal("Firma seit 2010", Tabelle(xDCO, "SELECT anmerkung FROM anmerkung WHERE fkfarm='" & xBetrieb & "' AND bezugsjahr='2014' AND id='mandant-bga_firma'").Rows(0)(0))
+        Assert.Contains("Firma seit 2010", xForm.RichTextBox_Anmerkung.Text)
+    End Sub
+
+    'J20: Überprüfe Datentyp meldet die Bereiche mit ungültigen Eingaben
+    <Fact>
+    Public Sub J20_Datentyp_pruefen()
+        Dim xForm As EvdeRa.EvdeRa_00001 = Nothing
+        Dim xDCO = Start(xForm)
+        Dim xBetrieb As String = Nr(20)
+        Anlegen(xDCO, xBetrieb, "2014")
+        Assert.Empty(Oeffnen(xForm, xBetrieb, "2014"))
+        xForm.TextBox_BK_2001.Text = "12x"
+        Dim xM = Bedienen(Sub() xForm.ToolStripMenuItem_Extras_UeberprüfeDatentyp.PerformClick())
+        Assert.Contains("betriebskosten", xM.Single)
+        xForm.TextBox_BK_2001.Text = "1234,5"
+        Assert.Empty(Bedienen(Sub() xForm.ToolStripMenuItem_Extras_UeberprüfeDatentyp.PerformClick()))
+    End Sub
+
+    'J21: Veraltete Personalkosten und -zeiten (betriebskosten k2003 ...) werden in die Personalliste übernommen
+    <Fact>
+    Public Sub J21_Personal_uebernehmen()
+        Dim xForm As EvdeRa.EvdeRa_00001 = Nothing
+        Dim xDCO = Start(xForm)
+        Dim xBetrieb As String = Nr(21)
+        Anlegen(xDCO, xBetrieb, "2014")
+        xDCO.ExecuteNonQuery("INSERT INTO betriebskosten (fkfarm, bezugsjahr, k2003_sum) VALUES ('" & xBetrieb & "', '2014', '1234,5')")
+        Dim xM = Bedienen(Sub() xForm.ToolStripMenuItem_UebernehmeVeraltetePersonalkostenUndzeiten.PerformClick())
+        Assert.StartsWith("Hinweis: Der Vorgang scheint erfolgreich gewesen zu sein!", xM.Last)
+        Dim xPersonal = Tabelle(xDCO, "SELECT * FROM personal WHERE fkfarm='" & xBetrieb & "' AND bezugsjahr='2014'")
+        Assert.NotEmpty(xPersonal.Rows)
+        Assert.All(xPersonal.Rows.Cast(Of DataRow), Sub(r) Assert.False(r.IsNull("nummer")))
+    End Sub
+
+    'J35: Datenbank-Sicherungskopie im gewählten Ordner
+    <Fact>
+    Public Sub J35_Sicherungskopie()
+        Dim xForm As EvdeRa.EvdeRa_00001 = Nothing
+        Start(xForm)
+        Using xOrdner As New TempFolder
+            Dim xM = Bedienen(Sub() xForm.ToolStripMenuItem_Wartung_Datenkbank_SicherungskopieErstellen.PerformClick(),
+                              Function(f)
+                                  Dim xDialog = TryCast(f.GetType().GetField("owner", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(f), FolderBrowserDialog)
+                                  If xDialog Is Nothing Then Return False
+                                  xDialog.SelectedPath = xOrdner.Pfad
+                                  f.DialogResult = DialogResult.OK
+                                  Return True
+                              End Function)
+            Dim xKopie = Directory.GetFiles(xOrdner.Pfad).Single
+            Assert.Matches("Backup\d{14}_LfLBJA\.mdb$", xKopie)
+            Assert.Equal(File.ReadAllBytes(Path.Combine(ExeFolder, "Daten", "LfLBJA.mdb")), File.ReadAllBytes(xKopie))
+            Assert.StartsWith("Hinweis: Sicherheitskopie der Datenbank erfolgreich erstellt", xM.Single)
+        End Using
+    End Sub
+
 End Class
