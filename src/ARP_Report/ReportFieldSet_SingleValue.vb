@@ -300,13 +300,13 @@ Namespace ARP_Report
 					Dim myDataRow(myDT.Columns.Count - 1) As Object
 					myColName_Intern = xDT_Intern_ColName_FarmId
 					myColName_Report = xDT_Report_ColName_FarmId
-					ARP_KeyFigure.keyfigure.Aktion_FillReportDataTable_byValue(myColName_Report, myDataRow, GetDataTableIntern, myFarmId)
+					ARP_KeyFigure.keyfigure.Aktion_FillReportDataTable_byValue(myColName_Report, myDataRow, myDT, myFarmId)
 					myColName_Intern = xDT_Intern_ColName_Farm
 					myColName_Report = xDT_Report_ColName_Farm
-					ARP_KeyFigure.keyfigure.Aktion_FillReportDataTable_byValue(myColName_Report, myDataRow, GetDataTableIntern, myFarmId)
+					ARP_KeyFigure.keyfigure.Aktion_FillReportDataTable_byValue(myColName_Report, myDataRow, myDT, myFarmId)
 					myColName_Intern = xDT_Intern_ColName_Year
 					myColName_Report = xDT_Report_ColName_Year
-					ARP_KeyFigure.keyfigure.Aktion_FillReportDataTable_byValue(myColName_Report, myDataRow, GetDataTableIntern, myYear)
+					ARP_KeyFigure.keyfigure.Aktion_FillReportDataTable_byValue(myColName_Report, myDataRow, myDT, myYear)
 
 					' Quotes in the farm id are doubled for DataTable expression syntax. The year
 					' is inserted without quotes, so it must compare as written against the year
@@ -321,7 +321,7 @@ Namespace ARP_Report
 						' Each matching internal row writes its value into the report column named
 						' by its value name, so value names must match report column names.
 						myColName_Report = CStr(myRows(myIndex).Item(xDT_Intern_ColName_ValueName))
-						ARP_KeyFigure.keyfigure.Aktion_FillReportDataTable_byValue(myColName_Report, myDataRow, GetDataTableIntern, myRows(myIndex).Item(myColName_Intern))
+						ARP_KeyFigure.keyfigure.Aktion_FillReportDataTable_byValue(myColName_Report, myDataRow, myDT, myRows(myIndex).Item(myColName_Intern))
 						myIndex += 1
 					End While
 

@@ -25,7 +25,7 @@ Namespace Microsoft.Reporting.WinForms
                 If vTable Is Nothing Then vTable = New DataTable
                 If vTable.Rows.Count = 1 Then vTable = FieldValuePairs(vTable)
                 Dim vGrid As New DataGridView With {.Dock = DockStyle.Fill, .ReadOnly = True, .AllowUserToAddRows = False,
-                    .AllowUserToDeleteRows = False, .DataSource = vTable}
+                    .AllowUserToDeleteRows = False, .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells, .DataSource = vTable}
                 Dim vPage As New TabPage(vSource.Name & " (" & vTable.Rows.Count & ")")
                 vPage.Controls.Add(vGrid)
                 vTabs.TabPages.Add(vPage)
