@@ -305,7 +305,7 @@ Partial Public Class EvdeRa_00001
 #Region "Module - Eventhandler > Hilfe > Info"
 
     ''' <summary>
-    ''' The PDF is expected in the "Vorlagen" folder under the application path. Process.Start opens
+    ''' The PDF is expected in the "Vorlagen" folder under the application path. Standardprogramm.Oeffnen opens
     ''' it with the program registered for PDF files.
     ''' </summary>
     Private Sub Eventhandler_ToolStripMenuItem_Info_Handbuch_Click(ByVal sender As Object, ByVal e As EventArgs)
@@ -318,7 +318,7 @@ Partial Public Class EvdeRa_00001
                 MsgBox("Die gewünschte Vorlage konnte nicht auf Ihrem System gefunden werden." & vbNewLine & vbNewLine, vbYesNo, "Vorlage nicht gefunden")
                 Exit Sub
             End If
-            Process.Start(_Path_Template)
+            ARP_Module.Standardprogramm.Oeffnen(_Path_Template)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, title:="Hinweis")
         End Try
@@ -334,7 +334,7 @@ Partial Public Class EvdeRa_00001
                 MsgBox("Die gewünschte Vorlage konnte nicht auf Ihrem System gefunden werden." & vbNewLine & vbNewLine, vbYesNo, "Vorlage nicht gefunden")
                 Exit Sub
             End If
-            Process.Start(_Path_Template)
+            ARP_Module.Standardprogramm.Oeffnen(_Path_Template)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, title:="Hinweis")
         End Try

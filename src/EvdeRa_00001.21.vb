@@ -228,7 +228,7 @@ Partial Public Class EvdeRa_00001
 #Region "Ribbon-Tabpage-Menie Extras"
     Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox2.Click
         Try
-            System.Diagnostics.Process.Start("http://www.agrarforschung.example/betriebswirtschaft")
+            ARP_Module.Standardprogramm.Oeffnen("http://www.agrarforschung.example/betriebswirtschaft")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Hinweis")
         End Try
@@ -236,7 +236,7 @@ Partial Public Class EvdeRa_00001
 
     Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox3.Click
         Try
-            System.Diagnostics.Process.Start("http://www.dlg.org/biogas")
+            ARP_Module.Standardprogramm.Oeffnen("http://www.dlg.org/biogas")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Hinweis")
         End Try

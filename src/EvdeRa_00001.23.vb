@@ -368,7 +368,7 @@ Partial Public Class EvdeRa_00001
         Try
             ' The page opens in the system's default handler. If no handler is available, the
             ' exception is shown as a message.
-            System.Diagnostics.Process.Start("http://www.agrarportal.example/energie/index.php")
+            ARP_Module.Standardprogramm.Oeffnen("http://www.agrarportal.example/energie/index.php")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Hinweis")
         End Try

@@ -108,9 +108,9 @@ Partial Public Class EvdeRa_00001
 
             Dim proc As System.Diagnostics.Process
 
-            ' Process.Start with a URL opens it through the shell's default browser. If no handler
+            ' Standardprogramm.Oeffnen opens the URL in the default browser. If no handler
             ' exists, it throws and the message below is shown.
-            proc = System.Diagnostics.Process.Start("http://www.dlg-verlag.de/shop/product_info.php/info/p38_Betriebszweigabrechnung-fuer-Biogasanlagen.html")
+            proc = ARP_Module.Standardprogramm.Oeffnen("http://www.dlg-verlag.de/shop/product_info.php/info/p38_Betriebszweigabrechnung-fuer-Biogasanlagen.html")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Hinweis")
         End Try
@@ -121,7 +121,7 @@ Partial Public Class EvdeRa_00001
 
             Dim proc As System.Diagnostics.Process
 
-            proc = System.Diagnostics.Process.Start("http://www.dlg.org/biogas.html")
+            proc = ARP_Module.Standardprogramm.Oeffnen("http://www.dlg.org/biogas.html")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Hinweis")
         End Try
