@@ -112,6 +112,139 @@ Public Class KeyFigureTests
         Assert.Contains("keine Werte", xLeer)
     End Sub
 
+
+
+
+    'J14: Reiter Betriebskosten füllt den kalkulatorischen Zinsansatz aus seiner Kenngröße, eine manuelle Eingabe bleibt.
+    'arp6359899 fehlt im Katalog (Quelle im Code nicht gezeigt): hier 6 % Zins auf 50 % der durchschnittlichen Buchwerte
+    <Fact>
+    Public Sub J14_Kalkulatorischer_Zinsansatz()
+        Using xTmp As New TempFolder
+            Dim xMaske = HofOeffnen(xTmp)
+            Dim xKF As New keyfigure("arp6359899", "Zinsansatz Eigenkapital", "€", "System.Double", "", Nothing, Nothing, Nothing)
+            xKF.Add_Adapter_GetValue_DerivatedValue("###ixsatra_lorrefen6109999_ixsatra###*50/100*6/100")
+            xMaske.ARP_ModuleObject.Add_KeyFigure(xKF)
+            Antworten(DialogResult.OK, Sub()
+                                           Inventar(xMaske, "1", "100000", "01.07.2010", "10")
+                                           xMaske.TabControl_Dateneingabe.SelectedTab = xMaske.TabPage_Betriebskosten
+                                       End Sub)
+            Assert.Equal("1.650,70", xMaske.TextBox_BK_2503.Text)
+            Antworten(DialogResult.OK, Sub()
+                                           xMaske.CheckBox_Zinsansatz_manuelleEingabe_Biogas_Energie.Checked = True
+                                           xMaske.TextBox_BK_2503.Text = "777"
+                                           xMaske.TabControl_Dateneingabe.SelectedTab = xMaske.TabPage_Inventar
+                                           xMaske.TabControl_Dateneingabe.SelectedTab = xMaske.TabPage_Betriebskosten
+                                       End Sub)
+            Assert.Equal("777", xMaske.TextBox_BK_2503.Text)
+            Schliessen(xMaske)
+        End Using
+    End Sub
+
+    'J15: Hinweise im Reiter Inventar: Anschaffungskosten und durchschnittlicher Buchwert im Bilanzjahr 1.7.2014-30.6.2015
+    <Fact>
+    Public Sub J15_Plausibilitaet_und_Buchwert()
+        Using xTmp As New TempFolder
+            Dim xMaske = HofOeffnen(xTmp)
+            Antworten(DialogResult.OK, Sub()
+                                           xMaske.TabControl_Dateneingabe.SelectedTab = xMaske.TabPage_Inventar
+                                           Inventar(xMaske, "1", "100000", "01.07.2010", "10")
+                                           xMaske.ToolStripButton_Inventar_Hinweis_Sichtbarkeit.PerformClick()
+                                           xMaske.ToolStripButton_Inventar_Assistent.PerformClick()
+                                           xMaske.TabControl_Dateneingabe.SelectedTab = xMaske.TabPage_Allgemein
+                                           xMaske.TabControl_Dateneingabe.SelectedTab = xMaske.TabPage_Inventar
+                                       End Sub)
+            Assert.Equal("100.000,00", xMaske.TextBox_Inventar_Hinweis_Anschaffungskosten.Text)
+            '100000 * (1 - (1461 + 1825) / 2 / 3653): Tage ab Anschaffung bis Beginn und Ende, Nutzungsdauer in Tagen
+            Assert.Equal("55.023,27", xMaske.TextBox_Inventar_Hinweis_Buchwertschaetzung_betriebsindividuell.Text)
+            Schliessen(xMaske)
+        End Using
+    End Sub
+
+    'J16: Reiter Cash-flow aus Finanzierung, Inventar und Einlagen
+    <Fact>
+    Public Sub J16_Cashflow()
+        Using xTmp As New TempFolder
+            Dim xMaske = HofOeffnen(xTmp)
+            Antworten(DialogResult.OK, Sub()
+                                           Inventar(xMaske, "1", "50000", "01.09.2014", "10")
+                                           Dim xFin = xMaske.DGV_Finanzierung
+                                           Dim xZeile = xFin.Rows(xFin.Rows.Add())
+                                           For Each xWert In {"id|1", "zins|1000", "gebuehr|100", "auszahlung|20000", "tilgung|5000"}
+                                               xZeile.Cells("DGV_Finanzierung_" & xWert.Split("|"c)(0)).Value = xWert.Split("|"c)(1)
+                                           Next
+                                           xMaske.TextBox_Ergaenzung_100001.Text = "300"
+                                           xMaske.TabControl_Dateneingabe.SelectedTab = xMaske.TabPage_extra_liquiditaet
+                                       End Sub)
+            Assert.Equal("1.100", xMaske.TextBox_cf_100003.Text)
+            Assert.Equal("50.000", xMaske.TextBox_cf_130000.Text)
+            '(Auszahlung 20000 + Einlagen 300) - (Zins und Gebühr 1100 + Tilgung 5000 + Entnahme 0)
+            Assert.Equal("14.200", xMaske.TextBox_cf_100022.Text)
+            Schliessen(xMaske)
+        End Using
+    End Sub
+
+    'J30: Kenngrößen-Maske für einen Berater (Recht 10 aus einer Schlüsseldatei): Wert aus der Datenbank, XML-Export
+    <Fact>
+    Public Sub J30_Kenngroessen_und_XML_Export()
+        Using xTmp As New TempFolder
+            Dim xMaske = HofOeffnen(xTmp, Tabelle("leistungen", "fkfarm,bezugsjahr,k1001_sum", cHof & "|2014|1000,5", cHof & "|2013|7"))
+            Dim xModul = xMaske.ARP_ModuleObject
+            Dim xFehler As String = String.Empty
+            Dim xSchluessel = ARP_Security.EncryptionTools.CreateKeyFile_DLGBJA(ARP_Security.Konstanten.mySecurityKeyFileEncoding, xFehler, xTmp.Pfad, "", xTmp.Pfad, "10", "Berater", "pw", "B1", "DE-", "20140101", "Test", "MDB")
+            Dim xBerater As New ARP_User.User
+            Assert.True(ARP_Security.EncryptionTools.Load_KeyFile_DLGBJA(xFehler, xSchluessel, xBerater, xFehler))
+            xModul.ChangeCurrentUser(xBerater)
+
+            Dim xKenngroessen As New EvdeRa.EvdeRa_00701(xModul)
+            Antworten(DialogResult.OK, Sub() xKenngroessen.Show())
+            Dim xListe = xKenngroessen.DataGridView_Kenngroessenliste
+            Dim xZeile = xListe.Rows.Cast(Of DataGridViewRow).First(Function(x) CStr(x.Cells("key").Value) = "lorrefen1001")
+            xListe.CurrentCell = xZeile.Cells("key")
+            Antworten(DialogResult.OK, Sub() xKenngroessen.Button_Berechnen.PerformClick())
+            Assert.Equal("1.000,5", xKenngroessen.TextBox_Ergebnis.Text)
+            Assert.Equal("€", xKenngroessen.Label_Ergebnis_Einheit.Text)
+
+            xZeile.Cells("DgvColumnCheckbox").Value = "-1"
+            Dim xDatei = xTmp.Datei("kenngroessen.xml")
+            Dim xMeldungen = Antworten(DialogResult.OK, Sub() xKenngroessen.Button_Export_XML_Datei.PerformClick(), xDatei)
+            Assert.Contains(xMeldungen, Function(x) x.StartsWith("Export abgeschlossen"))
+            Dim xExport As New DataSet
+            xExport.ReadXml(xDatei)
+            Assert.Equal(cHof, xExport.Tables("mandant").Rows(0)("idfarm"))
+            Dim xWert = xExport.Tables("kennwert").Rows.Cast(Of DataRow).Single()
+            Assert.Equal(cHof & "|2014|lorrefen1001|Grundvergütung|1000,5|€",
+                         String.Join("|", {"fkfarm", "bezugsjahr", "keyfigure", "bezeichnung", "wert", "einheit"}.Select(Function(x) xWert(x))))
+            xKenngroessen.Close()
+            Schliessen(xMaske)
+        End Using
+    End Sub
+
+    'Gespeicherter Vergleichswert einer Gruppe: Jahr aus dem Ende des Zeitbezugs, Bewertungsansatz, ersatzweise Standard
+    <Fact>
+    Public Sub Gespeicherter_Vergleichswert()
+        Using xTmp As New TempFolder
+            Dim xModul = Modul()
+            Dim xMdb = xTmp.Datei("LfLBJA.mdb")
+            File.Copy(Path.Combine(ExeFolder, "Daten", "LfLBJA.mdb"), xMdb)
+            Dim xDco As New ARP_Conn.DCO_access_mdb(xMdb, xModul.GetVersion_DataModel)
+            Dim xDS As New DataSet
+            xDS.Tables.Add(Tabelle("kennwert", "id,fkfarm,countfarms,fkgruppe,bezugsjahr,keyfigure,wert,bewertung", "1||3|G1|2015|kw|480,5|standard", "2||3|G1|2014|kw|1|standard", "3||3|G2|2015|kw|9|dlg"))
+            Assert.Equal(String.Empty, xDco.SaveFarm(xDS))
+            xModul.ChangeDataConnection_MDB = xDco
+            Kenngroesse(xModul, "kw", "kW", "bhkw", "leistungelektrisch", "kf_werteverrechnung_summe")
+            Dim xDetails = Details()
+            xDetails.SetTryGetDataFromDataConnbySQL = True
+            xDetails.SetOnlyUseGespeicherteVergleichswert = True
+            xDetails.SetOnlyUseGespeicherteVergleichswert_GroupKey = "G1"
+            xDetails.SetBewertungsAnsatzKey = Bewertungsansatz.Bewertungsansatz_DLG.vKey
+            Assert.Equal(480.5, xModul.GetKeyFigureValue("kw", xDetails, Constraints(2014, "F1")))
+            xDetails.SetOnlyUseGespeicherteVergleichswert_GroupKey = "G2"
+            Assert.Equal(9.0, xModul.GetKeyFigureValue("kw", xDetails, Constraints(2014, "F1")))
+            Assert.Null(xModul.GetKeyFigureValue("kw", xDetails, Constraints(2015, "F1")))
+            xDco.DisConnect()
+        End Using
+    End Sub
+
 End Class
 
 ''' <summary>Kleiner Datenbestand und Bausteine der Kenngrößen-Tests.</summary>
@@ -166,5 +299,63 @@ Friend Module KeyFigureTestDaten
         If yJahr > 0 Then xListe.AddConstraint(New keyfigureConstraint_Zeitbezug_Bezugsjahr(New Date(yJahr, 7, 1), New Date(yJahr + 1, 6, 30), "="))
         Return xListe
     End Function
+
+    Friend Const cHof As String = "DE-000000000001"
+
+    ''' <summary>Tabelle mit Textspalten, Zeilen "a|b|c".</summary>
+    Friend Function Tabelle(ByVal yName As String, ByVal ySpalten As String, ParamArray yZeilen() As String) As DataTable
+        Dim xDT As New DataTable(yName)
+        For Each xSpalte In ySpalten.Split(","c)
+            xDT.Columns.Add(xSpalte, GetType(String))
+        Next
+        For Each xZeile In yZeilen
+            xDT.Rows.Add(xZeile.Split("|"c))
+        Next
+        Return xDT
+    End Function
+
+    ''' <summary>
+    ''' Programmstart, dann Betrieb DE-000000000001 (Bilanzjahr ab 1.7.), Bezugsjahr 2014 aus einer Kopie der Datenbank mit
+    ''' "Laden MDB" öffnen: Betrieb und Jahr sind gesetzt, wie die Betriebsverwaltung sie beim Öffnen setzt, die mit OK schließt.
+    ''' </summary>
+    Friend Function HofOeffnen(ByVal yTmp As TempFolder, ParamArray yTabellen() As DataTable) As EvdeRa.EvdeRa_00001
+        Deutsch()
+        Dim xMaske As New EvdeRa.EvdeRa_00001
+        Antworten(DialogResult.OK, Sub() xMaske.Show())
+        Dim xModul = xMaske.ARP_ModuleObject
+        Dim xMdb = yTmp.Datei("LfLBJA.mdb")
+        File.Copy(Path.Combine(ExeFolder, "Daten", "LfLBJA.mdb"), xMdb)
+        Dim xDco As New ARP_Conn.DCO_access_mdb(xMdb, xModul.GetVersion_DataModel)
+        Dim xDS As New DataSet
+        xDS.Tables.Add(Tabelle("mandant", "idfarm,bilanzjahrstartdatum,bga_firma,erstinbetriebnahme", cHof & "|20140701|Biogas Hof|20100101"))
+        xDS.Tables.Add(Tabelle("bearbeitungstatus", "fkfarm,bezugsjahr", cHof & "|2014"))
+        For Each xDT In yTabellen
+            xDS.Tables.Add(xDT)
+        Next
+        Assert.Equal(String.Empty, xDco.SaveFarm(xDS))
+        Antworten(DialogResult.OK, Sub()
+                                       xModul.ChangeDataConnection_MDB = xDco
+                                       xModul.SetGV_CurrentFarmKey = cHof
+                                       xModul.SetGV_CurrentBezugsjahr = 2014
+                                       xMaske.ToolStripButton_Laden_MDB.PerformClick()
+                                   End Sub)
+        Return xMaske
+    End Function
+
+    Friend Sub Schliessen(ByVal yMaske As EvdeRa.EvdeRa_00001)
+        Dim xDco = yMaske.ARP_ModuleObject.GetDataConnection_MDB
+        Antworten(DialogResult.No, Sub() yMaske.Close())
+        xDco.DisConnect()
+    End Sub
+
+    ''' <summary>Eine Zeile im Inventar-Grid, wie der Benutzer sie eingibt.</summary>
+    Friend Sub Inventar(ByVal yMaske As EvdeRa.EvdeRa_00001, ByVal yNummer As String, ByVal yKosten As String, ByVal yDatum As String, ByVal yJahre As String)
+        Dim xGrid = yMaske.DataGridView_Inventar
+        Dim xZeile = xGrid.Rows(xGrid.Rows.Add())
+        xZeile.Cells("DataGridView_Inventar_nummer").Value = yNummer
+        xZeile.Cells("DataGridView_Inventar_anschaffungskosten").Value = yKosten
+        xZeile.Cells("DataGridView_Inventar_datum").Value = yDatum
+        xZeile.Cells("DataGridView_Inventar_afa_jahre").Value = yJahre
+    End Sub
 
 End Module
