@@ -596,8 +596,7 @@ Public Class EvdeRa_80000
             Me.ToolStripButton_InstallationAbbrechen.Enabled = False
             Me.ToolStripButton_InstallationManuellStarten.Enabled = True
 
-            DialogResult = Windows.Forms.DialogResult.OK
-            Me.Close()
+            Me.Action_Start_Application(True)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Hinweis")
         End Try
@@ -662,7 +661,7 @@ Public Class EvdeRa_80000
                     End If
                     If xPos_Slash <> -1 Then
                         'Interner Suchpfad 1: unter .install-Verzeichnis
-                        Dim xFileName = ySourceURI.AbsolutePath.Substring(xPos_Slash)
+                        Dim xFileName = Uri.UnescapeDataString(ySourceURI.AbsolutePath.Substring(xPos_Slash))
                         If System.IO.File.Exists(xCurrentDirectory & "/" & xFileName) Then
                             System.IO.File.Copy(xCurrentDirectory & "/" & xFileName, yTargetFolderFileName)
                             'prüfen ob Kopie erfolgreich war..
@@ -743,7 +742,7 @@ ErrorExit:
             Dim xStartAppl_String As String = My.Computer.FileSystem.SpecialDirectories.ProgramFiles & _
                                                   "\" & Me.GetLocal_ApplicationFolder & _
                                                   "\" & Me.GetLocal_ApplicationName
-            System.Diagnostics.Process.Start(xStartAppl_String)
+            System.Diagnostics.Process.Start(xStartAppl_String.Replace("\", IO.Path.DirectorySeparatorChar))
 
             'globales Exit-Routine aufrufen..
             Application.Exit()
