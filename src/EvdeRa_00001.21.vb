@@ -147,7 +147,7 @@ Partial Public Class EvdeRa_00001
             ' and no message is shown.
             If xPath.Length > 0 Then
                 ' Process.Start on a folder path opens that folder in the Windows shell.
-                System.Diagnostics.Process.Start(xPath)
+                ARP_Module.Standardprogramm.Oeffnen(xPath)
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Hinweis")
@@ -166,7 +166,7 @@ Partial Public Class EvdeRa_00001
             ' Process.Start throws and the message box shows the error.
             xPathDataFolder = yPathApplication & "\Daten"
             If xPathDataFolder.Length > 0 Then
-                System.Diagnostics.Process.Start(xPathDataFolder)
+                ARP_Module.Standardprogramm.Oeffnen(xPathDataFolder)
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Hinweis")
@@ -192,7 +192,7 @@ Partial Public Class EvdeRa_00001
     ''' <remarks></remarks>
     Private Sub LinkLabel_UpdateHinweis1_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs)
         Try
-            System.Diagnostics.Process.Start("http://www.anlagenbewertung.example")
+            ARP_Module.Standardprogramm.Oeffnen("http://www.anlagenbewertung.example")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Hinweis")
         End Try
@@ -243,7 +243,7 @@ Partial Public Class EvdeRa_00001
     End Sub
     Private Sub ToolStripMenuItem_Extras_Link_biogastool_de_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
-            System.Diagnostics.Process.Start("http://www.anlagenbewertung.example")
+            ARP_Module.Standardprogramm.Oeffnen("http://www.anlagenbewertung.example")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Hinweis")
         End Try

@@ -396,7 +396,7 @@ Partial Public Class EvdeRa_00007
             ' Um die Anwender zu schützen, ist das wohl jetzt unterbunden.
             Dim _MandantenFolder As String = String.Concat(System.Windows.Forms.Application.StartupPath, "\Mandanten\Mandant_", Me.xLocalFarmKey, "_", Me.TextBox_Paket_Benutzername.Text)
             If System.IO.Directory.Exists(_MandantenFolder) Then
-                Process.Start(_MandantenFolder)
+                ARP_Module.Standardprogramm.Oeffnen(_MandantenFolder)
             End If
 
 

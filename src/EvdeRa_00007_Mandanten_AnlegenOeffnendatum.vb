@@ -270,7 +270,7 @@ Partial Public Class EvdeRa_00007
                 ' exists.
                 If System.IO.Directory.Exists(zPackageFolder) Then
                     Me.ToolStripButton_MandantenOrdner_Oeffnen.Enabled = True
-                    Process.Start(zPackageFolder)
+                    ARP_Module.Standardprogramm.Oeffnen(zPackageFolder)
                 End If
             End If
 

@@ -155,7 +155,7 @@ Public Class EvdeRa_00022
         Try
             If TypeOf (sender) Is LinkLabel Then
                 CType(sender, LinkLabel).Links(CType(sender, LinkLabel).Links.IndexOf(e.Link)).Visited = True
-                System.Diagnostics.Process.Start(e.Link.LinkData.ToString())
+                ARP_Module.Standardprogramm.Oeffnen(e.Link.LinkData.ToString())
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Hinweis")

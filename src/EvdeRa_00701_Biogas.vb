@@ -478,7 +478,7 @@ Partial Public Class EvdeRa_00701
         Try
             ' Opens the address with the system's default handler. A failure, such as no
             ' registered handler, is only shown as a message.
-            System.Diagnostics.Process.Start("http://www.hlbs.de")
+            ARP_Module.Standardprogramm.Oeffnen("http://www.hlbs.de")
         Catch ex As Exception
             MsgBox(ex.Message, vbExclamation Or vbOKOnly, "Hinweis")
         End Try
