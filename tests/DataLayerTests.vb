@@ -336,4 +336,79 @@ Public Class DataLayerTests
         End Using
     End Sub
 
+    ''' <summary>Betrieb mit Daten öffnen und als .britelor exportieren (Export, oder Export inkl. Verschlüsselung);
+    ''' liefert die Datei und die Meldungen.</summary>
+    Private Shared Function Exportieren(yForm As EvdeRa.EvdeRa_00001, yBetrieb As String, yAES As Boolean, ByRef yMeldungen As List(Of String)) As String
+        If yAES Then
+            yMeldungen = Bedienen(Sub() yForm.ToolStripMenuItem_Export_Verschluesselung.PerformClick())
+        Else
+            yMeldungen = Bedienen(Sub() yForm.ToolStripSplitButton_Export.PerformButtonClick())
+        End If
+        Return Path.Combine(ExeFolder, "Daten", "BZABiogas_" & yBetrieb & "_2014" & If(yAES, "e", "") & ".britelor")
+    End Function
+
+    'J27: Export einer Betriebsdatei, unverschlüsselt und mit AES (ARP_Security.Encryption)
+    <Fact>
+    Public Sub J27_Export()
+        Dim xForm As EvdeRa.EvdeRa_00001 = Nothing
+        Dim xDCO = Start(xForm)
+        Dim xBetrieb As String = Nr(27)
+        Anlegen(xDCO, xBetrieb, "2014")
+        Assert.Empty(Oeffnen(xForm, xBetrieb, "2014"))
+        For Each xAES In {False, True}
+            Dim xM As List(Of String) = Nothing
+            Dim xDatei = Exportieren(xForm, xBetrieb, xAES, xM)
+            Try
+                Assert.Equal({"Hinweis: Daten erfolgreich in der XML-Datei gespeichert!"}, xM)
+                Assert.Equal(Not xAES, File.ReadAllText(xDatei).TrimStart.StartsWith("<"))
+                Dim xDS As New DataSet
+                xForm.ARP_ModuleObject.GetDataConnection_XML.Load_XML_File(xDS, xDatei, If(xAES, ARP_Security.EncryptionKey.myEncryption_AES, ""), XmlReadMode.Auto)
+                Assert.Equal(xBetrieb, xDS.Tables("mandant").Rows(0)("idfarm"))
+                Assert.Equal("250", xDS.Tables("bhkw").Rows(0)("leistungelektrisch").ToString)
+            Finally
+                File.Delete(xDatei)
+            End Try
+        Next
+    End Sub
+
+    'J26: Import einer Betriebsdatei (unverschlüsselt / Import verschlüsselte Datei) unter einem gewählten Betrieb und Jahr
+    <Fact>
+    Public Sub J26_Import()
+        Dim xForm As EvdeRa.EvdeRa_00001 = Nothing
+        Dim xDCO = Start(xForm)
+        Dim xQuelle As String = Nr(26), xZiel As String = Nr(28)
+        Anlegen(xDCO, xQuelle, "2014")
+        Assert.Empty(Oeffnen(xForm, xQuelle, "2014"))
+        Dim xM As List(Of String) = Nothing
+        Dim xDateien = {Exportieren(xForm, xQuelle, False, xM), Exportieren(xForm, xQuelle, True, xM)}
+        Try
+            For Each xAES In {False, True}
+                Dim xDatei = xDateien(If(xAES, 1, 0))
+                Dim xJahr As Integer = If(xAES, 2017, 2016)
+                xM = Bedienen(Sub() If xAES Then xForm.ToolStripMenuItem_Import_Spezial.PerformClick() Else xForm.ToolStripSplitButton_Import.PerformButtonClick(),
+                              Function(f)
+                                  Const yBF = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+                                  Dim xDialog = TryCast(f.GetType().GetField("owner", yBF)?.GetValue(f), FileDialog)
+                                  If xDialog IsNot Nothing Then
+                                      CType(GetType(FileDialog).GetField("fileNameComboBox", yBF).GetValue(xDialog), ComboBox).Text = xDatei
+                                      CType(GetType(FileDialog).GetField("openSaveButton", yBF).GetValue(xDialog), Button).PerformClick()
+                                      Return True
+                                  End If
+                                  If Not TypeOf f Is EvdeRa.EvdeRa_00031 Then Return False
+                                  Dim x = CType(f, EvdeRa.EvdeRa_00031)
+                                  x.ComboBox_Mandant.Text = xZiel
+                                  x.NumericUpDown_Bilanzjahr.Value = xJahr
+                                  x.Button_OK.PerformClick()
+                                  Return True
+                              End Function)
+                Assert.Equal({"Hinweis: Daten erfolgreich in der Datenbank gespeichert!"}, xM)
+                Assert.Equal("250", Tabelle(xDCO, "SELECT leistungelektrisch FROM bhkw WHERE fkfarm='" & xZiel & "' AND bezugsjahr='" & xJahr & "'").Rows(0)(0).ToString)
+                Assert.Equal(xZiel, xForm.ARP_ModuleObject.GetCurrentFarmKey)
+            Next
+        Finally
+            Array.ForEach(xDateien, AddressOf File.Delete)
+        End Try
+        Assert.Equal("Hof Alt", Tabelle(xDCO, "SELECT bga_firma FROM mandant WHERE idfarm='" & xZiel & "'").Rows(0)(0))
+    End Sub
+
 End Class
