@@ -411,4 +411,123 @@ Public Class DataLayerTests
         Assert.Equal("Hof Alt", Tabelle(xDCO, "SELECT bga_firma FROM mandant WHERE idfarm='" & xZiel & "'").Rows(0)(0))
     End Sub
 
+    'Leere Datei: DataModel_Check meldet das Fehlen, DataModel_Update legt jede Tabelle der Definitionen mit Spalten,
+    'Primärschlüssel, UNIQUE-Einschränkung (kennwert) und Zähler (personal.nummer) an und trägt die Version ein;
+    'einer älteren Datenbank fehlende Spalten werden ergänzt
+    <Fact>
+    Public Sub Datenmodell_aus_den_Tabellendefinitionen()
+        Dim xForm As EvdeRa.EvdeRa_00001 = Nothing
+        Start(xForm)
+        Dim xModul = xForm.ARP_ModuleObject
+        Dim xVersion As String = Format(xModul.GetVersion_DataModel, "yyyyMMdd")
+        Using xOrdner As New TempFolder
+            Dim xDCO As New DCO_access_mdb(xOrdner.Datei("neu.mdb"), xModul.GetVersion_DataModel)
+            Dim xMeldung As String = String.Empty
+            Assert.False(xDCO.DataModel_Check("systemparam", xVersion, xMeldung))
+            xDCO.DataModel_Update(xModul.GetDataTableDefinition, xMeldung, "Tester")
+            Assert.True(xDCO.DataModel_Check("systemparam", xVersion, xMeldung))
+            For Each xDTD In xModul.GetDataTableDefinition.Values
+                Dim xDT As New DataTable
+                xDCO.FillDataTable(xDT, "SELECT * FROM " & xDTD.Key, True)
+                Assert.Equal(xDTD.DataValueObjects.Keys.OrderBy(Function(k) k), xDT.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName).OrderBy(Function(k) k))
+                Assert.Equal(xDTD.PrimaryKeyColumnList.Split(","c).OrderBy(Function(k) k), xDT.PrimaryKey.Select(Function(c) c.ColumnName).OrderBy(Function(k) k))
+            Next
+            Dim xKennwert As String = "INSERT INTO kennwert (id, fkfarm, fkgruppe, bezugsjahr, keyfigure, countfarms, wert) VALUES ('{0}', 'DE-1', 'G1', '2014', 'kf1', '1', '5')"
+            xDCO.ExecuteNonQuery(String.Format(xKennwert, "1"))
+            Assert.ThrowsAny(Of Exception)(Sub() xDCO.ExecuteNonQuery(String.Format(xKennwert, "2")))
+            xDCO.ExecuteNonQuery("INSERT INTO personal (fkfarm, bezugsjahr, nummer) VALUES ('DE-1', '2014', '7')")
+            xDCO.ExecuteNonQuery("INSERT INTO personal (fkfarm, bezugsjahr, bezeichnung) VALUES ('DE-1', '2014', 'Neu')")
+            Assert.Equal("8", Tabelle(xDCO, "SELECT nummer FROM personal WHERE bezeichnung='Neu'").Rows(0)(0))
+
+            xDCO.ExecuteNonQuery("DELETE FROM systemparam")
+            xDCO.ExecuteNonQuery("INSERT INTO systemparam (datamodel_version) VALUES ('20110701')")
+            xDCO.ExecuteNonQuery("CREATE TABLE alt (fkfarm TEXT(255))")
+            xDCO.ExecuteNonQuery("DROP TABLE config_common")
+            xDCO.ExecuteNonQuery("CREATE TABLE config_common (fkfarm TEXT(255))")
+            xDCO.DataModel_Update(xModul.GetDataTableDefinition, xMeldung, "Tester")
+            Assert.True(Tabelle(xDCO, "SELECT * FROM config_common").Columns.Contains("workingpath_list"))
+            Assert.True(xDCO.DataModel_Check("systemparam", xVersion, xMeldung))
+            xDCO.DisConnect()
+        End Using
+    End Sub
+
+    'Jet-SQL auf SQLite: TOP n, Summen und Durchschnitte über deutsche Dezimaltexte (auch mit '/'; Zahlen bleiben Zahlen),
+    'Textvergleich ohne Groß-/Kleinschreibung, ###name###-Platzhalter mit Hochkomma
+    <Fact>
+    Public Sub Jet_SQL()
+        Dim xForm As EvdeRa.EvdeRa_00001 = Nothing
+        Dim xDCO = Start(xForm)
+        For Each xWerte In {"'1', '1.234,5', '2'", "'2', '1000,5', '4'", "'3', NULL, NULL"}
+            xDCO.ExecuteNonQuery("INSERT INTO inventar (fkfarm, bezugsjahr, nummer, anschaffungskosten, afa_jahre) VALUES ('DE-1', '2014', " & xWerte & ")")
+        Next
+        xDCO.ExecuteNonQuery("INSERT INTO bhkw (fkfarm, bezugsjahr, id, leistungelektrisch) VALUES ('DE-1', '2014', '1', 250)")
+        Assert.Equal(1, Tabelle(xDCO, "SELECT TOP 1 * FROM inventar ORDER BY nummer;").Rows.Count)
+        Dim xRow = Tabelle(xDCO, "SELECT sum(anschaffungskosten) AS s, sum(a.anschaffungskosten / a.afa_jahre) AS afa, avg(anschaffungskosten) AS m FROM inventar a WHERE fkfarm='de-1'").Rows(0)
+        Assert.Equal(2235.0, CDbl(xRow("s")), 6)
+        Assert.Equal(617.25 + 250.125, CDbl(xRow("afa")), 6)
+        Assert.Equal(1117.5, CDbl(xRow("m")), 6)
+        Assert.Equal(250.0, CDbl(Tabelle(xDCO, "SELECT avg(sq.kennwert) AS kennwert FROM (SELECT sum(leistungelektrisch) AS kennwert FROM bhkw GROUP BY fkfarm) sq").Rows(0)(0)))
+        Dim xParam As New ARP_SQL.SqlParamColl
+        xParam.Add("fkfarm", New ARP_SQL.SqlParameter("###fkfarm###", "x' OR 'a'='a"))
+        Dim xDT As New DataTable
+        xDCO.FillDataTable(xDT, "SELECT * FROM inventar WHERE fkfarm='###fkfarm###'", False, xParam)
+        Assert.Empty(xDT.Rows)
+    End Sub
+
+    'Transaktionen als Sql-Text auf der einen Verbindung; ein Fehler ohne Meldung geht an den Aufrufer, mit Meldung
+    'liefert ExecuteNonQuery 0; SaveFarm setzt bei einem Fehler alles zurück
+    <Fact>
+    Public Sub Transaktion_und_Ruecksetzen()
+        Dim xForm As EvdeRa.EvdeRa_00001 = Nothing
+        Dim xDCO = Start(xForm)
+        xDCO.ExecuteNonQuery("BEGIN TRANSACTION")
+        Assert.Equal(1L, xDCO.ExecuteNonQuery("INSERT INTO gruppe (id) VALUES ('G1')"))
+        xDCO.ExecuteNonQuery("ROLLBACK TRANSACTION")
+        xDCO.ExecuteNonQuery("BEGIN TRANSACTION")
+        xDCO.ExecuteNonQuery("INSERT INTO gruppe (id) VALUES ('G2')")
+        xDCO.ExecuteNonQuery("COMMIT TRANSACTION")
+        Assert.Equal({"G2"}, Tabelle(xDCO, "SELECT id FROM gruppe").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
+        Assert.ThrowsAny(Of Exception)(Sub() xDCO.ExecuteNonQuery("INSERT INTO gruppe (id) VALUES ('G2')"))
+        Dim xErgebnis As Long = -1
+        Assert.Single(Bedienen(Sub() xErgebnis = xDCO.ExecuteNonQuery("INSERT INTO gruppe (id) VALUES ('G2')", True)))
+        Assert.Equal(0L, xErgebnis)
+
+        Dim xBetrieb As String = Nr(40)
+        Anlegen(xDCO, xBetrieb, "2014")
+        Assert.Empty(Oeffnen(xForm, xBetrieb, "2014"))
+        Dim xModul = xForm.ARP_ModuleObject
+        Dim xBhkw = xModul.GetDataSet.Tables("bhkw")
+        xBhkw.Rows(0)("leistungelektrisch") = 999
+        xBhkw.ImportRow(xBhkw.Rows(0))
+        Dim xText As String = String.Empty, xFehler As Integer = 0
+        xDCO.SaveFarm(xModul.GetDataTableDefinition, xModul.GetDataSet, xModul.GetDataTableDefinition, xModul.GetCurrentSqlParamCollection, xText, xFehler, True)
+        Assert.Equal(1, xFehler)
+        Assert.Contains("[bhkw]", xText)
+        Assert.Equal("250", Tabelle(xDCO, "SELECT leistungelektrisch FROM bhkw WHERE fkfarm='" & xBetrieb & "'").Rows.Cast(Of DataRow).Single()(0).ToString)
+        Assert.Equal("Hof Alt", Tabelle(xDCO, "SELECT bga_firma FROM mandant WHERE idfarm='" & xBetrieb & "'").Rows(0)(0))
+    End Sub
+
+    'Gespeicherte Texte: Datum yyyyMMdd (gelesen auch dd.MM.yyyy), Uhrzeit, Wahrheitswerte "-1"/"0", Zahlen deutsch
+    <Fact>
+    Public Sub Parser_Umwandlungen()
+        Deutsch()
+        Dim xDatum As Date, xText As String = Nothing, xBool As Boolean, xZahl As Double, xGanz As Integer
+        Assert.True(ARP_Data.Parser.String_To_Date("20140701", xDatum)) : Assert.Equal(#7/1/2014#, xDatum)
+        Assert.True(ARP_Data.Parser.String_To_Date_DGVCell("01.07.2014", xDatum)) : Assert.Equal(#7/1/2014#, xDatum)
+        Assert.False(ARP_Data.Parser.String_To_Date("2014-13-45", xDatum))
+        ARP_Data.Parser.Date_To_String(#7/1/2014#, xText) : Assert.Equal("20140701", xText)
+        ARP_Data.Parser.Date_To_String_DGVCell(#7/1/2014#, xText) : Assert.Equal("01.07.2014", xText)
+        Assert.True(ARP_Data.Parser.String_To_Time("07:30", xDatum))
+        ARP_Data.Parser.Time_To_String(xDatum, xText) : Assert.Equal("07:30:00", xText)
+        For Each xFall In {"-1", "1", "True", "Wahr"}
+            Assert.True(ARP_Data.Parser.String_To_Bool(xFall, xBool)) : Assert.True(xBool)
+        Next
+        Assert.True(ARP_Data.Parser.String_To_Bool("0", xBool)) : Assert.False(xBool)
+        Assert.False(ARP_Data.Parser.String_To_Bool("ja", xBool))
+        ARP_Data.Parser.Bool_To_String(True, xText) : Assert.Equal("-1", xText)
+        Assert.True(ARP_Data.Parser.String_To_Double("1.234,5", xZahl)) : Assert.Equal(1234.5, xZahl)
+        Assert.True(ARP_Data.Parser.String_To_Integer("1.234", xGanz)) : Assert.Equal(1234, xGanz)
+        Assert.False(ARP_Data.Parser.String_To_Integer("1,5", xGanz))
+    End Sub
+
 End Class
