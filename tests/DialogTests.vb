@@ -16,7 +16,8 @@ Public Class DialogTests
             Sub()
                 For Each yForm In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal AndAlso x.Visible).ToList()
                     If TypeOf yForm Is T AndAlso yErledigt.Add(yForm) Then
-                        xEingabe(CType(yForm, T))
+                        'after this tick, so that the timer answers the boxes the confirmation opens
+                        yForm.BeginInvoke(xEingabe, yForm)
                     ElseIf TypeOf yForm Is T Then
                         yForm.DialogResult = DialogResult.Cancel
                     ElseIf TypeOf yForm.GetType().GetField("owner", yBF)?.GetValue(yForm) Is FileDialog Then
@@ -54,6 +55,23 @@ Public Class DialogTests
     Private Shared Function NeueNummer() As String
         Return "DE-" & (DateTime.Now.Ticks Mod 1000000000000L).ToString("000000000000")
     End Function
+
+    ''' <summary>Runs xAktion as an adviser (right 10) read from a key file that the program's own code writes in a temp folder.</summary>
+    Private Shared Sub AlsBerater(xModul As EvdeRa.ARP_Module.ARP_Module, xName As String, xAktion As Action)
+        Using xOrdner As New TempFolder
+            Dim xFehler As String = String.Empty
+            Dim xDatei As String = EvdeRa.ARP_Security.EncryptionTools.CreateKeyFile_DLGBJA(EvdeRa.ARP_Security.Konstanten.mySecurityKeyFileEncoding, xFehler, xOrdner.Pfad, String.Empty, xOrdner.Pfad,
+                                                                                           "10", xName, "pw", "B1", "DE-", "01.01.2015", "Test", New EvdeRa.ARP_User.User().GetDataConn_ListOfAllowed)
+            Dim xBerater As New EvdeRa.ARP_User.User
+            Assert.True(EvdeRa.ARP_Security.EncryptionTools.Load_KeyFile_DLGBJA(xFehler, xDatei, xBerater, String.Empty), xFehler)
+            xModul.ChangeCurrentUser(xBerater)
+        End Using
+        Try
+            xAktion()
+        Finally
+            xModul.ChangeCurrentUser(New EvdeRa.ARP_User.User)
+        End Try
+    End Sub
 
     'J6: "Neuen Betrieb anfügen" in der Betriebsverwaltung fragt die Nummer ab, legt die Zeile an und speichert mandant und bearbeitungstatus
     <Fact>
@@ -104,6 +122,150 @@ Public Class DialogTests
         Using xHilfe As New EvdeRa.EvdeRa_00008("7", xListe)
             Assert.Equal("Zur Hilfe-ID '7' ist kein Hilfetext vorhanden.", xHilfe.TextBox_Hilfe.Text)
         End Using
+    End Sub
+
+    'J23: Inventar > Import liest eine CSV-Datei (Spaltenköpfe: Überschrift, Schlüssel oder Synonym) in die Tabelle inventar
+    'und zeigt sie; fehlt eine Pflichtspalte, meldet der Dialog sie und übernimmt nichts
+    <Fact>
+    Public Sub J23_Inventar_aus_Datei_importieren()
+        Dim xForm = Hauptmaske()
+        Using xOrdner As New TempFolder
+            Dim xGut As String = xOrdner.Datei("inventar.csv")
+            Dim xOhneDatum As String = xOrdner.Datei("ohne_datum.csv")
+            File.WriteAllText(xGut, "Bezeichnung;Anschaffungskosten [EUR];Inventarisiert am;notiz;unbekannt" & vbCrLf & "Rührwerk;12500,5;01.03.2014;neu;x" & vbCrLf & "BHKW-Modul;80000;15.06.2014;;" & vbCrLf, Text.Encoding.Default)
+            File.WriteAllText(xOhneDatum, "Name;anschaffungskosten" & vbCrLf & "Pumpe;900" & vbCrLf, Text.Encoding.Default)
+            Dim xMeldung As String = Nothing
+            Dim xImport = Sub(xDatei As String) Mit(Of EvdeRa.ARP_Import_00001)(Sub(d)
+                                                                                     d.TextBox_Datei.Text = xDatei
+                                                                                     d.Button_Import.PerformClick()
+                                                                                     xMeldung = d.Label_Hinweis.Text
+                                                                                 End Sub, Sub() xForm.ToolStripButton_Inventar_Import.PerformClick(), DialogResult.No)
+            xImport(xOhneDatum)
+            Assert.Equal("In der Datei fehlt die Pflichtspalte: Inventarisiert am", xMeldung)
+            Assert.Empty(xForm.ARP_ModuleObject.GetDataSet.Tables("inventar").Select("bezeichnung='Pumpe'"))
+            xImport(xGut)
+            Dim xInventar As DataTable = xForm.ARP_ModuleObject.GetDataSet.Tables("inventar")
+            Dim xZeile As DataRow = xInventar.Select("bezeichnung='Rührwerk'").Single
+            Assert.Equal({"12500,5", "20140301", "neu"}, {xZeile("anschaffungskosten"), xZeile("datum"), xZeile("anmerkung")})
+            Assert.Single(xInventar.Select("bezeichnung='BHKW-Modul'"))
+            Assert.Same(xForm.TabPage_Inventar, xForm.TabControl_Dateneingabe.SelectedTab)
+            Assert.Contains("BHKW-Modul", xForm.DataGridView_Inventar.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("DataGridView_Inventar_bezeichnung").Value)))
+        End Using
+    End Sub
+
+    'Importregeln von inventar: eine Zeile wie eine vorhandene (eindeutige Spalten Bezeichnung und Anschaffungskosten), mit
+    'ungültiger Zahl oder ohne Pflichtwert bleibt aus; die laufende Nummer setzt fort
+    <Fact>
+    Public Sub Import_Regeln()
+        Dim xDTD = Hauptmaske().ARP_ModuleObject.GetDataTableDefinition("inventar")
+        Dim xDS As New DataSet
+        EvdeRa.ARP_Data.functions.Add_DataTable(Hauptmaske().ARP_ModuleObject.GetDataTableDefinition, "inventar", xDS)
+        Dim xZiel As DataTable = xDS.Tables("inventar")
+        Dim xVorhanden As DataRow = xZiel.NewRow
+        xVorhanden("nummer") = "4" : xVorhanden("bezeichnung") = "Pumpe" : xVorhanden("anschaffungskosten") = "900"
+        xZiel.Rows.Add(xVorhanden)
+        Using xOrdner As New TempFolder
+            File.WriteAllText(xOrdner.Datei("i.csv"), "Kurzname;Anschaffungskosten [EUR];datum" & vbCrLf & "Pumpe;900;01.01.2014" & vbCrLf & "Silo;abc;01.01.2014" & vbCrLf &
+                              ";100;01.01.2014" & vbCrLf & "Silo;5000;01.02.2014" & vbCrLf & "Silo;5000;01.02.2014" & vbCrLf, Text.Encoding.Default)
+            Dim xFehler As String = String.Empty
+            Dim xGelesen As DataTable = xDTD.FileImportObject.ReadFile(xOrdner.Datei("i.csv"), ";"c, xFehler)
+            Assert.Equal(1, xDTD.FileImportObject.ImportRows(xGelesen, xDTD, xZiel, xFehler))
+            Assert.Equal("Zeile 2: bereits vorhanden" & vbNewLine & "Zeile 3: 'abc' ist kein gültiger Wert für Anschaffungskosten [EUR]" & vbNewLine &
+                         "Zeile 4: ohne Bezeichnung" & vbNewLine & "Zeile 6: bereits vorhanden" & vbNewLine, xFehler)
+        End Using
+        Assert.Equal({"5", "Silo", "5000", "20140201"}, {"nummer", "bezeichnung", "anschaffungskosten", "datum"}.Select(Function(c) xZiel.Rows(1)(c).ToString))
+    End Sub
+
+    'J26: Import einer Betriebsdatei (*.britelor) unter einer anderen Betriebsnummer und einem anderen Jahr in die Datenbank
+    <Fact>
+    Public Sub J26_Betriebsdatei_unter_anderer_Nummer_importieren()
+        Dim xForm = Hauptmaske()
+        Dim xModul = xForm.ARP_ModuleObject
+        Dim xAlt As String = NeueNummer()
+        Dim xNeu As String = "DE-9" & xAlt.Substring(4)
+        Dim xDS As New DataSet(xModul.GetDataSet.DataSetName)
+        EvdeRa.ARP_Data.functions.Add_DataTable(xModul.GetDataTableDefinition, "mandant", xDS)
+        EvdeRa.ARP_Data.functions.Add_DataTable(xModul.GetDataTableDefinition, "inventar", xDS)
+        Dim xZeile As DataRow = xDS.Tables("mandant").NewRow
+        xZeile("idfarm") = xAlt : xZeile("bilanzjahrstartdatum") = "20140101" : xZeile("bga_firma") = "Biogas Alt GmbH"
+        xDS.Tables("mandant").Rows.Add(xZeile)
+        xZeile = xDS.Tables("inventar").NewRow
+        xZeile("fkfarm") = xAlt : xZeile("bezugsjahr") = "2014" : xZeile("nummer") = "1" : xZeile("bezeichnung") = "Gärrestlager" : xZeile("anschaffungskosten") = "1000" : xZeile("datum") = "20140101"
+        xDS.Tables("inventar").Rows.Add(xZeile)
+        Using xOrdner As New TempFolder
+            Dim xDatei As String = xModul.GetDataConnection_XML.SaveFarm(xDS, xOrdner.Datei("betrieb.britelor"), xModul.GetDefaultDataFileEncryption)
+            Dim xAngebot As String = Nothing
+            Dim xMeldungen = Mit(Of EvdeRa.EvdeRa_00031)(Sub(d)
+                                                              xAngebot = d.ComboBox_Mandant.Text & " " & d.NumericUpDown_Bilanzjahr.Value.ToString
+                                                              d.ComboBox_Mandant.Text = xNeu
+                                                              d.NumericUpDown_Bilanzjahr.Value = 2012
+                                                              d.Button_OK.PerformClick()
+                                                          End Sub, Sub() xForm.ToolStripSplitButton_Import.PerformButtonClick(), DialogResult.OK, xDatei)
+            Assert.Equal(xAlt & " 2014", xAngebot)
+            Assert.Contains("Hinweis: Daten erfolgreich in der Datenbank gespeichert!", xMeldungen)
+        End Using
+        Assert.Equal({xNeu, "2012"}, {xModul.GetCurrentFarmKey, xModul.GetGV_CurrentBezugsjahr.ToString})
+        Assert.Equal("Biogas Alt GmbH", Skalar(xModul, "SELECT bga_firma FROM mandant WHERE idfarm='" & xNeu & "'"))
+        Assert.Equal("Gärrestlager", Skalar(xModul, "SELECT bezeichnung FROM inventar WHERE fkfarm='" & xNeu & "' AND bezugsjahr='2012'"))
+    End Sub
+
+    'J31: Betriebsvergleich > Gespeicherte Vergleichswerte > Import legt aus einer Kennwert-Datei je Gruppe/Jahr eine
+    'Vergleichswertgruppe (grouptype_import) an und speichert ihre Werte
+    <Fact>
+    Public Sub J31_Vergleichswerte_importieren()
+        Dim xModul = Hauptmaske().ARP_ModuleObject
+        Dim xName As String = "J31 " & DateTime.Now.Ticks.ToString
+        Dim xDS As New DataSet(xModul.GetKey)
+        With xDS.Tables.Add("kennwert")
+            For Each xSpalte In {"fkgruppe", "bezugsjahr", "keyfigure", "wert", "bewertung", "countfarms"}
+                .Columns.Add(xSpalte)
+            Next
+            .Rows.Add("G7", "0", "lorrefen1001", "12,5", "standard", "3")
+            .Rows.Add("G7", "0", "lorrefen1002", "4", "standard", "3")
+        End With
+        AlsBerater(xModul, "Berater J31",
+            Sub()
+                Using xOrdner As New TempFolder, xVergleich As New EvdeRa.EvdeRa_00023(xModul)
+                    xDS.WriteXml(xOrdner.Datei("kennwerte.xml"))
+                    Antworten(DialogResult.OK, Sub() xVergleich.Show())
+                    Dim xListe As String = Nothing
+                    Dim xMeldungen = Mit(Of EvdeRa.EvdeRa_00036)(Sub(d)
+                                                                      xListe = String.Join(",", d.CheckedListBox_Kombinationen.CheckedItems.Cast(Of String))
+                                                                      d.TextBox_Bezeichnung.Text = xName
+                                                                      d.Button_Import.PerformClick()
+                                                                  End Sub, Sub() xVergleich.ToolStripButton_Vergleichswerte_Import.PerformClick(), DialogResult.OK, xOrdner.Datei("kennwerte.xml"))
+                    Assert.Equal("G7 / 0", xListe)
+                    Assert.Equal({"Hinweis: Die Vergleichswerte wurden erfolgreich gespeichert!"}, xMeldungen)
+                End Using
+            End Sub)
+        Dim xGruppe As String = Skalar(xModul, "SELECT id FROM gruppe WHERE bezeichnung='" & xName & " [G7 / 0]' AND grouptype='grouptype_import' AND sys_insertuser='Berater J31'")
+        Dim xWerte As New DataTable
+        xModul.GetDataConnection_MDB.FillDataTable(xWerte, "SELECT keyfigure, wert, bezugsjahr FROM kennwert WHERE fkgruppe='" & xGruppe & "' ORDER BY keyfigure", False)
+        Assert.Equal({"lorrefen1001|12,5|0", "lorrefen1002|4|0"}, xWerte.Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)))
+    End Sub
+
+    'J32: Extras > Ihre Beraterdetails zeigt die vom angemeldeten Berater bearbeiteten Betriebsjahre und seine Gruppen
+    <Fact>
+    Public Sub J32_Beraterdetails()
+        Dim xForm = Hauptmaske()
+        Dim xModul = xForm.ARP_ModuleObject
+        Dim xBerater As String = "Berater " & DateTime.Now.Ticks.ToString
+        Dim xNummer As String = NeueNummer()
+        xModul.GetDataConnection_MDB.ExecuteNonQuery("INSERT INTO mandant (idfarm, bga_firma) VALUES ('" & xNummer & "', 'Biogas Nord')")
+        xModul.GetDataConnection_MDB.ExecuteNonQuery("INSERT INTO bearbeitungstatus (fkfarm, bezugsjahr, sys_update_user) VALUES ('" & xNummer & "', '2014', '" & xBerater & "')")
+        Dim xZeilen As New List(Of String)
+        AlsBerater(xModul, xBerater,
+            Sub()
+                Dim xGruppe As String = xModul.GetGroup_AddNewGroup("Gruppe Nord", "grouptype_individuell")
+                Mit(Of EvdeRa.EvdeRa_00017)(Sub(d)
+                                                 xZeilen.Add(d.Label_Benutzer.Text)
+                                                 For Each xGrid In {d.DataGridView_Betriebsjahre, d.DataGridView_Gruppen}
+                                                     xZeilen.AddRange(xGrid.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell).Take(3).Select(Function(c) c.FormattedValue))))
+                                                 Next
+                                                 d.Button_Schliessen.PerformClick()
+                                             End Sub, Sub() GetType(EvdeRa.EvdeRa_00001).GetMethod("Eventhandler_ToolStripButton_Berater_Click", yBF).Invoke(xForm, {Nothing, EventArgs.Empty}))
+                Assert.Equal({"Benutzer: " & xBerater, xNummer & "|Biogas Nord|2014", xGruppe & "|Gruppe Nord|grouptype_individuell"}, xZeilen)
+            End Sub)
     End Sub
 
 End Class

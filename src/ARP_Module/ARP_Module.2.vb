@@ -804,7 +804,7 @@ Partial Friend MustInherit Class ARP_Module
 
             ' Each single quote in user text is doubled so that the value stays inside its SQL
             ' string literal, for example O'Neil becomes O''Neil.
-            xSQL_insert = xSQL_insert & " VALUES ('" & xIdStr & "', '" & Replace(yDefaultGroupName, "'", "''") & "'"
+            xSQL_insert = xSQL_insert & " VALUES ('" & xMaxID.ToString & "', '" & Replace(yDefaultGroupName, "'", "''") & "'"
             If yGroupRegion.Length > 0 Then
                 xSQL_insert = xSQL_insert & ", '" & Replace(yGroupRegion, "'", "''") & "'"
             End If
