@@ -90,6 +90,27 @@ Public Class DialogTests
         Assert.Equal((Now.Year - 1).ToString, Skalar(xModul, "SELECT bezugsjahr FROM bearbeitungstatus WHERE fkfarm='" & xNummer & "'"))
     End Sub
 
+    'EvdeRa_00027 nimmt nur eine Nummer der verlangten Länge an, die mit der Einschränkung beginnt und noch nicht vergeben ist;
+    'als Einschränkung (viertes Argument True) darf sie kürzer sein
+    <Fact>
+    Public Sub Betriebsnummer_Regeln()
+        Deutsch()
+        Dim xVergeben As New SortedList(Of String, String) From {{"DE-091234567890", ""}}
+        Dim xPruefen = Function(xKuerzer As Boolean, xEingabe As String) As String
+                           Using d As New EvdeRa.EvdeRa_00027(15, "DE-09", xVergeben, xKuerzer)
+                               d.Show()
+                               d.TextBox_Betriebsnummer.Text = xEingabe
+                               d.Button_OK.PerformClick()
+                               Return If(d.DialogResult = DialogResult.OK, "OK " & d.GetNewKey, d.Label_Hinweis.Text)
+                           End Using
+                       End Function
+        Assert.Equal("Die Nummer muss genau 15 Zeichen lang sein.", xPruefen(False, "DE-0912"))
+        Assert.Equal("Die Nummer muss mit 'DE-09' beginnen.", xPruefen(False, "DE-081234567890"))
+        Assert.Equal("Die Nummer 'DE-091234567890' ist bereits vergeben.", xPruefen(False, "DE-091234567890"))
+        Assert.Equal("OK DE-091234567891", xPruefen(False, " DE-091234567891 "))
+        Assert.Equal("OK DE-0912", xPruefen(True, "DE-0912"))
+    End Sub
+
     'J17: F1 in einem Eingabefeld zeigt den Hilfetext seiner Hilfe-ID aus der Hilfeliste, Extras > Hilfe-Assistent den zu "0";
     'eine ID ohne Eintrag sagt, dass es keinen Hilfetext gibt. Die Hilfeliste (AES wie ausgeliefert) trägt dafür zwei Einträge.
     <Fact>
@@ -266,6 +287,43 @@ Public Class DialogTests
                                              End Sub, Sub() GetType(EvdeRa.EvdeRa_00001).GetMethod("Eventhandler_ToolStripButton_Berater_Click", yBF).Invoke(xForm, {Nothing, EventArgs.Empty}))
                 Assert.Equal({"Benutzer: " & xBerater, xNummer & "|Biogas Nord|2014", xGruppe & "|Gruppe Nord|grouptype_individuell"}, xZeilen)
             End Sub)
+    End Sub
+
+    'Betriebsfilter (Schaltfläche in EvdeRa_00023, ausgeblendet): ein Kriterium "Kennzahl = Wert" im Bezugsjahr findet den Betrieb mit
+    'diesem Wert; der Aufrufer meldet die Zahl der Betriebe
+    <Fact>
+    Public Sub Betriebsfilter()
+        Dim xModul = Hauptmaske().ARP_ModuleObject
+        Dim xNummer As String = NeueNummer()
+        Dim xWert As String = "4711," & (DateTime.Now.Ticks Mod 1000).ToString
+        xModul.GetDataConnection_MDB.ExecuteNonQuery("INSERT INTO mandant (idfarm, bilanzjahrstartdatum) VALUES ('" & xNummer & "', '20140101')")
+        xModul.GetDataConnection_MDB.ExecuteNonQuery("INSERT INTO leistungen (fkfarm, bezugsjahr, k1001_sum) VALUES ('" & xNummer & "', '2014', '" & xWert & "')")
+        Dim xBewertung = xModul.GetKeyFigure("lorrefen1001").GetAdapterBewertung
+        xBewertung.SetFilterKriterium_ist = True
+        Dim xKriterien As String = Nothing
+        Try
+            AlsBerater(xModul, "Berater Filter",
+                Sub()
+                    Using xVergleich As New EvdeRa.EvdeRa_00023(xModul)
+                        Antworten(DialogResult.OK, Sub() xVergleich.Show())
+                        Dim xMeldungen = Mit(Of EvdeRa.ARP_KeyFigure_GUI_00001)(Sub(d)
+                                                                                     d.ComboBox_Kennzahl.SelectedIndex = 1
+                                                                                     d.ComboBox_Operator.SelectedItem = "="
+                                                                                     d.TextBox_Wert.Text = xWert
+                                                                                     d.NumericUpDown_JahrVon.Value = 2014
+                                                                                     d.NumericUpDown_JahrBis.Value = 2014
+                                                                                     d.Button_Hinzufuegen.PerformClick()
+                                                                                     xKriterien = String.Join(";", d.ListBox_Kriterien.Items.Cast(Of String))
+                                                                                     d.Button_Anwenden.PerformClick()
+                                                                                 End Sub, Sub() GetType(EvdeRa.EvdeRa_00023).GetMethod("Eventhandler_Button_Gruppe_Betriebsfilter_Anwenden_Click", yBF).Invoke(xVergleich, {Nothing, EventArgs.Empty}), DialogResult.No)
+                        Assert.StartsWith("Filterauswahl übernehmen?: Der Filter hat 1 Betrieb(e) ausgewählt.", xMeldungen(0))
+                    End Using
+                End Sub)
+        Finally
+            xBewertung.SetFilterKriterium_ist = False
+        End Try
+        Assert.StartsWith("[lorrefen1001] ", xKriterien)
+        Assert.EndsWith(" = " & xWert & " (2014-2014)", xKriterien)
     End Sub
 
 End Class
