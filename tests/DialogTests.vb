@@ -51,6 +51,22 @@ Public Class DialogTests
         Return CStr(xModul.GetDataConnection_MDB.ExecuteScalar(xSql))
     End Function
 
+    ''' <summary>Deletes what a test wrote to the shared database: the rows of the farms xBetriebe in every table with a farm column,
+    ''' and the groups that xGruppen selects, with their values and farm assignments.</summary>
+    Private Shared Sub Entfernen(xModul As EvdeRa.ARP_Module.ARP_Module, xBetriebe As String(), Optional xGruppen As String = Nothing)
+        Dim xDCO = xModul.GetDataConnection_MDB
+        If xGruppen IsNot Nothing Then
+            For Each xTabelle In {"kennwert", "gruppenzuordnung"}
+                xDCO.ExecuteNonQuery("DELETE FROM " & xTabelle & " WHERE fkgruppe IN (" & xGruppen & ")")
+            Next
+            xDCO.ExecuteNonQuery("DELETE FROM gruppe WHERE id IN (" & xGruppen & ")")
+        End If
+        For Each xDTD In xModul.GetDataTableDefinition.Values
+            Dim xSpalte As String = If(xDTD.Key = "mandant", "idfarm", "fkfarm")
+            If xDTD.DataValueObjects.ContainsKey(xSpalte) Then xDCO.ExecuteNonQuery("DELETE FROM " & xDTD.Key & " WHERE " & xSpalte & " IN ('" & String.Join("','", xBetriebe) & "')")
+        Next
+    End Sub
+
     ''' <summary>A new farm number "DE-" + 12 digits.</summary>
     Private Shared Function NeueNummer() As String
         Return "DE-" & (DateTime.Now.Ticks Mod 1000000000000L).ToString("000000000000")
@@ -78,16 +94,20 @@ Public Class DialogTests
     Public Sub J6_Betrieb_anlegen()
         Dim xModul = Hauptmaske().ARP_ModuleObject
         Dim xNummer As String = NeueNummer()
-        Using xVerwaltung As New EvdeRa.EvdeRa_00007(xModul)
-            Antworten(DialogResult.OK, Sub() xVerwaltung.Show())
-            Mit(Of EvdeRa.EvdeRa_00027)(Sub(d)
-                                             d.TextBox_Betriebsnummer.Text = xNummer
-                                             d.Button_OK.PerformClick()
-                                         End Sub, Sub() xVerwaltung.ToolStripButton_MandantAnfuegen.PerformClick())
-            Assert.Contains(xNummer, xVerwaltung.DataGridView_Mandanten.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("idfarm").Value)))
-        End Using
-        Assert.Equal((Now.Year - 1).ToString & "0101", Skalar(xModul, "SELECT bilanzjahrstartdatum FROM mandant WHERE idfarm='" & xNummer & "'"))
-        Assert.Equal((Now.Year - 1).ToString, Skalar(xModul, "SELECT bezugsjahr FROM bearbeitungstatus WHERE fkfarm='" & xNummer & "'"))
+        Try
+            Using xVerwaltung As New EvdeRa.EvdeRa_00007(xModul)
+                Antworten(DialogResult.OK, Sub() xVerwaltung.Show())
+                Mit(Of EvdeRa.EvdeRa_00027)(Sub(d)
+                                                 d.TextBox_Betriebsnummer.Text = xNummer
+                                                 d.Button_OK.PerformClick()
+                                             End Sub, Sub() xVerwaltung.ToolStripButton_MandantAnfuegen.PerformClick())
+                Assert.Contains(xNummer, xVerwaltung.DataGridView_Mandanten.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("idfarm").Value)))
+            End Using
+            Assert.Equal((Now.Year - 1).ToString & "0101", Skalar(xModul, "SELECT bilanzjahrstartdatum FROM mandant WHERE idfarm='" & xNummer & "'"))
+            Assert.Equal((Now.Year - 1).ToString, Skalar(xModul, "SELECT bezugsjahr FROM bearbeitungstatus WHERE fkfarm='" & xNummer & "'"))
+        Finally
+            Entfernen(xModul, {xNummer})
+        End Try
     End Sub
 
     'EvdeRa_00027 nimmt nur eine Nummer der verlangten Länge an, die mit der Einschränkung beginnt und noch nicht vergeben ist;
@@ -204,30 +224,34 @@ Public Class DialogTests
         Dim xModul = xForm.ARP_ModuleObject
         Dim xAlt As String = NeueNummer()
         Dim xNeu As String = "DE-9" & xAlt.Substring(4)
-        Dim xDS As New DataSet(xModul.GetDataSet.DataSetName)
-        EvdeRa.ARP_Data.functions.Add_DataTable(xModul.GetDataTableDefinition, "mandant", xDS)
-        EvdeRa.ARP_Data.functions.Add_DataTable(xModul.GetDataTableDefinition, "inventar", xDS)
-        Dim xZeile As DataRow = xDS.Tables("mandant").NewRow
-        xZeile("idfarm") = xAlt : xZeile("bilanzjahrstartdatum") = "20140101" : xZeile("bga_firma") = "Biogas Alt GmbH"
-        xDS.Tables("mandant").Rows.Add(xZeile)
-        xZeile = xDS.Tables("inventar").NewRow
-        xZeile("fkfarm") = xAlt : xZeile("bezugsjahr") = "2014" : xZeile("nummer") = "1" : xZeile("bezeichnung") = "Gärrestlager" : xZeile("anschaffungskosten") = "1000" : xZeile("datum") = "20140101"
-        xDS.Tables("inventar").Rows.Add(xZeile)
-        Using xOrdner As New TempFolder
-            Dim xDatei As String = xModul.GetDataConnection_XML.SaveFarm(xDS, xOrdner.Datei("betrieb.britelor"), xModul.GetDefaultDataFileEncryption)
-            Dim xAngebot As String = Nothing
-            Dim xMeldungen = Mit(Of EvdeRa.EvdeRa_00031)(Sub(d)
-                                                              xAngebot = d.ComboBox_Mandant.Text & " " & d.NumericUpDown_Bilanzjahr.Value.ToString
-                                                              d.ComboBox_Mandant.Text = xNeu
-                                                              d.NumericUpDown_Bilanzjahr.Value = 2012
-                                                              d.Button_OK.PerformClick()
-                                                          End Sub, Sub() xForm.ToolStripSplitButton_Import.PerformButtonClick(), DialogResult.OK, xDatei)
-            Assert.Equal(xAlt & " 2014", xAngebot)
-            Assert.Contains("Hinweis: Daten erfolgreich in der Datenbank gespeichert!", xMeldungen)
-        End Using
-        Assert.Equal({xNeu, "2012"}, {xModul.GetCurrentFarmKey, xModul.GetGV_CurrentBezugsjahr.ToString})
-        Assert.Equal("Biogas Alt GmbH", Skalar(xModul, "SELECT bga_firma FROM mandant WHERE idfarm='" & xNeu & "'"))
-        Assert.Equal("Gärrestlager", Skalar(xModul, "SELECT bezeichnung FROM inventar WHERE fkfarm='" & xNeu & "' AND bezugsjahr='2012'"))
+        Try
+            Dim xDS As New DataSet(xModul.GetDataSet.DataSetName)
+            EvdeRa.ARP_Data.functions.Add_DataTable(xModul.GetDataTableDefinition, "mandant", xDS)
+            EvdeRa.ARP_Data.functions.Add_DataTable(xModul.GetDataTableDefinition, "inventar", xDS)
+            Dim xZeile As DataRow = xDS.Tables("mandant").NewRow
+            xZeile("idfarm") = xAlt : xZeile("bilanzjahrstartdatum") = "20140101" : xZeile("bga_firma") = "Biogas Alt GmbH"
+            xDS.Tables("mandant").Rows.Add(xZeile)
+            xZeile = xDS.Tables("inventar").NewRow
+            xZeile("fkfarm") = xAlt : xZeile("bezugsjahr") = "2014" : xZeile("nummer") = "1" : xZeile("bezeichnung") = "Gärrestlager" : xZeile("anschaffungskosten") = "1000" : xZeile("datum") = "20140101"
+            xDS.Tables("inventar").Rows.Add(xZeile)
+            Using xOrdner As New TempFolder
+                Dim xDatei As String = xModul.GetDataConnection_XML.SaveFarm(xDS, xOrdner.Datei("betrieb.britelor"), xModul.GetDefaultDataFileEncryption)
+                Dim xAngebot As String = Nothing
+                Dim xMeldungen = Mit(Of EvdeRa.EvdeRa_00031)(Sub(d)
+                                                                  xAngebot = d.ComboBox_Mandant.Text & " " & d.NumericUpDown_Bilanzjahr.Value.ToString
+                                                                  d.ComboBox_Mandant.Text = xNeu
+                                                                  d.NumericUpDown_Bilanzjahr.Value = 2012
+                                                                  d.Button_OK.PerformClick()
+                                                              End Sub, Sub() xForm.ToolStripSplitButton_Import.PerformButtonClick(), DialogResult.OK, xDatei)
+                Assert.Equal(xAlt & " 2014", xAngebot)
+                Assert.Contains("Hinweis: Daten erfolgreich in der Datenbank gespeichert!", xMeldungen)
+            End Using
+            Assert.Equal({xNeu, "2012"}, {xModul.GetCurrentFarmKey, xModul.GetGV_CurrentBezugsjahr.ToString})
+            Assert.Equal("Biogas Alt GmbH", Skalar(xModul, "SELECT bga_firma FROM mandant WHERE idfarm='" & xNeu & "'"))
+            Assert.Equal("Gärrestlager", Skalar(xModul, "SELECT bezeichnung FROM inventar WHERE fkfarm='" & xNeu & "' AND bezugsjahr='2012'"))
+        Finally
+            Entfernen(xModul, {xAlt, xNeu})
+        End Try
     End Sub
 
     'J31: Betriebsvergleich > Gespeicherte Vergleichswerte > Import legt aus einer Kennwert-Datei je Gruppe/Jahr eine
@@ -236,33 +260,37 @@ Public Class DialogTests
     Public Sub J31_Vergleichswerte_importieren()
         Dim xModul = Hauptmaske().ARP_ModuleObject
         Dim xName As String = "J31 " & DateTime.Now.Ticks.ToString
-        Dim xDS As New DataSet(xModul.GetKey)
-        With xDS.Tables.Add("kennwert")
-            For Each xSpalte In {"fkgruppe", "bezugsjahr", "keyfigure", "wert", "bewertung", "countfarms"}
-                .Columns.Add(xSpalte)
-            Next
-            .Rows.Add("G7", "0", "lorrefen1001", "12,5", "standard", "3")
-            .Rows.Add("G7", "0", "lorrefen1002", "4", "standard", "3")
-        End With
-        AlsBerater(xModul, "Berater J31",
-            Sub()
-                Using xOrdner As New TempFolder, xVergleich As New EvdeRa.EvdeRa_00023(xModul)
-                    xDS.WriteXml(xOrdner.Datei("kennwerte.xml"))
-                    Antworten(DialogResult.OK, Sub() xVergleich.Show())
-                    Dim xListe As String = Nothing
-                    Dim xMeldungen = Mit(Of EvdeRa.EvdeRa_00036)(Sub(d)
-                                                                      xListe = String.Join(",", d.CheckedListBox_Kombinationen.CheckedItems.Cast(Of String))
-                                                                      d.TextBox_Bezeichnung.Text = xName
-                                                                      d.Button_Import.PerformClick()
-                                                                  End Sub, Sub() xVergleich.ToolStripButton_Vergleichswerte_Import.PerformClick(), DialogResult.OK, xOrdner.Datei("kennwerte.xml"))
-                    Assert.Equal("G7 / 0", xListe)
-                    Assert.Equal({"Hinweis: Die Vergleichswerte wurden erfolgreich gespeichert!"}, xMeldungen)
-                End Using
-            End Sub)
-        Dim xGruppe As String = Skalar(xModul, "SELECT id FROM gruppe WHERE bezeichnung='" & xName & " [G7 / 0]' AND grouptype='grouptype_import' AND sys_insertuser='Berater J31'")
-        Dim xWerte As New DataTable
-        xModul.GetDataConnection_MDB.FillDataTable(xWerte, "SELECT keyfigure, wert, bezugsjahr FROM kennwert WHERE fkgruppe='" & xGruppe & "' ORDER BY keyfigure", False)
-        Assert.Equal({"lorrefen1001|12,5|0", "lorrefen1002|4|0"}, xWerte.Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)))
+        Try
+            Dim xDS As New DataSet(xModul.GetKey)
+            With xDS.Tables.Add("kennwert")
+                For Each xSpalte In {"fkgruppe", "bezugsjahr", "keyfigure", "wert", "bewertung", "countfarms"}
+                    .Columns.Add(xSpalte)
+                Next
+                .Rows.Add("G7", "0", "lorrefen1001", "12,5", "standard", "3")
+                .Rows.Add("G7", "0", "lorrefen1002", "4", "standard", "3")
+            End With
+            AlsBerater(xModul, "Berater J31",
+                Sub()
+                    Using xOrdner As New TempFolder, xVergleich As New EvdeRa.EvdeRa_00023(xModul)
+                        xDS.WriteXml(xOrdner.Datei("kennwerte.xml"))
+                        Antworten(DialogResult.OK, Sub() xVergleich.Show())
+                        Dim xListe As String = Nothing
+                        Dim xMeldungen = Mit(Of EvdeRa.EvdeRa_00036)(Sub(d)
+                                                                          xListe = String.Join(",", d.CheckedListBox_Kombinationen.CheckedItems.Cast(Of String))
+                                                                          d.TextBox_Bezeichnung.Text = xName
+                                                                          d.Button_Import.PerformClick()
+                                                                      End Sub, Sub() xVergleich.ToolStripButton_Vergleichswerte_Import.PerformClick(), DialogResult.OK, xOrdner.Datei("kennwerte.xml"))
+                        Assert.Equal("G7 / 0", xListe)
+                        Assert.Equal({"Hinweis: Die Vergleichswerte wurden erfolgreich gespeichert!"}, xMeldungen)
+                    End Using
+                End Sub)
+            Dim xGruppe As String = Skalar(xModul, "SELECT id FROM gruppe WHERE bezeichnung='" & xName & " [G7 / 0]' AND grouptype='grouptype_import' AND sys_insertuser='Berater J31'")
+            Dim xWerte As New DataTable
+            xModul.GetDataConnection_MDB.FillDataTable(xWerte, "SELECT keyfigure, wert, bezugsjahr FROM kennwert WHERE fkgruppe='" & xGruppe & "' ORDER BY keyfigure", False)
+            Assert.Equal({"lorrefen1001|12,5|0", "lorrefen1002|4|0"}, xWerte.Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)))
+        Finally
+            Entfernen(xModul, {}, "SELECT id FROM gruppe WHERE sys_insertuser='Berater J31'")
+        End Try
     End Sub
 
     'J32: Extras > Ihre Beraterdetails zeigt die vom angemeldeten Berater bearbeiteten Betriebsjahre und seine Gruppen
@@ -272,21 +300,25 @@ Public Class DialogTests
         Dim xModul = xForm.ARP_ModuleObject
         Dim xBerater As String = "Berater " & DateTime.Now.Ticks.ToString
         Dim xNummer As String = NeueNummer()
-        xModul.GetDataConnection_MDB.ExecuteNonQuery("INSERT INTO mandant (idfarm, bga_firma) VALUES ('" & xNummer & "', 'Biogas Nord')")
-        xModul.GetDataConnection_MDB.ExecuteNonQuery("INSERT INTO bearbeitungstatus (fkfarm, bezugsjahr, sys_update_user) VALUES ('" & xNummer & "', '2014', '" & xBerater & "')")
-        Dim xZeilen As New List(Of String)
-        AlsBerater(xModul, xBerater,
-            Sub()
-                Dim xGruppe As String = xModul.GetGroup_AddNewGroup("Gruppe Nord", "grouptype_individuell")
-                Mit(Of EvdeRa.EvdeRa_00017)(Sub(d)
-                                                 xZeilen.Add(d.Label_Benutzer.Text)
-                                                 For Each xGrid In {d.DataGridView_Betriebsjahre, d.DataGridView_Gruppen}
-                                                     xZeilen.AddRange(xGrid.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell).Take(3).Select(Function(c) c.FormattedValue))))
-                                                 Next
-                                                 d.Button_Schliessen.PerformClick()
-                                             End Sub, Sub() GetType(EvdeRa.EvdeRa_00001).GetMethod("Eventhandler_ToolStripButton_Berater_Click", yBF).Invoke(xForm, {Nothing, EventArgs.Empty}))
-                Assert.Equal({"Benutzer: " & xBerater, xNummer & "|Biogas Nord|2014", xGruppe & "|Gruppe Nord|grouptype_individuell"}, xZeilen)
-            End Sub)
+        Try
+            xModul.GetDataConnection_MDB.ExecuteNonQuery("INSERT INTO mandant (idfarm, bga_firma) VALUES ('" & xNummer & "', 'Biogas Nord')")
+            xModul.GetDataConnection_MDB.ExecuteNonQuery("INSERT INTO bearbeitungstatus (fkfarm, bezugsjahr, sys_update_user) VALUES ('" & xNummer & "', '2014', '" & xBerater & "')")
+            Dim xZeilen As New List(Of String)
+            AlsBerater(xModul, xBerater,
+                Sub()
+                    Dim xGruppe As String = xModul.GetGroup_AddNewGroup("Gruppe Nord", "grouptype_individuell")
+                    Mit(Of EvdeRa.EvdeRa_00017)(Sub(d)
+                                                     xZeilen.Add(d.Label_Benutzer.Text)
+                                                     For Each xGrid In {d.DataGridView_Betriebsjahre, d.DataGridView_Gruppen}
+                                                         xZeilen.AddRange(xGrid.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell).Take(3).Select(Function(c) c.FormattedValue))))
+                                                     Next
+                                                     d.Button_Schliessen.PerformClick()
+                                                 End Sub, Sub() GetType(EvdeRa.EvdeRa_00001).GetMethod("Eventhandler_ToolStripButton_Berater_Click", yBF).Invoke(xForm, {Nothing, EventArgs.Empty}))
+                    Assert.Equal({"Benutzer: " & xBerater, xNummer & "|Biogas Nord|2014", xGruppe & "|Gruppe Nord|grouptype_individuell"}, xZeilen)
+                End Sub)
+        Finally
+            Entfernen(xModul, {xNummer}, "SELECT id FROM gruppe WHERE sys_insertuser='" & xBerater & "'")
+        End Try
     End Sub
 
     'Betriebsfilter (Schaltfläche in EvdeRa_00023, ausgeblendet): ein Kriterium "Kennzahl = Wert" im Bezugsjahr findet den Betrieb mit
@@ -295,35 +327,39 @@ Public Class DialogTests
     Public Sub Betriebsfilter()
         Dim xModul = Hauptmaske().ARP_ModuleObject
         Dim xNummer As String = NeueNummer()
-        Dim xWert As String = "4711," & (DateTime.Now.Ticks Mod 1000).ToString
-        xModul.GetDataConnection_MDB.ExecuteNonQuery("INSERT INTO mandant (idfarm, bilanzjahrstartdatum) VALUES ('" & xNummer & "', '20140101')")
-        xModul.GetDataConnection_MDB.ExecuteNonQuery("INSERT INTO leistungen (fkfarm, bezugsjahr, k1001_sum) VALUES ('" & xNummer & "', '2014', '" & xWert & "')")
-        Dim xBewertung = xModul.GetKeyFigure("lorrefen1001").GetAdapterBewertung
-        xBewertung.SetFilterKriterium_ist = True
-        Dim xKriterien As String = Nothing
         Try
-            AlsBerater(xModul, "Berater Filter",
-                Sub()
-                    Using xVergleich As New EvdeRa.EvdeRa_00023(xModul)
-                        Antworten(DialogResult.OK, Sub() xVergleich.Show())
-                        Dim xMeldungen = Mit(Of EvdeRa.ARP_KeyFigure_GUI_00001)(Sub(d)
-                                                                                     d.ComboBox_Kennzahl.SelectedIndex = 1
-                                                                                     d.ComboBox_Operator.SelectedItem = "="
-                                                                                     d.TextBox_Wert.Text = xWert
-                                                                                     d.NumericUpDown_JahrVon.Value = 2014
-                                                                                     d.NumericUpDown_JahrBis.Value = 2014
-                                                                                     d.Button_Hinzufuegen.PerformClick()
-                                                                                     xKriterien = String.Join(";", d.ListBox_Kriterien.Items.Cast(Of String))
-                                                                                     d.Button_Anwenden.PerformClick()
-                                                                                 End Sub, Sub() GetType(EvdeRa.EvdeRa_00023).GetMethod("Eventhandler_Button_Gruppe_Betriebsfilter_Anwenden_Click", yBF).Invoke(xVergleich, {Nothing, EventArgs.Empty}), DialogResult.No)
-                        Assert.StartsWith("Filterauswahl übernehmen?: Der Filter hat 1 Betrieb(e) ausgewählt.", xMeldungen(0))
-                    End Using
-                End Sub)
+            Dim xWert As String = "4711," & (DateTime.Now.Ticks Mod 1000).ToString
+            xModul.GetDataConnection_MDB.ExecuteNonQuery("INSERT INTO mandant (idfarm, bilanzjahrstartdatum) VALUES ('" & xNummer & "', '20140101')")
+            xModul.GetDataConnection_MDB.ExecuteNonQuery("INSERT INTO leistungen (fkfarm, bezugsjahr, k1001_sum) VALUES ('" & xNummer & "', '2014', '" & xWert & "')")
+            Dim xBewertung = xModul.GetKeyFigure("lorrefen1001").GetAdapterBewertung
+            xBewertung.SetFilterKriterium_ist = True
+            Dim xKriterien As String = Nothing
+            Try
+                AlsBerater(xModul, "Berater Filter",
+                    Sub()
+                        Using xVergleich As New EvdeRa.EvdeRa_00023(xModul)
+                            Antworten(DialogResult.OK, Sub() xVergleich.Show())
+                            Dim xMeldungen = Mit(Of EvdeRa.ARP_KeyFigure_GUI_00001)(Sub(d)
+                                                                                         d.ComboBox_Kennzahl.SelectedIndex = 1
+                                                                                         d.ComboBox_Operator.SelectedItem = "="
+                                                                                         d.TextBox_Wert.Text = xWert
+                                                                                         d.NumericUpDown_JahrVon.Value = 2014
+                                                                                         d.NumericUpDown_JahrBis.Value = 2014
+                                                                                         d.Button_Hinzufuegen.PerformClick()
+                                                                                         xKriterien = String.Join(";", d.ListBox_Kriterien.Items.Cast(Of String))
+                                                                                         d.Button_Anwenden.PerformClick()
+                                                                                     End Sub, Sub() GetType(EvdeRa.EvdeRa_00023).GetMethod("Eventhandler_Button_Gruppe_Betriebsfilter_Anwenden_Click", yBF).Invoke(xVergleich, {Nothing, EventArgs.Empty}), DialogResult.No)
+                            Assert.StartsWith("Filterauswahl übernehmen?: Der Filter hat 1 Betrieb(e) ausgewählt.", xMeldungen(0))
+                        End Using
+                    End Sub)
+            Finally
+                xBewertung.SetFilterKriterium_ist = False
+            End Try
+            Assert.StartsWith("[lorrefen1001] ", xKriterien)
+            Assert.EndsWith(" = " & xWert & " (2014-2014)", xKriterien)
         Finally
-            xBewertung.SetFilterKriterium_ist = False
+            Entfernen(xModul, {xNummer})
         End Try
-        Assert.StartsWith("[lorrefen1001] ", xKriterien)
-        Assert.EndsWith(" = " & xWert & " (2014-2014)", xKriterien)
     End Sub
 
 End Class
