@@ -43,7 +43,7 @@ Public Class EvdeRa_00008
     Private Sub Eventhandler_LinkLabel_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel_Links.LinkClicked
         Try
             e.Link.Visited = True
-            System.Diagnostics.Process.Start(e.Link.LinkData.ToString())
+            ARP_Module.Standardprogramm.Oeffnen(e.Link.LinkData.ToString())
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Hinweis")
         End Try
