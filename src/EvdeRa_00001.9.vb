@@ -348,7 +348,7 @@ Partial Public Class EvdeRa_00001
                 yConfigFileName = String.Empty
                 yFileName_Config = String.Empty
 
-                If Not ARP_Security.EncryptionTools.Load_KeyFile_DLGBJA(yConfigFileName, yWorkingPath, yUserNew, yFileName_Config) Then
+                If Not ARP_Security.EncryptionTools.Load_KeyFile_DLGBJA(yConfigFileName, yPathAndFileName_KeyFile, yUserNew, yFileName_Config) Then
                     MsgBox("Die Anwendung kann nicht gestartet werden!" & vbNewLine & vbNewLine & yConfigFileName, vbExclamation, "Hinweis")
                     AnwendungBeenden()
                 Else

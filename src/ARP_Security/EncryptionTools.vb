@@ -66,13 +66,13 @@ Namespace ARP_Security
         End Function
 
         ''' <summary>
-        ''' Liest die Schlüsseldatei im Ordner yPath in yUser; yFileName erhält ihren Pfad.
+        ''' Liest die Schlüsseldatei yPath (Datei oder Ordner) in yUser; yFileName erhält ihren Pfad.
         ''' </summary>
         Friend Shared Function Load_KeyFile_DLGBJA(ByRef yErrorMessage As String, ByVal yPath As String, ByRef yUser As ARP_User.User, ByRef yFileName As String) As Boolean
             Dim xRight, xName, xPW, xBerater, xEinschraenkung, xCreateDate, xAussteller, xDataConnTypes As String
             If Not Load_KeyFile_DLGBJA(yErrorMessage, yPath, xRight, xName, xPW, xBerater, xEinschraenkung, xCreateDate, xAussteller, xDataConnTypes) Then Return False
             yUser.Set_KeyFileValues(xRight, xName, xPW, xBerater, xEinschraenkung, xDataConnTypes)
-            yFileName = Path.Combine(yPath, Konstanten.myConstFileName_KeyFile_dlgbja)
+            yFileName = If(File.Exists(yPath), yPath, Path.Combine(yPath, Konstanten.myConstFileName_KeyFile_dlgbja))
             Return True
         End Function
 

@@ -1,0 +1,319 @@
+Imports EvdeRa.ARP_Security
+Imports EvdeRa.ARP_User
+
+''' <summary>Benutzer, Schlüsseldateien, Verschlüsselung, Anmeldung, Admin-Tool, Mandantenpaket, Einstellungen (J1, J3, J4, J11, J33).</summary>
+Public Class SecurityTests
+
+    Private Const yBF = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance
+    Private Const yAES = "FileEndocing_AES"
+
+    Private Shared Function Aufruf(xObjekt As Object, xName As String, ParamArray xArgs() As Object) As Object
+        Return xObjekt.GetType().GetMethod(xName, yBF).Invoke(xObjekt, xArgs)
+    End Function
+
+    Private Shared Function Wert(xObjekt As Object, xName As String) As Object
+        Return xObjekt.GetType().GetProperty(xName, yBF).GetValue(xObjekt)
+    End Function
+
+    ''' <summary>Runs xAktion; each modal form that opens meanwhile is handed to xSchritt (outside the timer tick).</summary>
+    Private Shared Sub Bedienen(xAktion As Action, xSchritt As Action(Of Form))
+        Dim yTimer As New Windows.Forms.Timer With {.Interval = 100}
+        AddHandler yTimer.Tick, Sub()
+                                    For Each yForm In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
+                                        Dim yOffen = yForm
+                                        yForm.BeginInvoke(Sub() xSchritt(yOffen))
+                                    Next
+                                End Sub
+        yTimer.Start()
+        Try
+            xAktion()
+        Finally
+            yTimer.Dispose()
+        End Try
+    End Sub
+
+    ''' <summary>Key file lflbja_keyfile.xml in xOrdner, written by the program's CreateKeyFile_DLGBJA (AES).</summary>
+    Private Shared Function Schluesseldatei(xOrdner As String, xRecht As String) As String
+        Dim yFehler As String = String.Empty
+        Dim yDatei = EncryptionTools.CreateKeyFile_DLGBJA(yAES, yFehler, xOrdner, String.Empty, xOrdner, xRecht, "berater1", "geheim", "B-1", "DE-09",
+                                                          Now.ToString, "admin", ARP_Conn.DCO_xmlfile.xName_de & "," & ARP_Conn.DCO_access_mdb.xName_de)
+        Assert.Equal(String.Empty, yFehler)
+        Dim yZiel = Path.Combine(xOrdner, Konstanten.myConstFileName_KeyFile_dlgbja)
+        File.Move(yDatei, yZiel)
+        Return yZiel
+    End Function
+
+    Private Shared Function Benutzer(xDatei As String) As User
+        Dim yUser As New User
+        Dim yFehler As String = String.Empty, yName As String = String.Empty
+        Assert.True(EncryptionTools.Load_KeyFile_DLGBJA(yFehler, xDatei, yUser, yName), yFehler)
+        Return yUser
+    End Function
+
+    ''' <summary>Admin tool as the admin opens it: the security code is typed into its InputBox.</summary>
+    Private Shared Function Admintool(xOrdner As String, xRecht As String, xEinschraenkung As String) As EvdeRa_99999
+        Dim yTool As EvdeRa_99999 = Nothing
+        Bedienen(Sub() yTool = New EvdeRa_99999(xOrdner, xRecht, "admin", xEinschraenkung, "B-1"),
+                 Sub(f)
+                     f.Controls.OfType(Of TextBox)().Single().Text = "<ADMIN_SECURITY_CODE>"
+                     f.DialogResult = DialogResult.OK
+                 End Sub)
+        Return yTool
+    End Function
+
+    Private Shared Function KeyFile_Speichern(xTool As EvdeRa_99999, xEinschraenkung As String, xRecht As RadioButton) As List(Of String)
+        xTool.TextBox_Benutzername.Text = "mandant1"
+        xTool.TextBox_BenutzerPW.Text = "pw1"
+        xTool.TextBox_Mandanteneinschraenkung.Text = xEinschraenkung
+        xTool.RadioButton_keyfile_Encryption_AES.Checked = True
+        xTool.CheckBox_DataSource_MDB.Checked = True
+        xRecht.Checked = True
+        Return Antworten(DialogResult.OK, Sub() Aufruf(xTool, "Eventhandler_ToolStripButton_KeyFile_Save_Click", Nothing, EventArgs.Empty))
+    End Function
+
+    Private Shared Function Substratliste() As DataSet
+        Dim yDS As New DataSet("lflbja_list_substrat")
+        With yDS.Tables.Add("list_substrat")
+            .Columns.Add("id")
+            .Columns.Add("bezeichnung")
+            .Rows.Add("1", "Gülle")
+            .Rows.Add("2", "Maissilage")
+        End With
+        Return yDS
+    End Function
+
+    <Fact>
+    Public Sub J1_Start_ohne_Schluesseldatei_als_Standardbenutzer()
+        Deutsch()
+        Assert.False(File.Exists(Path.Combine(ExeFolder, Konstanten.myConstFileName_KeyFile_dlgbja)))
+        Using yMaske As New EvdeRa_00001
+            Antworten(DialogResult.OK, Sub() Aufruf(yMaske, "Action_StarteAnwendung_MitNeuemBenutzerrecht", "", ""))
+            Assert.Equal("0", yMaske.ARP_CurrentUser.GetUserRight)
+            Assert.Equal(User.vAutoStart_UserName, yMaske.ARP_CurrentUser.GetUserName)
+            Assert.Contains(User.vAutoStart_UserName, yMaske.ToolStripStatusLabel_Benutzername.Text)
+            ' the AES lists of Listen\ were read
+            Assert.Equal(5, yMaske.ARP_ModuleObject.GetDataSet.Tables("list_afasatz").Rows.Count)
+            Assert.Equal(4, yMaske.ARP_ModuleObject.GetDataSet.Tables("list_bgabereich").Rows.Count)
+        End Using
+    End Sub
+
+    <Theory>
+    <InlineData("geheim", False, False)>
+    <InlineData("falsch", False, True)>
+    <InlineData(Nothing, True, False)>
+    Public Sub J1_Anmeldung_mit_Schluesseldatei(xPasswort As String, xAnonym As Boolean, xBeendet As Boolean)
+        Deutsch()
+        Using yOrdner As New TempFolder, yMaske As New EvdeRa_00001
+            Dim yDatei = Schluesseldatei(yOrdner.Pfad, "10")
+            Dim yUser As User = Nothing
+            Dim yMeldungen As New List(Of String)
+            Bedienen(Sub() yUser = CType(Aufruf(yMaske, "Load_KeyFile_User", yDatei, "", ""), User),
+                     Sub(f)
+                         Dim yLogin = TryCast(f, EvdeRa_00004)
+                         If yLogin Is Nothing Then
+                             ' "Die Benutzeranmeldung ist fehlgeschlagen ... 'NEIN' beenden"
+                             yMeldungen.Add(f.Text)
+                             f.DialogResult = DialogResult.No
+                         ElseIf xPasswort Is Nothing Then
+                             yLogin.TabControl1.SelectedTab = yLogin.TabPage_nowUerRights   ' "Passwort vergessen?"
+                             yLogin.Button_Start_Anonym.PerformClick()
+                         Else
+                             yLogin.TextBox_Username.Text = "berater1"
+                             yLogin.TextBox_UserPW.Text = xPasswort
+                             yLogin.CheckBox_Lizenzvereinbarung.Checked = True
+                             yLogin.Button_Anmelden.PerformClick()
+                         End If
+                     End Sub)
+            Assert.Equal("10", yUser.GetUserRight)
+            Assert.Equal(xBeendet, CBool(Wert(yMaske, "ExitApplication")))
+            Assert.Equal(xAnonym, CBool(Wert(yMaske, "myVar_ProgrammAnonymStarten")))
+            Assert.Equal(xBeendet, yMeldungen.Count > 0)
+            yMaske.ARP_ModuleObject.ChangeCurrentUser(yUser)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub J3_Eigene_Rechte_anzeigen()
+        Deutsch()
+        Using yOrdner As New TempFolder, yMaske As New EvdeRa_00001
+            yMaske.ARP_ModuleObject.ChangeCurrentUser(Benutzer(Schluesseldatei(yOrdner.Pfad, "10")))
+            Dim yText = Antworten(DialogResult.OK, Sub() Aufruf(yMaske, "Eventhandler_Benutzerrecht_aktuell_Info_Click", Nothing, EventArgs.Empty)).Single()
+            Assert.Contains("Benutzerrechtekennung ist: 10", yText)
+            Assert.Contains("Benutzername ist: berater1", yText)
+            Assert.Contains("Gebietseinschränkung ist: DE-09", yText)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub J4_Admintool_Schluesseldatei_und_Verschluesselung()
+        Deutsch()
+        Using yOrdner As New TempFolder
+            Using yTool = Admintool(yOrdner.Pfad, "20", String.Empty)
+                KeyFile_Speichern(yTool, "DE-090000000001", yTool.RadioButton_Benutzerrecht_Berater)
+                Dim yDatei = yTool.ToolStripTextBox_KeyFile_Dateiname.Text
+                Assert.Equal(yOrdner.Pfad, Path.GetDirectoryName(yDatei))
+
+                yTool.RadioButton_Benutzerrecht_Mandant.Checked = True
+                Antworten(DialogResult.OK, Sub() Aufruf(yTool, "Eventhandler_ToolStripButton_KeyFile_Load_Click", Nothing, EventArgs.Empty), yDatei)
+                Assert.Equal("mandant1", yTool.TextBox_Benutzername.Text)
+                Assert.Equal("pw1", yTool.TextBox_BenutzerPW.Text)
+                Assert.Equal("DE-090000000001", yTool.TextBox_Mandanteneinschraenkung.Text)
+                Assert.True(yTool.RadioButton_Benutzerrecht_Berater.Checked)
+                Assert.Equal(Konstanten.mySecurityCode1, yTool.TextBox_Sicherheitscode1.Text)
+
+                Substratliste().WriteXml(yOrdner.Datei("klar.xml"))
+                yTool.RadioButton_Algorithmus_AES.Checked = True
+                For Each yAktion In {yTool.RadioButton_Aktion_Verschluesseln, yTool.RadioButton_Aktion_Entschluesseln}
+                    yAktion.Checked = True
+                    yTool.TextBox_Ausgangsdatei.Text = yOrdner.Datei(If(yAktion Is yTool.RadioButton_Aktion_Verschluesseln, "klar.xml", "aes.xml"))
+                    yTool.TextBox_Zieldatei.Text = yOrdner.Datei(If(yAktion Is yTool.RadioButton_Aktion_Verschluesseln, "aes.xml", "zurueck.xml"))
+                    yTool.TextBox_Ausgangsdatei_XML_RootElement.Text = "lflbja_list_substrat"
+                    Assert.Equal("Hinweis: Aktion ausgeführt.", Antworten(DialogResult.OK, Sub() Aufruf(yTool, "Eventhandler_ToolStripButton_Transformationstarten_Click", Nothing, EventArgs.Empty)).Single())
+                Next
+                Assert.DoesNotContain("Maissilage", File.ReadAllText(yOrdner.Datei("aes.xml")))
+                Dim yZurueck As New DataSet
+                yZurueck.ReadXml(yOrdner.Datei("zurueck.xml"))
+                Assert.Equal({"Gülle", "Maissilage"}, yZurueck.Tables("list_substrat").Rows.Cast(Of DataRow).Select(Function(r) r("bezeichnung").ToString))
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub J11_Mandanten_Programmpaket()
+        Deutsch()
+        Dim yMaske = EvdeRa.My.MyProject.Forms.EvdeRa_00001
+        Dim yMandanten = Path.Combine(ExeFolder, "Mandanten")
+        Using yOrdner As New TempFolder
+            Try
+                yMaske.ARP_ModuleObject.ChangeCurrentUser(Benutzer(Schluesseldatei(yOrdner.Pfad, "10")))
+                Using yDialog As New EvdeRa_00007(yMaske.ARP_ModuleObject)
+                    yDialog.GetType().GetField("xLocalFarmKey", yBF).SetValue(yDialog, "DE-090000000001")
+                    yDialog.TextBox_Paket_Benutzername.Text = "mandant1"
+                    yDialog.TextBox_Paket_PW.Text = "pw1"
+                    yDialog.TextBox_Paket_Mandanteneinschränkung.Text = "DE-09"
+                    yDialog.CheckBox_NeuesProgrammpaket_OrdnerNachErstellenOeffnen.Checked = False
+                    Antworten(DialogResult.OK, Sub() Aufruf(yDialog, "Eventhandler_ToolStripButton_Mandantenpaket_Speichern_Click", Nothing, EventArgs.Empty))
+                End Using
+                Dim yPaket = Path.Combine(yMandanten, "Mandant_DE-090000000001_mandant1")
+                Dim yMandant = Benutzer(Path.Combine(yPaket, Konstanten.myConstFileName_KeyFile_dlgbja))
+                Assert.Equal({"0", "mandant1", "pw1", "DE-090000000001"}, {yMandant.GetUserRight, yMandant.GetUserName, yMandant.GetUserPW, yMandant.GetMandantenEinschraenkung})
+                Assert.Single(Directory.GetFiles(yMandanten, "lflbja_keyfile_DE-090000000001_*.xml"))
+                Assert.Single(Directory.GetFiles(yPaket, "lflbja_keyfile*"))
+                For Each yDatei In {"EvdeRa.ico", "Listen/lflbja_list_substrat.xml", "Listen/lflbja_help.xml", "Vorlagen/EvdeRa_Handbuch.pdf", "Vorlagen/EvdeRa_Lizenztext.rtf"}
+                    Assert.True(File.Exists(Path.Combine(yPaket, yDatei)), yDatei)
+                Next
+            Finally
+                yMaske.ARP_ModuleObject.ChangeCurrentUser(New User)
+                If Directory.Exists(yMandanten) Then Directory.Delete(yMandanten, True)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub J33_Einstellungen_Substratliste_wird_mit_AES_geschrieben_und_wieder_gelesen()
+        Deutsch()
+        Using yOrdner As New TempFolder, yMaske As New EvdeRa_00001
+            Antworten(DialogResult.OK, Sub() Aufruf(yMaske, "Action_StarteAnwendung_MitNeuemBenutzerrecht", "", ""))
+            yMaske.GetType().GetField("xWorkingPath_List", yBF).SetValue(yMaske, yOrdner.Pfad)
+            Bedienen(Sub() Aufruf(yMaske, "Eventhandler_ToolStripButton_Einstellungen_Click", Nothing, EventArgs.Empty),
+                     Sub(f)
+                         Dim yDialog = TryCast(f, EvdeRa_00002)
+                         If yDialog Is Nothing Then f.DialogResult = DialogResult.OK : Return
+                         yDialog.DataGridView_Substratliste.Rows(0).Cells("vorauswahl").Value = "-1"
+                         yDialog.ToolStripButton_OK.PerformClick()
+                     End Sub)
+            Dim yDatei = yOrdner.Datei("lflbja_list_substrat.xml")
+            Assert.DoesNotContain("list_substrat", File.ReadAllText(yDatei))
+
+            ' read as the next start reads it (EvdeRa_00001.20.vb)
+            Dim yDS As New DataSet
+            Dim yDefinition = yMaske.ARP_ModuleObject.GetDataTableDefinition
+            ARP_Data.functions.Add_DataTable(yDefinition, "list_substrat", yDS, True, False, True)
+            ARP_Data.functions.Load_DataTable_byFile(yDefinition, yDS.Tables("list_substrat"), yDatei, "lflbja_list_substrat", "list_substrat", True,
+                                                     yMaske.ARP_ModuleObject.GetListFileEncryption, XmlReadMode.IgnoreSchema)
+            Assert.Equal("-1", yDS.Tables("list_substrat").Rows.Cast(Of DataRow).Single()("vorauswahl").ToString)
+        End Using
+    End Sub
+
+    <Theory>
+    <InlineData("AES")>
+    <InlineData("DES")>
+    Public Sub Verschluesselung_Hin_und_zurueck(xVerfahren As String)
+        Using yOrdner As New TempFolder
+            Dim yDatei = yOrdner.Datei("liste.xml")
+            Dim yZurueck As New DataSet
+            If xVerfahren = "AES" Then
+                Encryption.Encrypt_AES_XMLFile(yDatei, Substratliste(), "lflbja_list_substrat", False)
+                Encryption.Decrypt_AES_XMLFile(yDatei, yZurueck, CType(-1, XmlReadMode), False)
+                Assert.ThrowsAny(Of Exception)(Sub() Encryption.Decrypt_DES_XMLFile(yDatei, New DataSet, XmlReadMode.Auto, False))
+            Else
+                Encryption.Encrypt_DES_XMLFile(yDatei, Substratliste(), "lflbja_list_substrat", False)
+                Encryption.Decrypt_DES_XMLFile(yDatei, yZurueck, CType(-1, XmlReadMode), False)
+                Assert.ThrowsAny(Of Exception)(Sub() Encryption.Decrypt_AES_XMLFile(yDatei, New DataSet, XmlReadMode.Auto, False))
+            End If
+            Assert.DoesNotContain("list_substrat", File.ReadAllText(yDatei))
+            Assert.Equal("lflbja_list_substrat", yZurueck.DataSetName)
+            Assert.Equal({"Gülle", "Maissilage"}, yZurueck.Tables("list_substrat").Rows.Cast(Of DataRow).Select(Function(r) r("bezeichnung").ToString))
+        End Using
+    End Sub
+
+    ''' <summary>Only an AES key file with a valid right is accepted at start; a plain or DES one is refused.</summary>
+    <Theory>
+    <InlineData("FileEndocing_AES", "10", True)>
+    <InlineData("FileEncoding_DES", "10", False)>
+    <InlineData("FileEncoding_No", "10", False)>
+    <InlineData("FileEndocing_AES", "30", False)>
+    Public Sub Schluesseldatei_Hin_und_zurueck(xVerschluesselung As String, xRecht As String, xGelesen As Boolean)
+        Using yOrdner As New TempFolder
+            Dim yFehler As String = String.Empty
+            Dim yDatei = EncryptionTools.CreateKeyFile_DLGBJA(xVerschluesselung, yFehler, String.Empty, "DE-090000000001", yOrdner.Pfad, xRecht, "mandant1", "pw1", "B-1",
+                                                              "DE-090000000001", "01.02.2024 10:00:00", "admin", "XML")
+            Assert.Equal(xRecht = "30", yFehler.Length > 0)
+            Dim yWerte(7) As String
+            Dim yOk = EncryptionTools.Load_KeyFile_DLGBJA(yFehler, If(yDatei.Length > 0, yDatei, yOrdner.Pfad), yWerte(0), yWerte(1), yWerte(2), yWerte(3), yWerte(4), yWerte(5), yWerte(6), yWerte(7))
+            Assert.Equal(xGelesen, yOk)
+            If yOk Then Assert.Equal({"10", "mandant1", "pw1", "B-1", "DE-090000000001", "01.02.2024 10:00:00", "admin", "XML"}, yWerte)
+            If xVerschluesselung = "FileEncoding_No" Then Assert.Contains("<lflbja_key", File.ReadAllText(yDatei))
+        End Using
+    End Sub
+
+    <Theory>
+    <InlineData("10", "Admin", "10")>
+    <InlineData("0", "Berater", "0")>
+    <InlineData("20", "Admin", "20")>
+    Public Sub Admintool_Recht_hoechstens_das_des_Ausstellers(xAussteller As String, xGewaehlt As String, xErwartet As String)
+        Deutsch()
+        Using yOrdner As New TempFolder, yTool = Admintool(yOrdner.Pfad, xAussteller, "DE-09")
+            KeyFile_Speichern(yTool, "DE-090000000001", CType(yTool.GetType().GetProperty("RadioButton_Benutzerrecht_" & xGewaehlt, yBF).GetValue(yTool), RadioButton))
+            Dim yFehler As String = String.Empty, yWerte(7) As String
+            Assert.True(EncryptionTools.Load_KeyFile_DLGBJA(yFehler, yTool.ToolStripTextBox_KeyFile_Dateiname.Text, yWerte(0), yWerte(1), yWerte(2), yWerte(3), yWerte(4), yWerte(5), yWerte(6), yWerte(7)), yFehler)
+            Assert.Equal(xErwartet, yWerte(0))
+        End Using
+    End Sub
+
+    <Theory>
+    <InlineData("10", "DE-091", True)>
+    <InlineData("10", "DE-08", False)>
+    <InlineData("0", "DE-08", False)>
+    <InlineData("20", "DE-08", True)>
+    Public Sub Admintool_Einschraenkung_beginnt_mit_der_des_Ausstellers(xAussteller As String, xEinschraenkung As String, xErstellt As Boolean)
+        Deutsch()
+        Using yOrdner As New TempFolder, yTool = Admintool(yOrdner.Pfad, xAussteller, "DE-09")
+            Dim yMeldungen = KeyFile_Speichern(yTool, xEinschraenkung, yTool.RadioButton_Benutzerrecht_Mandant)
+            Assert.Equal(xErstellt, Directory.GetFiles(yOrdner.Pfad).Length = 1)
+            Assert.Equal(xErstellt, Not yMeldungen.Any(Function(m) m.Contains("ungültige Mandanteneinschränkung")))
+        End Using
+    End Sub
+
+    <Theory>
+    <InlineData("DE-090000000001", "DE-09", True)>
+    <InlineData("DE-080000000001", "DE-09", False)>
+    <InlineData("DE-0900000001", "DE-09", False)>
+    <InlineData("DE-000000000000", "DE-09", True)>
+    <InlineData("DE-123456789012", Nothing, True)>
+    Public Sub Check_MandantenNr(xMandantNr As String, xEinschraenkung As String, xErlaubt As Boolean)
+        ' Nothing: the restriction of the default user (New User) must let its own farms through
+        Assert.Equal(xErlaubt, ARP_Data.functions.Check_MandantenNr(xMandantNr, If(xEinschraenkung, New User().GetMandantenEinschraenkung), False))
+    End Sub
+
+End Class
