@@ -9,18 +9,21 @@ Public Class DataLayerTests
     End Function
 
     ''' <summary>Hauptfenster, wie das Programm startet (Standardinstanz, Load läuft den Start), mit einer frischen Kopie
-    ''' der mitgelieferten Datenbank als MDB-Verbindung. Liefert die Datenbank.</summary>
+    ''' der mitgelieferten leeren Datenbank als MDB-Verbindung. Liefert die Datenbank.</summary>
     Private Shared Function Start(ByRef yForm As EvdeRa.EvdeRa_00001) As DCO_access_mdb
         Deutsch()
         yForm = EvdeRa.My.MyProject.Forms.EvdeRa_00001
         Dim xForm = yForm
         If Not xForm.Visible Then Antworten(DialogResult.OK, Sub() xForm.Show())
         Dim xDatei As String = Path.Combine(Path.GetTempPath, "evdera_" & Guid.NewGuid.ToString("N") & ".mdb")
-        File.Copy(Path.Combine(ExeFolder, "Daten", "LfLBJA.mdb"), xDatei)
+        File.Copy(Path.Combine(ExeFolder, "Daten", "LfLBJA_template.mdb"), xDatei) 'die Vorlage schreibt kein Test
         Dim xDCO As New DCO_access_mdb(xDatei, xForm.ARP_ModuleObject.GetVersion_DataModel)
         xForm.ARP_ModuleObject.ChangeDataConnection_MDB = xDCO
+        If xLetzte IsNot Nothing Then xLetzte.DisConnect() : File.Delete(xLetzteDatei)
+        xLetzte = xDCO : xLetzteDatei = xDatei
         Return xDCO
     End Function
+    Private Shared xLetzte As DCO_access_mdb, xLetzteDatei As String
 
     ''' <summary>Führt xAktion aus und bedient jeden modalen Dialog, der dabei aufgeht: zuerst xBediener; liefert der
     ''' False (oder fehlt er), bekommt das Fenster xAntwort. Liefert "Titel: Text" jedes so beantworteten Fensters.</summary>
