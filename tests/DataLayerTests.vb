@@ -11,10 +11,8 @@ Public Class DataLayerTests
     ''' <summary>Hauptfenster, wie das Programm startet (Standardinstanz, Load läuft den Start), mit einer frischen Kopie
     ''' der mitgelieferten leeren Datenbank als MDB-Verbindung. Liefert die Datenbank.</summary>
     Private Shared Function Start(ByRef yForm As EvdeRa.EvdeRa_00001) As DCO_access_mdb
-        Deutsch()
-        yForm = EvdeRa.My.MyProject.Forms.EvdeRa_00001
+        yForm = Hauptmaske()
         Dim xForm = yForm
-        If Not xForm.Visible Then Antworten(DialogResult.OK, Sub() xForm.Show())
         Dim xDatei As String = Path.Combine(Path.GetTempPath, "evdera_" & Guid.NewGuid.ToString("N") & ".mdb")
         File.Copy(Path.Combine(ExeFolder, "Daten", "LfLBJA_template.mdb"), xDatei) 'die Vorlage schreibt kein Test
         Dim xDCO As New DCO_access_mdb(xDatei, xForm.ARP_ModuleObject.GetVersion_DataModel)
@@ -25,31 +23,6 @@ Public Class DataLayerTests
     End Function
     Private Shared xLetzte As DCO_access_mdb, xLetzteDatei As String
 
-    ''' <summary>Führt xAktion aus und bedient jeden modalen Dialog, der dabei aufgeht: zuerst xBediener; liefert der
-    ''' False (oder fehlt er), bekommt das Fenster xAntwort. Liefert "Titel: Text" jedes so beantworteten Fensters.</summary>
-    Private Shared Function Bedienen(xAktion As Action, Optional xBediener As Func(Of Form, Boolean) = Nothing, Optional xAntwort As DialogResult = DialogResult.Yes) As List(Of String)
-        Const yBF = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
-        Dim yTexte As New List(Of String)
-        Dim yBedient As New HashSet(Of Form)
-        Dim yTimer As New Windows.Forms.Timer With {.Interval = 100}
-        AddHandler yTimer.Tick,
-            Sub()
-                For Each yForm In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal AndAlso Not yBedient.Contains(x)).ToList()
-                    yBedient.Add(yForm)
-                    If xBediener IsNot Nothing AndAlso xBediener(yForm) Then Continue For
-                    yTexte.Add(yForm.Text & ": " & CStr(yForm.GetType().GetField("msgbox_text", yBF)?.GetValue(yForm)))
-                    yForm.DialogResult = xAntwort
-                Next
-            End Sub
-        yTimer.Start()
-        Try
-            xAktion()
-        Finally
-            yTimer.Dispose()
-        End Try
-        Return yTexte
-    End Function
-
     Private Shared Function Tabelle(yDCO As DCO_access_mdb, ySql As String) As DataTable
         Dim xDT As New DataTable
         yDCO.FillDataTable(xDT, ySql, False)
@@ -59,19 +32,12 @@ Public Class DataLayerTests
     ''' <summary>Betriebsverwaltung (EvdeRa_00007) aus dem Hauptfenster; yAktion bedient sie, dann wird sie geschlossen
     ''' (außer yAktion hat sie geschlossen).</summary>
     Private Shared Function Betriebsverwaltung(yForm As EvdeRa.EvdeRa_00001, yAktion As Action(Of EvdeRa.EvdeRa_00007), Optional yBediener As Func(Of Form, Boolean) = Nothing) As List(Of String)
-        Return Bedienen(Sub() yForm.ToolStripButton_Laden_MDB.PerformClick(),
-                        Function(f)
-                            If TypeOf f Is EvdeRa.EvdeRa_00007 Then
-                                Dim x = CType(f, EvdeRa.EvdeRa_00007)
-                                'nach dem Tick, damit Dialoge, die yAktion öffnet, ebenfalls bedient werden
-                                x.BeginInvoke(Sub()
-                                                  yAktion(x)
-                                                  If x.Visible Then x.ToolStripButton_Exit.PerformClick()
-                                              End Sub)
-                                Return True
-                            End If
-                            Return yBediener IsNot Nothing AndAlso yBediener(f)
-                        End Function)
+        Dim xVerwaltung = Mit(Of EvdeRa.EvdeRa_00007)(Sub(x)
+                                                          yAktion(x)
+                                                          If x.Visible Then x.ToolStripButton_Exit.PerformClick()
+                                                      End Sub)
+        Return Antworten(DialogResult.Yes, Sub() yForm.ToolStripButton_Laden_MDB.PerformClick(),
+                         xBediener:=Function(f) xVerwaltung(f) OrElse (yBediener IsNot Nothing AndAlso yBediener(f)))
     End Function
 
     ''' <summary>Betrieb und Jahr in der Betriebsverwaltung wählen</summary>
@@ -92,20 +58,22 @@ Public Class DataLayerTests
         yDCO.ExecuteNonQuery("INSERT INTO bhkw (fkfarm, bezugsjahr, id, bezeichnung, leistungelektrisch) VALUES ('" & yBetrieb & "', '" & yJahr & "', '1', 'BHKW 1', 250)")
     End Sub
 
-    'J6: Neuen Betrieb anfügen (Nummer im Dialog EvdeRa_00027) legt mandant und das Vorjahr in bearbeitungstatus an
+    'J6: Neuen Betrieb anfügen (Nummer im Dialog EvdeRa_00027) zeigt ihn in der Liste und legt mandant und das Vorjahr in bearbeitungstatus an
     <Fact>
     Public Sub J06_Betrieb_anlegen()
         Dim xForm As EvdeRa.EvdeRa_00001 = Nothing
         Dim xDCO = Start(xForm)
         Dim xBetrieb As String = Nr(6)
-        Dim xM = Betriebsverwaltung(xForm, Sub(d) d.ToolStripButton_MandantAnfuegen.PerformClick(),
-                                    Function(f)
-                                        If Not TypeOf f Is EvdeRa.EvdeRa_00027 Then Return False
-                                        CType(f, EvdeRa.EvdeRa_00027).TextBox_Betriebsnummer.Text = xBetrieb
-                                        CType(f, EvdeRa.EvdeRa_00027).Button_OK.PerformClick()
-                                        Return True
-                                    End Function)
+        Dim xListe As List(Of String) = Nothing
+        Dim xM = Betriebsverwaltung(xForm, Sub(d)
+                                               d.ToolStripButton_MandantAnfuegen.PerformClick()
+                                               xListe = d.DataGridView_Mandanten.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("idfarm").Value)).ToList()
+                                           End Sub, Mit(Of EvdeRa.EvdeRa_00027)(Sub(d)
+                                                                                    d.TextBox_Betriebsnummer.Text = xBetrieb
+                                                                                    d.Button_OK.PerformClick()
+                                                                                End Sub))
         Assert.Empty(xM)
+        Assert.Contains(xBetrieb, xListe)
         Dim xJahr As String = (Now.Year - 1).ToString
         Assert.Equal(xJahr & "0101", Tabelle(xDCO, "SELECT bilanzjahrstartdatum FROM mandant WHERE idfarm='" & xBetrieb & "'").Rows(0)(0))
         Assert.Equal(xJahr, Tabelle(xDCO, "SELECT bezugsjahr FROM bearbeitungstatus WHERE fkfarm='" & xBetrieb & "'").Rows(0)(0))
@@ -196,14 +164,7 @@ Public Class DataLayerTests
         Dim xForm As EvdeRa.EvdeRa_00001 = Nothing
         Dim xDCO = Start(xForm)
         Dim xBetrieb As String = Nr(10)
-        Using xOrdner As New TempFolder
-            Dim xFehler As String = String.Empty
-            Dim xDatei = ARP_Security.EncryptionTools.CreateKeyFile_DLGBJA(ARP_Security.EncryptionKey.myEncryption_AES, xFehler, xOrdner.Pfad, "", "", "10", "Berater1", "pw", "B1", "DE-", Now.ToString, "Test", "XML,MDB")
-            Dim xBerater As New ARP_User.User
-            Assert.True(ARP_Security.EncryptionTools.Load_KeyFile_DLGBJA(xFehler, xDatei, xBerater, xDatei), xFehler)
-            xForm.ARP_ModuleObject.ChangeCurrentUser(xBerater)
-        End Using
-        Try
+        AlsBerater(xForm.ARP_ModuleObject, "Berater1", Sub()
             Anlegen(xDCO, xBetrieb, "2014")
             xDCO.ExecuteNonQuery("INSERT INTO gruppe (id, bezeichnung, grouptype, sys_insertuser) VALUES ('G1', 'Gruppe 1', 'grouptype_individuell', 'Berater1')")
             xDCO.ExecuteNonQuery("INSERT INTO gruppe (id, bezeichnung, grouptype, sys_insertuser) VALUES ('G2', 'Gruppe 2', 'grouptype_individuell', 'Berater1')")
@@ -217,9 +178,7 @@ Public Class DataLayerTests
                                                End Sub)
             Assert.Equal({"Hinweis: Neue Gruppenzuordnung erfolgreich gespeichert."}, xM)
             Assert.Equal("G2", Tabelle(xDCO, "SELECT fkgruppe FROM gruppenzuordnung WHERE fkfarm='" & xBetrieb & "'").Rows.Cast(Of DataRow).Single()(0))
-        Finally
-            xForm.ARP_ModuleObject.ChangeCurrentUser(New ARP_User.User)
-        End Try
+        End Sub)
     End Sub
 
     ''' <summary>Betrieb und Jahr über die Betriebsverwaltung öffnen (wie J5)</summary>
@@ -240,7 +199,7 @@ Public Class DataLayerTests
         Assert.Empty(Oeffnen(xForm, xBetrieb, "2014"))
         xForm.TextBox_Allgemein_BGA_Firma.Text = "Hof Neu"
         xForm.DGV_BHKW.Rows(0).Cells("DGV_BHKW_leistungelektrisch").Value = 300
-        Dim xM = Bedienen(Sub() xForm.ToolStripSplitButton_Speichern_MDB.PerformButtonClick())
+        Dim xM = Antworten(DialogResult.Yes, Sub() xForm.ToolStripSplitButton_Speichern_MDB.PerformButtonClick())
         Assert.Equal({"Hinweis: Daten erfolgreich in der Datenbank gespeichert!"}, xM)
         xForm.TextBox_Allgemein_BGA_Firma.Text = String.Empty
         Assert.Empty(Oeffnen(xForm, xBetrieb, "2014"))
@@ -256,7 +215,7 @@ Public Class DataLayerTests
         Dim xBetrieb As String = Nr(25)
         Anlegen(xDCO, xBetrieb, "2014")
         Assert.Empty(Oeffnen(xForm, xBetrieb, "2014"))
-        Dim xM = Bedienen(Sub() xForm.ToolStripMenuItem_MDB_Daten_Folgejahr_Speichern.PerformClick())
+        Dim xM = Antworten(DialogResult.Yes, Sub() xForm.ToolStripMenuItem_MDB_Daten_Folgejahr_Speichern.PerformClick())
         Assert.Equal({"Hinweis: Daten erfolgreich in der Datenbank gespeichert!"}, xM)
         Assert.Equal(1, Tabelle(xDCO, "SELECT * FROM bhkw WHERE fkfarm='" & xBetrieb & "' AND bezugsjahr='2015'").Rows.Count)
         Assert.Equal(1, Tabelle(xDCO, "SELECT * FROM bhkw WHERE fkfarm='" & xBetrieb & "' AND bezugsjahr='2014'").Rows.Count)
@@ -273,16 +232,11 @@ Public Class DataLayerTests
         Assert.Empty(Oeffnen(xForm, xBetrieb, "2014"))
         Dim xFeld = xForm.TextBox_Allgemein_BGA_Firma
         Dim xTaste = GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        Dim xM = Bedienen(Sub() xTaste.Invoke(xFeld, {New KeyEventArgs(Keys.F5)}),
-                          Function(f)
-                              If Not TypeOf f Is EvdeRa.EvdeRa_00022 Then Return False
-                              Dim x = CType(f, EvdeRa.EvdeRa_00022)
-                              x.BeginInvoke(Sub()
-                                                x.TextBox_Anmerkung.Text = "Firma seit 2010"
-                                                x.ToolStripButton_Exit.PerformClick()
-                                            End Sub)
-                              Return True
-                          End Function)
+        Dim xM = Antworten(DialogResult.Yes, Sub() xTaste.Invoke(xFeld, {New KeyEventArgs(Keys.F5)}),
+                          xBediener:=Mit(Of EvdeRa.EvdeRa_00022)(Sub(x)
+                                                                     x.TextBox_Anmerkung.Text = "Firma seit 2010"
+                                                                     x.ToolStripButton_Exit.PerformClick()
+                                                                 End Sub))
         Assert.Empty(xM)
         Assert.Equal("Firma seit 2010", Tabelle(xDCO, "SELECT anmerkung FROM anmerkung WHERE fkfarm='" & xBetrieb & "' AND bezugsjahr='2014' AND id='mandant-bga_firma'").Rows(0)(0))
         Assert.Contains("Firma seit 2010", xForm.RichTextBox_Anmerkung.Text)
@@ -297,10 +251,10 @@ Public Class DataLayerTests
         Anlegen(xDCO, xBetrieb, "2014")
         Assert.Empty(Oeffnen(xForm, xBetrieb, "2014"))
         xForm.TextBox_BK_2001.Text = "12x"
-        Dim xM = Bedienen(Sub() xForm.ToolStripMenuItem_Extras_UeberprüfeDatentyp.PerformClick())
+        Dim xM = Antworten(DialogResult.Yes, Sub() xForm.ToolStripMenuItem_Extras_UeberprüfeDatentyp.PerformClick())
         Assert.Contains("betriebskosten", xM.Single)
         xForm.TextBox_BK_2001.Text = "1234,5"
-        Assert.Empty(Bedienen(Sub() xForm.ToolStripMenuItem_Extras_UeberprüfeDatentyp.PerformClick()))
+        Assert.Empty(Antworten(DialogResult.Yes, Sub() xForm.ToolStripMenuItem_Extras_UeberprüfeDatentyp.PerformClick()))
     End Sub
 
     'J21: Veraltete Personalkosten und -zeiten (betriebskosten k2003 ...) werden in die Personalliste übernommen
@@ -311,7 +265,7 @@ Public Class DataLayerTests
         Dim xBetrieb As String = Nr(21)
         Anlegen(xDCO, xBetrieb, "2014")
         xDCO.ExecuteNonQuery("INSERT INTO betriebskosten (fkfarm, bezugsjahr, k2003_sum) VALUES ('" & xBetrieb & "', '2014', '1234,5')")
-        Dim xM = Bedienen(Sub() xForm.ToolStripMenuItem_UebernehmeVeraltetePersonalkostenUndzeiten.PerformClick())
+        Dim xM = Antworten(DialogResult.Yes, Sub() xForm.ToolStripMenuItem_UebernehmeVeraltetePersonalkostenUndzeiten.PerformClick())
         Assert.StartsWith("Hinweis: Der Vorgang scheint erfolgreich gewesen zu sein!", xM.Last)
         Dim xPersonal = Tabelle(xDCO, "SELECT * FROM personal WHERE fkfarm='" & xBetrieb & "' AND bezugsjahr='2014'")
         Assert.NotEmpty(xPersonal.Rows)
@@ -324,8 +278,8 @@ Public Class DataLayerTests
         Dim xForm As EvdeRa.EvdeRa_00001 = Nothing
         Start(xForm)
         Using xOrdner As New TempFolder
-            Dim xM = Bedienen(Sub() xForm.ToolStripMenuItem_Wartung_Datenkbank_SicherungskopieErstellen.PerformClick(),
-                              Function(f)
+            Dim xM = Antworten(DialogResult.Yes, Sub() xForm.ToolStripMenuItem_Wartung_Datenkbank_SicherungskopieErstellen.PerformClick(),
+                               xBediener:=Function(f)
                                   Dim xDialog = TryCast(f.GetType().GetField("owner", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(f), FolderBrowserDialog)
                                   If xDialog Is Nothing Then Return False
                                   xDialog.SelectedPath = xOrdner.Pfad
@@ -343,9 +297,9 @@ Public Class DataLayerTests
     ''' liefert die Datei und die Meldungen.</summary>
     Private Shared Function Exportieren(yForm As EvdeRa.EvdeRa_00001, yBetrieb As String, yAES As Boolean, ByRef yMeldungen As List(Of String)) As String
         If yAES Then
-            yMeldungen = Bedienen(Sub() yForm.ToolStripMenuItem_Export_Verschluesselung.PerformClick())
+            yMeldungen = Antworten(DialogResult.Yes, Sub() yForm.ToolStripMenuItem_Export_Verschluesselung.PerformClick())
         Else
-            yMeldungen = Bedienen(Sub() yForm.ToolStripSplitButton_Export.PerformButtonClick())
+            yMeldungen = Antworten(DialogResult.Yes, Sub() yForm.ToolStripSplitButton_Export.PerformButtonClick())
         End If
         Return Path.Combine(ExeFolder, "Daten", "BZABiogas_" & yBetrieb & "_2014" & If(yAES, "e", "") & ".britelor")
     End Function
@@ -374,7 +328,8 @@ Public Class DataLayerTests
         Next
     End Sub
 
-    'J26: Import einer Betriebsdatei (unverschlüsselt / Import verschlüsselte Datei) unter einem gewählten Betrieb und Jahr
+    'J26: Import einer Betriebsdatei (unverschlüsselt / Import verschlüsselte Datei): der Dialog bietet Betrieb und Jahr der Datei an,
+    'sie wird unter einem anderen Betrieb und Jahr gespeichert und geöffnet
     <Fact>
     Public Sub J26_Import()
         Dim xForm As EvdeRa.EvdeRa_00001 = Nothing
@@ -388,25 +343,18 @@ Public Class DataLayerTests
             For Each xAES In {False, True}
                 Dim xDatei = xDateien(If(xAES, 1, 0))
                 Dim xJahr As Integer = If(xAES, 2017, 2016)
-                xM = Bedienen(Sub() If xAES Then xForm.ToolStripMenuItem_Import_Spezial.PerformClick() Else xForm.ToolStripSplitButton_Import.PerformButtonClick(),
-                              Function(f)
-                                  Const yBF = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
-                                  Dim xDialog = TryCast(f.GetType().GetField("owner", yBF)?.GetValue(f), FileDialog)
-                                  If xDialog IsNot Nothing Then
-                                      CType(GetType(FileDialog).GetField("fileNameComboBox", yBF).GetValue(xDialog), ComboBox).Text = xDatei
-                                      CType(GetType(FileDialog).GetField("openSaveButton", yBF).GetValue(xDialog), Button).PerformClick()
-                                      Return True
-                                  End If
-                                  If Not TypeOf f Is EvdeRa.EvdeRa_00031 Then Return False
-                                  Dim x = CType(f, EvdeRa.EvdeRa_00031)
-                                  x.ComboBox_Mandant.Text = xZiel
-                                  x.NumericUpDown_Bilanzjahr.Value = xJahr
-                                  x.Button_OK.PerformClick()
-                                  Return True
-                              End Function)
-                Assert.Equal({"Hinweis: Daten erfolgreich in der Datenbank gespeichert!"}, xM)
+                Dim xAngebot As String = Nothing
+                xM = Antworten(DialogResult.Yes, Sub() If xAES Then xForm.ToolStripMenuItem_Import_Spezial.PerformClick() Else xForm.ToolStripSplitButton_Import.PerformButtonClick(), xDatei,
+                               Mit(Of EvdeRa.EvdeRa_00031)(Sub(x)
+                                                               xAngebot = x.ComboBox_Mandant.Text & " " & x.NumericUpDown_Bilanzjahr.Value.ToString
+                                                               x.ComboBox_Mandant.Text = xZiel
+                                                               x.NumericUpDown_Bilanzjahr.Value = xJahr
+                                                               x.Button_OK.PerformClick()
+                                                           End Sub))
+                Assert.Equal({"Open: " & xDatei, "Hinweis: Daten erfolgreich in der Datenbank gespeichert!"}, xM)
+                Assert.Equal(xQuelle & " 2014", xAngebot)
                 Assert.Equal("250", Tabelle(xDCO, "SELECT leistungelektrisch FROM bhkw WHERE fkfarm='" & xZiel & "' AND bezugsjahr='" & xJahr & "'").Rows(0)(0).ToString)
-                Assert.Equal(xZiel, xForm.ARP_ModuleObject.GetCurrentFarmKey)
+                Assert.Equal({xZiel, xJahr.ToString}, {xForm.ARP_ModuleObject.GetCurrentFarmKey, xForm.ARP_ModuleObject.GetGV_CurrentBezugsjahr.ToString})
             Next
         Finally
             Array.ForEach(xDateien, AddressOf File.Delete)
@@ -492,7 +440,7 @@ Public Class DataLayerTests
         Assert.Equal({"G2"}, Tabelle(xDCO, "SELECT id FROM gruppe").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
         Assert.ThrowsAny(Of Exception)(Sub() xDCO.ExecuteNonQuery("INSERT INTO gruppe (id) VALUES ('G2')"))
         Dim xErgebnis As Long = -1
-        Assert.Single(Bedienen(Sub() xErgebnis = xDCO.ExecuteNonQuery("INSERT INTO gruppe (id) VALUES ('G2')", True)))
+        Assert.Single(Antworten(DialogResult.Yes, Sub() xErgebnis = xDCO.ExecuteNonQuery("INSERT INTO gruppe (id) VALUES ('G2')", True)))
         Assert.Equal(0L, xErgebnis)
 
         Dim xBetrieb As String = Nr(40)

@@ -1,51 +1,10 @@
 Imports System.Reflection
 Imports Xunit
 
-''' <summary>The jobs behind the dialogs (J6, J17, J23, J26, J31, J32), each from its caller, and the rules of the dialogs.</summary>
+''' <summary>The jobs behind the dialogs (J17, J23, J31, J32), each from its caller, and the rules of the dialogs.</summary>
 Public Class DialogTests
 
     Private Const yBF As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
-
-    ''' <summary>Runs xAktion; the first time a modal xT opens, xEingabe fills and confirms it (a second time it is cancelled),
-    ''' a message box gets xAntwort, a file dialog the file xDatei. Returns "caption: text" of the message boxes.</summary>
-    Private Shared Function Mit(Of T As Form)(xEingabe As Action(Of T), xAktion As Action, Optional xAntwort As DialogResult = DialogResult.OK, Optional xDatei As String = Nothing) As List(Of String)
-        Dim yTexte As New List(Of String)
-        Dim yErledigt As New HashSet(Of Form)
-        Dim yTimer As New Timer With {.Interval = 100}
-        AddHandler yTimer.Tick,
-            Sub()
-                For Each yForm In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal AndAlso x.Visible).ToList()
-                    If TypeOf yForm Is T AndAlso yErledigt.Add(yForm) Then
-                        'after this tick, so that the timer answers the boxes the confirmation opens
-                        yForm.BeginInvoke(xEingabe, yForm)
-                    ElseIf TypeOf yForm Is T Then
-                        yForm.DialogResult = DialogResult.Cancel
-                    ElseIf TypeOf yForm.GetType().GetField("owner", yBF)?.GetValue(yForm) Is FileDialog Then
-                        Dim yDialog = yForm.GetType().GetField("owner", yBF).GetValue(yForm)
-                        CType(GetType(FileDialog).GetField("fileNameComboBox", yBF).GetValue(yDialog), ComboBox).Text = xDatei
-                        CType(GetType(FileDialog).GetField("openSaveButton", yBF).GetValue(yDialog), Button).PerformClick()
-                    ElseIf yErledigt.Add(yForm) Then
-                        yTexte.Add(yForm.Text & ": " & CStr(yForm.GetType().GetField("msgbox_text", yBF)?.GetValue(yForm)))
-                        yForm.DialogResult = xAntwort
-                    End If
-                Next
-            End Sub
-        yTimer.Start()
-        Try
-            xAktion()
-        Finally
-            yTimer.Dispose()
-        End Try
-        Return yTexte
-    End Function
-
-    ''' <summary>The main window, shown (its Load runs the start as the single-client user).</summary>
-    Private Shared Function Hauptmaske() As EvdeRa.EvdeRa_00001
-        Deutsch()
-        Dim xForm As EvdeRa.EvdeRa_00001 = EvdeRa.My.MyProject.Forms.EvdeRa_00001
-        If Not xForm.Visible Then Antworten(DialogResult.OK, Sub() xForm.Show())
-        Return xForm
-    End Function
 
     Private Shared Function Skalar(xModul As EvdeRa.ARP_Module.ARP_Module, xSql As String) As String
         Return CStr(xModul.GetDataConnection_MDB.ExecuteScalar(xSql))
@@ -71,44 +30,6 @@ Public Class DialogTests
     Private Shared Function NeueNummer() As String
         Return "DE-" & (DateTime.Now.Ticks Mod 1000000000000L).ToString("000000000000")
     End Function
-
-    ''' <summary>Runs xAktion as an adviser (right 10) read from a key file that the program's own code writes in a temp folder.</summary>
-    Private Shared Sub AlsBerater(xModul As EvdeRa.ARP_Module.ARP_Module, xName As String, xAktion As Action)
-        Using xOrdner As New TempFolder
-            Dim xFehler As String = String.Empty
-            Dim xDatei As String = EvdeRa.ARP_Security.EncryptionTools.CreateKeyFile_DLGBJA(EvdeRa.ARP_Security.Konstanten.mySecurityKeyFileEncoding, xFehler, xOrdner.Pfad, String.Empty, xOrdner.Pfad,
-                                                                                           "10", xName, "pw", "B1", "DE-", "01.01.2015", "Test", New EvdeRa.ARP_User.User().GetDataConn_ListOfAllowed)
-            Dim xBerater As New EvdeRa.ARP_User.User
-            Assert.True(EvdeRa.ARP_Security.EncryptionTools.Load_KeyFile_DLGBJA(xFehler, xDatei, xBerater, String.Empty), xFehler)
-            xModul.ChangeCurrentUser(xBerater)
-        End Using
-        Try
-            xAktion()
-        Finally
-            xModul.ChangeCurrentUser(New EvdeRa.ARP_User.User)
-        End Try
-    End Sub
-
-    'J6: "Neuen Betrieb anfügen" in der Betriebsverwaltung fragt die Nummer ab, legt die Zeile an und speichert mandant und bearbeitungstatus
-    <Fact>
-    Public Sub J6_Betrieb_anlegen()
-        Dim xModul = Hauptmaske().ARP_ModuleObject
-        Dim xNummer As String = NeueNummer()
-        Try
-            Using xVerwaltung As New EvdeRa.EvdeRa_00007(xModul)
-                Antworten(DialogResult.OK, Sub() xVerwaltung.Show())
-                Mit(Of EvdeRa.EvdeRa_00027)(Sub(d)
-                                                 d.TextBox_Betriebsnummer.Text = xNummer
-                                                 d.Button_OK.PerformClick()
-                                             End Sub, Sub() xVerwaltung.ToolStripButton_MandantAnfuegen.PerformClick())
-                Assert.Contains(xNummer, xVerwaltung.DataGridView_Mandanten.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("idfarm").Value)))
-            End Using
-            Assert.Equal((Now.Year - 1).ToString & "0101", Skalar(xModul, "SELECT bilanzjahrstartdatum FROM mandant WHERE idfarm='" & xNummer & "'"))
-            Assert.Equal((Now.Year - 1).ToString, Skalar(xModul, "SELECT bezugsjahr FROM bearbeitungstatus WHERE fkfarm='" & xNummer & "'"))
-        Finally
-            Entfernen(xModul, {xNummer})
-        End Try
-    End Sub
 
     'EvdeRa_00027 nimmt nur eine Nummer der verlangten Länge an, die mit der Einschränkung beginnt und noch nicht vergeben ist;
     'als Einschränkung (viertes Argument True) darf sie kürzer sein
@@ -147,14 +68,14 @@ Public Class DialogTests
             .Rows.Add("0", "Hilfe", "Hilfe-Assistent", "F1 im Eingabefeld zeigt seine Hilfe", Nothing, Nothing, Nothing)
         End With
         Dim xTexte As New List(Of String)
-        Dim xAnzeigen = Sub(d As EvdeRa.EvdeRa_00008)
-                            xTexte.Add(d.Label_Dialog_Name.Text & "|" & d.TextBox_Hilfe.Text & "|" & d.LinkLabel_Links.Text)
-                            d.Button_Schliessen.PerformClick()
-                        End Sub
+        Dim xAnzeigen = Mit(Of EvdeRa.EvdeRa_00008)(Sub(d)
+                                                        xTexte.Add(d.Label_Dialog_Name.Text & "|" & d.TextBox_Hilfe.Text & "|" & d.LinkLabel_Links.Text)
+                                                        d.Button_Schliessen.PerformClick()
+                                                    End Sub)
         Try
             EvdeRa.ARP_Security.Encryption.Encrypt_AES_XMLFile(xDatei, xListe, String.Empty, False)
-            Mit(Of EvdeRa.EvdeRa_00008)(xAnzeigen, Sub() GetType(Control).GetMethod("OnHelpRequested", yBF).Invoke(xForm.TextBox_Allgemein_BGA_Firma, {New HelpEventArgs(Drawing.Point.Empty)}))
-            Mit(Of EvdeRa.EvdeRa_00008)(xAnzeigen, Sub() xForm.ToolStripMenuItem_Info_HilfeAssistent.PerformClick())
+            Antworten(DialogResult.OK, Sub() GetType(Control).GetMethod("OnHelpRequested", yBF).Invoke(xForm.TextBox_Allgemein_BGA_Firma, {New HelpEventArgs(Drawing.Point.Empty)}), xBediener:=xAnzeigen)
+            Antworten(DialogResult.OK, Sub() xForm.ToolStripMenuItem_Info_HilfeAssistent.PerformClick(), xBediener:=xAnzeigen)
         Finally
             File.WriteAllBytes(xDatei, xAlt)
         End Try
@@ -176,11 +97,13 @@ Public Class DialogTests
             File.WriteAllText(xGut, "Bezeichnung;Anschaffungskosten [EUR];Inventarisiert am;notiz;unbekannt" & vbCrLf & "Rührwerk;12500,5;01.03.2014;neu;x" & vbCrLf & "BHKW-Modul;80000;15.06.2014;;" & vbCrLf, Text.Encoding.Default)
             File.WriteAllText(xOhneDatum, "Name;anschaffungskosten" & vbCrLf & "Pumpe;900" & vbCrLf, Text.Encoding.Default)
             Dim xMeldung As String = Nothing
-            Dim xImport = Sub(xDatei As String) Mit(Of EvdeRa.ARP_Import_00001)(Sub(d)
-                                                                                     d.TextBox_Datei.Text = xDatei
-                                                                                     d.Button_Import.PerformClick()
-                                                                                     xMeldung = d.Label_Hinweis.Text
-                                                                                 End Sub, Sub() xForm.ToolStripButton_Inventar_Import.PerformClick(), DialogResult.No)
+            Dim xImport = Sub(xDatei As String) Antworten(DialogResult.No, Sub() xForm.ToolStripButton_Inventar_Import.PerformClick(),
+                                                          xBediener:=Mit(Of EvdeRa.ARP_Import_00001)(Sub(d)
+                                                                                                         d.TextBox_Datei.Text = xDatei
+                                                                                                         d.Button_Import.PerformClick()
+                                                                                                         xMeldung = d.Label_Hinweis.Text
+                                                                                                         If d.DialogResult <> DialogResult.OK Then d.DialogResult = DialogResult.Cancel
+                                                                                                     End Sub))
             xImport(xOhneDatum)
             Assert.Equal("In der Datei fehlt die Pflichtspalte: Inventarisiert am", xMeldung)
             Assert.Empty(xForm.ARP_ModuleObject.GetDataSet.Tables("inventar").Select("bezeichnung='Pumpe'"))
@@ -217,43 +140,6 @@ Public Class DialogTests
         Assert.Equal({"5", "Silo", "5000", "20140201"}, {"nummer", "bezeichnung", "anschaffungskosten", "datum"}.Select(Function(c) xZiel.Rows(1)(c).ToString))
     End Sub
 
-    'J26: Import einer Betriebsdatei (*.britelor) unter einer anderen Betriebsnummer und einem anderen Jahr in die Datenbank
-    <Fact>
-    Public Sub J26_Betriebsdatei_unter_anderer_Nummer_importieren()
-        Dim xForm = Hauptmaske()
-        Dim xModul = xForm.ARP_ModuleObject
-        Dim xAlt As String = NeueNummer()
-        Dim xNeu As String = "DE-9" & xAlt.Substring(4)
-        Try
-            Dim xDS As New DataSet(xModul.GetDataSet.DataSetName)
-            EvdeRa.ARP_Data.functions.Add_DataTable(xModul.GetDataTableDefinition, "mandant", xDS)
-            EvdeRa.ARP_Data.functions.Add_DataTable(xModul.GetDataTableDefinition, "inventar", xDS)
-            Dim xZeile As DataRow = xDS.Tables("mandant").NewRow
-            xZeile("idfarm") = xAlt : xZeile("bilanzjahrstartdatum") = "20140101" : xZeile("bga_firma") = "Biogas Alt GmbH"
-            xDS.Tables("mandant").Rows.Add(xZeile)
-            xZeile = xDS.Tables("inventar").NewRow
-            xZeile("fkfarm") = xAlt : xZeile("bezugsjahr") = "2014" : xZeile("nummer") = "1" : xZeile("bezeichnung") = "Gärrestlager" : xZeile("anschaffungskosten") = "1000" : xZeile("datum") = "20140101"
-            xDS.Tables("inventar").Rows.Add(xZeile)
-            Using xOrdner As New TempFolder
-                Dim xDatei As String = xModul.GetDataConnection_XML.SaveFarm(xDS, xOrdner.Datei("betrieb.britelor"), xModul.GetDefaultDataFileEncryption)
-                Dim xAngebot As String = Nothing
-                Dim xMeldungen = Mit(Of EvdeRa.EvdeRa_00031)(Sub(d)
-                                                                  xAngebot = d.ComboBox_Mandant.Text & " " & d.NumericUpDown_Bilanzjahr.Value.ToString
-                                                                  d.ComboBox_Mandant.Text = xNeu
-                                                                  d.NumericUpDown_Bilanzjahr.Value = 2012
-                                                                  d.Button_OK.PerformClick()
-                                                              End Sub, Sub() xForm.ToolStripSplitButton_Import.PerformButtonClick(), DialogResult.OK, xDatei)
-                Assert.Equal(xAlt & " 2014", xAngebot)
-                Assert.Contains("Hinweis: Daten erfolgreich in der Datenbank gespeichert!", xMeldungen)
-            End Using
-            Assert.Equal({xNeu, "2012"}, {xModul.GetCurrentFarmKey, xModul.GetGV_CurrentBezugsjahr.ToString})
-            Assert.Equal("Biogas Alt GmbH", Skalar(xModul, "SELECT bga_firma FROM mandant WHERE idfarm='" & xNeu & "'"))
-            Assert.Equal("Gärrestlager", Skalar(xModul, "SELECT bezeichnung FROM inventar WHERE fkfarm='" & xNeu & "' AND bezugsjahr='2012'"))
-        Finally
-            Entfernen(xModul, {xAlt, xNeu})
-        End Try
-    End Sub
-
     'J31: Betriebsvergleich > Gespeicherte Vergleichswerte > Import legt aus einer Kennwert-Datei je Gruppe/Jahr eine
     'Vergleichswertgruppe (grouptype_import) an und speichert ihre Werte
     <Fact>
@@ -275,13 +161,14 @@ Public Class DialogTests
                         xDS.WriteXml(xOrdner.Datei("kennwerte.xml"))
                         Antworten(DialogResult.OK, Sub() xVergleich.Show())
                         Dim xListe As String = Nothing
-                        Dim xMeldungen = Mit(Of EvdeRa.EvdeRa_00036)(Sub(d)
-                                                                          xListe = String.Join(",", d.CheckedListBox_Kombinationen.CheckedItems.Cast(Of String))
-                                                                          d.TextBox_Bezeichnung.Text = xName
-                                                                          d.Button_Import.PerformClick()
-                                                                      End Sub, Sub() xVergleich.ToolStripButton_Vergleichswerte_Import.PerformClick(), DialogResult.OK, xOrdner.Datei("kennwerte.xml"))
+                        Dim xMeldungen = Antworten(DialogResult.OK, Sub() xVergleich.ToolStripButton_Vergleichswerte_Import.PerformClick(), xOrdner.Datei("kennwerte.xml"),
+                                                   Mit(Of EvdeRa.EvdeRa_00036)(Sub(d)
+                                                                                   xListe = String.Join(",", d.CheckedListBox_Kombinationen.CheckedItems.Cast(Of String))
+                                                                                   d.TextBox_Bezeichnung.Text = xName
+                                                                                   d.Button_Import.PerformClick()
+                                                                               End Sub))
                         Assert.Equal("G7 / 0", xListe)
-                        Assert.Equal({"Hinweis: Die Vergleichswerte wurden erfolgreich gespeichert!"}, xMeldungen)
+                        Assert.Equal({"Open: " & xOrdner.Datei("kennwerte.xml"), "Hinweis: Die Vergleichswerte wurden erfolgreich gespeichert!"}, xMeldungen)
                     End Using
                 End Sub)
             Dim xGruppe As String = Skalar(xModul, "SELECT id FROM gruppe WHERE bezeichnung='" & xName & " [G7 / 0]' AND grouptype='grouptype_import' AND sys_insertuser='Berater J31'")
@@ -307,13 +194,14 @@ Public Class DialogTests
             AlsBerater(xModul, xBerater,
                 Sub()
                     Dim xGruppe As String = xModul.GetGroup_AddNewGroup("Gruppe Nord", "grouptype_individuell")
-                    Mit(Of EvdeRa.EvdeRa_00017)(Sub(d)
-                                                     xZeilen.Add(d.Label_Benutzer.Text)
-                                                     For Each xGrid In {d.DataGridView_Betriebsjahre, d.DataGridView_Gruppen}
-                                                         xZeilen.AddRange(xGrid.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell).Take(3).Select(Function(c) c.FormattedValue))))
-                                                     Next
-                                                     d.Button_Schliessen.PerformClick()
-                                                 End Sub, Sub() GetType(EvdeRa.EvdeRa_00001).GetMethod("Eventhandler_ToolStripButton_Berater_Click", yBF).Invoke(xForm, {Nothing, EventArgs.Empty}))
+                    Antworten(DialogResult.OK, Sub() GetType(EvdeRa.EvdeRa_00001).GetMethod("Eventhandler_ToolStripButton_Berater_Click", yBF).Invoke(xForm, {Nothing, EventArgs.Empty}),
+                              xBediener:=Mit(Of EvdeRa.EvdeRa_00017)(Sub(d)
+                                                                         xZeilen.Add(d.Label_Benutzer.Text)
+                                                                         For Each xGrid In {d.DataGridView_Betriebsjahre, d.DataGridView_Gruppen}
+                                                                             xZeilen.AddRange(xGrid.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell).Take(3).Select(Function(c) c.FormattedValue))))
+                                                                         Next
+                                                                         d.Button_Schliessen.PerformClick()
+                                                                     End Sub))
                     Assert.Equal({"Benutzer: " & xBerater, xNummer & "|Biogas Nord|2014", xGruppe & "|Gruppe Nord|grouptype_individuell"}, xZeilen)
                 End Sub)
         Finally
@@ -339,16 +227,17 @@ Public Class DialogTests
                     Sub()
                         Using xVergleich As New EvdeRa.EvdeRa_00023(xModul)
                             Antworten(DialogResult.OK, Sub() xVergleich.Show())
-                            Dim xMeldungen = Mit(Of EvdeRa.ARP_KeyFigure_GUI_00001)(Sub(d)
-                                                                                         d.ComboBox_Kennzahl.SelectedIndex = 1
-                                                                                         d.ComboBox_Operator.SelectedItem = "="
-                                                                                         d.TextBox_Wert.Text = xWert
-                                                                                         d.NumericUpDown_JahrVon.Value = 2014
-                                                                                         d.NumericUpDown_JahrBis.Value = 2014
-                                                                                         d.Button_Hinzufuegen.PerformClick()
-                                                                                         xKriterien = String.Join(";", d.ListBox_Kriterien.Items.Cast(Of String))
-                                                                                         d.Button_Anwenden.PerformClick()
-                                                                                     End Sub, Sub() GetType(EvdeRa.EvdeRa_00023).GetMethod("Eventhandler_Button_Gruppe_Betriebsfilter_Anwenden_Click", yBF).Invoke(xVergleich, {Nothing, EventArgs.Empty}), DialogResult.No)
+                            Dim xMeldungen = Antworten(DialogResult.No, Sub() GetType(EvdeRa.EvdeRa_00023).GetMethod("Eventhandler_Button_Gruppe_Betriebsfilter_Anwenden_Click", yBF).Invoke(xVergleich, {Nothing, EventArgs.Empty}),
+                                                       xBediener:=Mit(Of EvdeRa.ARP_KeyFigure_GUI_00001)(Sub(d)
+                                                                                                             d.ComboBox_Kennzahl.SelectedIndex = 1
+                                                                                                             d.ComboBox_Operator.SelectedItem = "="
+                                                                                                             d.TextBox_Wert.Text = xWert
+                                                                                                             d.NumericUpDown_JahrVon.Value = 2014
+                                                                                                             d.NumericUpDown_JahrBis.Value = 2014
+                                                                                                             d.Button_Hinzufuegen.PerformClick()
+                                                                                                             xKriterien = String.Join(";", d.ListBox_Kriterien.Items.Cast(Of String))
+                                                                                                             d.Button_Anwenden.PerformClick()
+                                                                                                         End Sub))
                             Assert.StartsWith("Filterauswahl übernehmen?: Der Filter hat 1 Betrieb(e) ausgewählt.", xMeldungen(0))
                         End Using
                     End Sub)

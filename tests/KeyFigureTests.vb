@@ -21,21 +21,15 @@ Public Class KeyFigureTests
         Assert.Null(xModul.GetKeyFigureValue("kw", Details(), Constraints(2015, "F1")))
     End Sub
 
-    <Fact>
-    Public Sub Stammdaten_gelten_mit_Jahr_0()
+    'Wert von F1 im Jahr 2014: Stammdaten gelten mit Jahr 0; einfacher Mittelwert; gewichteter (250*8000 + 190*4000) / 12000
+    <Theory>
+    <InlineData("%", "list_zinssatz", "zinssatz", "kf_werteverrechnung_summe", "", 3.0)>
+    <InlineData("kW", "bhkw", "leistungelektrisch", "kf_werteverrechnung_einfachermittelwert", "", 220.0)>
+    <InlineData("kW", "bhkw", "leistungelektrisch", "kf_werteverrechnung_gewichtetermittelwert", "betriebsstunden", 230.0)>
+    Public Sub Verrechnung_der_Werte(xEinheit As String, xTabelle As String, xSpalte As String, xVerrechnung As String, xGewicht As String, xErwartet As Double)
         Dim xModul = Modul()
-        Kenngroesse(xModul, "zins", "%", "list_zinssatz", "zinssatz", "kf_werteverrechnung_summe")
-        Assert.Equal(3.0, xModul.GetKeyFigureValue("zins", Details(), Constraints(2014, "F1")))
-    End Sub
-
-    <Fact>
-    Public Sub Summe_Mittelwert_gewichteter_Mittelwert()
-        Dim xModul = Modul()
-        Kenngroesse(xModul, "kw_mittel", "kW", "bhkw", "leistungelektrisch", "kf_werteverrechnung_einfachermittelwert")
-        Kenngroesse(xModul, "kw_gewichtet", "kW", "bhkw", "leistungelektrisch", "kf_werteverrechnung_gewichtetermittelwert", "betriebsstunden")
-        Assert.Equal(220.0, xModul.GetKeyFigureValue("kw_mittel", Details(), Constraints(2014, "F1")))
-        '(250*8000 + 190*4000) / 12000
-        Assert.Equal(230.0, xModul.GetKeyFigureValue("kw_gewichtet", Details(), Constraints(2014, "F1")))
+        Kenngroesse(xModul, "kf", xEinheit, xTabelle, xSpalte, xVerrechnung, xGewicht)
+        Assert.Equal(xErwartet, xModul.GetKeyFigureValue("kf", Details(), Constraints(2014, "F1")))
     End Sub
 
     <Fact>
@@ -189,11 +183,7 @@ Public Class KeyFigureTests
         Using xTmp As New TempFolder
             Dim xMaske = HofOeffnen(xTmp, Tabelle("leistungen", "fkfarm,bezugsjahr,k1001_sum", cHof & "|2014|1000,5", cHof & "|2013|7"))
             Dim xModul = xMaske.ARP_ModuleObject
-            Dim xFehler As String = String.Empty
-            Dim xSchluessel = ARP_Security.EncryptionTools.CreateKeyFile_DLGBJA(ARP_Security.Konstanten.mySecurityKeyFileEncoding, xFehler, xTmp.Pfad, "", xTmp.Pfad, "10", "Berater", "pw", "B1", "DE-", "20140101", "Test", "MDB")
-            Dim xBerater As New ARP_User.User
-            Assert.True(ARP_Security.EncryptionTools.Load_KeyFile_DLGBJA(xFehler, xSchluessel, xBerater, xFehler))
-            xModul.ChangeCurrentUser(xBerater)
+            xModul.ChangeCurrentUser(Berater("Berater"))
 
             Dim xKenngroessen As New EvdeRa.EvdeRa_00701(xModul)
             Antworten(DialogResult.OK, Sub() xKenngroessen.Show())

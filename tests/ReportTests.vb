@@ -49,7 +49,7 @@ Public Class ReportTests
             Dim xModul As EvdeRa.ARP_Module.ARP_Module = xMaske.ARP_ModuleObject
             File.Copy(Path.Combine(ExeFolder, "Daten", "LfLBJA.mdb"), xOrdner.Datei("LfLBJA.mdb"))
             Dim xDB As New EvdeRa.ARP_Conn.DCO_access_mdb(xOrdner.Datei("LfLBJA.mdb"), xModul.GetVersion_DataModel)
-            xModul.ChangeCurrentUser(Berater(xOrdner))
+            xModul.ChangeCurrentUser(Berater("berater"))
             xModul.ChangeDataConnection_MDB = xDB
             For Each xBetrieb In {"DE-000000000001|Hof Eins|400000", "DE-000000000002|Hof Zwei|200000", "DE-000000000003|Hof Drei|"}
                 Dim x() As String = xBetrieb.Split("|"c)
@@ -76,15 +76,5 @@ Public Class ReportTests
             End Using
         End Using
     End Sub
-
-    ''' <summary>Berater mit Recht 10, gelesen aus einer Schlüsseldatei, die der Programmcode im Ordner schreibt.</summary>
-    Private Shared Function Berater(xOrdner As TempFolder) As EvdeRa.ARP_User.User
-        Dim xFehler As String = ""
-        Dim xDatei As String = EvdeRa.ARP_Security.EncryptionTools.CreateKeyFile_DLGBJA(EvdeRa.ARP_Security.Konstanten.mySecurityKeyFileEncoding, xFehler, "", "", xOrdner.Pfad,
-            "10", "berater", "pw", "B1", "DE-", "01.01.2015", "test", "XML,MDB")
-        Dim xUser As New EvdeRa.ARP_User.User
-        Assert.True(EvdeRa.ARP_Security.EncryptionTools.Load_KeyFile_DLGBJA(xFehler, xDatei, xUser, xDatei), xFehler)
-        Return xUser
-    End Function
 
 End Class

@@ -15,23 +15,6 @@ Public Class SecurityTests
         Return xObjekt.GetType().GetProperty(xName, yBF).GetValue(xObjekt)
     End Function
 
-    ''' <summary>Runs xAktion; each modal form that opens meanwhile is handed to xSchritt (outside the timer tick).</summary>
-    Private Shared Sub Bedienen(xAktion As Action, xSchritt As Action(Of Form))
-        Dim yTimer As New Windows.Forms.Timer With {.Interval = 100}
-        AddHandler yTimer.Tick, Sub()
-                                    For Each yForm In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
-                                        Dim yOffen = yForm
-                                        yForm.BeginInvoke(Sub() xSchritt(yOffen))
-                                    Next
-                                End Sub
-        yTimer.Start()
-        Try
-            xAktion()
-        Finally
-            yTimer.Dispose()
-        End Try
-    End Sub
-
     ''' <summary>Key file lflbja_keyfile.xml in xOrdner, written by the program's CreateKeyFile_DLGBJA (AES).</summary>
     Private Shared Function Schluesseldatei(xOrdner As String, xRecht As String) As String
         Dim yFehler As String = String.Empty
@@ -41,6 +24,12 @@ Public Class SecurityTests
         Dim yZiel = Path.Combine(xOrdner, Konstanten.myConstFileName_KeyFile_dlgbja)
         File.Move(yDatei, yZiel)
         Return yZiel
+    End Function
+
+    ''' <summary>The eight values of a key file, Nothing when it is refused.</summary>
+    Private Shared Function Werte(xDatei As String) As String()
+        Dim yFehler As String = String.Empty, y(7) As String
+        Return If(EncryptionTools.Load_KeyFile_DLGBJA(yFehler, xDatei, y(0), y(1), y(2), y(3), y(4), y(5), y(6), y(7)), y, Nothing)
     End Function
 
     Private Shared Function Benutzer(xDatei As String) As User
@@ -53,11 +42,12 @@ Public Class SecurityTests
     ''' <summary>Admin tool as the admin opens it: the security code is typed into its InputBox.</summary>
     Private Shared Function Admintool(xOrdner As String, xRecht As String, xEinschraenkung As String) As EvdeRa_99999
         Dim yTool As EvdeRa_99999 = Nothing
-        Bedienen(Sub() yTool = New EvdeRa_99999(xOrdner, xRecht, "admin", xEinschraenkung, "B-1"),
-                 Sub(f)
-                     f.Controls.OfType(Of TextBox)().Single().Text = "<ADMIN_SECURITY_CODE>"
-                     f.DialogResult = DialogResult.OK
-                 End Sub)
+        Antworten(DialogResult.OK, Sub() yTool = New EvdeRa_99999(xOrdner, xRecht, "admin", xEinschraenkung, "B-1"),
+                  xBediener:=Function(f)
+                                 f.Controls.OfType(Of TextBox)().Single().Text = "<ADMIN_SECURITY_CODE>"
+                                 f.DialogResult = DialogResult.OK
+                                 Return True
+                             End Function)
         Return yTool
     End Function
 
@@ -106,24 +96,19 @@ Public Class SecurityTests
         Using yOrdner As New TempFolder, yMaske As New EvdeRa_00001
             Dim yDatei = Schluesseldatei(yOrdner.Pfad, "10")
             Dim yUser As User = Nothing
-            Dim yMeldungen As New List(Of String)
-            Bedienen(Sub() yUser = CType(Aufruf(yMaske, "Load_KeyFile_User", yDatei, "", ""), User),
-                     Sub(f)
-                         Dim yLogin = TryCast(f, EvdeRa_00004)
-                         If yLogin Is Nothing Then
-                             ' "Die Benutzeranmeldung ist fehlgeschlagen ... 'NEIN' beenden"
-                             yMeldungen.Add(f.Text)
-                             f.DialogResult = DialogResult.No
-                         ElseIf xPasswort Is Nothing Then
-                             yLogin.TabControl1.SelectedTab = yLogin.TabPage_nowUerRights   ' "Passwort vergessen?"
-                             yLogin.Button_Start_Anonym.PerformClick()
-                         Else
-                             yLogin.TextBox_Username.Text = "berater1"
-                             yLogin.TextBox_UserPW.Text = xPasswort
-                             yLogin.CheckBox_Lizenzvereinbarung.Checked = True
-                             yLogin.Button_Anmelden.PerformClick()
-                         End If
-                     End Sub)
+            ' a box: "Die Benutzeranmeldung ist fehlgeschlagen ... 'NEIN' beenden"
+            Dim yMeldungen = Antworten(DialogResult.No, Sub() yUser = CType(Aufruf(yMaske, "Load_KeyFile_User", yDatei, "", ""), User),
+                                       xBediener:=Mit(Of EvdeRa_00004)(Sub(yLogin)
+                                                                           If xPasswort Is Nothing Then
+                                                                               yLogin.TabControl1.SelectedTab = yLogin.TabPage_nowUerRights   ' "Passwort vergessen?"
+                                                                               yLogin.Button_Start_Anonym.PerformClick()
+                                                                           Else
+                                                                               yLogin.TextBox_Username.Text = "berater1"
+                                                                               yLogin.TextBox_UserPW.Text = xPasswort
+                                                                               yLogin.CheckBox_Lizenzvereinbarung.Checked = True
+                                                                               yLogin.Button_Anmelden.PerformClick()
+                                                                           End If
+                                                                       End Sub))
             Assert.Equal("10", yUser.GetUserRight)
             Assert.Equal(xBeendet, CBool(Wert(yMaske, "ExitApplication")))
             Assert.Equal(xAnonym, CBool(Wert(yMaske, "myVar_ProgrammAnonymStarten")))
@@ -215,13 +200,11 @@ Public Class SecurityTests
         Using yOrdner As New TempFolder, yMaske As New EvdeRa_00001
             Antworten(DialogResult.OK, Sub() Aufruf(yMaske, "Action_StarteAnwendung_MitNeuemBenutzerrecht", "", ""))
             yMaske.GetType().GetField("xWorkingPath_List", yBF).SetValue(yMaske, yOrdner.Pfad)
-            Bedienen(Sub() Aufruf(yMaske, "Eventhandler_ToolStripButton_Einstellungen_Click", Nothing, EventArgs.Empty),
-                     Sub(f)
-                         Dim yDialog = TryCast(f, EvdeRa_00002)
-                         If yDialog Is Nothing Then f.DialogResult = DialogResult.OK : Return
-                         yDialog.DataGridView_Substratliste.Rows(0).Cells("vorauswahl").Value = "-1"
-                         yDialog.ToolStripButton_OK.PerformClick()
-                     End Sub)
+            Antworten(DialogResult.OK, Sub() Aufruf(yMaske, "Eventhandler_ToolStripButton_Einstellungen_Click", Nothing, EventArgs.Empty),
+                      xBediener:=Mit(Of EvdeRa_00002)(Sub(yDialog)
+                                                          yDialog.DataGridView_Substratliste.Rows(0).Cells("vorauswahl").Value = "-1"
+                                                          yDialog.ToolStripButton_OK.PerformClick()
+                                                      End Sub))
             Dim yDatei = yOrdner.Datei("lflbja_list_substrat.xml")
             Assert.DoesNotContain("list_substrat", File.ReadAllText(yDatei))
 
@@ -269,39 +252,30 @@ Public Class SecurityTests
             Dim yDatei = EncryptionTools.CreateKeyFile_DLGBJA(xVerschluesselung, yFehler, String.Empty, "DE-090000000001", yOrdner.Pfad, xRecht, "mandant1", "pw1", "B-1",
                                                               "DE-090000000001", "01.02.2024 10:00:00", "admin", "XML")
             Assert.Equal(xRecht = "30", yFehler.Length > 0)
-            Dim yWerte(7) As String
-            Dim yOk = EncryptionTools.Load_KeyFile_DLGBJA(yFehler, If(yDatei.Length > 0, yDatei, yOrdner.Pfad), yWerte(0), yWerte(1), yWerte(2), yWerte(3), yWerte(4), yWerte(5), yWerte(6), yWerte(7))
-            Assert.Equal(xGelesen, yOk)
-            If yOk Then Assert.Equal({"10", "mandant1", "pw1", "B-1", "DE-090000000001", "01.02.2024 10:00:00", "admin", "XML"}, yWerte)
+            Dim yWerte = Werte(If(yDatei.Length > 0, yDatei, yOrdner.Pfad))
+            Assert.Equal(xGelesen, yWerte IsNot Nothing)
+            If xGelesen Then Assert.Equal({"10", "mandant1", "pw1", "B-1", "DE-090000000001", "01.02.2024 10:00:00", "admin", "XML"}, yWerte)
             If xVerschluesselung = "FileEncoding_No" Then Assert.Contains("<lflbja_key", File.ReadAllText(yDatei))
         End Using
     End Sub
 
+    ''' <summary>An issuer (right, restriction DE-09) gives at most his own right, and a restriction that begins with his own
+    ''' (right 20: any). xErwartet: the right in the saved key file, Nothing when none is saved.</summary>
     <Theory>
-    <InlineData("10", "Admin", "10")>
-    <InlineData("0", "Berater", "0")>
-    <InlineData("20", "Admin", "20")>
-    Public Sub Admintool_Recht_hoechstens_das_des_Ausstellers(xAussteller As String, xGewaehlt As String, xErwartet As String)
+    <InlineData("10", "DE-090000000001", "Admin", "10")>
+    <InlineData("0", "DE-090000000001", "Berater", "0")>
+    <InlineData("20", "DE-090000000001", "Admin", "20")>
+    <InlineData("10", "DE-091", "Mandant", "0")>
+    <InlineData("10", "DE-08", "Mandant", Nothing)>
+    <InlineData("0", "DE-08", "Mandant", Nothing)>
+    <InlineData("20", "DE-08", "Mandant", "0")>
+    Public Sub Admintool_Recht_und_Einschraenkung_hoechstens_die_des_Ausstellers(xAussteller As String, xEinschraenkung As String, xGewaehlt As String, xErwartet As String)
         Deutsch()
         Using yOrdner As New TempFolder, yTool = Admintool(yOrdner.Pfad, xAussteller, "DE-09")
-            KeyFile_Speichern(yTool, "DE-090000000001", CType(yTool.GetType().GetProperty("RadioButton_Benutzerrecht_" & xGewaehlt, yBF).GetValue(yTool), RadioButton))
-            Dim yFehler As String = String.Empty, yWerte(7) As String
-            Assert.True(EncryptionTools.Load_KeyFile_DLGBJA(yFehler, yTool.ToolStripTextBox_KeyFile_Dateiname.Text, yWerte(0), yWerte(1), yWerte(2), yWerte(3), yWerte(4), yWerte(5), yWerte(6), yWerte(7)), yFehler)
-            Assert.Equal(xErwartet, yWerte(0))
-        End Using
-    End Sub
-
-    <Theory>
-    <InlineData("10", "DE-091", True)>
-    <InlineData("10", "DE-08", False)>
-    <InlineData("0", "DE-08", False)>
-    <InlineData("20", "DE-08", True)>
-    Public Sub Admintool_Einschraenkung_beginnt_mit_der_des_Ausstellers(xAussteller As String, xEinschraenkung As String, xErstellt As Boolean)
-        Deutsch()
-        Using yOrdner As New TempFolder, yTool = Admintool(yOrdner.Pfad, xAussteller, "DE-09")
-            Dim yMeldungen = KeyFile_Speichern(yTool, xEinschraenkung, yTool.RadioButton_Benutzerrecht_Mandant)
-            Assert.Equal(xErstellt, Directory.GetFiles(yOrdner.Pfad).Length = 1)
-            Assert.Equal(xErstellt, Not yMeldungen.Any(Function(m) m.Contains("ungültige Mandanteneinschränkung")))
+            Dim yMeldungen = KeyFile_Speichern(yTool, xEinschraenkung, CType(yTool.GetType().GetProperty("RadioButton_Benutzerrecht_" & xGewaehlt, yBF).GetValue(yTool), RadioButton))
+            Assert.Equal(xErwartet IsNot Nothing, Directory.GetFiles(yOrdner.Pfad).Length = 1)
+            Assert.Equal(xErwartet IsNot Nothing, Not yMeldungen.Any(Function(m) m.Contains("ungültige Mandanteneinschränkung")))
+            If xErwartet IsNot Nothing Then Assert.Equal(xErwartet, Werte(yTool.ToolStripTextBox_KeyFile_Dateiname.Text)(0))
         End Using
     End Sub
 

@@ -20,23 +20,39 @@ Friend Module TestSupport
         Thread.CurrentThread.CurrentUICulture = Thread.CurrentThread.CurrentCulture
     End Sub
 
-    ''' <summary>Runs xAktion and answers each modal box that opens meanwhile (Mono's WinForms): a message box with
-    ''' xAntwort, a file dialog with the file xDatei (Cancel when Nothing). Returns "caption: text" of each box.</summary>
-    Friend Function Antworten(xAntwort As DialogResult, xAktion As Action, Optional xDatei As String = Nothing) As List(Of String)
+    ''' <summary>The main window's default instance, shown (its Load runs the start as the single-client user).</summary>
+    Friend Function Hauptmaske() As EvdeRa.EvdeRa_00001
+        Deutsch()
+        Dim xForm As EvdeRa.EvdeRa_00001 = EvdeRa.My.MyProject.Forms.EvdeRa_00001
+        If Not xForm.Visible Then Antworten(DialogResult.OK, Sub() xForm.Show())
+        Return xForm
+    End Function
+
+    ''' <summary>Runs xAktion and answers each modal window that opens meanwhile (Mono's WinForms), outside the timer tick
+    ''' (Mono's timer does not fire again while its tick runs): xBediener first, if it returns True the window is its own;
+    ''' else a file dialog gets the file xDatei (Cancel when Nothing), any other window xAntwort. Returns "caption: text"
+    ''' of each window so answered (a file dialog's text: xDatei).</summary>
+    Friend Function Antworten(xAntwort As DialogResult, xAktion As Action, Optional xDatei As String = Nothing, Optional xBediener As Func(Of Form, Boolean) = Nothing) As List(Of String)
         Const yBF = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
         Dim yTexte As New List(Of String)
+        Dim yGesehen As New HashSet(Of Form)
+        Dim yBeantworten As Action(Of Form) =
+            Sub(yForm)
+                If xBediener IsNot Nothing AndAlso xBediener(yForm) Then Return
+                Dim yDialog = TryCast(yForm.GetType().GetField("owner", yBF)?.GetValue(yForm), FileDialog)
+                yTexte.Add(yForm.Text & ": " & If(yForm.GetType().GetField("msgbox_text", yBF)?.GetValue(yForm), xDatei))
+                If yDialog IsNot Nothing AndAlso xDatei IsNot Nothing Then
+                    CType(GetType(FileDialog).GetField("fileNameComboBox", yBF).GetValue(yDialog), ComboBox).Text = xDatei
+                    CType(GetType(FileDialog).GetField("openSaveButton", yBF).GetValue(yDialog), Button).PerformClick()
+                Else
+                    yForm.DialogResult = If(yDialog Is Nothing, xAntwort, DialogResult.Cancel)
+                End If
+            End Sub
         Dim yTimer As New Windows.Forms.Timer With {.Interval = 100}
         AddHandler yTimer.Tick,
             Sub()
-                For Each yForm In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
-                    Dim yDialog = TryCast(yForm.GetType().GetField("owner", yBF)?.GetValue(yForm), FileDialog)
-                    yTexte.Add(yForm.Text & ": " & If(yForm.GetType().GetField("msgbox_text", yBF)?.GetValue(yForm), xDatei))
-                    If yDialog IsNot Nothing AndAlso xDatei IsNot Nothing Then
-                        CType(GetType(FileDialog).GetField("fileNameComboBox", yBF).GetValue(yDialog), ComboBox).Text = xDatei
-                        CType(GetType(FileDialog).GetField("openSaveButton", yBF).GetValue(yDialog), Button).PerformClick()
-                    Else
-                        yForm.DialogResult = If(yDialog Is Nothing, xAntwort, DialogResult.Cancel)
-                    End If
+                For Each yForm In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal AndAlso x.Visible AndAlso yGesehen.Add(x)).ToList()
+                    yForm.BeginInvoke(yBeantworten, yForm)
                 Next
             End Sub
         yTimer.Start()
@@ -47,6 +63,36 @@ Friend Module TestSupport
         End Try
         Return yTexte
     End Function
+
+    ''' <summary>An xBediener for Antworten: a modal xT is handed to xEingabe, which fills and closes it.</summary>
+    Friend Function Mit(Of T As Form)(xEingabe As Action(Of T)) As Func(Of Form, Boolean)
+        Return Function(f)
+                   If TypeOf f Is T Then xEingabe(CType(f, T))
+                   Return TypeOf f Is T
+               End Function
+    End Function
+
+    ''' <summary>An adviser (right 10) named xName, read from a key file that the program's own code writes in a temp folder.</summary>
+    Friend Function Berater(xName As String) As ARP_User.User
+        Using xOrdner As New TempFolder
+            Dim xFehler As String = String.Empty
+            Dim xDatei As String = ARP_Security.EncryptionTools.CreateKeyFile_DLGBJA(ARP_Security.Konstanten.mySecurityKeyFileEncoding, xFehler, xOrdner.Pfad, String.Empty, xOrdner.Pfad,
+                                                                                     "10", xName, "pw", "B1", "DE-", "01.01.2015", "Test", "XML,MDB")
+            Dim xBerater As New ARP_User.User
+            Assert.True(ARP_Security.EncryptionTools.Load_KeyFile_DLGBJA(xFehler, xDatei, xBerater, String.Empty), xFehler)
+            Return xBerater
+        End Using
+    End Function
+
+    ''' <summary>Runs xAktion with the adviser xName as the module's current user, then the default user again.</summary>
+    Friend Sub AlsBerater(xModul As ARP_Module.ARP_Module, xName As String, xAktion As Action)
+        xModul.ChangeCurrentUser(Berater(xName))
+        Try
+            xAktion()
+        Finally
+            xModul.ChangeCurrentUser(New ARP_User.User)
+        End Try
+    End Sub
 
 End Module
 
