@@ -50,13 +50,6 @@ Namespace ARP_Conn
             End Get
         End Property
 
-        ''' <summary> Gespeicherte Sql-Texte für FillDataTableBySqlSyntaxCollection </summary>
-        Friend ReadOnly Property SqlSyntaxCollection As SortedList(Of String, String)
-            Get
-                Return xSqlSyntaxCollection
-            End Get
-        End Property
-
         Friend Overrides Sub Connect()
             If xConnection Is Nothing Then xConnection = CreateConnection(xMdbPathAndFileName)
             If xConnection.State <> ConnectionState.Open Then xConnection.Open()

@@ -46,12 +46,6 @@ Public Class JetConnection
         End Get
     End Property
 
-    Protected Overrides ReadOnly Property DbProviderFactory As DbProviderFactory
-        Get
-            Return JetProviderFactory.Instance
-        End Get
-    End Property
-
     Public Overrides Sub ChangeDatabase(databaseName As String)
         Inner.ChangeDatabase(databaseName)
     End Sub

@@ -1,7 +1,6 @@
 ' Stand-in for the Access engine (System.Data.OleDb with Microsoft.Jet.OLEDB.4.0), which Mono lacks: an ADO.NET provider,
 ' registered in App.config (system.data/DbProviderFactories), that runs the program's Jet SQL on SQLite (Mono.Data.Sqlite).
 Imports System.Data.Common
-Imports Mono.Data.Sqlite
 
 Public NotInheritable Class JetProviderFactory
     Inherits DbProviderFactory
@@ -12,16 +11,8 @@ Public NotInheritable Class JetProviderFactory
         Return New JetConnection
     End Function
 
-    Public Overrides Function CreateCommand() As DbCommand
-        Return New JetCommand
-    End Function
-
     Public Overrides Function CreateDataAdapter() As DbDataAdapter
         Return New JetDataAdapter
-    End Function
-
-    Public Overrides Function CreateParameter() As DbParameter
-        Return New SqliteParameter
     End Function
 End Class
 
