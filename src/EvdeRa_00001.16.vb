@@ -188,18 +188,14 @@ Partial Public Class EvdeRa_00001
                     End If
 
                     'RECHTEZUWEISUNG datenbankfile
-                    Dim DataModule As String = String.Empty
                     Dim DataSource As String = String.Empty
-                    Dim DataConnection As String = String.Empty
                     Dim yDataConnectionOLE As System.Data.Common.DbConnection = Nothing
                     Dim yOleDbCommand_mandant As System.Data.Common.DbCommand = Nothing
                     Dim yOleDbCommand_bearbeitungsstatus As System.Data.Common.DbCommand = Nothing
                     Try
                         ' The connection uses the provider and connection pattern of App.config, as
                         ' DCO_access_mdb does (Jet on Windows needs an x86 process).
-                        DataModule = "Microsoft.Jet.OLEDB.4.0"
                         DataSource = ypath & "\Daten\" & fName
-                        DataConnection = "Provider=" & DataModule & ";Data Source=" & DataSource & ";"
                         yDataConnectionOLE = ARP_Conn.DCO_access_mdb.CreateConnection(DataSource)
                         ' The ? placeholders are bound by position, so the values passed to
                         ' CreateCommand must stay in the same order as the column
