@@ -72,8 +72,15 @@ Namespace ARP_Security
             Dim xRight, xName, xPW, xBerater, xEinschraenkung, xCreateDate, xAussteller, xDataConnTypes As String
             If Not Load_KeyFile_DLGBJA(yErrorMessage, yPath, xRight, xName, xPW, xBerater, xEinschraenkung, xCreateDate, xAussteller, xDataConnTypes) Then Return False
             yUser.Set_KeyFileValues(xRight, xName, xPW, xBerater, xEinschraenkung, xDataConnTypes)
-            yFileName = If(File.Exists(yPath), yPath, Path.Combine(yPath, Konstanten.myConstFileName_KeyFile_dlgbja))
+            yFileName = KeyFilePfad(yPath)
             Return True
+        End Function
+
+        ''' <summary>
+        ''' yPath selbst, wenn es eine Datei ist, sonst Konstanten.myConstFileName_KeyFile_dlgbja im Ordner yPath.
+        ''' </summary>
+        Private Shared Function KeyFilePfad(ByVal yPath As String) As String
+            Return If(File.Exists(yPath), yPath, Path.Combine(yPath, Konstanten.myConstFileName_KeyFile_dlgbja))
         End Function
 
         ''' <summary>
@@ -86,7 +93,7 @@ Namespace ARP_Security
                                                    ByRef yAussteller As String, ByRef yDataConnTypes As String) As Boolean
             yErrorMessage = String.Empty
             Try
-                Dim xFile As String = If(File.Exists(yPath), yPath, Path.Combine(yPath, Konstanten.myConstFileName_KeyFile_dlgbja))
+                Dim xFile As String = KeyFilePfad(yPath)
                 If Not File.Exists(xFile) Then
                     yErrorMessage = "Die Schlüsseldatei wurde nicht gefunden: " & xFile
                     Return False
