@@ -8,8 +8,5 @@ Namespace ARP_KeyFigure
 
         Friend MustOverride Sub GetAdapterBeschreibung(ByRef yDGV As DataGridView)
 
-        Public Sub New()
-        End Sub
-
     End Class
 End Namespace
