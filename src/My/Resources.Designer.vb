@@ -13,8 +13,6 @@ Namespace My.Resources
         
         Private resourceMan As Global.System.Resources.ResourceManager
         
-        Private resourceCulture As Global.System.Globalization.CultureInfo
-        
         <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)>  _
         Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
             Get
@@ -26,19 +24,9 @@ Namespace My.Resources
             End Get
         End Property
         
-        <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Friend Property Culture() As Global.System.Globalization.CultureInfo
-            Get
-                Return resourceCulture
-            End Get
-            Set
-                resourceCulture = value
-            End Set
-        End Property
-        
         Friend ReadOnly Property Icon_ChangedValues() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("Icon_ChangedValues", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("Icon_ChangedValues")
                 Return CType(obj,System.Drawing.Bitmap)
             End Get
         End Property
