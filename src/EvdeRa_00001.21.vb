@@ -146,7 +146,7 @@ Partial Public Class EvdeRa_00001
             ' An empty path means the folder is missing or the number is empty. Nothing is opened
             ' and no message is shown.
             If xPath.Length > 0 Then
-                ' Process.Start on a folder path opens that folder in the Windows shell.
+                ' Standardprogramm.Oeffnen opens the folder in the desktop's file manager.
                 ARP_Module.Standardprogramm.Oeffnen(xPath)
             End If
         Catch ex As Exception
@@ -163,7 +163,7 @@ Partial Public Class EvdeRa_00001
         Try
             Dim xPathDataFolder As String
             ' The data folder is the application path plus "\Daten". If the folder is missing,
-            ' Process.Start throws and the message box shows the error.
+            ' Process.Start (Windows) throws and the message box shows the error.
             xPathDataFolder = yPathApplication & "\Daten"
             If xPathDataFolder.Length > 0 Then
                 ARP_Module.Standardprogramm.Oeffnen(xPathDataFolder)
