@@ -62,9 +62,9 @@ Public Class EvdeRa_99999
     End Sub
 
     Public Sub New(ByVal WorkingPath_data As String, ByVal UserRight As String, ByVal UserName As String, ByVal MandantenEinschraenkung As String, ByVal BeraterName As String)
+        InitializeComponent()
 
         If InputBox("Sicherheitscode: ", "Admin-Bereich") = "<ADMIN_SECURITY_CODE>" Then
-            InitializeComponent()
 
             xWorkingPathData = WorkingPath_data
             xUserRight = UserRight
@@ -183,11 +183,13 @@ Public Class EvdeRa_99999
 
                         If xDataConnType_String.Contains(ARP_Conn.DCO_xmlfile.xName_de) Then
                             CheckBox_DataSource_XmlFile.Checked = True
-                        ElseIf xDataConnType_String.Contains(ARP_Conn.DCO_access_mdb.xName_de) Then
+                        End If
+                        If xDataConnType_String.Contains(ARP_Conn.DCO_access_mdb.xName_de) Then
                             CheckBox_DataSource_MDB.Checked = True
-                        ElseIf xDataConnType_String.Contains(ARP_Conn.DCO_pgSQL.xName_de) Then
+                        End If
+                        If xDataConnType_String.Contains(ARP_Conn.DCO_pgSQL.xName_de) Then
                             CheckBox_DataSource_pgSQL.Checked = True
-                        Else
+                        ElseIf CheckBox_DataSource_XmlFile.Checked = False And CheckBox_DataSource_MDB.Checked = False Then
                             MsgBox("Der DataConnType wurde nicht erkannt: " & ControlChars.NewLine &
                                    xDataConnType_String, MsgBoxStyle.Information, "Hinweis")
                         End If

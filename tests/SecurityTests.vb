@@ -39,15 +39,19 @@ Public Class SecurityTests
         Return yUser
     End Function
 
-    ''' <summary>Admin tool as the admin opens it: the security code is typed into its InputBox.</summary>
-    Private Shared Function Admintool(xOrdner As String, xRecht As String, xEinschraenkung As String) As EvdeRa_99999
+    ''' <summary>Admin tool as the admin opens it: the security code xCode is typed into its InputBox; xMeldungen gets the
+    ''' other boxes shown meanwhile.</summary>
+    Private Shared Function Admintool(xOrdner As String, xRecht As String, xEinschraenkung As String, Optional xCode As String = "<ADMIN_SECURITY_CODE>",
+                                      Optional xMeldungen As List(Of String) = Nothing) As EvdeRa_99999
         Dim yTool As EvdeRa_99999 = Nothing
-        Antworten(DialogResult.OK, Sub() yTool = New EvdeRa_99999(xOrdner, xRecht, "admin", xEinschraenkung, "B-1"),
-                  xBediener:=Function(f)
-                                 f.Controls.OfType(Of TextBox)().Single().Text = "<ADMIN_SECURITY_CODE>"
-                                 f.DialogResult = DialogResult.OK
-                                 Return True
-                             End Function)
+        Dim yMeldungen = Antworten(DialogResult.OK, Sub() yTool = New EvdeRa_99999(xOrdner, xRecht, "admin", xEinschraenkung, "B-1"),
+                                   xBediener:=Function(f)
+                                                  If f.Text <> "Admin-Bereich" Then Return False
+                                                  f.Controls.OfType(Of TextBox)().Single().Text = xCode
+                                                  f.DialogResult = DialogResult.OK
+                                                  Return True
+                                              End Function)
+        xMeldungen?.AddRange(yMeldungen)
         Return yTool
     End Function
 
@@ -56,6 +60,7 @@ Public Class SecurityTests
         xTool.TextBox_BenutzerPW.Text = "pw1"
         xTool.TextBox_Mandanteneinschraenkung.Text = xEinschraenkung
         xTool.RadioButton_keyfile_Encryption_AES.Checked = True
+        xTool.CheckBox_DataSource_XmlFile.Checked = True
         xTool.CheckBox_DataSource_MDB.Checked = True
         xRecht.Checked = True
         Return Antworten(DialogResult.OK, Sub() Aufruf(xTool, "Eventhandler_ToolStripButton_KeyFile_Save_Click", Nothing, EventArgs.Empty))
@@ -145,6 +150,7 @@ Public Class SecurityTests
                 Assert.Equal("DE-090000000001", yTool.TextBox_Mandanteneinschraenkung.Text)
                 Assert.True(yTool.RadioButton_Benutzerrecht_Berater.Checked)
                 Assert.Equal(Konstanten.mySecurityCode1, yTool.TextBox_Sicherheitscode1.Text)
+                Assert.Equal({True, True, False}, {yTool.CheckBox_DataSource_XmlFile.Checked, yTool.CheckBox_DataSource_MDB.Checked, yTool.CheckBox_DataSource_pgSQL.Checked})
 
                 Substratliste().WriteXml(yOrdner.Datei("klar.xml"))
                 yTool.RadioButton_Algorithmus_AES.Checked = True
@@ -277,6 +283,16 @@ Public Class SecurityTests
             Assert.Equal(xErwartet IsNot Nothing, Not yMeldungen.Any(Function(m) m.Contains("ungültige Mandanteneinschränkung")))
             If xErwartet IsNot Nothing Then Assert.Equal(xErwartet, Werte(yTool.ToolStripTextBox_KeyFile_Dateiname.Text)(0))
         End Using
+    End Sub
+
+    ''' <summary>A wrong security code: the tool disposes itself without a box, so the refusal that the caller's ShowDialog
+    ''' (EvdeRa_00001.13.vb:355) then shows is the only one. (ShowDialog itself is not called: under Mono it leaves the disposed
+    ''' form as the thread's main form.)</summary>
+    <Fact>
+    Public Sub Admintool_falscher_Sicherheitscode_wird_abgewiesen()
+        Dim yMeldungen As New List(Of String)
+        Assert.True(Admintool(String.Empty, "20", String.Empty, "falsch", yMeldungen).IsDisposed)
+        Assert.Empty(yMeldungen)
     End Sub
 
     <Theory>
