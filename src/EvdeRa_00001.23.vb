@@ -180,6 +180,8 @@ Partial Public Class EvdeRa_00001
                 ARP_Data.functions.Fill_DataSet_by_GUI(Me.ARP_ModuleObject.GetDataTableDefinition, Me.ARP_ModuleObject.GetDataSet, "inventar", Me.ARP_ModuleObject.GetCurrentSqlParamCollection)
                 ARP_Data.functions.Fill_DataSet_by_GUI(Me.ARP_ModuleObject.GetDataTableDefinition, Me.ARP_ModuleObject.GetDataSet, "finanzierung", Me.ARP_ModuleObject.GetCurrentSqlParamCollection)
                 ARP_Data.functions.Fill_DataSet_by_GUI(Me.ARP_ModuleObject.GetDataTableDefinition, Me.ARP_ModuleObject.GetDataSet, "ergaenzungsdaten", Me.ARP_ModuleObject.GetCurrentSqlParamCollection)
+                ARP_Data.functions.Fill_DataSet_by_GUI(Me.ARP_ModuleObject.GetDataTableDefinition, Me.ARP_ModuleObject.GetDataSet, "leistungen", Me.ARP_ModuleObject.GetCurrentSqlParamCollection)
+                ARP_Data.functions.Fill_DataSet_by_GUI(Me.ARP_ModuleObject.GetDataTableDefinition, Me.ARP_ModuleObject.GetDataSet, "betriebskosten", Me.ARP_ModuleObject.GetCurrentSqlParamCollection)
 
                 calcDetails = New ARP_KeyFigure.keyfigure_CalculationDetails
                 With calcDetails

@@ -196,6 +196,18 @@ Partial Public Class EvdeRa_00001
             kf.Add_Adapter_GetValue_DerivatedValue("(###ixsatra_lorrefen120000_ixsatra###+###ixsatra_lorrefen100001_ixsatra###)-(###ixsatra_lorrefen100003_ixsatra###+###ixsatra_lorrefen110000_ixsatra###+###ixsatra_lorrefen100002_ixsatra###)")
             kf.Add_Adapter_GUI(True, 0, cCashflow, 2, String.Empty, cCashflow)
             yARP_ModuleObject.Add_KeyFigure(kf)
+            ' Cash-flow from operations for "Substrat, Biogas und Energie" (Label175): the pagatorisch fields of the Leistungen
+            ' and Kosten tabs of both areas (Biogas und Energie, then Substrat; the kalkulatorisch boxes 15xx/25xx stand
+            ' beside them); the +/-/= beside the boxes give lorrefen100020.
+            For Each xLine As String In New String() {"lorrefen100008|umsatzwirksame Leistungen|1001+1002+1003+1004+1005+1006+1007+1008+1011+1012+1015+1016+1017+1018+1009+1010+1029", _
+                                                      "lorrefen100009|umsatzwirksame Kosten|2002+2004+2005+2006+2007+2008+2009+2010+2011+2012+2013+2014+2015+2016+2001+2020+2021+2022+2023+2024", _
+                                                      "lorrefen100020|Cash-flow aus laufender Geschäftstätigkeit|100008-100009"}
+                Dim x() As String = xLine.Split("|"c)
+                kf = New keyfigure(x(0), x(1), "EUR", GetType(Double).FullName, String.Empty, Nothing, Nothing, Nothing)
+                kf.Add_Adapter_GetValue_DerivatedValue("###ixsatra_lorrefen" & x(2).Replace("+", "_ixsatra###+###ixsatra_lorrefen").Replace("-", "_ixsatra###-###ixsatra_lorrefen") & "_ixsatra###")
+                kf.Add_Adapter_GUI(True, 0, cCashflow, 2, String.Empty, cCashflow)
+                yARP_ModuleObject.Add_KeyFigure(kf)
+            Next
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Hinweis")
