@@ -215,11 +215,11 @@ Partial Public Class EvdeRa_00001
                 Case Windows.Forms.DialogResult.OK
                     _Mandant = EvdeRa_00031_Item.GetMandant_Auswahl_Nummer
                     _Bilanzjahr = EvdeRa_00031_Item.GetMandant_Auswahl_Bilanzjahr
-                    ' The chosen farm and year become the current ones before saving, so the save
-                    ' and the following GUI reload use the same selection.
+                    ' The data are saved with the file's start date, then the chosen farm and year
+                    ' become the current ones for the following GUI reload.
+                    SaveData_byMDBFile(ARP_ModuleObject.GetDataSet, ARP_ModuleObject.GetDataTableDefinition, ARP_ModuleObject.GetDataConnection_MDB, ARP_ModuleObject.GetCurrentSqlParamCollection, _Bilanzjahr, _Mandant, ARP_CurrentUser.GetMandantenEinschraenkung, _DT_Datensatz_Bilanzjahr)
                     ARP_ModuleObject.SetGV_CurrentFarmKey = _Mandant
                     ARP_ModuleObject.SetGV_CurrentBezugsjahr = _Bilanzjahr
-                    SaveData_byMDBFile(ARP_ModuleObject.GetDataSet, ARP_ModuleObject.GetDataTableDefinition, ARP_ModuleObject.GetDataConnection_MDB, ARP_ModuleObject.GetCurrentSqlParamCollection, _Bilanzjahr, _Mandant, ARP_CurrentUser.GetMandantenEinschraenkung, ARP_ModuleObject(ARP_ModuleObject.GetGV_CurrentBezugsjahr))
                     LoadGUI_AfterLoadingData()
                     ' Right after a fresh load, nothing counts as changed, so closing does not
                     ' warn about unsaved data.

@@ -329,7 +329,7 @@ Public Class DataLayerTests
     End Sub
 
     'J26: Import einer Betriebsdatei (unverschlüsselt / Import verschlüsselte Datei): der Dialog bietet Betrieb und Jahr der Datei an,
-    'sie wird unter einem anderen Betrieb und Jahr gespeichert und geöffnet
+    'sie wird unter einem anderen Betrieb und Jahr gespeichert und geöffnet; die verschlüsselte zuerst, in einen neuen Betrieb mit dem Startdatum der Datei
     <Fact>
     Public Sub J26_Import()
         Dim xForm As EvdeRa.EvdeRa_00001 = Nothing
@@ -340,7 +340,7 @@ Public Class DataLayerTests
         Dim xM As List(Of String) = Nothing
         Dim xDateien = {Exportieren(xForm, xQuelle, False, xM), Exportieren(xForm, xQuelle, True, xM)}
         Try
-            For Each xAES In {False, True}
+            For Each xAES In {True, False}
                 Dim xDatei = xDateien(If(xAES, 1, 0))
                 Dim xJahr As Integer = If(xAES, 2017, 2016)
                 Dim xAngebot As String = Nothing
@@ -355,6 +355,7 @@ Public Class DataLayerTests
                 Assert.Equal(xQuelle & " 2014", xAngebot)
                 Assert.Equal("250", Tabelle(xDCO, "SELECT leistungelektrisch FROM bhkw WHERE fkfarm='" & xZiel & "' AND bezugsjahr='" & xJahr & "'").Rows(0)(0).ToString)
                 Assert.Equal({xZiel, xJahr.ToString}, {xForm.ARP_ModuleObject.GetCurrentFarmKey, xForm.ARP_ModuleObject.GetGV_CurrentBezugsjahr.ToString})
+                If xAES Then Assert.Equal("20140701", Tabelle(xDCO, "SELECT bilanzjahrstartdatum FROM mandant WHERE idfarm='" & xZiel & "'").Rows(0)(0))
             Next
         Finally
             Array.ForEach(xDateien, AddressOf File.Delete)
