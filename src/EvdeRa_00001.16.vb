@@ -14,7 +14,6 @@ Imports System.Net.Mail
 Partial Public Class EvdeRa_00001
     Inherits System.Windows.Forms.Form
 
-    Private yVar_NumSavedToCloseApplication As Integer = 0
     Private yVar_ProgrammAnonymStarten As Boolean = False
 
     'Standard-Zinssatz in der Anwendung

@@ -514,9 +514,7 @@ Partial Public Class EvdeRa_00001
     End Sub
     Private Sub AnwendungBeenden()
         Try
-            If myGUIChangedValues And yVar_NumSavedToCloseApplication >= 1 Then
-                yVar_NumSavedToCloseApplication += 1
-
+            If myGUIChangedValues Then
                 If MsgBox("Wahrscheinlich sind noch nicht alle Daten gespeichert. " & vbNewLine & vbNewLine & " Wollen Sie die Anwendung wirklich ohne Speichern beenden?", MsgBoxStyle.YesNo, "Hinweis") = MsgBoxResult.No Then
                     Exit Sub
                 End If

@@ -54,8 +54,10 @@ Public Class MainWindowTests
         Dim xForm = Hauptfenster()
         Dim xMeldungen As List(Of String) = Nothing
         Verlassen(xForm.TextBox_L_Strom_EUR_1001, "1500", xMeldungen)
+        Dim xFrage As String = "Hinweis: Wahrscheinlich sind noch nicht alle Daten gespeichert. " & vbNewLine & vbNewLine & " Wollen Sie die Anwendung wirklich ohne Speichern beenden?"
+        Assert.Equal(xFrage, Antworten(DialogResult.No, Sub() xForm.ToolStripButton_Exit.PerformClick()).Single()) '"Beenden" fragt ebenso
         xMeldungen = Antworten(DialogResult.No, Sub() xForm.Close())
-        Assert.Equal("Hinweis: Wahrscheinlich sind noch nicht alle Daten gespeichert. " & vbNewLine & vbNewLine & " Wollen Sie die Anwendung wirklich ohne Speichern beenden?", xMeldungen.Single())
+        Assert.Equal(xFrage, xMeldungen.Single())
         Assert.False(xForm.IsDisposed)
         Antworten(DialogResult.Yes, Sub() xForm.Close())
         Assert.True(xForm.IsDisposed)
