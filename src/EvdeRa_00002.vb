@@ -127,9 +127,7 @@ Public Class EvdeRa_00002
             End With
             '2.3. EventHadler hinzufügen
             AddHandler Me.ToolStripButton_OK.Click, AddressOf Eventhandler_ToolStripButton_Exit_Click
-            ' ToolStripButton_Abbrech also goes to the save handler, so it stores the checkbox
-            ' values and returns OK. Only ToolStripButton_Abbrechen cancels.
-            AddHandler Me.ToolStripButton_Abbrech.Click, AddressOf Eventhandler_ToolStripButton_Exit_Click
+            AddHandler Me.ToolStripButton_Abbrech.Click, AddressOf Eventhandler_ToolStripButton_Abbrechen_Click
             AddHandler Me.ToolStripButton_Exit.Click, AddressOf Eventhandler_ToolStripButton_Exit_Click
             AddHandler Me.ToolStripButton_Abbrechen.Click, AddressOf Eventhandler_ToolStripButton_Abbrechen_Click
             AddHandler Me.DataGridView_Substratliste.CellValueChanged, AddressOf Eventhandler_DataGridView_Substratliste_CellValueChanged
@@ -330,8 +328,8 @@ Public Class EvdeRa_00002
                 .Width = 80
                 .AutoSizeMode = DataGridViewAutoSizeColumnMode.None
                 .SortMode = DataGridViewColumnSortMode.Automatic
-                ' These must match the strings written at 1449-1452. Row cells hold the text "-1"
-                ' or "0", not Booleans.
+                ' These must match the strings written at 1449-1452. Loaded row cells hold the
+                ' text "-1" or "0"; Mono's grid sets a cell ticked with the mouse to a Boolean.
                 .TrueValue = "-1"
                 .FalseValue = "0"
                 ' With ThreeState off, only the two string values above are used for ticked and

@@ -2,7 +2,7 @@ Imports System.ComponentModel
 Imports System.Reflection
 Imports EvdeRa.ARP_Data
 
-''' <summary>The start and the main window's own jobs (J2, J12, J13, J19, J22, J34), each through the window's controls.</summary>
+''' <summary>The start and the main window's own jobs (J2, J12, J13, J19, J22, J33, J34), each through the window's controls.</summary>
 Public Class MainWindowTests
 
     ''' <summary>A new main window, shown as the program starts it (constructor, Load). Returns it and the boxes it showed.
@@ -189,6 +189,33 @@ Public Class MainWindowTests
             xMeldungen = Antworten(DialogResult.Cancel, Sub() xForm.ToolStripButton_Behaelter_Export_DGV.PerformClick())
             Assert.Single(xMeldungen)
             Assert.False(File.Exists(xDatei))
+        End Using
+        Schliessen(xForm)
+    End Sub
+
+    'J33: das sichtbare "Abbrechen" übernimmt nichts; ein mit der Maus gesetzter Haken der Vorauswahl (Monos Zellwert True) ist beim nächsten Öffnen gesetzt
+    <Fact>
+    Public Sub J33_Einstellungen_Abbrechen_und_Vorauswahl()
+        Dim xForm = Hauptfenster()
+        Using xOrdner As New TempFolder
+            GetType(EvdeRa.EvdeRa_00001).GetField("xWorkingPath_List", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(xForm, xOrdner.Pfad)
+            Dim xEinstellungen = Sub(yAktion As Action(Of EvdeRa.EvdeRa_00002)) Antworten(DialogResult.OK, Sub() xForm.ToolStripMenuItem_Info_Einstellung.PerformClick(), xBediener:=Mit(yAktion))
+            Dim xAnmerkung = xForm.ARP_ModuleObject.GetGV_AssistentAnmerkung_aktiv()
+            xEinstellungen(Sub(d)
+                               d.CheckBox_Anzeige_Assistent_Anmerkung.Checked = Not xAnmerkung
+                               d.ToolStripButton_Abbrech.PerformClick()
+                           End Sub)
+            Assert.Equal(xAnmerkung, xForm.ARP_ModuleObject.GetGV_AssistentAnmerkung_aktiv())
+            Dim xHaken As Object = Nothing
+            xEinstellungen(Sub(d)
+                               d.DataGridView_Substratliste.Rows(0).Cells("vorauswahl").Value = True
+                               d.ToolStripButton_OK.PerformClick()
+                           End Sub)
+            xEinstellungen(Sub(d)
+                               xHaken = d.DataGridView_Substratliste.Rows(0).Cells("vorauswahl").Value
+                               d.ToolStripButton_Abbrech.PerformClick()
+                           End Sub)
+            Assert.Equal("-1", xHaken)
         End Using
         Schliessen(xForm)
     End Sub
