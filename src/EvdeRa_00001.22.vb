@@ -263,6 +263,9 @@ Partial Public Class EvdeRa_00001
                     ' arguments.
                     Call Eventhandler_DataGridView_Inventar_RowValidated(Nothing, Nothing)
 
+                Case TabPage_Substrateinsatz.Name
+                    Call Eventhandler_DataGridView_Substrat_RowValidated(Nothing, Nothing)
+
                 Case TabPage_extra_liquiditaet.Name
                     Eventhandler_Tab_Extra_Liquiditaet_Calculate()
 

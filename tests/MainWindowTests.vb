@@ -168,6 +168,20 @@ Public Class MainWindowTests
 
         Antworten(DialogResult.Yes, Sub() xForm.ToolStripMenuItem_Substrat_Assistent_SubstratStandardwerte.PerformClick())
         Assert.Equal({"33,5", "95", "500", "52"}, {"tmanteil", "otmanteil", "nlkgotm", "ch4"}.Select(Function(x) CStr(xZellen("DGV_Substrat_substrat_" & x).Value)))
+
+        'der Hinweis theoretischer Methanertrag erscheint, wenn der Reiter gewählt wird
+        xZellen("DGV_Substrat_substrat_fm").Value = "1000"
+        xForm.ARP_ModuleObject.GetFarms.Add("DE-19", New EvdeRa.ARP_Farm.Farm("DE-19", "Hof", #7/1/2014#, #1/1/2010#))
+        xForm.ARP_ModuleObject.SetGV_CurrentFarmKey = "DE-19"
+        xForm.ARP_ModuleObject.SetGV_CurrentBezugsjahr = 2014
+        Assert.Empty(Antworten(DialogResult.OK, Sub()
+                                                    xForm.TabControl_Dateneingabe.SelectedTab = xForm.TabPage_Substrateinsatz
+                                                    xForm.ToolStripButton_Substrat_Hinweis_Sichtbarkeit.PerformClick()
+                                                    xForm.TabControl_Dateneingabe.SelectedTab = xForm.TabPage_Allgemein
+                                                    xForm.TabControl_Dateneingabe.SelectedTab = xForm.TabPage_Substrateinsatz
+                                                End Sub))
+        '1000 t x 33,5 % x 95 % x 500 Nl/kg oTM x 52 %
+        Assert.Equal("82.745", xForm.TextBox_Substrat_Hinweis_lorrefen13000.Text)
         Schliessen(xForm)
     End Sub
 
