@@ -114,8 +114,7 @@ Partial Class EvdeRa_00023
     Friend Property CurrentVergleichswertgruppeId() As String
         Set(ByVal value As String)
             ' The field is set before the preview loads, because the loads below read it. An empty
-            ' value hides the statistics and disables the buttons without loading. A Nothing value
-            ' throws at value.Length, outside the Try block.
+            ' value hides the statistics and disables the buttons without loading.
             xCurrentVergleichswertgruppeId = value
             'Preview Vergleichswert
             Me.TableLayoutPanel_Vergleichswert_Statistik.Visible = (value.Length > 0)

@@ -77,10 +77,10 @@
     Private xARP_ModuleObject As ARP_Module.ARP_Module
 
     ''' <summary>
-    ''' Both ids are Nothing until they are assigned. Code that reads them has to treat Nothing as
-    ''' the state in which no record is current.
+    ''' An empty id is the state in which no record is current. The comparison value id starts
+    ''' empty; the group id is set empty by Load.
     ''' </summary>
-    Private xCurrentVergleichswertgruppeId As String
+    Private xCurrentVergleichswertgruppeId As String = String.Empty
     Private xCurrentGroupId As String
 
     ''' <summary>

@@ -140,8 +140,8 @@ Public Class DialogTests
         Assert.Equal({"5", "Silo", "5000", "20140201"}, {"nummer", "bezeichnung", "anschaffungskosten", "datum"}.Select(Function(c) xZiel.Rows(1)(c).ToString))
     End Sub
 
-    'J31: Betriebsvergleich > Gespeicherte Vergleichswerte > Import legt aus einer Kennwert-Datei je Gruppe/Jahr eine
-    'Vergleichswertgruppe (grouptype_import) an und speichert ihre Werte
+    'J31: Betriebsvergleich > Gespeicherte Vergleichswerte (der Reiter öffnet ohne Meldung) > Import legt aus einer Kennwert-Datei
+    'je Gruppe/Jahr eine Vergleichswertgruppe (grouptype_import) an und speichert ihre Werte
     <Fact>
     Public Sub J31_Vergleichswerte_importieren()
         Dim xModul = Hauptmaske().ARP_ModuleObject
@@ -160,6 +160,7 @@ Public Class DialogTests
                     Using xOrdner As New TempFolder, xVergleich As New EvdeRa.EvdeRa_00023(xModul)
                         xDS.WriteXml(xOrdner.Datei("kennwerte.xml"))
                         Antworten(DialogResult.OK, Sub() xVergleich.Show())
+                        Assert.Empty(Antworten(DialogResult.OK, Sub() xVergleich.TabControl_Gruppe_Vergleichswert.SelectedTab = xVergleich.TabPage_Vergleichswert))
                         Dim xListe As String = Nothing
                         Dim xMeldungen = Antworten(DialogResult.OK, Sub() xVergleich.ToolStripButton_Vergleichswerte_Import.PerformClick(), xOrdner.Datei("kennwerte.xml"),
                                                    Mit(Of EvdeRa.EvdeRa_00036)(Sub(d)
