@@ -151,7 +151,7 @@ Public Class MainWindowTests
         Dim xForm = Hauptfenster()
         Dim xListe = xForm.ARP_ModuleObject.GetDataSet.Tables("list_substrat")
         Dim xZeile = xListe.NewRow()
-        xZeile("id") = "7" : xZeile("bezeichnung") = "Maissilage" : xZeile("tm") = "33.5" : xZeile("otm") = "95" : xZeile("nl_kgotm") = "650" : xZeile("ch4") = "52"
+        xZeile("id") = "99" : xZeile("bezeichnung") = "Maissilage" : xZeile("tm") = "33.5" : xZeile("otm") = "95" : xZeile("nl_kgotm") = "650" : xZeile("ch4") = "52"
         xListe.Rows.Add(xZeile)
         Dim xGrid = xForm.DGV_Substrat
         xForm.ToolStripButton_Tab_Substrat_Neu.PerformClick()

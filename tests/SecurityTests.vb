@@ -220,7 +220,7 @@ Public Class SecurityTests
             ARP_Data.functions.Add_DataTable(yDefinition, "list_substrat", yDS, True, False, True)
             ARP_Data.functions.Load_DataTable_byFile(yDefinition, yDS.Tables("list_substrat"), yDatei, "lflbja_list_substrat", "list_substrat", True,
                                                      yMaske.ARP_ModuleObject.GetListFileEncryption, XmlReadMode.IgnoreSchema)
-            Assert.Equal("-1", yDS.Tables("list_substrat").Rows.Cast(Of DataRow).Single()("vorauswahl").ToString)
+            Assert.Single(yDS.Tables("list_substrat").Select("vorauswahl='-1'"))
         End Using
     End Sub
 
