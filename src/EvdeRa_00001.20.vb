@@ -454,6 +454,22 @@ Partial Public Class EvdeRa_00001
                 AddHandler CheckBox_Zinsansatz_manuelleEingabe_Substrat.CheckedChanged, AddressOf Eventhandler_CheckBox_KalkulatorischerAnsatz_manuelleEingabe_CheckedChanged
                 AddHandler CheckBox_Substratansatz_manuelleEingabe.CheckedChanged, AddressOf Eventhandler_CheckBox_KalkulatorischerAnsatz_manuelleEingabe_CheckedChanged
 
+                ' Each data-entry grid (the definitions' DGV) gets its cell type check, substrate
+                ' standard values, F1 help and data-error handler, removed first so a repeated
+                ' start attaches each once.
+                For Each xDTD As ARP_Data.DataTableDefinition In ARP_ModuleObject.GetDataTableDefinition.Values
+                    If xDTD.DGV IsNot Nothing Then
+                        RemoveHandler xDTD.DGV.CellValidating, AddressOf Eventhandler_Assistent_DGVCell_Validating
+                        RemoveHandler xDTD.DGV.CellValueChanged, AddressOf Eventhandler_Assistent_DGVCell_CellValueChanged
+                        RemoveHandler xDTD.DGV.HelpRequested, AddressOf Eventhandler_HelpRequested_DGVCell
+                        RemoveHandler xDTD.DGV.DataError, AddressOf Eventhandler_Error_DGV_DataError
+                        AddHandler xDTD.DGV.CellValidating, AddressOf Eventhandler_Assistent_DGVCell_Validating
+                        AddHandler xDTD.DGV.CellValueChanged, AddressOf Eventhandler_Assistent_DGVCell_CellValueChanged
+                        AddHandler xDTD.DGV.HelpRequested, AddressOf Eventhandler_HelpRequested_DGVCell
+                        AddHandler xDTD.DGV.DataError, AddressOf Eventhandler_Error_DGV_DataError
+                    End If
+                Next
+
 #End Region
 
                 'xLOG - Kapitel EventhandlerTextboxValidation

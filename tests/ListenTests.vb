@@ -9,7 +9,8 @@ Public Class ListenTests
         yControl.GetType().GetMethod(xMethode, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {xArgs.GetType()}, Nothing).Invoke(yControl, {xArgs})
     End Sub
 
-    'J19/J15: Maissilage aus der Substratliste wählen, Assistent ▸ Substrat-Standardwerte füllt TM, oTM, Gasertrag, Methangehalt;
+    'J19/J15: Maissilage in der Substrat-Spalte wählen (Zellwert die id aus der Auswahlliste): mit AutoWert (Programmeinstellungen,
+    'voreingestellt an) füllt die Wahl allein TM, oTM, Gasertrag, Methangehalt (nach der Rückfrage, da die neue Zeile Nullen hat);
     'der Hinweis zeigt den Methanertrag daraus: 1000 t x 33 % x 95 % x 638 Nl/kg oTM x 53 % = 106.006,89 Nm³
     <Fact>
     Public Sub Substrat_aus_der_Liste_gibt_Standardwerte_und_Methanertrag()
@@ -20,10 +21,10 @@ Public Class ListenTests
             xMaske.ToolStripButton_Tab_Substrat_Neu.PerformClick()
             Dim xZellen = xGrid.Rows(0).Cells
             Dim xAuswahl = CType(CType(xGrid.Columns("DGV_Substrat_fksubstrat"), DataGridViewComboBoxColumn).DataSource, DataView)
-            xZellen("DGV_Substrat_fksubstrat").Value = xAuswahl.Cast(Of DataRowView).Single(Function(r) CStr(r("bezeichnung")) = "Maissilage")("id")
+            Dim xFrage = Antworten(DialogResult.Yes, Sub() xZellen("DGV_Substrat_fksubstrat").Value = xAuswahl.Cast(Of DataRowView).Single(Function(r) CStr(r("bezeichnung")) = "Maissilage")("id"))
+            Assert.StartsWith("Standardwerte anhand Listenauswahl: ", xFrage.Single())
+            Assert.Equal({"33,00", "95,00", "638,00", "53,00"}, {"tmanteil", "otmanteil", "nlkgotm", "ch4"}.Select(Function(x) CStr(xZellen("DGV_Substrat_substrat_" & x).Value)))
             xZellen("DGV_Substrat_substrat_fm").Value = "1000"
-            Antworten(DialogResult.Yes, Sub() xMaske.ToolStripMenuItem_Substrat_Assistent_SubstratStandardwerte.PerformClick())
-            Assert.Equal({"33", "95", "638", "53"}, {"tmanteil", "otmanteil", "nlkgotm", "ch4"}.Select(Function(x) CStr(xZellen("DGV_Substrat_substrat_" & x).Value)))
 
             Antworten(DialogResult.OK, Sub()
                                            xMaske.ToolStripButton_Substrat_Hinweis_Sichtbarkeit.PerformClick()
@@ -53,21 +54,41 @@ Public Class ListenTests
         End Using
     End Sub
 
+    ''' <summary>F1 on yControl (its HelpRequested event): title and text of the field help (EvdeRa_00008) that opens.</summary>
+    Private Shared Function F1(yControl As Control) As String()
+        Dim xHilfe As String() = Nothing
+        Antworten(DialogResult.OK, Sub() Ausloesen(yControl, "OnHelpRequested", New HelpEventArgs(Drawing.Point.Empty)),
+                  xBediener:=Mit(Of EvdeRa.EvdeRa_00008)(Sub(d)
+                                                            xHilfe = {d.Label_Dialog_Name.Text, d.TextBox_Hilfe.Text}
+                                                            d.DialogResult = DialogResult.OK
+                                                        End Sub))
+        Return xHilfe
+    End Function
+
+    ''' <summary>x in German quotes „x“, as the help texts quote labels.</summary>
+    Private Shared Function Q(x As String) As String
+        Return ChrW(&H201E) & x & ChrW(&H201C)
+    End Function
+
     'F1 im Feld Biomasse (kalkulatorisch) des Reiters Kosten ▸ Substrat: der Hilfe-Assistent zeigt den Text zu Hilfe-ID 2505
     <Fact>
     Public Sub F1_im_Feld_zeigt_den_Hilfetext()
-        Dim xMaske = Hauptmaske()
-        Dim xTitel As String = Nothing, xText As String = Nothing
-        Antworten(DialogResult.OK, Sub() Ausloesen(xMaske.TextBox_BK_2505, "OnHelpRequested", New HelpEventArgs(Drawing.Point.Empty)),
-                  xBediener:=Mit(Of EvdeRa.EvdeRa_00008)(Sub(d)
-                                                            xTitel = d.Label_Dialog_Name.Text
-                                                            xText = d.TextBox_Hilfe.Text
-                                                            d.DialogResult = DialogResult.OK
-                                                        End Sub))
-        Assert.Equal("Biomasse (kalkulatorisch)", xTitel)
-        Dim Q = Function(x As String) ChrW(&H201E) & x & ChrW(&H201C)
-        Assert.Equal("(Definition) Eingabefeld " & Q("Biomasse (kalkulatorisch)") & " im Reiter " & Q("Kosten / Substrat") & "." & vbNewLine &
-                     "(Hinweise) Spalte " & Q("kalkulatorisch") & vbNewLine & "[€]", xText)
+        Assert.Equal({"Biomasse (kalkulatorisch)", "(Definition) Eingabefeld " & Q("Biomasse (kalkulatorisch)") & " im Reiter " & Q("Kosten / Substrat") & "." & vbNewLine &
+                     "(Hinweise) Spalte " & Q("kalkulatorisch") & vbNewLine & "[€]"}, F1(Hauptmaske().TextBox_BK_2505))
+    End Sub
+
+    'F1 in einer Zelle der Spalte Trockenmasse-Anteil des Reiters Substrat-Einsatz: der Hilfe-Assistent zeigt den Text zu Hilfe-ID 10005
+    <Fact>
+    Public Sub F1_in_der_Tabellenzelle_zeigt_den_Hilfetext()
+        Using xTmp As New TempFolder
+            Dim xMaske = HofOeffnen(xTmp)
+            xMaske.TabControl_Dateneingabe.SelectedTab = xMaske.TabPage_Substrateinsatz
+            xMaske.ToolStripButton_Tab_Substrat_Neu.PerformClick()
+            xMaske.DGV_Substrat.CurrentCell = xMaske.DGV_Substrat.Rows(0).Cells("DGV_Substrat_substrat_tmanteil")
+            Assert.Equal({"Trockenmasse-Anteil", "(Definition) Spalte " & Q("Trockenmasse-Anteil") & " der Tabelle im Reiter " & Q("Substrat-Einsatz") & "." & vbNewLine & "[%]"},
+                         F1(xMaske.DGV_Substrat))
+            Schliessen(xMaske)
+        End Using
     End Sub
 
 End Class

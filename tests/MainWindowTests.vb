@@ -92,6 +92,15 @@ Public Class MainWindowTests
         xGrid.Rows(0).Cells(1).Selected = True
         xForm.ToolStripButton_Tab_Behaelter_Entfernen.PerformClick()
         Assert.Equal({False, True}, {xGrid.Rows(0).Visible, xGrid.Rows(1).Visible})
+
+        'in der Tabellenzelle ebenso: "zwölf" als Bruttovolumen, dann verlässt der Benutzer die Zelle
+        Dim xZelle = xGrid.Rows(1).Cells("DGV_Behaelter_bruttovolumen")
+        xGrid.CurrentCell = xZelle
+        xGrid.BeginEdit(False)
+        xGrid.EditingControl.Text = "zwölf"
+        xMeldungen = Antworten(DialogResult.OK, Sub() xGrid.CurrentCell = xGrid.Rows(1).Cells("DGV_Behaelter_nettovolumen"))
+        Assert.Equal({"Eingabe ungültig: Bitte geben Sie eine gültige Ganzzahl ein!"}, xMeldungen)
+        Assert.Equal(Konstanten.Colors.Validation_TB_Background_Cancel_True, xZelle.Style.BackColor)
         Schliessen(xForm)
     End Sub
 
