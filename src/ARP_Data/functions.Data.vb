@@ -1253,6 +1253,7 @@ Partial Class functions
                     Case "dgvcol_combobox"
                         Dim xDGVCol As New DataGridViewComboBoxColumn
                         With xDGVCol
+                            .CellTemplate = New DGVComboBoxCell_ValueMember
                             .Name = myDGV.Name & "_" & myDVO.Key
                             .HeaderText = myDVO.xHeaderText
                             .DataPropertyName = myDVO.Key
@@ -1327,5 +1328,23 @@ Partial Class functions
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Hinweis")
         End Try
     End Sub
+End Class
+
+''' <summary>
+''' Combo cell of the grids built by Load_DGV_Schema: a picked entry is stored as its ValueMember (the list id). Mono's grid
+''' hands the shown text only to the cell's ParseFormattedValue and would keep that text as the cell value.
+''' </summary>
+Friend Class DGVComboBoxCell_ValueMember
+    Inherits DataGridViewComboBoxCell
+
+    Public Overrides Function ParseFormattedValue(ByVal formattedValue As Object, ByVal cellStyle As DataGridViewCellStyle, ByVal formattedValueTypeConverter As System.ComponentModel.TypeConverter, ByVal valueTypeConverter As System.ComponentModel.TypeConverter) As Object
+        If TypeOf DataSource Is DataView Then
+            For Each xItem As DataRowView In CType(DataSource, DataView)
+                If Equals(xItem(DisplayMember).ToString, formattedValue) Then Return xItem(ValueMember)
+            Next
+        End If
+        Return MyBase.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter)
+    End Function
+
 End Class
 End Namespace
