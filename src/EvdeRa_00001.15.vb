@@ -44,8 +44,7 @@ Partial Public Class EvdeRa_00001
                                 If Not Row.Tag Is Nothing Then
                                     If Row.Tag.ToString = myDlg_Config.myConst_DGV_Key_RowValueChanged Then
                                         Dim myID As String = Row.Cells("id").Value.ToString
-                                        ' A ticked cell holds "-1" or, ticked with the mouse under Mono, True.
-                                        Dim myValue As String = If(CBool(Row.Cells("vorauswahl").Value), "-1", "0")
+                                        Dim myValue As String = Row.Cells("vorauswahl").Value.ToString
                                         ' Every row with a matching id gets the new value. If no
                                         ' row matches, the grid edit is simply not carried over.
                                         Dim myRowSelection() As DataRow = myTable_Substratliste.Select("id='" & myID & "'")

@@ -320,6 +320,7 @@ Public Class EvdeRa_00002
             '3.3 Vorauswahl
             Dim myDGV_Column_vorauswahl As New DataGridViewCheckBoxColumn
             With myDGV_Column_vorauswahl
+                .CellTemplate = New ARP_Data.DGVCheckBoxCell_TrueValue
                 .Name = "vorauswahl"
                 .HeaderText = "Vorauswahl"
                 .DataPropertyName = "vorauswahl"
@@ -328,8 +329,8 @@ Public Class EvdeRa_00002
                 .Width = 80
                 .AutoSizeMode = DataGridViewAutoSizeColumnMode.None
                 .SortMode = DataGridViewColumnSortMode.Automatic
-                ' These must match the strings written at 1449-1452. Loaded row cells hold the
-                ' text "-1" or "0"; Mono's grid sets a cell ticked with the mouse to a Boolean.
+                ' These must match the strings written at 1449-1452. Row cells hold the text "-1"
+                ' or "0", not Booleans.
                 .TrueValue = "-1"
                 .FalseValue = "0"
                 ' With ThreeState off, only the two string values above are used for ticked and

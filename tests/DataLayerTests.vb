@@ -158,7 +158,8 @@ Public Class DataLayerTests
         Assert.Equal(1, xForm.ARP_ModuleObject.GetCurrentFarm.GetBilanzZeitraum_StartDatum_Monat)
     End Sub
 
-    'J10: Gruppenzuordnung speichern (Berater, Recht 10) ersetzt die Zuordnungen des Betriebs
+    'J10: Gruppenzuordnung speichern (Berater, Recht 10) ersetzt die Zuordnungen des Betriebs; der Benutzer nimmt den Haken
+    'der gespeicherten Gruppe G1 ("-1") mit der Maus heraus und setzt den von G2
     <Fact>
     Public Sub J10_Gruppenzuordnung()
         Dim xForm As EvdeRa.EvdeRa_00001 = Nothing
@@ -169,13 +170,17 @@ Public Class DataLayerTests
             xDCO.ExecuteNonQuery("INSERT INTO gruppe (id, bezeichnung, grouptype, sys_insertuser) VALUES ('G1', 'Gruppe 1', 'grouptype_individuell', 'Berater1')")
             xDCO.ExecuteNonQuery("INSERT INTO gruppe (id, bezeichnung, grouptype, sys_insertuser) VALUES ('G2', 'Gruppe 2', 'grouptype_individuell', 'Berater1')")
             xDCO.ExecuteNonQuery("INSERT INTO gruppenzuordnung (fkfarm, fkgruppe) VALUES ('" & xBetrieb & "', 'G1')")
+            Dim xHaken As New List(Of Object)
             Dim xM = Betriebsverwaltung(xForm, Sub(d)
                                                    Waehlen(d, xBetrieb)
-                                                   For Each xRow As DataGridViewRow In d.DataGridView_Gruppenzuordnung.Rows
-                                                       xRow.Cells("DgvColumnCheckbox").Value = If(CStr(xRow.Cells("id").Value) = "G2", "-1", "0")
+                                                   Dim xZeilen = d.DataGridView_Gruppenzuordnung.Rows.Cast(Of DataGridViewRow).Where(Function(r) CStr(r.Cells("id").Value) Like "G[12]").OrderBy(Function(r) r.Cells("id").Value).ToList()
+                                                   For Each xRow In xZeilen
+                                                       Anklicken(xRow.Cells("DgvColumnCheckbox"))
+                                                       xHaken.Add(xRow.Cells("DgvColumnCheckbox").Value)
                                                    Next
                                                    d.ToolStripButton_Gruppierung_Speichern.PerformClick()
                                                End Sub)
+            Assert.Equal({"0", "-1"}, xHaken)
             Assert.Equal({"Hinweis: Neue Gruppenzuordnung erfolgreich gespeichert."}, xM)
             Assert.Equal("G2", Tabelle(xDCO, "SELECT fkgruppe FROM gruppenzuordnung WHERE fkfarm='" & xBetrieb & "'").Rows.Cast(Of DataRow).Single()(0))
         End Sub)

@@ -216,7 +216,7 @@ Public Class MainWindowTests
         Schliessen(xForm)
     End Sub
 
-    'J33: das sichtbare "Abbrechen" übernimmt nichts; ein mit der Maus gesetzter Haken der Vorauswahl (Monos Zellwert True) ist beim nächsten Öffnen gesetzt
+    'J33: das sichtbare "Abbrechen" übernimmt nichts; ein mit der Maus gesetzter Haken der Vorauswahl ist beim nächsten Öffnen gesetzt
     <Fact>
     Public Sub J33_Einstellungen_Abbrechen_und_Vorauswahl()
         Dim xForm = Hauptfenster()
@@ -231,7 +231,7 @@ Public Class MainWindowTests
             Assert.Equal(xAnmerkung, xForm.ARP_ModuleObject.GetGV_AssistentAnmerkung_aktiv())
             Dim xHaken As Object = Nothing
             xEinstellungen(Sub(d)
-                               d.DataGridView_Substratliste.Rows(0).Cells("vorauswahl").Value = True
+                               Anklicken(d.DataGridView_Substratliste.Rows(0).Cells("vorauswahl"))
                                d.ToolStripButton_OK.PerformClick()
                            End Sub)
             xEinstellungen(Sub(d)

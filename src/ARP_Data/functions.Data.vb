@@ -1300,6 +1300,7 @@ Partial Class functions
                     Case "dgvcol_checkbox"
                         Dim xDGVCol As New DataGridViewCheckBoxColumn
                         With xDGVCol
+                            .CellTemplate = New DGVCheckBoxCell_TrueValue
                             .Name = myDGV.Name & "_" & myDVO.Key
                             .HeaderText = myDVO.xHeaderText
                             .DataPropertyName = myDVO.Key
@@ -1345,6 +1346,44 @@ Friend Class DGVComboBoxCell_ValueMember
         End If
         Return MyBase.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter)
     End Function
+
+End Class
+
+''' <summary>
+''' Check box cell of the program's grids, which keep a tick as TrueValue/FalseValue ("-1"/"0"), as .NET's grid does. Mono's
+''' grid paints and toggles a box only for a Boolean value and commits the Boolean: this cell shows TrueValue ticked, starts
+''' a toggle from the stored value and stores TrueValue/FalseValue.
+''' </summary>
+Friend Class DGVCheckBoxCell_TrueValue
+    Inherits DataGridViewCheckBoxCell
+
+    Public Overrides Function ParseFormattedValue(ByVal formattedValue As Object, ByVal cellStyle As DataGridViewCellStyle, ByVal formattedValueTypeConverter As System.ComponentModel.TypeConverter, ByVal valueTypeConverter As System.ComponentModel.TypeConverter) As Object
+        If TypeOf formattedValue Is Boolean And Not TrueValue Is Nothing Then Return If(CBool(formattedValue), TrueValue, FalseValue)
+        Return MyBase.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter)
+    End Function
+
+    ''' <summary>Ticked: True, or equal to TrueValue; while editing, the changed edit value counts.</summary>
+    Private Function IsTicked(ByVal yValue As Object) As Boolean
+        If IsInEditMode And EditingCellValueChanged Then yValue = EditingCellFormattedValue
+        Return Equals(yValue, True) Or (Not yValue Is Nothing And Not TrueValue Is Nothing AndAlso Equals(yValue.ToString, TrueValue.ToString))
+    End Function
+
+    Protected Overrides Sub OnContentClick(ByVal e As DataGridViewCellEventArgs)
+        If Not EditingCellValueChanged Then EditingCellFormattedValue = IsTicked(Value) : EditingCellValueChanged = True
+        MyBase.OnContentClick(e)
+    End Sub
+
+    Protected Overrides Sub OnKeyUp(ByVal e As KeyEventArgs, ByVal rowIndex As Integer)
+        If Not EditingCellValueChanged Then EditingCellFormattedValue = IsTicked(Value) : EditingCellValueChanged = True
+        MyBase.OnKeyUp(e, rowIndex)
+    End Sub
+
+    Protected Overrides Sub Paint(ByVal graphics As Graphics, ByVal clipBounds As Rectangle, ByVal cellBounds As Rectangle, ByVal rowIndex As Integer, ByVal elementState As DataGridViewElementStates, ByVal value As Object, ByVal formattedValue As Object, ByVal errorText As String, ByVal cellStyle As DataGridViewCellStyle, ByVal advancedBorderStyle As DataGridViewAdvancedBorderStyle, ByVal paintParts As DataGridViewPaintParts)
+        MyBase.Paint(graphics, clipBounds, cellBounds, rowIndex, elementState, value, formattedValue, errorText, cellStyle, advancedBorderStyle, paintParts And Not DataGridViewPaintParts.ContentForeground)
+        If (paintParts And DataGridViewPaintParts.ContentForeground) = 0 Then Exit Sub
+        CheckBoxRenderer.DrawCheckBox(graphics, New Point(cellBounds.X + (cellBounds.Width - 13) \ 2, cellBounds.Y + (cellBounds.Height - 13) \ 2), _
+                                      If(IsTicked(value), VisualStyles.CheckBoxState.CheckedNormal, VisualStyles.CheckBoxState.UncheckedNormal))
+    End Sub
 
 End Class
 End Namespace

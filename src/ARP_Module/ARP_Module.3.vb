@@ -656,6 +656,7 @@ Namespace ARP_Module
                 '-- CheckBox
                 Dim cDgvColumnCheckbox As New DataGridViewCheckBoxColumn
                 With cDgvColumnCheckbox
+                    .CellTemplate = New ARP_Data.DGVCheckBoxCell_TrueValue
                     .Name = "DgvColumnCheckbox"
                     .HeaderText = "Auswahl"
                     .DataPropertyName = "DgvColumnCheckbox"

@@ -223,6 +223,7 @@ Namespace ARP_Module
                 If Not myDGV Is Nothing Then
                     vSpalteCB = New DataGridViewCheckBoxColumn
                     With vSpalteCB
+                        .CellTemplate = New ARP_Data.DGVCheckBoxCell_TrueValue
                         .Name = "DgvColumnCheckbox"
                         .HeaderText = ""
                         .DataPropertyName = "DgvColumnCheckbox"
