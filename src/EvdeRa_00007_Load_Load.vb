@@ -445,8 +445,9 @@ Partial Public Class EvdeRa_00007
                 End If
             Next
             ' The grid is sorted descending on the checkbox column after all rows have been
-            ' marked.
-            yDGV_Gruppenzugeoerigkeit.Sort(yDGV_Gruppenzugeoerigkeit.Columns("DgvColumnCheckbox"), System.ComponentModel.ListSortDirection.Descending)
+            ' marked, so the ticked groups ("-1") come first, as .NET's grid sorts these texts. Mono's
+            ' grid compares texts that parse as numbers as numbers and would put them last.
+            yDGV_Gruppenzugeoerigkeit.Sort(New Vergleich_Auswahl_Absteigend)
 
 
         Catch ex As Exception
@@ -483,5 +484,15 @@ Partial Public Class EvdeRa_00007
     End Sub
 
 #End Region       'EventHandler    Other:          Filters, Fragebogen, Zahlungseingaenge, Gruppen
+
+    ''' <summary>Grid rows descending by the text of their cell "DgvColumnCheckbox" in the current culture, as .NET's grid
+    ''' sorts a column of texts: "-1" before "0".</summary>
+    Private Class Vergleich_Auswahl_Absteigend
+        Implements System.Collections.IComparer
+
+        Public Function Compare(ByVal x As Object, ByVal y As Object) As Integer Implements System.Collections.IComparer.Compare
+            Return String.Compare(CStr(CType(y, DataGridViewRow).Cells("DgvColumnCheckbox").Value), CStr(CType(x, DataGridViewRow).Cells("DgvColumnCheckbox").Value))
+        End Function
+    End Class
 
 End Class

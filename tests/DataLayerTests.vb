@@ -159,7 +159,7 @@ Public Class DataLayerTests
     End Sub
 
     'J10: Gruppenzuordnung speichern (Berater, Recht 10) ersetzt die Zuordnungen des Betriebs; der Benutzer nimmt den Haken
-    'der gespeicherten Gruppe G1 ("-1") mit der Maus heraus und setzt den von G2
+    'der gespeicherten Gruppe G1 ("-1", oben angezeigt) mit der Maus heraus und setzt den von G2
     <Fact>
     Public Sub J10_Gruppenzuordnung()
         Dim xForm As EvdeRa.EvdeRa_00001 = Nothing
@@ -171,8 +171,10 @@ Public Class DataLayerTests
             xDCO.ExecuteNonQuery("INSERT INTO gruppe (id, bezeichnung, grouptype, sys_insertuser) VALUES ('G2', 'Gruppe 2', 'grouptype_individuell', 'Berater1')")
             xDCO.ExecuteNonQuery("INSERT INTO gruppenzuordnung (fkfarm, fkgruppe) VALUES ('" & xBetrieb & "', 'G1')")
             Dim xHaken As New List(Of Object)
+            Dim xErste As String = Nothing
             Dim xM = Betriebsverwaltung(xForm, Sub(d)
                                                    Waehlen(d, xBetrieb)
+                                                   xErste = CStr(d.DataGridView_Gruppenzuordnung.Rows(0).Cells("id").Value)
                                                    Dim xZeilen = d.DataGridView_Gruppenzuordnung.Rows.Cast(Of DataGridViewRow).Where(Function(r) CStr(r.Cells("id").Value) Like "G[12]").OrderBy(Function(r) r.Cells("id").Value).ToList()
                                                    For Each xRow In xZeilen
                                                        Anklicken(xRow.Cells("DgvColumnCheckbox"))
@@ -180,6 +182,7 @@ Public Class DataLayerTests
                                                    Next
                                                    d.ToolStripButton_Gruppierung_Speichern.PerformClick()
                                                End Sub)
+            Assert.Equal("G1", xErste)
             Assert.Equal({"0", "-1"}, xHaken)
             Assert.Equal({"Hinweis: Neue Gruppenzuordnung erfolgreich gespeichert."}, xM)
             Assert.Equal("G2", Tabelle(xDCO, "SELECT fkgruppe FROM gruppenzuordnung WHERE fkfarm='" & xBetrieb & "'").Rows.Cast(Of DataRow).Single()(0))

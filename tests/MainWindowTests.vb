@@ -216,6 +216,27 @@ Public Class MainWindowTests
         Schliessen(xForm)
     End Sub
 
+    'J12 (Behälter): ein gespeicherter Haken "direkt beschickt?" ("-1") bleibt, wenn die Zelle ohne Klick auf das Kästchen
+    'bearbeitet wird (Klick neben das Kästchen, F2); nach einem mit Escape verworfenen Klick nimmt der nächste Klick ihn heraus
+    <Fact>
+    Public Sub J12_Haken_bei_Bearbeiten_ohne_Klick_und_Escape()
+        Dim xForm = Hauptfenster()
+        Antworten(DialogResult.OK, Sub() xForm.TabControl_Dateneingabe.SelectedTab = xForm.TabPage_Behaelter)
+        xForm.ToolStripButton_Tab_Behaelter_Neu.PerformClick()
+        Dim xGrid = xForm.DGV_Behaelter
+        Dim xZelle = xGrid.Rows(0).Cells("DGV_Behaelter_direkt_beschickt")
+        xZelle.Value = "-1"
+        xGrid.CurrentCell = xZelle
+        xGrid.BeginEdit(False)
+        xGrid.EndEdit()
+        Assert.Equal("-1", xZelle.Value)
+        Anklicken(xZelle, False)
+        xGrid.CancelEdit()
+        Anklicken(xZelle)
+        Assert.Equal("0", xZelle.Value)
+        Schliessen(xForm)
+    End Sub
+
     'J33: das sichtbare "Abbrechen" übernimmt nichts; ein mit der Maus gesetzter Haken der Vorauswahl ist beim nächsten Öffnen gesetzt
     <Fact>
     Public Sub J33_Einstellungen_Abbrechen_und_Vorauswahl()

@@ -72,16 +72,16 @@ Friend Module TestSupport
                End Function
     End Function
 
-    ''' <summary>A left mouse click in the middle of a grid cell (a check box cell: on its box), then the edit is ended, as when
-    ''' the user goes on to another cell.</summary>
-    Friend Sub Anklicken(yZelle As DataGridViewCell)
+    ''' <summary>A left mouse click in the middle of a grid cell (a check box cell: on its box), then (yBeenden) the edit is ended,
+    ''' as when the user goes on to another cell.</summary>
+    Friend Sub Anklicken(yZelle As DataGridViewCell, Optional yBeenden As Boolean = True)
         Dim yGrid = yZelle.DataGridView
         Dim yFeld = yGrid.GetCellDisplayRectangle(yZelle.ColumnIndex, yZelle.RowIndex, False)
         Dim yArgs As New MouseEventArgs(MouseButtons.Left, 1, yFeld.X + yFeld.Width \ 2, yFeld.Y + yFeld.Height \ 2, 0)
         For Each yMethode In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
             GetType(DataGridView).GetMethod(yMethode, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(yGrid, {yArgs})
         Next
-        yGrid.EndEdit()
+        If yBeenden Then yGrid.EndEdit()
     End Sub
 
     ''' <summary>An adviser (right 10) named xName, read from a key file that the program's own code writes in a temp folder.</summary>

@@ -1352,7 +1352,7 @@ End Class
 ''' <summary>
 ''' Check box cell of the program's grids, which keep a tick as TrueValue/FalseValue ("-1"/"0"), as .NET's grid does. Mono's
 ''' grid paints and toggles a box only for a Boolean value and commits the Boolean: this cell shows TrueValue ticked, starts
-''' a toggle from the stored value and stores TrueValue/FalseValue.
+''' each edit from the stored value and stores TrueValue/FalseValue.
 ''' </summary>
 Friend Class DGVCheckBoxCell_TrueValue
     Inherits DataGridViewCheckBoxCell
@@ -1362,27 +1362,33 @@ Friend Class DGVCheckBoxCell_TrueValue
         Return MyBase.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter)
     End Function
 
-    ''' <summary>Ticked: True, or equal to TrueValue; while editing, the changed edit value counts.</summary>
+    ''' <summary>Ticked: True, or equal to TrueValue.</summary>
     Private Function IsTicked(ByVal yValue As Object) As Boolean
-        If IsInEditMode And EditingCellValueChanged Then yValue = EditingCellFormattedValue
         Return Equals(yValue, True) Or (Not yValue Is Nothing And Not TrueValue Is Nothing AndAlso Equals(yValue.ToString, TrueValue.ToString))
     End Function
 
-    Protected Overrides Sub OnContentClick(ByVal e As DataGridViewCellEventArgs)
-        If Not EditingCellValueChanged Then EditingCellFormattedValue = IsTicked(Value) : EditingCellValueChanged = True
-        MyBase.OnContentClick(e)
+    ''' <summary>
+    ''' Every edit (a click on the box or beside it, space, F2) starts from the stored value: Mono's cell started it unticked
+    ''' for any value but a Boolean, and after Esc from the cancelled edit.
+    ''' </summary>
+    Public Overrides Sub PrepareEditingCellForEdit(ByVal selectAll As Boolean)
+        EditingCellFormattedValue = IsTicked(Value)
+        EditingCellValueChanged = True
+        MyBase.PrepareEditingCellForEdit(selectAll)
     End Sub
 
-    Protected Overrides Sub OnKeyUp(ByVal e As KeyEventArgs, ByVal rowIndex As Integer)
-        If Not EditingCellValueChanged Then EditingCellFormattedValue = IsTicked(Value) : EditingCellValueChanged = True
-        MyBase.OnKeyUp(e, rowIndex)
+    ''' <summary>Mono's grid ends or cancels (Esc) an edit of the cell here without painting it again.</summary>
+    Public Overrides Sub DetachEditingControl()
+        MyBase.DetachEditingControl()
+        If Not DataGridView Is Nothing And RowIndex >= 0 Then DataGridView.InvalidateCell(Me)
     End Sub
 
+    ''' <summary>The box being edited shows its edit value, the one the end of the edit stores, as in .NET's grid.</summary>
     Protected Overrides Sub Paint(ByVal graphics As Graphics, ByVal clipBounds As Rectangle, ByVal cellBounds As Rectangle, ByVal rowIndex As Integer, ByVal elementState As DataGridViewElementStates, ByVal value As Object, ByVal formattedValue As Object, ByVal errorText As String, ByVal cellStyle As DataGridViewCellStyle, ByVal advancedBorderStyle As DataGridViewAdvancedBorderStyle, ByVal paintParts As DataGridViewPaintParts)
         MyBase.Paint(graphics, clipBounds, cellBounds, rowIndex, elementState, value, formattedValue, errorText, cellStyle, advancedBorderStyle, paintParts And Not DataGridViewPaintParts.ContentForeground)
         If (paintParts And DataGridViewPaintParts.ContentForeground) = 0 Then Exit Sub
         CheckBoxRenderer.DrawCheckBox(graphics, New Point(cellBounds.X + (cellBounds.Width - 13) \ 2, cellBounds.Y + (cellBounds.Height - 13) \ 2), _
-                                      If(IsTicked(value), VisualStyles.CheckBoxState.CheckedNormal, VisualStyles.CheckBoxState.UncheckedNormal))
+                                      If(IsTicked(If(IsInEditMode, EditingCellFormattedValue, value)), VisualStyles.CheckBoxState.CheckedNormal, VisualStyles.CheckBoxState.UncheckedNormal))
     End Sub
 
 End Class
