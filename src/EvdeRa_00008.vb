@@ -32,7 +32,8 @@ Public Class EvdeRa_00008
                 If xR.Table.Columns.Contains(xC) AndAlso Not xR.IsNull(xC) AndAlso xR(xC).ToString.Length > 0 Then xLinks.Add(xR(xC).ToString)
             Next
             Me.LinkLabel_Links.Text = String.Join(vbNewLine, xLinks)
-            Me.LinkLabel_Links.Links.Clear()
+            ' Ohne Links bleibt die Linkliste unberührt: Monos LinkLabel wirft bei einer Mausbewegung über einem leeren Text mit geleerter Linkliste
+            If xLinks.Count > 0 Then Me.LinkLabel_Links.Links.Clear()
             For Each xLink As String In xLinks
                 Me.LinkLabel_Links.Links.Add(Me.LinkLabel_Links.Text.IndexOf(xLink), xLink.Length, xLink)
             Next

@@ -84,6 +84,10 @@ Public Class DialogTests
         Using xHilfe As New EvdeRa.EvdeRa_00008("7", xListe)
             Assert.Equal("Zur Hilfe-ID '7' ist kein Hilfetext vorhanden.", xHilfe.TextBox_Hilfe.Text)
         End Using
+        'ein Hilfetext ohne Link: die Maus fährt über das leere Linkfeld
+        Using xHilfe As New EvdeRa.EvdeRa_00008("0", xListe)
+            GetType(Control).GetMethod("OnMouseMove", yBF).Invoke(xHilfe.LinkLabel_Links, {New MouseEventArgs(MouseButtons.None, 0, 5, 5, 0)})
+        End Using
     End Sub
 
     'J23: Inventar > Import liest eine CSV-Datei (Spaltenköpfe: Überschrift, Schlüssel oder Synonym) in die Tabelle inventar
