@@ -9,7 +9,8 @@ Public Class ListenTests
         yControl.GetType().GetMethod(xMethode, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {xArgs.GetType()}, Nothing).Invoke(yControl, {xArgs})
     End Sub
 
-    'J19/J15: Maissilage in der Substrat-Spalte aus der Auswahl wählen wie der Benutzer (die Zelle erhält die id der Liste): mit
+    'J19/J15: Maissilage in der Substrat-Spalte aus der Auswahl wählen wie der Benutzer (die Auswahl beginnt beim Eintrag der
+    'Zelle, "keine Angabe"; die Zelle erhält die id der Liste und zeigt den Namen): mit
     'AutoWert (Programmeinstellungen, voreingestellt an) füllt die Wahl allein TM, oTM, Gasertrag, Methangehalt (nach der
     'Rückfrage, da die neue Zeile Nullen hat); der Hinweis zeigt den Methanertrag daraus: 1000 t x 33 % x 95 % x 638 Nl/kg oTM
     'x 53 % = 106.006,89 Nm³
@@ -21,17 +22,16 @@ Public Class ListenTests
             xMaske.TabControl_Dateneingabe.SelectedTab = xMaske.TabPage_Substrateinsatz
             xMaske.ToolStripButton_Tab_Substrat_Neu.PerformClick()
             Dim xZellen = xGrid.Rows(0).Cells
-            'Monos Tabelle springt beim ersten Bearbeiten einer Auswahlzelle in die erste Spalte: der Benutzer klickt ein zweites Mal
-            For Each xKlick In {1, 2}
-                xGrid.CurrentCell = xZellen("DGV_Substrat_fksubstrat")
-                xGrid.BeginEdit(True)
-            Next
+            xGrid.CurrentCell = xZellen("DGV_Substrat_fksubstrat")
+            xGrid.BeginEdit(True)
             Dim xAuswahl = CType(xGrid.EditingControl, ComboBox)
+            Assert.Equal("keine Angabe", xAuswahl.Text)
             xAuswahl.SelectedIndex = xAuswahl.FindStringExact("Maissilage")
             Dim xId As Object = xAuswahl.SelectedValue
             Dim xFrage = Antworten(DialogResult.Yes, Sub() xGrid.EndEdit())
             Assert.StartsWith("Standardwerte anhand Listenauswahl: ", xFrage.Single())
             Assert.Equal(xId, xZellen("DGV_Substrat_fksubstrat").Value)
+            Assert.Equal("Maissilage", xZellen("DGV_Substrat_fksubstrat").FormattedValue)
             Assert.Equal({"33,00", "95,00", "638,00", "53,00"}, {"tmanteil", "otmanteil", "nlkgotm", "ch4"}.Select(Function(x) CStr(xZellen("DGV_Substrat_substrat_" & x).Value)))
             xZellen("DGV_Substrat_substrat_fm").Value = "1000"
 

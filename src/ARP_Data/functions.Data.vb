@@ -1347,6 +1347,33 @@ Friend Class DGVComboBoxCell_ValueMember
         Return MyBase.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter)
     End Function
 
+    ''' <summary>A list id shows as its entry's DisplayMember text, as in .NET's grid; Mono's cell showed the id.</summary>
+    Protected Overrides Function GetFormattedValue(ByVal value As Object, ByVal rowIndex As Integer, ByRef cellStyle As DataGridViewCellStyle, ByVal valueTypeConverter As System.ComponentModel.TypeConverter, ByVal formattedValueTypeConverter As System.ComponentModel.TypeConverter, ByVal context As DataGridViewDataErrorContexts) As Object
+        If TypeOf DataSource Is DataView Then
+            For Each xItem As DataRowView In CType(DataSource, DataView)
+                If Equals(xItem(ValueMember), value) Then Return xItem(DisplayMember).ToString
+            Next
+        End If
+        Return MyBase.GetFormattedValue(value, rowIndex, cellStyle, valueTypeConverter, formattedValueTypeConverter, context)
+    End Function
+
+    ''' <summary>The editor starts on the cell's entry, as in .NET's grid; Mono's started on the list's first entry and stored it.</summary>
+    Public Overrides Sub InitializeEditingControl(ByVal rowIndex As Integer, ByVal initialFormattedValue As Object, ByVal dataGridViewCellStyle As DataGridViewCellStyle)
+        MyBase.InitializeEditingControl(rowIndex, initialFormattedValue, dataGridViewCellStyle)
+        With CType(DataGridView.EditingControl, ComboBox)
+            .SelectedIndex = .FindStringExact(CStr(initialFormattedValue))
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' A row's cell asks for the grid's BindingContext as it enters the grid, as .NET's cell does. Mono's form made it only when
+    ''' the first editor's DataSource asked for it; the grid rebound then and ended that edit with the text "System.Data.DataRowView".
+    ''' </summary>
+    Protected Overrides Sub OnDataGridViewChanged()
+        MyBase.OnDataGridViewChanged()
+        If Not DataGridView Is Nothing Then Dim xBindingContext As BindingContext = DataGridView.BindingContext
+    End Sub
+
 End Class
 
 ''' <summary>
