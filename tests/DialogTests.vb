@@ -86,7 +86,7 @@ Public Class DialogTests
         End Using
         'ein Hilfetext ohne Link: die Maus fährt über das leere Linkfeld
         Using xHilfe As New EvdeRa.EvdeRa_00008("0", xListe)
-            GetType(Control).GetMethod("OnMouseMove", yBF).Invoke(xHilfe.LinkLabel_Links, {New MouseEventArgs(MouseButtons.None, 0, 5, 5, 0)})
+            Ausloesen(xHilfe.LinkLabel_Links, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 5, 5, 0))
         End Using
     End Sub
 

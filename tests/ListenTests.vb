@@ -1,13 +1,6 @@
-Imports System.Reflection
-
 ''' <summary>The lists beside the exe (Listen\, README "Data layer and files beside the exe"), each through the job that
 ''' reads it: substrate standard values and methane hint, DLG book value, field help.</summary>
 Public Class ListenTests
-
-    ''' <summary>Raises a control's protected On… event method, as the user's action does.</summary>
-    Private Shared Sub Ausloesen(yControl As Control, xMethode As String, xArgs As EventArgs)
-        yControl.GetType().GetMethod(xMethode, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {xArgs.GetType()}, Nothing).Invoke(yControl, {xArgs})
-    End Sub
 
     'J19/J15: Maissilage in der Substrat-Spalte aus der Auswahl wählen wie der Benutzer (die Auswahl beginnt beim Eintrag der
     'Zelle, "keine Angabe"; die Zelle erhält die id der Liste und zeigt den Namen): mit

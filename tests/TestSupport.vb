@@ -72,6 +72,11 @@ Friend Module TestSupport
                End Function
     End Function
 
+    ''' <summary>Raises a control's protected On… event method, as the user's action does.</summary>
+    Friend Sub Ausloesen(yControl As Control, xMethode As String, xArgs As EventArgs)
+        yControl.GetType().GetMethod(xMethode, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {xArgs.GetType()}, Nothing).Invoke(yControl, {xArgs})
+    End Sub
+
     ''' <summary>A left mouse click in the middle of a grid cell (a check box cell: on its box), then (yBeenden) the edit is ended,
     ''' as when the user goes on to another cell.</summary>
     Friend Sub Anklicken(yZelle As DataGridViewCell, Optional yBeenden As Boolean = True)
@@ -79,7 +84,7 @@ Friend Module TestSupport
         Dim yFeld = yGrid.GetCellDisplayRectangle(yZelle.ColumnIndex, yZelle.RowIndex, False)
         Dim yArgs As New MouseEventArgs(MouseButtons.Left, 1, yFeld.X + yFeld.Width \ 2, yFeld.Y + yFeld.Height \ 2, 0)
         For Each yMethode In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
-            GetType(DataGridView).GetMethod(yMethode, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(yGrid, {yArgs})
+            Ausloesen(yGrid, yMethode, yArgs)
         Next
         If yBeenden Then yGrid.EndEdit()
     End Sub
