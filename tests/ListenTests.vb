@@ -13,8 +13,12 @@ Public Class ListenTests
             Dim xMaske = HofOeffnen(xTmp)
             Dim xGrid = xMaske.DGV_Substrat
             xMaske.TabControl_Dateneingabe.SelectedTab = xMaske.TabPage_Substrateinsatz
-            xMaske.ToolStripButton_Tab_Substrat_Neu.PerformClick()
+            Application.DoEvents()
+            'Neu auf dem gezeigten Reiter: ohne Meldung eine Zeile mit einer Zelle je Spalte, die sich zeichnen lässt
+            Assert.Empty(Antworten(DialogResult.OK, Sub() xMaske.ToolStripButton_Tab_Substrat_Neu.PerformClick()))
             Dim xZellen = xGrid.Rows(0).Cells
+            Assert.Equal(xGrid.Columns.Count, xZellen.Count)
+            xGrid.Refresh()
             xGrid.CurrentCell = xZellen("DGV_Substrat_fksubstrat")
             xGrid.BeginEdit(True)
             Dim xAuswahl = CType(xGrid.EditingControl, ComboBox)

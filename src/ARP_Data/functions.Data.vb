@@ -1297,6 +1297,9 @@ Partial Class functions
                             .Tag = myCTO
                         End With
                         myDGV.Columns.Add(xDGVCol)
+                        ' The grid gets its BindingContext before its first row, as in .NET. Mono's made it when the first
+                        ' editor's DataSource asked and rebound the grid then, which ended that edit with "System.Data.DataRowView".
+                        Dim xBindingContext As BindingContext = myDGV.BindingContext
                     Case "dgvcol_checkbox"
                         Dim xDGVCol As New DataGridViewCheckBoxColumn
                         With xDGVCol
@@ -1363,15 +1366,6 @@ Friend Class DGVComboBoxCell_ValueMember
         With CType(DataGridView.EditingControl, ComboBox)
             .SelectedIndex = .FindStringExact(CStr(initialFormattedValue))
         End With
-    End Sub
-
-    ''' <summary>
-    ''' A row's cell asks for the grid's BindingContext as it enters the grid, as .NET's cell does. Mono's form made it only when
-    ''' the first editor's DataSource asked for it; the grid rebound then and ended that edit with the text "System.Data.DataRowView".
-    ''' </summary>
-    Protected Overrides Sub OnDataGridViewChanged()
-        MyBase.OnDataGridViewChanged()
-        If Not DataGridView Is Nothing Then Dim xBindingContext As BindingContext = DataGridView.BindingContext
     End Sub
 
 End Class
