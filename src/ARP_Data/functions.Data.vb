@@ -1297,8 +1297,9 @@ Partial Class functions
                             .Tag = myCTO
                         End With
                         myDGV.Columns.Add(xDGVCol)
-                        ' The grid gets its BindingContext before its first row, as in .NET. Mono's made it when the first
-                        ' editor's DataSource asked and rebound the grid then, which ended that edit with "System.Data.DataRowView".
+                        ' The grid gets its BindingContext before its first row, as in .NET. Mono makes it when first asked and
+                        ' rebinds the grid then: asked by the first editor's DataSource, that ended the edit with the text
+                        ' "System.Data.DataRowView"; asked while a new row's cells enter the grid, it broke the row's add.
                         Dim xBindingContext As BindingContext = myDGV.BindingContext
                     Case "dgvcol_checkbox"
                         Dim xDGVCol As New DataGridViewCheckBoxColumn
