@@ -64,10 +64,11 @@ Public Class DataLayerTests
         Dim xForm As EvdeRa.EvdeRa_00001 = Nothing
         Dim xDCO = Start(xForm)
         Dim xBetrieb As String = Nr(6)
-        Dim xListe As List(Of String) = Nothing
+        Dim xListe As List(Of String) = Nothing, xJahre As List(Of String) = Nothing
         Dim xM = Betriebsverwaltung(xForm, Sub(d)
                                                d.ToolStripButton_MandantAnfuegen.PerformClick()
                                                xListe = d.DataGridView_Mandanten.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("idfarm").Value)).ToList()
+                                               xJahre = d.ListView_Bezugsjahr.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToList()
                                            End Sub, Mit(Of EvdeRa.EvdeRa_00027)(Sub(d)
                                                                                     d.TextBox_Betriebsnummer.Text = xBetrieb
                                                                                     d.Button_OK.PerformClick()
@@ -77,6 +78,7 @@ Public Class DataLayerTests
         Dim xJahr As String = (Now.Year - 1).ToString
         Assert.Equal(xJahr & "0101", Tabelle(xDCO, "SELECT bilanzjahrstartdatum FROM mandant WHERE idfarm='" & xBetrieb & "'").Rows(0)(0))
         Assert.Equal(xJahr, Tabelle(xDCO, "SELECT bezugsjahr FROM bearbeitungstatus WHERE fkfarm='" & xBetrieb & "'").Rows(0)(0))
+        Assert.Equal({xJahr}, xJahre) 'der erste Betrieb einer leeren Liste zeigt sein Jahr gleich
     End Sub
 
     'J5: Betrieb und Jahr öffnen lädt die Tabellen des Jahres in das DataSet und füllt die Maske
