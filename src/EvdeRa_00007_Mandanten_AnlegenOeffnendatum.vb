@@ -490,10 +490,10 @@ Partial Public Class EvdeRa_00007
                     Me.ARP_ModuleObject.GetDataConnection_MDB.ExecuteNonQuery(zSqlStringStatus, False)
                     'Ausgewählte Reihe wechseln
                     If Not zAddedRowID = -1 Then
-                        ' The first row of an empty list is selected as it is added, before its mandant
-                        ' and year rows exist, and selecting it again raises no SelectionChanged: the
-                        ' handler loads its year, start date and groups here.
-                        If .Rows(zAddedRowID).Selected Then Me.Eventhandler_DataGridView_Mandanten_SelectionChanged(Me.DataGridView_Mandanten, EventArgs.Empty)
+                        ' The selection is cleared first, so the new row is the only one selected (Mono
+                        ' keeps the earlier row) and SelectionChanged loads its year, start date and groups
+                        ' even when the grid selected it as it was added, before these rows existed.
+                        .ClearSelection()
                         .Rows(zAddedRowID).Selected = True
                     End If
                 Else

@@ -63,14 +63,16 @@ Public Class DataLayerTests
     Public Sub J06_Betrieb_anlegen()
         Dim xForm As EvdeRa.EvdeRa_00001 = Nothing
         Dim xDCO = Start(xForm)
-        Dim xBetrieb As String = Nr(6)
-        Dim xListe As List(Of String) = Nothing, xJahre As List(Of String) = Nothing
+        Dim xBetrieb As String = Nr(6), xNummer As String = xBetrieb
+        Dim xListe As List(Of String) = Nothing, xJahre As List(Of String) = Nothing, xAuswahl As List(Of String) = Nothing
         Dim xM = Betriebsverwaltung(xForm, Sub(d)
                                                d.ToolStripButton_MandantAnfuegen.PerformClick()
                                                xListe = d.DataGridView_Mandanten.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("idfarm").Value)).ToList()
                                                xJahre = d.ListView_Bezugsjahr.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToList()
+                                               xNummer = Nr(60) : d.ToolStripButton_MandantAnfuegen.PerformClick()
+                                               xAuswahl = d.DataGridView_Mandanten.SelectedRows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("idfarm").Value)).ToList()
                                            End Sub, Mit(Of EvdeRa.EvdeRa_00027)(Sub(d)
-                                                                                    d.TextBox_Betriebsnummer.Text = xBetrieb
+                                                                                    d.TextBox_Betriebsnummer.Text = xNummer
                                                                                     d.Button_OK.PerformClick()
                                                                                 End Sub))
         Assert.Empty(xM)
@@ -79,6 +81,7 @@ Public Class DataLayerTests
         Assert.Equal(xJahr & "0101", Tabelle(xDCO, "SELECT bilanzjahrstartdatum FROM mandant WHERE idfarm='" & xBetrieb & "'").Rows(0)(0))
         Assert.Equal(xJahr, Tabelle(xDCO, "SELECT bezugsjahr FROM bearbeitungstatus WHERE fkfarm='" & xBetrieb & "'").Rows(0)(0))
         Assert.Equal({xJahr}, xJahre) 'der erste Betrieb einer leeren Liste zeigt sein Jahr gleich
+        Assert.Equal({Nr(60)}, xAuswahl) 'ein weiterer ist danach allein gewählt
     End Sub
 
     'J5: Betrieb und Jahr öffnen lädt die Tabellen des Jahres in das DataSet und füllt die Maske
