@@ -10,10 +10,9 @@ Namespace ARP_Conn
         Private Shared vKey As String = "PersonaleintraegeZuPersonalListe_KostenUndZeiten"
         Private Shared vDialogTitle As String = "Personalkosten und -zeiten, die bisher durch vier Eingabefelder gebucht wurden (2003, 2501, 70204, 70404, kg10024) werden in die zukünftig geltende Personalliste umgebucht!"
         ''' <summary>
-        ''' The string is converted to Date when the type is initialised, using the current
-        ''' culture's date order.
+        ''' The date is 1 July 2011 and does not depend on the current culture's date order.
         ''' </summary>
-        Private Shared vRequiredVersionDataModel As Date = "01.07.2011"
+        Private Shared vRequiredVersionDataModel As Date = New Date(2011, 7, 1)
         ''' <summary>
         ''' Date.MaxValue sets no upper limit on the data model version.
         ''' </summary>
@@ -283,6 +282,7 @@ Namespace ARP_Conn
                             Try
                                 myCheckAggregator += CType(yDCO, DCO_access_mdb).ExecuteNonQuery(mySQL_ausgabe, False)
                             Catch ex As Exception
+                                MsgBox(ex.Message, vbExclamation, "Hinweis")
                                 myResult = False
                                 Return myResult
                             End Try
@@ -341,7 +341,8 @@ Namespace ARP_Conn
                 mySQL_ergänzung &= " , ed.bezugsjahr"
                 mySQL_ergänzung &= " , ed.kg10024"
                 mySQL_ergänzung &= " FROM ergaenzungsdaten ed"
-                mySQL_ergänzung &= " WHERE " & " NOT ed.kg10024 IS NULL;"
+                mySQL_ergänzung &= " WHERE " & " NOT ed.kg10024 IS NULL"
+                mySQL_ergänzung &= " AND NOT EXISTS (SELECT p.fkfarm FROM personal p WHERE p.fkfarm=ed.fkfarm AND p.bezugsjahr=ed.bezugsjahr AND p.bezeichnung='ehemals Konto kg10024 (Ergänzungsdaten: Arbeitsstunden pro Jahr)');"
 
                 Dim myDT_ergänzung As New DataTable()
                 CType(yDCO, DCO_access_mdb).FillDataTable(myDT_ergänzung, mySQL_ergänzung, True, True)
