@@ -10,13 +10,13 @@ Class LaenderEinstellung
         "GetThreadLocale" () As Long
 
     Private Declare Function GetSystemDefaultLCID Lib "kernel32" Alias _
-        "GetSystemDefaultLCID" () As Long
+        "GetSystemDefaultLCID" () As Integer
 
     Private Declare Function GetLocaleInfo Lib "kernel32" Alias _
-        "GetLocaleInfoA" (ByVal Locale As Long, _
-        ByVal LCType As Long, _
+        "GetLocaleInfoA" (ByVal Locale As Integer, _
+        ByVal LCType As Integer, _
         ByVal lpLCData As String, _
-        ByVal cchData As Long) As Long
+        ByVal cchData As Integer) As Integer
 #End Region
 
 #Region "Konstanten"
