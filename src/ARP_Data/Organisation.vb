@@ -941,6 +941,7 @@ Namespace ARP_Data
                        myDatatype_GUI, myNotNull, myAutoIncrement, myHelpingKey)
 
             x_DVO_AutoWert = yDVO_AutoWert
+            x_DataGridViewContentAlignment = yDataGridViewContentAlignment
         End Sub
 
 
@@ -1089,7 +1090,7 @@ Namespace ARP_Data
                        Optional ByVal mySaveInSingleFarmFile As Boolean = True)
             MyBase.New(myOwningTableKey, String.Empty, myHasAssistent_Help, myHasAssistent_Validating,
                        myHasAssistent_Note, False, myDataColumnOrder, myDatatype_Source,
-                       myDatatype_GUI, myNotNull, myAutoIncrement, mySaveInSingleFarmFile)
+                       myDatatype_GUI, myNotNull, myAutoIncrement, String.Empty)
         End Sub
 
     End Class
