@@ -30,6 +30,7 @@ Partial Class functions
                 Dim ydgvRowArray() As Object
                 Dim ydgvCellOrdi As Integer
                 For Each row As DataGridViewRow In yDGV.Rows
+                    If row.IsNewRow Then Continue For
                     ' A fresh array per grid row. Slots that found no column stay Nothing and are
                     ' written as empty fields.
                     ReDim ydgvRowArray(.Columns.Count - 1)
@@ -53,7 +54,7 @@ Partial Class functions
             ' An empty path opens a dialog. ypath is ByRef, so the chosen name goes back to the
             ' caller with backslashes turned into forward slashes, which Windows file APIs accept.
             If ypath.Length = 0 Then
-                Dim SFD As New OpenFileDialog
+                Using SFD As New OpenFileDialog
                 Dim ydefaultPath = My.Computer.FileSystem.SpecialDirectories.Desktop
                 Dim xcheckPath As String = My.Computer.FileSystem.SpecialDirectories.Desktop
                 If System.IO.Directory.Exists(xcheckPath) Then ydefaultPath = xcheckPath
@@ -76,7 +77,7 @@ Partial Class functions
                     ' Cancel ends the call without writing anything and without a message.
                     Exit Sub
                 End If
-                SFD.Dispose()
+                End Using
             End If
             ' The grid export always writes a header row.
             Call Action_DT_ExportToFile(ypath, yDT, seperator, True)
@@ -118,7 +119,7 @@ Partial Class functions
                 ' ends with the writer's NewLine, CRLF by default.
                 For Each row As DataRow In datatable.Rows
                     For p As Integer = 0 To columnCount - 1
-                        writer.Write(row(p).ToString())
+                        writer.Write(Quote_CsvField(row(p).ToString(), seperator))
                         If p < columnCount - 1 Then
                             writer.Write(seperator)
                         End If
@@ -132,6 +133,14 @@ Partial Class functions
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Hinweis")
         End Try
     End Sub
+
+    Private Shared Function Quote_CsvField(ByVal yValue As String, ByVal seperator As Char) As String
+        If yValue.IndexOf(seperator) >= 0 OrElse yValue.IndexOf(""""c) >= 0 OrElse _
+           yValue.IndexOf(ControlChars.Cr) >= 0 OrElse yValue.IndexOf(ControlChars.Lf) >= 0 Then
+            Return """" & yValue.Replace("""", """""") & """"
+        End If
+        Return yValue
+    End Function
 
     ''' <summary>
     ''' Erzeugt je nach ErrorCode eine gültige XML-Datei, die den Programmabgleich ermöglicht -> Updates
@@ -174,7 +183,7 @@ Partial Class functions
                 Action_WriteVersionXMLFile = False
             End If
         Catch ex As Exception
-
+            yErrorMessage = ex.Message
         End Try
     End Function
     ''' <summary>
@@ -226,7 +235,7 @@ Partial Class functions
                 Return False
             End If
         Catch ex As Exception
-
+            yErrorMessage = ex.Message
         End Try
     End Function
 
