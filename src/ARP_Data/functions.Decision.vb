@@ -40,7 +40,7 @@ Partial Class functions
                     ' Two-digit years always get 20 in front.
                     If myText.Length = 6 And myText.Contains(".") = False Then
                         myText = myText.Substring(0, 2) & "." & myText.Substring(2, 2) & ".20" & myText.Substring(4, 2)
-                    ElseIf myText.Length = 8 And myText.Contains(".") = True Then
+                    ElseIf myText.Length = 8 And myText.Contains(".") = True And myText.LastIndexOf(".") = 5 Then
                         myText = myText.Substring(0, 2) & "." & myText.Substring(3, 2) & ".20" & myText.Substring(6, 2)
                     ElseIf myText.Length = 8 And myText.Contains(".") = False Then
                         myText = myText.Substring(0, 2) & "." & myText.Substring(2, 2) & "." & myText.Substring(4, 4)
@@ -141,7 +141,7 @@ Partial Class functions
                                                             ' back; RefreshEdit updates a cell that is currently
                                                             ' being edited.
                                                             .Value = xCellValue_String
-                                                            .DataGridView.RefreshEdit()
+                                                            If .IsInEditMode Then .DataGridView.RefreshEdit()
                                                         End With
                                                     End If
                                                 End If
