@@ -136,6 +136,7 @@ Namespace ARP_Farm
                     Exit Sub
                 ElseIf (yARP_ModuleObject.GetFarms Is Nothing) Then
                     MsgBox("Die Struktur der Betriebsliste ist ungültig! Abbruch.", MsgBoxStyle.Exclamation, "Hinweis")
+                    Exit Sub
                 Else
                     ' Clears the previous load so farms no longer permitted do not remain in the
                     ' list.
@@ -582,6 +583,10 @@ Namespace ARP_Farm
                 ' Nothing means no filter, so every client in the table is read. Keys become a
                 ' quoted list, e.g. A and O'B give WHERE idfarm IN ('A','O''B').
                 If (ySL_PreSelectedFarmKeys IsNot Nothing) Then
+                    If (ySL_PreSelectedFarmKeys.Count = 0) Then
+                        yDGV.ClearSelection()
+                        Exit Sub
+                    End If
                     For Each FarmKey_str As String In ySL_PreSelectedFarmKeys.Keys
                         where_constraint &= "'" & Replace(FarmKey_str, "'", "''") & "',"
                     Next
@@ -985,7 +990,7 @@ Namespace ARP_Farm
                 With (yCLB)
                     .Items.Clear()
                     If (yMultiSelect) Then
-                        .SelectionMode = SelectionMode.MultiExtended
+                        .SelectionMode = SelectionMode.One
                     Else
                         .SelectionMode = SelectionMode.One
                     End If
