@@ -150,6 +150,7 @@ Namespace ARP_KeyFigure
 
                     keyfigure.GetBeschreibung_ToDGV_Add_And_Format_DataGridViewRow(String.Empty, String.Empty, yDGV)
                     keyfigure.GetBeschreibung_ToDGV_Add_And_Format_DataGridViewRow("Schnittstelle zur Wertermittlung (Erfasste Kenngröße)", String.Empty, yDGV, True)
+                    keyfigure.GetBeschreibung_ToDGV_Add_And_Format_DataGridViewRow("Bewertungsansatz", Me.GetBewertungsAnsatz, yDGV)
 
                     'Definition Template: GetConstraints vorhanden?
                     If Me.GetKeyfigureConstraintList Is Nothing Then
