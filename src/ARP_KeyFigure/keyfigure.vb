@@ -181,7 +181,7 @@ Friend Class keyfigure
             If Not Me.GetAdapterGUI Is Nothing Then
                 Return Me.GetAdapterGUI.GetKeyFigureDialog_Visible
             Else
-                Return String.Empty
+                Return False
             End If
         End Get
     End Property
@@ -566,7 +566,7 @@ Friend Class keyfigure
                         If Me.GetAdapterGetValue(keyreaded).GetBewertungsAnsatz = yCalcDetails.GetBewertungsAnsatzKey Then
                             count = count + 1
                             Me.xValue = Me.GetAdapterGetValue(keyreaded).GetValue(Me.GetKey, yARP_ModuleObject, yCalcDetails, yCalcConstraints, yAdapterDocumentation)
-                            If Not Me.xValue = Nothing Then
+                            If Not Me.xValue Is Nothing Then
                                 Exit For
                             End If
                         End If
@@ -583,7 +583,7 @@ Friend Class keyfigure
                     For Each keyreaded2 As String In Me.GetAdapterGetValue.Keys
                         count = count + 1
                         Me.xValue = Me.GetAdapterGetValue(keyreaded2).GetValue(Me.GetKey, yARP_ModuleObject, yCalcDetails, yCalcConstraints, yAdapterDocumentation)
-                        If Not Me.xValue = Nothing Then
+                        If Not Me.xValue Is Nothing Then
                             Exit For
                         End If
                     Next
@@ -610,7 +610,7 @@ Friend Class keyfigure
                     xValue = Me.GetAdapterGetValue_GespeicherterVergleichswert.GetValue(Me.GetKey, yARP_ModuleObject, xcalcDetailsLocal, yCalcConstraints, yAdapterDocumentation)
                     ' If there is no stored comparison value for the requested Bewertungsansatz,
                     ' it retries once with the standard one.
-                    If xValue = Nothing Then
+                    If xValue Is Nothing Then
                         xcalcDetailsLocal.SetBewertungsAnsatzKey = Bewertungsansatz.Bewertungsansatz_Standard.vKey
                         xValue = Me.GetAdapterGetValue_GespeicherterVergleichswert.GetValue(Me.GetKey, yARP_ModuleObject, xcalcDetailsLocal, yCalcConstraints, yAdapterDocumentation)
                     End If
