@@ -190,6 +190,8 @@ Namespace ARP_KeyFigure
                             xMessages_IncludingThisType += 1
 
                             .Text += vbNewLine & "{" & xMessages_IncludingThisType & "} " & xMessage.GetErrorMessage
+                        Else
+                            xMessages_ExcludingThisType += 1
                         End If
 
                         ' Checked after every message, so reaching 100 matches appends the limit
