@@ -648,8 +648,8 @@ Namespace ARP_KeyFigure
                 ' Both names refer to the same DataSet, and list-reference tables are looked up in
                 ' it.
                 Dim xLookupDataSet As DataSet = yARP_ModuleObject.GetDataSet
-                If xDataSet Is Nothing Then Exit Try
-                If xLookupDataSet Is Nothing Then Exit Try
+                If xDataSet Is Nothing And yDT Is Nothing Then Exit Try
+                If xLookupDataSet Is Nothing And yDT Is Nothing Then Exit Try
                 Dim xKF As keyfigure = yARP_ModuleObject.GetKeyFigure(yKeyFigureKey)
                 If xKF Is Nothing Then Exit Try
 
@@ -713,6 +713,7 @@ Namespace ARP_KeyFigure
                 ' Sonderbehandlung für DataRowFunction, da hier keine Constraintliste auftaucht
                 ' h(DRF)::: Prüfung, ob Voraussetzung für DataRowFunction erfüllt ist
                 ' keine zusätzliche Filterung.. z.B.: xFiterKey, xFilterColumnName, xFilterKeyValue
+                Dim xDRF_AusgangsspaltenVorhanden As Boolean = True
                 If Not Me.GetDataRowFunction Is Nothing Then
                     If Me.GetDataRowFunction.GetRequiredTargetColumn.Length > 0 Then
                         ' A missing target column is added, as String, to yDT itself. On the
@@ -721,7 +722,6 @@ Namespace ARP_KeyFigure
                         If yDT.Columns.Contains(Me.GetDataRowFunction.GetRequiredTargetColumn) = False Then yDT.Columns.Add(Me.GetDataRowFunction.GetRequiredTargetColumn, GetType(String))
                     End If
 
-                    Dim xDRF_AusgangsspaltenVorhanden As Boolean = True
                     For Each xRequSourceColumn As String In Me.GetDataRowFunction.GetRequiredSourceColumns.Values
                         If yDT.Columns.Contains(xRequSourceColumn) = False Then
                             xDRF_AusgangsspaltenVorhanden = False
@@ -776,8 +776,7 @@ Namespace ARP_KeyFigure
                             End If
                         End If
 
-                        ' An exception while comparing is logged and leaves the row's pass flag as
-                        ' it was, so the row can still be counted.
+                        ' An exception while comparing is logged and rejects the row.
                         Try
                             Select Case xCalcConstraints_Values.ConstraintOperator
 
@@ -846,6 +845,7 @@ Namespace ARP_KeyFigure
 
                             End Select
                         Catch ex As Exception
+                            xDRF_Constraints_Prüfung_erfolgreich = False
                             yAdapterDocumentation.Add_Message(New keyfigureMessage_Error("[" & yKeyFigureKey & "] Abbruch.. ..Verarbeitung im Arbeitsspeicher (Filter):" & ex.Message))
                         End Try
                     Next xCalcConstraints_Values
@@ -867,7 +867,7 @@ Namespace ARP_KeyFigure
                             Else
                                 ' The DataRowFunction runs only when a Bezugsjahr constraint
                                 ' carries an end date; otherwise it is skipped without a message.
-                                If xHatBewertungszeitpunkt = False Then
+                                If xHatBewertungszeitpunkt = False Or xDRF_AusgangsspaltenVorhanden = False Then
                                 Else
                                     Dim xErrormessage As String = String.Empty
                                     Dim xNowAsString As String = Format(xBewertungszeitpunktDate, "yyyyMMdd")
@@ -1164,7 +1164,7 @@ Namespace ARP_KeyFigure
                             yConstraintKey_String = yConstraintKey.ToString
                             xErfolg = True
                         Case GetType(Double).FullName  ' double
-                            yConstraintKey_String = yConstraintKey.ToString
+                            yConstraintKey_String = CDbl(yConstraintKey).ToString(System.Globalization.CultureInfo.InvariantCulture)
                             xErfolg = True
                         Case GetType(Single).FullName  ' float, Single
                             yConstraintKey_String = yConstraintKey.ToString
