@@ -215,10 +215,10 @@ Class keyfigure_measured_DataRowFunction_Finanzierung_Durchschnitt_Kontostand
                 End If
             End If
 
-            If xBewertungsStichtag_AnfangTestValue = False And _
-                xBewertungsStichtag_EndeTestValue = False And _
-                xStartdatumTestValue = False And _
-                xKontostand_AnfangTestValue = False And _
+            If xBewertungsStichtag_AnfangTestValue = False Or _
+                xBewertungsStichtag_EndeTestValue = False Or _
+                xStartdatumTestValue = False Or _
+                xKontostand_AnfangTestValue = False Or _
                 xKontostand_EndeTestValue = False Then
                 Return -2
             End If
