@@ -165,17 +165,16 @@ Friend Class keyfigure_measured_DataRowFunction_Investitionssumme_ImBewertungsZe
                 End If
             End If
 
-            ' Returns 0 only when both date and cost failed; a single failure continues with its
-            ' default value.
-            If (Not vValueCheck_AnschaffungsDatumGefunden) And (Not vValueCheck_AnschaffungsKostenGefunden) Then
+            ' Returns 0 when the date or the cost failed.
+            If (Not vValueCheck_AnschaffungsDatumGefunden) Or (Not vValueCheck_AnschaffungsKostenGefunden) Then
                 vReturn = 0
                 Exit Try
             End If
 
-            ' The window length follows the leap year of the end date's year. 2024-12-31 gives 366
+            ' The window length counts the days of the year that ends on the end date. 2024-12-31 gives 366
             ' days and a start of 2024-01-01; 2023-12-31 gives 365 days and 2023-01-01.
             Dim vBwZeitraumTage As Integer = 365
-            If DateTime.IsLeapYear(vValue_BewertungsDatum_DateTime.Year) Then
+            If vValue_BewertungsDatum_DateTime.Subtract(vValue_BewertungsDatum_DateTime.AddYears(-1)).Days = 366 Then
                 vBwZeitraumTage = 366
             End If
 
