@@ -248,7 +248,7 @@ Friend Class keyfigure_measured_DataRowFunction_Restwert_Inventar_DurchschnittIm
                 End If
             End If
 
-            If (Not vValueCheck_AnschaffungsKostenGefunden) And (Not vValueCheck_AnschaffungsDatumGefunden) And (Not vValueCheck_EndDatumGefunden) And (Not vValueCheck_BewertungsDatumGefunden) And (Not vValueCheck_BewertungsEndDatumGefunden) And (Not vValueCheck_AfaJahreGefunden) Then
+            If (Not vValueCheck_AnschaffungsKostenGefunden) Or (Not vValueCheck_AnschaffungsDatumGefunden) Or (Not vValueCheck_BewertungsDatumGefunden) Or (Not vValueCheck_BewertungsEndDatumGefunden) Or (Not vValueCheck_AfaJahreGefunden) Then
                 vReturn = -2
                 Exit Try
             End If
