@@ -279,11 +279,10 @@ Class keyfigure_measured_DataRowFunction_Restwert_Inventar_DurchschnittImBewertu
             End If
 
 
-            If xAnschaffungskostenTestValue = False And _
-                xAnschaffungsdatumTestValue = False And _
-                xEnddatumTestValue = False And _
-                xBewertungsStichtag_AnfangTestValue = False And _
-                xBewertungsStichtag_EndeTestValue = False And _
+            If xAnschaffungskostenTestValue = False Or _
+                xAnschaffungsdatumTestValue = False Or _
+                xBewertungsStichtag_AnfangTestValue = False Or _
+                xBewertungsStichtag_EndeTestValue = False Or _
                 xAnschaffungskostenAfaKategorieValue = False Then
                 Return -2
             End If
