@@ -368,10 +368,12 @@ Partial Friend MustInherit Class ARP_Module
     Friend WriteOnly Property ChangeDataConnectionObject() As EvdeRa.ARP_Conn.DCO
         Set(ByVal value As EvdeRa.ARP_Conn.DCO)
 
-            ' The value is stored in the MDB field, not in xDataConnectionObject. CType throws
-            ' InvalidCastException for any DCO that is not a DCO_access_mdb, and then no event is
-            ' raised.
-            xDataConnection_MDB = CType(value, EvdeRa.ARP_Conn.DCO_access_mdb)
+            ' The value is stored in xDataConnectionObject. When it is a DCO_access_mdb, it is
+            ' also stored in the MDB field.
+            xDataConnectionObject = value
+            If TypeOf value Is EvdeRa.ARP_Conn.DCO_access_mdb Then
+                xDataConnection_MDB = CType(value, EvdeRa.ARP_Conn.DCO_access_mdb)
+            End If
 
             RaiseEvent Changed_DataConnectionObject(value)
         End Set
@@ -470,7 +472,16 @@ Partial Friend MustInherit Class ARP_Module
             End If
 
             '------ clear GridView rows -----------
+            Dim xOldFonts As New List(Of System.Drawing.Font)
+            For Each xOldRow As DataGridViewRow In yDGV.Rows
+                If xOldRow.HasDefaultCellStyle AndAlso xOldRow.DefaultCellStyle.Font IsNot Nothing Then
+                    xOldFonts.Add(xOldRow.DefaultCellStyle.Font)
+                End If
+            Next
             yDGV.Rows.Clear()
+            For Each xOldFont As System.Drawing.Font In xOldFonts
+                xOldFont.Dispose()
+            Next
 
             '------ set style for GridView-Control ------------------
             If yDGV.Columns.Count = 0 Then
@@ -755,9 +766,11 @@ Partial Friend MustInherit Class ARP_Module
             Me.GetDataConnection_MDB.FillDataTable(xDT_MaxID, xSQL_select, False, False)
 
             If xDT_MaxID Is Nothing Then
-                xMaxID = 0
+                xMaxID = 1
+                xIdStr = xMaxID.ToString
             ElseIf xDT_MaxID.Rows.Count = 0 Then
-                xMaxID = 0
+                xMaxID = 1
+                xIdStr = xMaxID.ToString
             Else
 
 
