@@ -55,8 +55,8 @@ Namespace ARP_Module
                         Case keyfigureFilter.vOperator_OberesQuartil
                             'Operator ist entsprechend zu setzen und Operatormuster:
                             cOp = keyfigureFilter.vOperator_groessergleich 'Prinzip: Wert >= Oberes-Quartil
-                            ' If the quartile function catches an exception, it returns -1.0, and
-                            ' that value becomes the threshold here.
+                            ' If the quartile function catches an exception, it returns NaN, and
+                            ' no farm value compares true against that threshold.
                             cValue = CStr(Get_Farmkeys_byFilterKriteria_SearchForQuartil(cKeyFigureKey, cBezugsjahrStartdatum, cBezugsjahrEndDatum, True))
                         Case keyfigureFilter.vOperator_UnteresQuartil
                             'Operator ist entsprechend zu setzen und Operatormuster: 
@@ -217,7 +217,7 @@ Namespace ARP_Module
         ''' <summary>
         ''' Computes the upper or lower quartile of one key figure over all farms for the given
         ''' reference-year range. Farms with no value or a non-numeric value are left out of the
-        ''' table. The function returns -1.0 if an exception is caught.
+        ''' table. The function returns Double.NaN if an exception is caught.
         ''' </summary>
         Friend Function Get_Farmkeys_byFilterKriteria_SearchForQuartil(ByVal yKeyFigureKey As String,
                                                                        ByVal yBezugsjahrStartDatum As Date,
@@ -226,7 +226,7 @@ Namespace ARP_Module
 
             ' This stays the return value whenever the Try block fails before the final
             ' assignment.
-            Dim cReturn As Double = -1.0
+            Dim cReturn As Double = Double.NaN
 
             Try
 
@@ -385,6 +385,11 @@ Namespace ARP_Module
 
                 End Select
             Catch ex As Exception
+                '-- Transaktion zurücksetzen
+                Try
+                    GetDataConnection_MDB.ExecuteNonQuery("ROLLBACK TRANSACTION", False)
+                Catch
+                End Try
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.ApplicationModal, "Hinweis")
             End Try
 
@@ -537,6 +542,7 @@ Namespace ARP_Module
                 '--------------------------------------------------------------------------------------------------------------------------------
                 '---- ComboBox vorbereiten 
                 With yCB
+                    .DataSource = Nothing
                     .Items.Clear()
                     ' "id" and "bezeichnung" must match the column names selected in
                     ' GetGroup_Load_DT, or the binding cannot resolve the value and display
@@ -553,6 +559,7 @@ Namespace ARP_Module
                 '----
 
                 yCB.DataSource = GetGroup_Load_DT(yFilterInsertUser, yFilterGroupType, yDefaultGroupId)
+                If Not String.IsNullOrEmpty(yDefaultGroupId) Then yCB.SelectedValue = yDefaultGroupId
 
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.ApplicationModal, "Hinweis")
