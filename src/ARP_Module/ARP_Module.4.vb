@@ -237,6 +237,7 @@ Partial Friend MustInherit Class ARP_Module
   Friend Function GetGroup_Update_byID(ByVal yGroupId As String, ByVal yGroupName As String, ByVal yGroupType As String, ByVal yGroupRegion As String, _
                                          ByVal yGroupAnmerkung As String) As Boolean
     Dim bIsSuccessful As Boolean = False
+    Dim bTransactionOpen As Boolean = False
 
     Try
       Dim sSql As String = "UPDATE gruppe"
@@ -252,18 +253,27 @@ Partial Friend MustInherit Class ARP_Module
       sSql &= " WHERE id = '" & Replace(yGroupId, "'", "''") & "';"
 
       Me.GetDataConnection_MDB.ExecuteNonQuery("BEGIN TRANSACTION", False)
+      bTransactionOpen = True
       Dim i_affectetRows As Long = Me.GetDataConnection_MDB.ExecuteNonQuery(sSql, False)
 
       If i_affectetRows = 1 Then
         Me.GetDataConnection_MDB.ExecuteNonQuery("COMMIT TRANSACTION", False)
+        bTransactionOpen = False
         bIsSuccessful = True
       Else
         MsgBox("Beim Ändern der Gruppe ist ein Fehler aufgetreten! Die Änderung wird nicht umgesetzt!", MsgBoxStyle.Exclamation, "Hinweis")
         Me.GetDataConnection_MDB.ExecuteNonQuery("ROLLBACK TRANSACTION", False)
+        bTransactionOpen = False
         bIsSuccessful = False
       End If
 
     Catch ex As Exception
+      If bTransactionOpen = True Then
+        Try
+          Me.GetDataConnection_MDB.ExecuteNonQuery("ROLLBACK TRANSACTION", False)
+        Catch
+        End Try
+      End If
       MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Hinweis")
     End Try
     Return bIsSuccessful
@@ -281,6 +291,7 @@ Partial Friend MustInherit Class ARP_Module
   ''' </summary>
   Friend Function GetGroup_Update_GroupHasFarm_byID(ByVal yGroupId As String, ByVal ySL_FarmKeys As SortedList(Of String, String)) As Boolean
     Dim bIsSuccessful As Boolean = False
+    Dim bTransactionOpen As Boolean = False
 
     Try
       '- loop sl
@@ -297,6 +308,7 @@ Partial Friend MustInherit Class ARP_Module
       sSQL_delete &= " WHERE fkgruppe='" & Replace(yGroupId, "'", "''") & "';"
 
       Me.GetDataConnection_MDB.ExecuteNonQuery("BEGIN TRANSACTION", False)
+      bTransactionOpen = True
       Me.GetDataConnection_MDB.ExecuteNonQuery(sSQL_delete, False)
 
       '- loop sl
@@ -316,15 +328,23 @@ Partial Friend MustInherit Class ARP_Module
       '- trans
       If iCountInsert = ySL_FarmKeys.Count Then
         Me.GetDataConnection_MDB.ExecuteNonQuery("COMMIT TRANSACTION", False)
+        bTransactionOpen = False
 
         bIsSuccessful = True
       Else
         MsgBox("Beim Speichern der Mandantenzuordnung der Gruppe ist ein Fehler aufgetreten! Die Änderung wird nicht umgesetzt!", MsgBoxStyle.Exclamation, "Hinweis")
         Me.GetDataConnection_MDB.ExecuteNonQuery("ROLLBACK TRANSACTION", False)
+        bTransactionOpen = False
         bIsSuccessful = False
       End If
 
     Catch ex As Exception
+      If bTransactionOpen = True Then
+        Try
+          Me.GetDataConnection_MDB.ExecuteNonQuery("ROLLBACK TRANSACTION", False)
+        Catch
+        End Try
+      End If
       MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Hinweis")
     End Try
     Return bIsSuccessful
@@ -336,6 +356,7 @@ Partial Friend MustInherit Class ARP_Module
   ''' </summary>
   Friend Function GetGroup_Update_FarmHasGroup_byID(ByVal yFarmId As String, ByVal ySL_GroupKeys As SortedList(Of String, String)) As Boolean
     Dim bIsSuccessful As Boolean = False
+    Dim bTransactionOpen As Boolean = False
 
     Try
       Dim iCountInsert As Long = 0
@@ -346,6 +367,7 @@ Partial Friend MustInherit Class ARP_Module
       sSQL_delete &= " WHERE fkfarm='" & Replace(yFarmId, "'", "''") & "';"
 
       Me.GetDataConnection_MDB.ExecuteNonQuery("BEGIN TRANSACTION", False)
+      bTransactionOpen = True
       Me.GetDataConnection_MDB.ExecuteNonQuery(sSQL_delete, False)
 
       '- loop sl
@@ -363,15 +385,23 @@ Partial Friend MustInherit Class ARP_Module
       '- trans
       If iCountInsert = ySL_GroupKeys.Count Then
         Me.GetDataConnection_MDB.ExecuteNonQuery("COMMIT TRANSACTION", False)
+        bTransactionOpen = False
 
         bIsSuccessful = True
       Else
         MsgBox("Beim Speichern der Gruppenzuordnung ist ein Fehler aufgetreten! Die Änderung wird nicht umgesetzt!", MsgBoxStyle.Exclamation, "Hinweis")
         Me.GetDataConnection_MDB.ExecuteNonQuery("ROLLBACK TRANSACTION", False)
+        bTransactionOpen = False
         bIsSuccessful = False
       End If
 
     Catch ex As Exception
+      If bTransactionOpen = True Then
+        Try
+          Me.GetDataConnection_MDB.ExecuteNonQuery("ROLLBACK TRANSACTION", False)
+        Catch
+        End Try
+      End If
       MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Hinweis")
     End Try
     Return bIsSuccessful
