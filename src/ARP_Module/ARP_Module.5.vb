@@ -170,6 +170,7 @@ Namespace ARP_Module
                                                                          ByVal yBezugsjahr As String) As Long
 
             Dim vReturnValue As Long = 0
+            Dim vTransactionOpen As Boolean = False
             Try
 
                 'Delete aller Werte der Gruppe und des Jahres
@@ -186,6 +187,7 @@ Namespace ARP_Module
                 End If
 
                 Me.GetDataConnection_MDB.ExecuteNonQuery("BEGIN TRANSACTION", False)
+                vTransactionOpen = True
 
                 vReturnValue = Me.GetDataConnection_MDB.ExecuteNonQuery(sqlD, False)
 
@@ -200,6 +202,13 @@ Namespace ARP_Module
                 Return vReturnValue
 
             Catch ex As Exception
+                If vTransactionOpen Then
+                    Try
+                        Me.GetDataConnection_MDB.ExecuteNonQuery("ROLLBACK TRANSACTION", False)
+                    Catch
+                    End Try
+                End If
+                vReturnValue = 0
                 MsgBox(ex.Message, vbExclamation, "Hinweis")
             End Try
 
