@@ -213,6 +213,7 @@ Partial Friend MustInherit Class ARP_Module
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Hinweis")
+            Throw
         End Try
     End Sub
     ''' <summary>Ausgabe erfolgt als Datentabelle.</summary>
@@ -259,6 +260,7 @@ Partial Friend MustInherit Class ARP_Module
                     If xobj Is Nothing = False Then
                         Dim xFarmID As String = String.Empty
                         Dim xYear As String = String.Empty
+                        Dim xCountFarms As Integer = 0
                         ' Farm and year cells list the constraint keys joined by commas, so farm
                         ' keys "12" and "17" become "12,17"; the trailing comma is trimmed after
                         ' each constraint.
@@ -266,6 +268,7 @@ Partial Friend MustInherit Class ARP_Module
                             If TypeOf xConstraint Is ARP_KeyFigure.keyfigureConstraint_Farm Then
                                 For Each xKey As String In CType(xConstraint, ARP_KeyFigure.keyfigureConstraint_Farm).ConstraintKeys.Values
                                     xFarmID = xFarmID & xKey & ","
+                                    xCountFarms += 1
                                 Next
                                 xFarmID = xFarmID.TrimEnd(","c)
                             End If
@@ -296,9 +299,10 @@ Partial Friend MustInherit Class ARP_Module
                             .SetValue(xCalcUnit, yDT.Columns("einheit").Ordinal)
                             .SetValue(xOneCostUnit, yDT.Columns("kostentraeger").Ordinal)
                             .SetValue(yCalcDetails.GetBewertungsAnsatzKey, yDT.Columns("bewertung").Ordinal)
-                            ' This overload always reports one farm, unlike the group overload,
-                            ' which takes the count from the calculation.
-                            .SetValue("1", yDT.Columns("countfarms").Ordinal)
+                            ' This overload reports the number of farm keys in the constraints (one
+                            ' when none is given), unlike the group overload, which takes the count
+                            ' from the calculation.
+                            .SetValue(If(xCountFarms > 0, xCountFarms, 1), yDT.Columns("countfarms").Ordinal)
                         End With
                         yDT.Rows.Add(ColListe)
                     End If
@@ -307,6 +311,7 @@ Partial Friend MustInherit Class ARP_Module
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Hinweis")
+            Throw
         End Try
     End Sub
 
