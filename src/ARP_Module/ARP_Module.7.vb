@@ -147,9 +147,9 @@ Partial Friend MustInherit Class ARP_Module
               'Verrechnungtext
               Dim tTmp_EinheitText_new As String = ""
               Dim tTmp_DoLog As String = "[" & yKeyFigureKey & "] ## Verrechnung mit Kostenträger '" & yCostUnitKeyFigureKey & "'"
-              ' Both values must parse as Double under the current culture; if either does not,
-              ' the absolute value is kept.
-              If Double.TryParse(tNewValue.ToString, tValue_Dbl) = True And Double.TryParse(tCostValue.ToString, tValueKostenTraeger_Dbl) = True Then
+              ' Both values must parse as Double under the current culture and the cost-unit value
+              ' must not be zero; otherwise the absolute value is kept.
+              If Double.TryParse(tNewValue.ToString, tValue_Dbl) = True And Double.TryParse(tCostValue.ToString, tValueKostenTraeger_Dbl) = True AndAlso tValueKostenTraeger_Dbl <> 0 Then
                 Dim tFaktor As Double = 1
                 tTmp_EinheitText_new = tKF.GetUnit
                 If Not tKF_CostUnit.GetAdapterBewertung Is Nothing Then
