@@ -506,6 +506,7 @@ Namespace ARP_Module
         Friend Sub GetAnmerkung_Save_MDB(ByVal yKeyAnmerkung As String, ByVal yAnmerkungText As String, Optional ByVal yIndividualYear As Integer = 0)
             Dim xSQLInsert As String
             Dim xSQLDelete As String
+            Dim xInTransaction As Boolean = False
             Try
                 Dim xCount As Long
                 If yKeyAnmerkung.Length = 0 Then Return
@@ -517,6 +518,7 @@ Namespace ARP_Module
                 ' The delete and insert must share this transaction so a failed insert does not
                 ' leave the remark deleted.
                 GetDataConnection_MDB.ExecuteNonQuery("BEGIN TRANSACTION", False)
+                xInTransaction = True
 
                 xSQLDelete = "DELETE FROM anmerkung"
                 xSQLDelete = xSQLDelete & " WHERE fkfarm='" & Replace(GetGV_CurrentFarmKey, "'", "''") & "'"
@@ -554,7 +556,14 @@ Namespace ARP_Module
                 Else
                     GetDataConnection_MDB.ExecuteNonQuery("ROLLBACK TRANSACTION", False)
                 End If
+                xInTransaction = False
             Catch ex As Exception
+                If xInTransaction Then
+                    Try
+                        GetDataConnection_MDB.ExecuteNonQuery("ROLLBACK TRANSACTION", False)
+                    Catch
+                    End Try
+                End If
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Hinweis")
             End Try
         End Sub
