@@ -27,12 +27,12 @@ Class ARP_Module_BZABiogas
   Private Shared vKey As String = "ARP_Module_BZABiogas"                          'Bezeichnung des Moduls (bei neuem Namen MUSS DIESER ANGEPASST WERDEN!!!!!!)
 
   ''' <summary>
-  ''' CDate parses these strings by the current culture's date format.
+  ''' These strings are parsed as dd.MM.yyyy, independent of the current culture.
   ''' </summary>
-  Friend Shared vVersion As Date = CDate("25.08.2015")
-  Private Shared vVersionCurrent_Application As Date = CDate("25.08.2015")
-  Private Shared vVersionCurrent_DataModel As Date = CDate("25.06.2015")
-  Private Shared vVersionCurrent_KeyFigures As Date = CDate("25.06.2015")
+  Friend Shared vVersion As Date = Date.ParseExact("25.08.2015", "dd.MM.yyyy", System.Globalization.CultureInfo.InvariantCulture)
+  Private Shared vVersionCurrent_Application As Date = Date.ParseExact("25.08.2015", "dd.MM.yyyy", System.Globalization.CultureInfo.InvariantCulture)
+  Private Shared vVersionCurrent_DataModel As Date = Date.ParseExact("25.06.2015", "dd.MM.yyyy", System.Globalization.CultureInfo.InvariantCulture)
+  Private Shared vVersionCurrent_KeyFigures As Date = Date.ParseExact("25.06.2015", "dd.MM.yyyy", System.Globalization.CultureInfo.InvariantCulture)
   ''' <summary>
   ''' Nothing for a Date is Date.MinValue, which is what the base receives.
   ''' </summary>
