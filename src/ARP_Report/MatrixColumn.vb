@@ -215,7 +215,8 @@ Namespace ARP_Report
 
                             ' Strips the Color.ToString wrapper down to the bare name, e.g. "Color
                             ' [Red]" becomes "Red".
-                            aRowColor = yMatrix.MatrixRows.Item(aRowKey).GetBackgroundColor.ToString.TrimStart("C").TrimEnd("]").Trim("C").Trim("o").Trim("l").Trim("o").Trim("r").Trim(" ").Trim("[").TrimEnd("]")
+                            aRowColor = yMatrix.MatrixRows.Item(aRowKey).GetBackgroundColor.ToString
+                            If aRowColor.StartsWith("Color [") AndAlso aRowColor.EndsWith("]") Then aRowColor = aRowColor.Substring(7, aRowColor.Length - 8)
                             ' The column header puts the farm id on the first line and the year on
                             ' the second.
                             Dim aColumnName As String = Me.GetFarmId & vbCrLf & Me.GetYear.ToString
