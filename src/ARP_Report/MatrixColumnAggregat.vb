@@ -90,6 +90,9 @@ Namespace ARP_Report
                         vCostUnitKeyFigureUnit = vKeyFigure_CostUnit.GetKostentraeger_EUR_EinheitenText & "/" & vKeyFigure_CostUnit.GetUnit
                         vCostUnitKeyFigureValueFaktor = vKeyFigure_CostUnit.GetKostentraeger_EUR_WerteFaktor
                     End If
+                ElseIf TypeOf Me Is MatrixColumnAbweichung_Mittelwert_arith_rel Then
+                    vCostUnitKeyFigureUnit = MatrixColumnAbweichung_Mittelwert_arith_rel.vDefUnitText
+                    vCostUnitKeyFigureValueFaktor = MatrixColumnAbweichung_Mittelwert_arith_rel.vDefValueFactor
                 End If
 
                 If yDT Is Nothing Then
@@ -123,7 +126,7 @@ Namespace ARP_Report
                     vKeyFigureId = yMatrix.MatrixRows(vRowId).GetKeyFigureId
                     vKeyFigureValueKey = yMatrix.MatrixRows(vRowId).GetKeyFigureId
                     '---Aktion_FillReportDataTable_byValue---
-                    vCsValue = (yMatrix.MatrixRows(vRowId).GetBackgroundColor.ToString()).TrimStart(New Char() {"C"c}).TrimEnd(New Char() {"]"c}).Trim(New Char() {"C"c}).Trim(New Char() {"o"c}).Trim(New Char() {"l"c}).Trim(New Char() {"o"c}).Trim(New Char() {"r"c}).Trim(New Char() {" "c}).Trim(New Char() {"["c}).TrimEnd(New Char() {"]"c})
+                    vCsValue = (yMatrix.MatrixRows(vRowId).GetBackgroundColor.ToString()).TrimStart(New Char() {"C"c}).TrimEnd(New Char() {"]"c}).TrimStart(New Char() {"C"c}).TrimStart(New Char() {"o"c}).TrimStart(New Char() {"l"c}).TrimStart(New Char() {"o"c}).TrimStart(New Char() {"r"c}).Trim(New Char() {" "c}).TrimStart(New Char() {"["c}).TrimEnd(New Char() {"]"c})
                     ' Key, name, year, hidden flag and aggregate marker are the same for every row
                     ' of this column. Only the row id, key figure id, colour and value change from
                     ' row to row.
@@ -211,8 +214,8 @@ Namespace ARP_Report
 #Region " Method "
             ''' <summary>
             ''' If the calculation throws, the error is appended to yFehlerbericht and the function
-            ''' ends without a Return, so it yields 0.0. The matrix row then gets the value 0, not
-            ''' an empty cell. The same holds for every aggregate class below.
+            ''' returns Double.NaN, so the matrix row does not get a number that looks valid. The
+            ''' same holds for every aggregate class below.
             ''' </summary>
             Protected Overrides Function Calc(ByRef yDT As System.Data.DataTable, ByVal yFilterExpression As System.String, ByVal yColName_Value As System.String, ByVal yColName_Value_FarmValue As System.String, ByRef yFehlerbericht As System.String) As System.Double
 
@@ -220,6 +223,7 @@ Namespace ARP_Report
                     Return New ARP_Math.Aggregat.Aggregat_Summe().Calc(yDT, yFilterExpression, yColName_Value, yColName_Value_FarmValue, yFehlerbericht)
                 Catch ex As System.Exception
                     yFehlerbericht = yFehlerbericht & vbNewLine & "Fehler bei Berechnung des Aggregats " & vName & ": " & ex.Message
+                    Return Double.NaN
                 End Try
             End Function
 #End Region 'Method
@@ -269,6 +273,7 @@ Namespace ARP_Report
                     Return New ARP_Math.Aggregat.Aggregat_Mittelwert_arithmetrisch().Calc(yDT, yFilterExpression, yColName_Value, yColName_Value_FarmValue, yFehlerbericht)
                 Catch ex As System.Exception
                     yFehlerbericht = yFehlerbericht & vbNewLine & "Fehler bei Berechnung des Aggregats " & vName & ": " & ex.Message
+                    Return Double.NaN
                 End Try
             End Function
 #End Region 'Method
@@ -314,6 +319,7 @@ Namespace ARP_Report
                     Return New ARP_Math.Aggregat.Aggregat_Abweichung_Mittelwert_arith_abs().Calc(yDT, yFilterExpression, yColName_Value, yColName_Value_FarmValue, yFehlerbericht)
                 Catch ex As System.Exception
                     yFehlerbericht = yFehlerbericht & vbNewLine & "Fehler bei Berechnung des Aggregats " & vName & ": " & ex.Message
+                    Return Double.NaN
                 End Try
             End Function
 
@@ -363,6 +369,7 @@ Namespace ARP_Report
                     Return New ARP_Math.Aggregat.Aggregat_Abweichung_Mittelwert_arith_rel().Calc(yDT, yFilterExpression, yColName_Value, yColName_Value_FarmValue, yFehlerbericht)
                 Catch ex As System.Exception
                     yFehlerbericht = yFehlerbericht & vbNewLine & "Fehler bei Berechnung des Aggregats " & vName & ": " & ex.Message
+                    Return Double.NaN
                 End Try
             End Function
 
@@ -452,6 +459,7 @@ Namespace ARP_Report
                     Return New ARP_Math.Aggregat.Aggregat_Minimum().Calc(yDT, yFilterExpression, yColName_Value, yColName_Value_FarmValue, yFehlerbericht)
                 Catch ex As System.Exception
                     yFehlerbericht = yFehlerbericht & vbNewLine & "Fehler bei Berechnung des Aggregats " & vName & ": " & ex.Message
+                    Return Double.NaN
                 End Try
             End Function
 
@@ -498,6 +506,7 @@ Namespace ARP_Report
                     Return New ARP_Math.Aggregat.Aggregat_Maximum().Calc(yDT, yFilterExpression, yColName_Value, yColName_Value_FarmValue, yFehlerbericht)
                 Catch ex As System.Exception
                     yFehlerbericht = yFehlerbericht & vbNewLine & "Fehler bei Berechnung des Aggregats " & vName & ": " & ex.Message
+                    Return Double.NaN
                 End Try
             End Function
 
@@ -542,6 +551,7 @@ Namespace ARP_Report
                     Return New ARP_Math.Aggregat.Aggregat_Anzahl().Calc(yDT, yFilterExpression, yColName_Value, yColName_Value_FarmValue, yFehlerbericht)
                 Catch ex As System.Exception
                     yFehlerbericht = yFehlerbericht & vbNewLine & "Fehler bei Berechnung des Aggregats " & vName & ": " & ex.Message
+                    Return Double.NaN
                 End Try
             End Function
 
@@ -587,6 +597,7 @@ Namespace ARP_Report
                     Return New ARP_Math.Aggregat.Aggregat_Standardabweichung().Calc(yDT, yFilterExpression, yColName_Value, yColName_Value_FarmValue, yFehlerbericht)
                 Catch ex As System.Exception
                     yFehlerbericht = yFehlerbericht & vbNewLine & "Fehler bei Berechnung des Aggregats " & vName & ": " & ex.Message
+                    Return Double.NaN
                 End Try
             End Function
 
@@ -633,6 +644,7 @@ Namespace ARP_Report
                     Return New ARP_Math.Aggregat.Aggregat_Statistische_Varianz().Calc(yDT, yFilterExpression, yColName_Value, yColName_Value_FarmValue, yFehlerbericht)
                 Catch ex As System.Exception
                     yFehlerbericht = yFehlerbericht & vbNewLine & "Fehler bei Berechnung des Aggregats " & vName & ": " & ex.Message
+                    Return Double.NaN
                 End Try
             End Function
 
@@ -677,6 +689,7 @@ Namespace ARP_Report
                     Return New ARP_Math.Aggregat.Aggregat_Median().Calc(yDT, yFilterExpression, yColName_Value, yColName_Value_FarmValue, yFehlerbericht)
                 Catch ex As System.Exception
                     yFehlerbericht = yFehlerbericht & vbNewLine & "Fehler bei Berechnung des Aggregats " & vName & ": " & ex.Message
+                    Return Double.NaN
                 End Try
             End Function
 
@@ -722,6 +735,7 @@ Namespace ARP_Report
                     Return New ARP_Math.Aggregat.Aggregat_Quartil_unteres().Calc(yDT, yFilterExpression, yColName_Value, yColName_Value_FarmValue, yFehlerbericht)
                 Catch ex As System.Exception
                     yFehlerbericht = yFehlerbericht & vbNewLine & "Fehler bei Berechnung des Aggregats " & vName & ": " & ex.Message
+                    Return Double.NaN
                 End Try
             End Function
 
@@ -767,6 +781,7 @@ Namespace ARP_Report
                     Return New ARP_Math.Aggregat.Aggregat_Quartil_oberes().Calc(yDT, yFilterExpression, yColName_Value, yColName_Value_FarmValue, yFehlerbericht)
                 Catch ex As System.Exception
                     yFehlerbericht = yFehlerbericht & vbNewLine & "Fehler bei Berechnung des Aggregats " & vName & ": " & ex.Message
+                    Return Double.NaN
                 End Try
             End Function
 
