@@ -93,8 +93,8 @@ Namespace ARP_Report
 
                             'Daten einsammeln
                             Dim zDataTableRowAsArray(.Columns.Count - 1) As Object
-                            Dim zBilanzzeitraum As String = yARP_ModuleObject.GetCurrentFarm.GetBilanzZeitraumAsLongString(zYear)
-                            Dim zErstInbetriebnahme As String = "Erstinbetriebnahme: " & Format(yARP_ModuleObject.GetCurrentFarm.GetErstInbetriebnahmeDatum, "dd.MM.yyyy")
+                            Dim zBilanzzeitraum As String = zFarm.GetBilanzZeitraumAsLongString(zYear)
+                            Dim zErstInbetriebnahme As String = "Erstinbetriebnahme: " & Format(zFarm.GetErstInbetriebnahmeDatum, "dd.MM.yyyy")
                             Dim zColumnName As String
 
                             'Static_Fields initialisieren
