@@ -178,7 +178,6 @@ Namespace ARP_Report
                     ' check without an exception and simply yields False.
                     If yDT_Export IsNot Nothing Then
 
-                        MsgBox("halt")
                         With .Columns
 
                             ' Each column is added only when no column of that name exists, so
@@ -224,6 +223,7 @@ Namespace ARP_Report
 
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Hinweis")
+                Throw
             End Try
 
         End Sub
