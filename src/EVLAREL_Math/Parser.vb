@@ -73,7 +73,7 @@ Friend Class Parser
                         ' The bracket content is evaluated first and put back as number text, so
                         ' "2*(3+4)" is split again as "2*7".
                         n = Split(t.Substring(pp + 1, tpos - pp - 1)).Value
-                        nl = n.ToString
+                        nl = n.ToString("0." & New String("#"c, 339))
                         nr = t.Substring(tpos + 1)
                         Return Split(m + nl + nr)
                     End If
@@ -87,21 +87,21 @@ Friend Class Parser
                 If pp = 0 Then sp = 1
                 pp = t.Substring(sp).IndexOf("+")
                 ' Lower precedence is tried first (+, -, *, /), so "*" and "/" end up deeper in
-                ' the tree and bind tighter. Each split is at the first occurrence, and pp > 0
-                ' rejects an operator at the start.
+                ' the tree and bind tighter. "+" and "*" split at the first occurrence, "-" and "/"
+                ' at the last, and pp > 0 rejects an operator at the start.
                 If pp > 0 Then Return New Addition(t.Substring(0, sp + pp), t.Substring(sp + pp + 1))
 
                 ''#### SUB ####''
                 '- suchen, ohne negativen operanden (x*-1)
-                pp = t.Substring(sp).IndexOf("-")
-                If pp > 0 Then Return New Subtraction(t.Substring(0, sp + pp), t.Substring(sp + pp + 1))
+                pp = LastBinaryMinus(t)
+                If pp > 0 Then Return New Subtraction(t.Substring(0, pp), t.Substring(pp + 1))
 
                 ''#### MULTI ####''
                 pp = t.Substring(sp).IndexOf("*")
                 If pp > 0 Then Return New Multiplication(t.Substring(0, sp + pp), t.Substring(sp + pp + 1))
 
                 ''#### DIVI ####''
-                pp = t.Substring(sp).IndexOf("/")
+                pp = t.Substring(sp).LastIndexOf("/")
                 If pp > 0 Then Return New Division(t.Substring(0, sp + pp), t.Substring(sp + pp + 1))
 
                 ''string is constant .. ''
@@ -111,6 +111,16 @@ Friend Class Parser
             End Try
             ' No operator is left, so the text is taken as a number.
             Return New Variable(t)
+        End Function
+
+        ''' <summary>
+        ''' last "-" that follows an operand, or -1
+        ''' </summary>
+        Private Shared Function LastBinaryMinus(ByVal t As String) As Integer
+            For i As Integer = t.Length - 1 To 1 Step -1
+                If t(i) = "-"c AndAlso "+-*/".IndexOf(t(i - 1)) < 0 Then Return i
+            Next
+            Return -1
         End Function
 
     End Class
