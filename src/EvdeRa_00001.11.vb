@@ -114,7 +114,7 @@ Partial Public Class EvdeRa_00001
                 ' for the farm to load into the prepared tables.
                 If ARP_ModuleObject.GetDataConnection_MDB_IsAvailable Then
                     Dim xNummer_checked As String = ARP_ModuleObject.GetCurrentFarmKey
-                    Dim myForm As New EvdeRa.EvdeRa_00007(ARP_ModuleObject)
+                    Using myForm As New EvdeRa.EvdeRa_00007(ARP_ModuleObject)
                     Dim myDlgResult As DialogResult = myForm.ShowDialog
                     If myDlgResult = DialogResult.OK Then
                         ARP_ModuleObject.GetDataConnection_MDB.LoadFarm(yARP_ModuleObject)
@@ -126,7 +126,7 @@ Partial Public Class EvdeRa_00001
                     Else
                         Exit Sub
                     End If
-                    myForm.Dispose()
+                    End Using
                 Else
                     MsgBox("Laden der Mandantenverwaltung nicht möglich. Keine Aktion. Es ist leider gerade keine Datenverbindung zur MDB-Datenbank verfügbar.", MsgBoxStyle.Information, "Hinweis")
                 End If
@@ -180,7 +180,7 @@ Partial Public Class EvdeRa_00001
             ' An empty path opens a file dialog; a given path is used directly. The unsaved-data
             ' prompt above applies in both cases.
             If localXMLFilePathAndName.Length = 0 Then
-                Dim myOFD As New OpenFileDialog
+                Using myOFD As New OpenFileDialog
                 With myOFD
                     .Multiselect = False
                     .CheckFileExists = True
@@ -201,7 +201,7 @@ Partial Public Class EvdeRa_00001
                 Else
                     Exit Function
                 End If
-                myOFD.Dispose()
+                End Using
             End If
             FileName_Open = LoadData_FillDataSet_byXML(ARP_ModuleObject.GetDataConnection_XML, ARP_ModuleObject, localXMLFilePathAndName, yFileEncryption)
 
@@ -225,6 +225,7 @@ Partial Public Class EvdeRa_00001
                         Exit Function
                     End If
                 End If
+                If ARP_ModuleObject.GetDataSet.Tables("mandant").Rows.Count = 0 Then Exit Function
             End If
 
             ' The client key must pass Check_MandantenNr against the user's client restriction
