@@ -279,6 +279,8 @@ Partial Public Class EvdeRa_00001
 
             End If
 
+            myAssistent.Dispose()
+
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Hinweis")
         End Try
