@@ -31,12 +31,13 @@ Partial Public Class EvdeRa_00001
         Try
             If Me.ARP_ModuleObject.GetDataConnection_MDB_IsAvailable = True Then
                 Dim SelectionKey As String = Me.ARP_ModuleObject.GetCurrentFarmKey
-                ' Any dialog result other than OK jumps to the end of the method, so the dialog is
-                ' not disposed and the tab stays as it was.
+                ' Any dialog result other than OK disposes the dialog and jumps to the end of the
+                ' method, so the tab stays as it was.
                 Dim EvdeRa_00023 As New EvdeRa_00023(Me.ARP_ModuleObject)
 
                 If EvdeRa_00023.ShowDialog = System.Windows.Forms.DialogResult.OK Then
                 Else
+                    EvdeRa_00023.Dispose()
                     GoTo UnloadModule
                 End If
 
