@@ -9,7 +9,7 @@ Partial Public Class EvdeRa_00001
 
     Private Sub Eventhandler_ToolStripButton_Einstellungen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
-            Dim myDlg_Config As New EvdeRa_00002(ARP_ModuleObject)
+            Using myDlg_Config As New EvdeRa_00002(ARP_ModuleObject)
             With myDlg_Config
                 .myConstWorkingDirectoryName = "EvdeRa"
                 .mySelectedWorkingPath_Data = Me.GetWorkingPathData
@@ -83,9 +83,9 @@ Partial Public Class EvdeRa_00001
                         End If
                     End If
             End Select
-            ' A form shown with ShowDialog is not disposed on close, so it is disposed here after
-            ' both Cancel and OK.
-            myDlg_Config.Dispose()
+            ' A form shown with ShowDialog is not disposed on close, so the Using block disposes it
+            ' after both Cancel and OK.
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Hinweis")
         End Try
