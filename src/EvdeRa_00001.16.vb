@@ -210,7 +210,7 @@ Partial Public Class EvdeRa_00001
 
 
                         yDataConnectionOLE.Open()
-                        ' A failed insert is ignored here, and a failed open is ignored by the
+                        ' A failed insert is ignored here, and a failed open is reported by the
                         ' outer handler. The package is still finished, but the database may then
                         ' lack the client row.
                         Try
@@ -221,6 +221,7 @@ Partial Public Class EvdeRa_00001
                         End Try
                         yDataConnectionOLE.Close()
                     Catch ex As Exception
+                        MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Hinweis")
                     End Try
                     yOleDbCommand_mandant = Nothing
                     yOleDbCommand_bearbeitungsstatus = Nothing
@@ -381,6 +382,7 @@ Partial Public Class EvdeRa_00001
                 Load_KeyFigures_EvdeRa(ARP_ModuleObject)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Hinweis")
             End
         End Try
     End Sub
