@@ -45,7 +45,7 @@ Partial Public Class EvdeRa_00001
             ' One systemparam row per data model version, keyed by datamodel_version.
             dtd.Add_DataValueObject("datamodel_version", New DVO_SqlParam(strDataTableName, False, False, False, 2, "Versionsnummer", GetType(String), GetType(String), False, False, "0"), True)
             dtd.Add_DataValueObject("datamodel_updated_date", New DVO_SqlParam(strDataTableName, False, False, False, 3, "Version - Update (Datum)", GetType(String), GetType(Date), False, False, "0"), True)
-            dtd.Add_DataValueObject("datamodel_updated_user", New DVO_SqlParam(strDataTableName, False, False, False, 4, "Version - Update (Benutzer)", GetType(String), GetType(Date), False, False, "0"), True)
+            dtd.Add_DataValueObject("datamodel_updated_user", New DVO_SqlParam(strDataTableName, False, False, False, 4, "Version - Update (Benutzer)", GetType(String), GetType(String), False, False, "0"), True)
             ' datamodel_version alone is the key of systemparam.
             dtd.Set_PrimaryKeyColumnList("datamodel_version")
             ' Clears only the local variable. The definition was handed to the module object by
