@@ -280,11 +280,17 @@ Partial Public Class EvdeRa_00001
                 Else
                     ' This runs only when the check did not return True. The update receives the
                     ' complete table definition and the current login name.
+                    myErrorMessage = String.Empty
                     ARP_ModuleObject.GetDataConnection_MDB.DataModel_Update(ARP_ModuleObject.GetDataTableDefinition, myErrorMessage, ARP_CurrentUser.GetUserName)
-                    ' The version shown is the target version from the module, not a value read
-                    ' back from the database.
-                    MsgBox("Das Datenmodell wurde erfolgreich aktualisiert! Die neue Version ist: " & (Format(ARP_ModuleObject.GetVersion_DataModel, "yyyyMMdd")),
-                           MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Aktualisierung abgeschlossen")
+                    If String.IsNullOrEmpty(myErrorMessage) Then
+                        ' The version shown is the target version from the module, not a value read
+                        ' back from the database.
+                        MsgBox("Das Datenmodell wurde erfolgreich aktualisiert! Die neue Version ist: " & (Format(ARP_ModuleObject.GetVersion_DataModel, "yyyyMMdd")),
+                               MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Aktualisierung abgeschlossen")
+                    Else
+                        MsgBox("Das Datenmodell konnte nicht aktualisiert werden! " & myErrorMessage,
+                               MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Hinweis")
+                    End If
                 End If
             Else
                 ' Without an available MDB connection nothing is checked or changed.
