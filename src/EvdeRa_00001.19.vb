@@ -159,7 +159,7 @@ Partial Public Class EvdeRa_00001
         'Die aktuelle Datenbankdatei wird als Backup im gewählten Ordner gespeichert
         Try
             Dim _BackupPath As String = String.Empty
-            Dim fbd As New FolderBrowserDialog()
+            Using fbd As New FolderBrowserDialog()
             With fbd
                 .RootFolder = Environment.SpecialFolder.Desktop
                 .Description = "Bitte Speicherort der Backup-Datei festlegen!"
@@ -172,7 +172,7 @@ Partial Public Class EvdeRa_00001
                 MsgBox("Backup-Datei der Datenbank wurde nicht erstellt!", vbExclamation, title:="Hinweis") : Exit Sub
             End If
 
-            fbd.Dispose()
+            End Using
             ' The backup name is "Backup", a fourteen-digit timestamp down to the second, an
             ' underscore and the database file name. For example, folder C:\B and file x.mdb give
             ' C:\B\Backup<timestamp>_x.mdb. The per-second timestamp keeps repeated backups from
@@ -210,7 +210,7 @@ Partial Public Class EvdeRa_00001
             Dim _Bilanzjahr As Integer = -1
             ' The year is taken from the date read from the file. If the loader did not set that
             ' date, it stays DateTime.MinValue and passes year 1.
-            Dim EvdeRa_00031_Item As New EvdeRa_00031(ARP_ModuleObject, ARP_ModuleObject.GetCurrentFarmKey, String.Empty, ARP_ModuleObject.GetGV_CurrentBezugsjahr, _TBX_Importpfad_Datei_Text, String.Empty, _DT_Datensatz_Bilanzjahr.Year)
+            Using EvdeRa_00031_Item As New EvdeRa_00031(ARP_ModuleObject, ARP_ModuleObject.GetCurrentFarmKey, String.Empty, ARP_ModuleObject.GetGV_CurrentBezugsjahr, _TBX_Importpfad_Datei_Text, String.Empty, _DT_Datensatz_Bilanzjahr.Year)
             Select Case EvdeRa_00031_Item.ShowDialog
                 Case Windows.Forms.DialogResult.OK
                     _Mandant = EvdeRa_00031_Item.GetMandant_Auswahl_Nummer
@@ -227,7 +227,7 @@ Partial Public Class EvdeRa_00001
                 Case Else
                     MsgBox("Abbruch durch Benutzer", MsgBoxStyle.Exclamation, title:="Hinweis") : Exit Sub
             End Select
-            EvdeRa_00031_Item.Dispose()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, title:="Hinweis")
         End Try
