@@ -193,7 +193,7 @@ Partial Public Class EvdeRa_00001
                 Eventhandler_CheckBox_KalkulatorischerAnsatz_manuelleEingabe_CheckedChanged(CheckBox_Zinsansatz_manuelleEingabe_Substrat, Nothing)
                 Eventhandler_CheckBox_KalkulatorischerAnsatz_manuelleEingabe_CheckedChanged(CheckBox_Zinsansatz_manuelleEingabe_Biogas_Energie, Nothing)
                 Eventhandler_CheckBox_KalkulatorischerAnsatz_manuelleEingabe_CheckedChanged(CheckBox_Zinsansatz_manuelleEingabe_Ext_Waermenutzung, Nothing)
-                Eventhandler_CheckBox_KalkulatorischerAnsatz_manuelleEingabe_CheckedChanged(CheckBox_Zinsansatz_manuelleEingabe_Substrat, Nothing)
+                Eventhandler_CheckBox_KalkulatorischerAnsatz_manuelleEingabe_CheckedChanged(CheckBox_Substratansatz_manuelleEingabe, Nothing)
 
 #Region "gui berechtigung-eventhandler entfernen"
                 'entferne Eventhandler
@@ -206,6 +206,7 @@ Partial Public Class EvdeRa_00001
                 RemoveHandler TextBox_Tab_Substrateinsatz.Click, AddressOf Eventhandler_TextBox_Tab_Click
                 RemoveHandler TextBox_Tab_Betriebskosten.Click, AddressOf Eventhandler_TextBox_Tab_Click
                 RemoveHandler TextBox_Tab_Leistungen.Click, AddressOf Eventhandler_TextBox_Tab_Click
+                RemoveHandler TextBox_Tab_Personal.Click, AddressOf Eventhandler_TextBox_Tab_Click
                 RemoveHandler TextBox_Tab_Finanzierung.Click, AddressOf Eventhandler_TextBox_Tab_Click
                 RemoveHandler TextBox_Tab_Ergaenzungsdaten.Click, AddressOf Eventhandler_TextBox_Tab_Click
                 RemoveHandler TextBox_Tab_Inventar.Click, AddressOf Eventhandler_TextBox_Tab_Click
