@@ -121,7 +121,7 @@ Partial Public Class EvdeRa_00001
             'Prüfung ob Mandantennummer gefüllt
             If yMandantenNummer.Length <> 0 Then
                 'Start- und Datenordner der Anwendung
-                Dim strPathToFolder As String = yPathApplciation & System.Windows.Forms.Application.StartupPath & "\Mandanten\Mandant_" & yMandantenNummer & "_" & yUserName
+                Dim strPathToFolder As String = yPathApplciation & "\Mandanten\Mandant_" & yMandantenNummer & "_" & yUserName
                 If Directory.Exists(strPathToFolder) Then
                     Aktion_Mandantenordner_verfuegbar = strPathToFolder
                 Else
