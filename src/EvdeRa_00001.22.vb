@@ -84,7 +84,7 @@ Partial Public Class EvdeRa_00001
 
                 'Besonderer Fall bei Substrat-Zinsansatz
                 'Betriebskosten aktualisieren da Zinsansatz berechnet auf Anteil fremde Substrate
-                If CheckBox_Zinsansatz_manuelleEingabe_Substrat.Checked = True Then
+                If CheckBox_Zinsansatz_manuelleEingabe_Substrat.Checked = False Then
                     ' This stays after the assignment to TextBox_BK_2505, so the operating cost
                     ' table is taken only after the new substrate figure has been written.
                     Fill_DataSet_by_GUI(ARP_ModuleObject.GetDataTableDefinition, ARP_ModuleObject.GetDataSet, "betriebskosten", ARP_ModuleObject.GetCurrentSqlParamCollection)
@@ -344,11 +344,10 @@ Partial Public Class EvdeRa_00001
 
             LabelBezeichnung_Text_BySortedList_DataTables(ARP_ModuleObject.GetGV_AssistentNummerierung_aktiv, ARP_ModuleObject.GetDataTableDefinition)
 
-            Me.Cursor = Cursors.Default
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Hinweis")
         Finally
-
+            Me.Cursor = Cursors.Default
         End Try
     End Sub
 
