@@ -409,7 +409,7 @@ Partial Public Class EvdeRa_00001
                 Return yUserNew
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, vbExclamation, "Hinweis")
         End Try
         Return Nothing
     End Function
