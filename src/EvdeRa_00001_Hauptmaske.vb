@@ -157,7 +157,7 @@ Partial Public Class EvdeRa_00001
     Private Sub Eventhandler_Benutzerrecht_KeyFileLaden__Lokal_Click(sender As Object, e As EventArgs)
         Try
 
-            Dim ofdialog As New OpenFileDialog                     ' Open-File-Dialog
+            Using ofdialog As New OpenFileDialog                     ' Open-File-Dialog
 
             With ofdialog
                 .Title = "Neue Schlüsseldatei auswählen"          ' Dialog-Titel
@@ -254,7 +254,7 @@ Partial Public Class EvdeRa_00001
                 MsgBox("Vorgang wurde durch den Benutzer abgebrochen.", MsgBoxStyle.Exclamation, "Hinweis")
                 Exit Sub
             End If
-            ofdialog.Dispose()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Hinweis")
