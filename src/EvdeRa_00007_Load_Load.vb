@@ -304,6 +304,7 @@ Partial Public Class EvdeRa_00007
             Me.TextBox_Allgemein_BGA_Telefon.Clear()
             Me.TextBox_Allgemein_BGA_Fax.Clear()
 
+            Me.TextBox_Allgemein_Kontakt_Firma.Clear()
             Me.TextBox_Allgemein_Kontakt_Vorname.Clear()
             Me.TextBox_Allgemein_Kontakt_Nachname.Clear()
             Me.TextBox_Allgemein_Kontakt_Strasse_Hausnr.Clear()
