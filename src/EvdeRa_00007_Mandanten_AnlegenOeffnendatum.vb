@@ -91,9 +91,9 @@ Partial Public Class EvdeRa_00007
             Me.ToolStripStatusLabel_Meldung.Text = String.Empty
 
             Me.ToolStripButton_MandantenOrdner_Oeffnen.Enabled = False
-            ' This runs after every earlier assignment to the restriction box, so the box always
-            ' ends up showing the current user's own restriction.
-            Me.TextBox_Paket_Mandanteneinschränkung.Text = Me.ARP_ModuleObject.GetCurrentUser.GetMandantenEinschraenkung
+            ' This runs after every earlier assignment to the restriction box, so with a current
+            ' user the box ends up showing that user's own restriction.
+            If Not Me.ARP_ModuleObject.GetCurrentUser Is Nothing Then Me.TextBox_Paket_Mandanteneinschränkung.Text = Me.ARP_ModuleObject.GetCurrentUser.GetMandantenEinschraenkung
             'Eventhandler zuweisen
             AddHandler Me.RadioButton_Gruppen_NurEigene.CheckedChanged, AddressOf Me.Eventhandler_RadioButton_Gruppen_Auswahl_CheckedChanged
             ' The group grid handlers are attached after the group grid has loaded, so loading it
@@ -462,10 +462,6 @@ Partial Public Class EvdeRa_00007
                     Exit Sub
                 End If
 
-                xnew_MandantenNummer = zNewFarmKey
-                xLocalFarmKey = zNewFarmKey
-                SetLocalFarmKey = zNewFarmKey 'Bei SetLocalFarmKey wird auch das ARP_ModuleObject.GetCurrentFarmKey festgelegt.
-
                 'Reihe in das DataGrid einfügen
                 Dim zArrayOneRow(.Columns.Count - 1) As Object
                 With zArrayOneRow
@@ -474,9 +470,6 @@ Partial Public Class EvdeRa_00007
                     .SetValue(zNewFarmKey, 0)
                     .SetValue(String.Empty, 1)
                 End With
-                ' The grid row is added before the insert runs. A failed insert only shows the
-                ' message below.
-                Dim zAddedRowID As Int32 = .Rows.Add(zArrayOneRow)
 
                 'In die Datenbank schreiben.
                 Dim zSqlString As String = "INSERT INTO mandant (idfarm, bilanzjahrstartdatum) VALUES ('" & zNewFarmKey.Replace("'", "''") & "','" & (Now.AddYears(-1).Year.ToString) & "0101');"
@@ -484,9 +477,14 @@ Partial Public Class EvdeRa_00007
 
 
                 Dim zROWS_Affected As Int64 = Me.ARP_ModuleObject.GetDataConnection_MDB.ExecuteNonQuery(zSqlString, False)
-                ' The status row is written and the new row selected only if exactly one mandant
-                ' row was inserted.
+                ' The farm key is switched, the grid row added, the status row written and the new
+                ' row selected only if exactly one mandant row was inserted.
                 If zROWS_Affected = 1 Then
+                    xnew_MandantenNummer = zNewFarmKey
+                    xLocalFarmKey = zNewFarmKey
+                    SetLocalFarmKey = zNewFarmKey 'Bei SetLocalFarmKey wird auch das ARP_ModuleObject.GetCurrentFarmKey festgelegt.
+                    ' The grid row is added only after the insert has succeeded.
+                    Dim zAddedRowID As Int32 = .Rows.Add(zArrayOneRow)
                     Me.ARP_ModuleObject.GetDataConnection_MDB.ExecuteNonQuery(zSqlStringStatus, False)
                     'Ausgewählte Reihe wechseln
                     If Not zAddedRowID = -1 Then
