@@ -14,10 +14,12 @@ Partial Public Class EvdeRa_00011
             ' stops the handler with no report opened and no export written.
             If xARP_ModuleObject.GetCurrentBezugsjahr <= 0 Then
                 MsgBox("Ungültiges Bezugsjahr erhalten. Abbruch.", MsgBoxStyle.Exclamation, "Hinweis")
+                Me.Cursor = Cursors.Default
                 Exit Sub
             End If
             If ARP_ModuleObject.GetCurrentFarm Is Nothing Then
                 MsgBox("Ungültigen Betrieb erhalten. Abbruch.", MsgBoxStyle.Exclamation, "Hinweis")
+                Me.Cursor = Cursors.Default
                 Exit Sub
             End If
 
@@ -123,6 +125,7 @@ Partial Public Class EvdeRa_00011
                 ' instead of building an empty comparison.
                 If DGV_VergleichsgruppeDetails.Columns.Contains(DT_Intern_ColName) = False Then
                     MsgBox("Die Detailtabelle für den vertikalen Vergleich hat ein ungültiges Schema. Abbruch", MsgBoxStyle.Exclamation, "Hinweis")
+                    Me.Cursor = Cursors.Default
                     Exit Sub
                 End If
                 For Each row As DataGridViewRow In DGV_VergleichsgruppeDetails.SelectedRows
@@ -161,6 +164,7 @@ Partial Public Class EvdeRa_00011
                     DT_Intern_ColName = "id"
                     If DGV_VergleichsgruppeDetails.Columns.Contains(DT_Intern_ColName) = False Then
                         MsgBox("Die Detailtabelle für den horizontalen Vergleich hat ein ungültiges Schema. Abbruch", MsgBoxStyle.Exclamation, "Hinweis")
+                        Me.Cursor = Cursors.Default
                         Exit Sub
                     End If
                     ' Every selected group contributes all of its farms. The display name comes
@@ -200,6 +204,7 @@ Partial Public Class EvdeRa_00011
                     DT_Intern_ColName = "idfarm"
                     If DGV_VergleichsgruppeDetails.Columns.Contains(DT_Intern_ColName) = False Then
                         MsgBox("Die Detailtabelle für den horizontalen Vergleich hat ein ungültiges Schema. Abbruch", MsgBoxStyle.Exclamation, "Hinweis")
+                        Me.Cursor = Cursors.Default
                         Exit Sub
                     End If
                     ' Each selected row names one farm by "idfarm". A farm that cannot be loaded
@@ -235,6 +240,7 @@ Partial Public Class EvdeRa_00011
                 Dim DT_Intern_ColName As String = "id"
                 If DGV_VergleichsgruppeDetails.Columns.Contains(DT_Intern_ColName) = False Then
                     MsgBox("Die Detailtabelle für die gespeicherten Vergleichswerte hat ein ungültiges Schema. Abbruch", MsgBoxStyle.Exclamation, "Hinweis")
+                    Me.Cursor = Cursors.Default
                     Exit Sub
                 End If
                 ' If no row is selected, key and name stay empty.
@@ -265,6 +271,7 @@ Partial Public Class EvdeRa_00011
                 ' An empty list can only mean that no selected row yielded a farm or year.
                 If o_Betriebsvergleichsgruppe_horizontal_List.Count = 0 Then
                     MsgBox("Der ausgewählten Vergleichsgruppe sind keine Betriebe zugeordnet. Der gewünschte Bericht kann daher nicht geladen werden.", MsgBoxStyle.Information, "Hinweis")
+                    Me.Cursor = Cursors.Default
                     Exit Sub
                 End If
 
