@@ -398,11 +398,10 @@ Partial Public Class EvdeRa_00020
             ' occurrence of each year depends on the string keys of that list.
             For Each myFarmId_Year_Kombination In Me.GetFarmId_Year_Kombination_Group.Values
                 If mySortedList_Bezugsjahre.ContainsValue(myFarmId_Year_Kombination.GetYear) = False Then
-                    ' The key is the insertion index as text, so SortedList orders the entries by
-                    ' string comparison of "0", "1", "2"… With eleven distinct years, the year
-                    ' added eleventh (key "10") comes third in Values. ContainsValue drops
+                    ' The key is the insertion index as zero-padded text, so SortedList keeps the
+                    ' entries in insertion order. ContainsValue drops
                     ' repeats, so years 2014, 2015, 2014 give two entries.
-                    mySortedList_Bezugsjahre.Add(mySortedList_Bezugsjahre.Count.ToString, myFarmId_Year_Kombination.GetYear)
+                    mySortedList_Bezugsjahre.Add(mySortedList_Bezugsjahre.Count.ToString("D10"), myFarmId_Year_Kombination.GetYear)
                 End If
             Next
             Dim myBezugsjahr As Integer
