@@ -104,8 +104,11 @@ Public Class EvdeRa_00022
 
             '' gib die Anmerkung zur Anmerkung-ID zurück. anmw in ARP_MODULE
             Me.TextBox_Anmerkung.Text = Me.ARP_ModuleObject.GetAnmerkung_byID(myAnmerkungId, 0)
+            Me.ToolStripButton_Exit.Enabled = True
 
         Catch ex As Exception
+            Me.TextBox_Anmerkung.ReadOnly = True
+            Me.ToolStripButton_Exit.Enabled = False
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Hinweis")
         End Try
     End Sub
