@@ -175,10 +175,10 @@ Partial Class EvdeRa_00023
 
     Friend Property CurrentChangedValues() As Boolean
         Set(ByVal value As Boolean)
-            ' Both change flags drive the same status label, so whichever flag was set last
-            ' decides its visibility.
+            ' Both change flags drive the same status label, so it stays visible while either
+            ' flag is set.
             xChangedValues = value
-            Me.ToolStripStatusLabel_ChangedValues.Visible = value
+            Me.ToolStripStatusLabel_ChangedValues.Visible = value OrElse xChangedValues_Vergleichsgruppe
         End Set
         Get
             Return xChangedValues
@@ -188,7 +188,7 @@ Partial Class EvdeRa_00023
     Friend Property CurrentChangedValues_Vergleichsgruppe() As Boolean
         Set(ByVal value As Boolean)
             xChangedValues_Vergleichsgruppe = value
-            Me.ToolStripStatusLabel_ChangedValues.Visible = value
+            Me.ToolStripStatusLabel_ChangedValues.Visible = value OrElse xChangedValues
         End Set
         Get
             Return xChangedValues_Vergleichsgruppe
@@ -345,7 +345,9 @@ Partial Class EvdeRa_00023
             ' This runs whether or not the details update succeeded.
             ARP_Module.Tools.DGV_DisplayFirstCell_Of_FirstSelectedRow(Me.DataGridView_Gruppenzuordnung)
 
-            MsgBox("Änderungen an der Gruppe erfolgreich gespeichert.", MsgBoxStyle.Information, "Hinweis")
+            If Me.CurrentChangedValues = False Then
+                MsgBox("Änderungen an der Gruppe erfolgreich gespeichert.", MsgBoxStyle.Information, "Hinweis")
+            End If
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Hinweis")
@@ -526,9 +528,13 @@ Partial Class EvdeRa_00023
                                                                       String.Empty, _
                                                                       String.Empty)
             RemoveHandler Me.DataGridView_Gruppenzuordnung.SelectionChanged, AddressOf Eventhandler_DataGridView_Gruppenzuordnung_SelectionChanged
-            ' This passes an empty user name, so the list shows the groups of all users regardless
-            ' of the "own groups only" option.
-            ARP_ModuleObject.GetGroup_Load_DGV_Data(Me.DataGridView_Gruppenzuordnung, String.Empty, "grouptype_individuell", Me.CurrentGroupId)
+            ' The user name is passed only when "own groups only" is checked; otherwise the list
+            ' shows the groups of all users.
+            Dim xUser As String = String.Empty
+            If Me.RadioButton_Gruppen_NurEigene.Checked = True AndAlso (ARP_ModuleObject.GetCurrentUser Is Nothing) = False Then
+                xUser = ARP_ModuleObject.GetCurrentUser.GetUserName
+            End If
+            ARP_ModuleObject.GetGroup_Load_DGV_Data(Me.DataGridView_Gruppenzuordnung, xUser, "grouptype_individuell", Me.CurrentGroupId)
             AddHandler Me.DataGridView_Gruppenzuordnung.SelectionChanged, AddressOf Eventhandler_DataGridView_Gruppenzuordnung_SelectionChanged
             ARP_Module.Tools.DGV_DisplayFirstCell_Of_FirstSelectedRow(Me.DataGridView_Gruppenzuordnung)
 
