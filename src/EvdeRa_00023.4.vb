@@ -463,12 +463,14 @@ Private Sub Eventhandler_ToolStripButton_Vergleichswert_Import_Click(ByVal sende
 
                 Else
 
+                    openDialog.Dispose()
                     Exit Sub
 
                 End If
 
             Else
 
+                openDialog.Dispose()
                 Exit Sub
 
             End If
@@ -504,6 +506,9 @@ Private Sub Eventhandler_ToolStripButton_Vergleichswert_Import_Click(ByVal sende
 
             allCheckswereOk = False
             allCheckswereOkErrorMSG = "Keine Kennwert-Tabelle erkannt!" & vbNewLine
+
+            MsgBox("Während des Imports trat ein Fehler auf." & vbNewLine & allCheckswereOkErrorMSG & vbNewLine & "Der Import wurde abgebrochen.", MsgBoxStyle.Exclamation, "Hinweis")
+            Exit Sub
 
         End If
 
@@ -589,7 +594,7 @@ Private Sub Eventhandler_ToolStripButton_Vergleichswert_Import_Click(ByVal sende
                 ' Each farm/year pair is recorded as "farm(year)," in one running string, and a
                 ' row is kept only if its pair is not yet in it. For example, farm 12 with year
                 ' 2021 adds "12(2021),", so a second row for 12/2021 is not added again.
-                If keyfigureFarmYearCheck.Contains(_tmpFarm & "(" & _tmpYear.ToString & "),") = False Then
+                If ("," & keyfigureFarmYearCheck).Contains("," & _tmpFarm & "(" & _tmpYear.ToString & "),") = False Then
 
                     ' Betrieb trat noch nicht auf
 
@@ -673,7 +678,7 @@ Private Sub Eventhandler_ToolStripButton_Vergleichswert_Import_Click(ByVal sende
 
                 Me.ToolStripStatusLabel_Berater.Text = Me.ARP_ModuleObject.GetCurrentUser.GetUserName
 
-                If Me.RadioButton_Gruppen_NurEigene.Checked = True Then
+                If Me.RadioButton_Vergleichswert_nurEigene.Checked = True Then
 
                     userName = Me.ARP_ModuleObject.GetCurrentUser.GetUserName
 
@@ -689,6 +694,7 @@ Private Sub Eventhandler_ToolStripButton_Vergleichswert_Import_Click(ByVal sende
         Else
 
             MsgBox("Der Importvorgang wurde durch den Benutzer abgebrochen.", MsgBoxStyle.Exclamation, "Hinweis")
+            importReportDialog.Dispose()
             Exit Sub
 
         End If
