@@ -48,7 +48,9 @@ Partial Public Class EvdeRa_00023
             RemoveHandler DataGridView_Vergleichswert.SelectionChanged, AddressOf Eventhandler_DataGridView_Vergleichswert_SelectionChanged
             ARP_ModuleObject.GetGroup_Load_DGV_Data(DataGridView_Vergleichswert, String.Empty, "grouptype_import", CurrentVergleichswertgruppeId)
             AddHandler DataGridView_Vergleichswert.SelectionChanged, AddressOf Eventhandler_DataGridView_Vergleichswert_SelectionChanged
-            MsgBox("Änderungen an der Vergleichsgruppe erfolgreich gespeichert.", MsgBoxStyle.Information, "Hinweis")
+            If Not CurrentChangedValues_Vergleichsgruppe Then
+                MsgBox("Änderungen an der Vergleichsgruppe erfolgreich gespeichert.", MsgBoxStyle.Information, "Hinweis")
+            End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Hinweis")
         End Try
@@ -154,9 +156,9 @@ Partial Public Class EvdeRa_00023
             Dim yTotal As Int64 = 0
             'Bezugsjahr aus dem Checklistbox Control erheben
             Dim iYear As Int32 = 0
-            ' Only the first selected entry is read. If nothing is selected or the text is not an
+            ' Only the first checked entry is read. If nothing is checked or the text is not an
             ' integer, iYear stays 0 for every farm.
-            For Each tmp_Item In CheckedListBox_Detail_Jahr.SelectedItems
+            For Each tmp_Item In CheckedListBox_Detail_Jahr.CheckedItems
                 Dim testInteger As Integer = -1
                 If Integer.TryParse(tmp_Item.ToString, testInteger) Then
                     iYear = testInteger
