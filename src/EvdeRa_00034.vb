@@ -306,6 +306,7 @@ Public Class EvdeRa_00034
     ''' </summary>
     Private Sub EvdeRa_Report_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
+            RemoveHandler ToolStripButton_Exit.Click, AddressOf Eventhandler_ToolStripButton_Exit_Click
             AddHandler ToolStripButton_Exit.Click, AddressOf Eventhandler_ToolStripButton_Exit_Click
 
             Dim xSL_Lines As New SortedList(Of String, String)
