@@ -227,6 +227,19 @@ Partial Public Class EvdeRa_00700
             AddHandler ToolStripButton_Berichtswesen.Click, AddressOf Eventhandler_ToolStripButton_Hauptauswahl_Click
 
             ' ##### Detailcheckboxen
+            ' Aktion_Load_GUI_Berichtswesen has already attached these, so they are detached first.
+            RemoveHandler CheckBox_Detail_Kenngroesse.CheckedChanged, AddressOf Eventhandler_CheckBox_Detail_Kenngroesse_CheckedChanged
+            RemoveHandler CheckBox_Detail_Betrieb.CheckedChanged, AddressOf Eventhandler_CheckBox_Detail_Betrieb_CheckedChanged
+            RemoveHandler CheckBox_Detail_Jahr.CheckedChanged, AddressOf Eventhandler_CheckBox_Detail_Jahr_CheckedChanged
+            RemoveHandler CheckBox_Detail_Ergebnis.CheckedChanged, AddressOf Eventhandler_CheckBox_Detail_Ergebnis_CheckedChanged
+            RemoveHandler CheckBox_Detail_BewertungsAnsatz.CheckedChanged, AddressOf Eventhandler_CheckBox_Detail_BewertungsAnsatz_CheckedChanged
+            RemoveHandler CheckBox_Detail_Kostentraeger.CheckedChanged, AddressOf Eventhandler_CheckBox_Detail_Kostentraeger_CheckedChanged
+            RemoveHandler CheckBox_Admin_AdminDetails.CheckedChanged, AddressOf Eventhandler_CheckBox_Admin_AdminDetails_CheckedChanged
+            RemoveHandler CheckBox_Admin_AdminEinstellungen.CheckedChanged, AddressOf Eventhandler_CheckBox_Admin_AdminEinstellungen_CheckedChanged
+            RemoveHandler CheckBox_Gruppe_Betrieb.CheckedChanged, AddressOf Eventhandler_CheckBox_Gruppe_Betrieb_CheckedChanged
+            RemoveHandler CheckBox_Gruppe_Jahr.CheckedChanged, AddressOf Eventhandler_CheckBox_Gruppe_Jahr_CheckedChanged
+            RemoveHandler CheckBox_Gruppe_Bewertungsansatz.CheckedChanged, AddressOf Eventhandler_CheckBox_Gruppe_BewertungsAnsatz_CheckedChanged
+            RemoveHandler CheckBox_Gruppe_Kostentraeger.CheckedChanged, AddressOf Eventhandler_CheckBox_Gruppe_Kostentraeger_CheckedChanged
             AddHandler CheckBox_Detail_Kenngroesse.CheckedChanged, AddressOf Eventhandler_CheckBox_Detail_Kenngroesse_CheckedChanged
             AddHandler CheckBox_Detail_Betrieb.CheckedChanged, AddressOf Eventhandler_CheckBox_Detail_Betrieb_CheckedChanged
             AddHandler CheckBox_Detail_Jahr.CheckedChanged, AddressOf Eventhandler_CheckBox_Detail_Jahr_CheckedChanged
@@ -354,11 +367,13 @@ Partial Public Class EvdeRa_00700
             If yARP_ModuleObject.GetCurrentBezugsjahr <> (-1) Then
                 Dim tmp_Item As Object = Nothing
 
-                ' When no item matches, this For Each leaves tmp_Item on the last item instead of
-                ' Nothing, so the latest year in the list gets selected. tmp_Item stays Nothing
-                ' only when the list is empty.
-                For Each tmp_Item In yLB.Items
-                    If tmp_Item.ToString = yARP_ModuleObject.GetCurrentBezugsjahr.ToString Then Exit For
+                ' tmp_Item is set only on a match, so it stays Nothing when no item matches and
+                ' no year gets selected.
+                For Each tmp_Entry As Object In yLB.Items
+                    If tmp_Entry.ToString = yARP_ModuleObject.GetCurrentBezugsjahr.ToString Then
+                        tmp_Item = tmp_Entry
+                        Exit For
+                    End If
                 Next
 
                 If tmp_Item IsNot Nothing Then yLB.SelectedItem = tmp_Item
