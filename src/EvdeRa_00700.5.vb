@@ -263,7 +263,7 @@ Partial Public Class EvdeRa_00700
                 yDGV.Rows.Clear()
             End If
             If yDGV Is Nothing Then Exit Sub
-            If ySearchKey_KF.Length = 0 Then Exit Sub
+            If String.IsNullOrEmpty(ySearchKey_KF) Then Exit Sub
             obj_ssoll = Me.ARP_ModuleObject.GetKeyFigure(ySearchKey_KF)
             If Not obj_ssoll Is Nothing Then
                 obj_ssoll.GetBeschreibung_ToDGV(yDGV)
@@ -396,7 +396,7 @@ Partial Public Class EvdeRa_00700
             Label_Ergebnis_Kostentraeger_Info.Text = String.Empty
             TextBox_info_code.Clear()
             TextBox_Info_Name.Clear()
-            zKey_Kenngroesse = mySelectedKeyFigureKey
+            zKey_Kenngroesse = If(mySelectedKeyFigureKey, String.Empty)
             tmpKeyList_farm = New SortedList(Of String, String)
             ' The farm list holds only the current farm, and its value is left empty.
             tmpKeyList_farm.Add(ARP_ModuleObject.GetCurrentFarmKey, String.Empty)
