@@ -326,6 +326,7 @@ Namespace ARP_Conn
                             Try
                                 myCheckAggregator += CType(yDCO, DCO_access_mdb).ExecuteNonQuery(mySQL_ausgabe, False)
                             Catch ex As Exception
+                                MsgBox(ex.Message, vbExclamation, "Hinweis")
                                 myResult = False
                                 Return myResult
                             End Try
@@ -413,6 +414,7 @@ Namespace ARP_Conn
                             Try
                                 myCheckAggregator += CType(yDCO, DCO_access_mdb).ExecuteNonQuery(mySQL_ausgabe, False)
                             Catch ex As Exception
+                                MsgBox(ex.Message, vbExclamation, "Hinweis")
                                 myResult = False
                                 Return myResult
                             End Try
