@@ -205,7 +205,7 @@ Public Class MainWindowTests
             Dim xMeldungen = Antworten(DialogResult.OK, Sub() xForm.ToolStripButton_Behaelter_Export_DGV.PerformClick(), xDatei)
             Assert.Equal("Export abgeschlossen", xMeldungen.Last().Split(":"c)(0))
             Assert.Contains(xDatei, xMeldungen.Last())
-            Assert.Equal({"nummer;bezeichnung;bruttovolumen;nettovolumen;anteil_arbeitsvolumen;direkt_beschickt", "1;Fermenter; 1;0;0;100;0"},
+            Assert.Equal({"nummer;bezeichnung;bruttovolumen;nettovolumen;anteil_arbeitsvolumen;direkt_beschickt", "1;""Fermenter; 1"";0;0;100;0"},
                          File.ReadAllLines(xDatei, Text.Encoding.Default))
 
             File.Delete(xDatei)
