@@ -412,6 +412,13 @@ Public Class DataLayerTests
             xDCO.DataModel_Update(xModul.GetDataTableDefinition, xMeldung, "Tester")
             Assert.True(Tabelle(xDCO, "SELECT * FROM config_common").Columns.Contains("workingpath_list"))
             Assert.True(xDCO.DataModel_Check("systemparam", xVersion, xMeldung))
+            'Umbuchung in die Personalliste: ein späterer Lauf (ein weiterer Betrieb mit altem Konto) bucht kg10024 nicht noch einmal
+            xDCO.ExecuteNonQuery("INSERT INTO ergaenzungsdaten (fkfarm, bezugsjahr, kg10024) VALUES ('DE-1', '2010', '1500')")
+            For Each xBetrieb In {"DE-1", "DE-2"}
+                xDCO.ExecuteNonQuery("INSERT INTO betriebskosten (fkfarm, bezugsjahr, k2003_sum) VALUES ('" & xBetrieb & "', '2010', '100')")
+                Antworten(DialogResult.OK, Sub() xDCO.DataModel_Update(xModul.GetDataTableDefinition, xMeldung, "Tester"))
+            Next
+            Assert.Equal(1, Tabelle(xDCO, "SELECT * FROM personal WHERE fkfarm='DE-1' AND bezugsjahr='2010' AND kalk_akh='1500'").Rows.Count)
             xDCO.DisConnect()
         End Using
     End Sub
