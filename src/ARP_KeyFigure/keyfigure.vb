@@ -194,12 +194,15 @@ Friend Class keyfigure
             End If
         End Get
     End Property
+    ''' <summary>
+    ''' Without a GUI adapter the two decimal places of the default GUI adapter are reported.
+    ''' </summary>
     Friend ReadOnly Property GetNachkommastellen() As Integer
         Get
             If Not Me.GetAdapterGUI Is Nothing Then
                 Return Me.GetAdapterGUI.GetNachkommastellen
             Else
-                Return String.Empty
+                Return 2
             End If
         End Get
     End Property
