@@ -177,6 +177,23 @@ Public Class KeyFigureTests
         End Using
     End Sub
 
+    'J16, Anlagenzugang im Bilanzjahr 1.2.2015-31.1.2016: ein Kauf am 31.1.2015 gehört ins Vorjahr
+    <Fact>
+    Public Sub J16_Investitionen_im_Bilanzjahr_bis_Januar()
+        Dim xModul = Modul()
+        xModul.GetFarms.Add("F3", New ARP_Farm.Farm("F3", "Hof Drei", #2/1/2015#, #1/1/2010#))
+        xModul.SetGV_CurrentFarmKey = "F3"
+        xModul.SetGV_CurrentBezugsjahr = 2015
+        xModul.GetDataSet.Tables.Add(Tabelle("inventar", "fkfarm,bezugsjahr,anschaffungskosten,datum", "F3|2015|1000|20150131", "F3|2015|500|20150201"))
+        Dim xKF As New keyfigure("inv", "Anlagenzugang", "EUR", "System.Double", "", Nothing, Nothing, Nothing)
+        Dim xDRF As New keyfigure_measured_DataRowFunction_Investitionssumme_ImBewertungsZeitraum
+        xKF.Add_Adapter_GetValue_MeasuredValue("inventar", xDRF.GetRequiredTargetColumn, xDRF.GetRequiredTargetColumn, "kf_werteverrechnung_summe", Nothing, xDRF)
+        xModul.Add_KeyFigure(xKF)
+        Dim xJahr As New keyfigureConstraintList
+        xJahr.AddConstraint(New keyfigureConstraint_Zeitbezug_Bezugsjahr(#2/1/2015#, #1/31/2016#, "="))
+        Assert.Equal(500.0, xModul.GetKeyFigureValue("inv", Details(), xJahr))
+    End Sub
+
     'J30: Kenngrößen-Maske für einen Berater (Recht 10 aus einer Schlüsseldatei): Wert aus der Datenbank, XML-Export
     <Fact>
     Public Sub J30_Kenngroessen_und_XML_Export()
