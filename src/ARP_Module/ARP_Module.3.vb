@@ -413,6 +413,7 @@ Namespace ARP_Module
             ' deletes nothing, rolls back and returns 0.
             Dim cReturn As Long = 0
             Dim cCmd As String
+            Dim cTransactionOpen As Boolean = False
 
             Try
                 cCmd = "DELETE FROM kennwert"
@@ -421,6 +422,7 @@ Namespace ARP_Module
 
                 '-- Start Transaktion
                 GetDataConnection_MDB.ExecuteNonQuery("BEGIN TRANSACTION", False)
+                cTransactionOpen = True
 
                 cReturn = GetDataConnection_MDB.ExecuteNonQuery(cCmd, False)
 
@@ -432,7 +434,14 @@ Namespace ARP_Module
                     '-- Transaktion zurücksetzen
                     GetDataConnection_MDB.ExecuteNonQuery("ROLLBACK TRANSACTION", False)
                 End If
+                cTransactionOpen = False
             Catch ex As Exception
+                If cTransactionOpen Then
+                    Try
+                        GetDataConnection_MDB.ExecuteNonQuery("ROLLBACK TRANSACTION", False)
+                    Catch
+                    End Try
+                End If
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.ApplicationModal, "Hinweis")
             End Try
 
@@ -454,6 +463,7 @@ Namespace ARP_Module
             ' assigned farms rolls back and returns 0.
             Dim cReturn As Long = 0
             Dim cCmd As String
+            Dim cTransactionOpen As Boolean = False
 
             Try
                 cCmd = "DELETE FROM gruppenzuordnung"
@@ -462,6 +472,7 @@ Namespace ARP_Module
 
                 '-- Start Transaktion
                 GetDataConnection_MDB.ExecuteNonQuery("BEGIN TRANSACTION", False)
+                cTransactionOpen = True
 
                 cReturn = GetDataConnection_MDB.ExecuteNonQuery(cCmd, False)
 
@@ -472,8 +483,15 @@ Namespace ARP_Module
                     '-- Transaktion zurücksetzen
                     GetDataConnection_MDB.ExecuteNonQuery("ROLLBACK TRANSACTION", False)
                 End If
+                cTransactionOpen = False
 
             Catch ex As Exception
+                If cTransactionOpen Then
+                    Try
+                        GetDataConnection_MDB.ExecuteNonQuery("ROLLBACK TRANSACTION", False)
+                    Catch
+                    End Try
+                End If
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.ApplicationModal, "Hinweis")
             End Try
 
@@ -496,6 +514,7 @@ Namespace ARP_Module
             ' rolls back and returns 0.
             Dim cReturn As Long = 0
             Dim cCmd As String
+            Dim cTransactionOpen As Boolean = False
 
             Try
                 cCmd = "DELETE FROM gruppenzuordnung"
@@ -504,6 +523,7 @@ Namespace ARP_Module
 
                 '-- Start Transaktion
                 GetDataConnection_MDB.ExecuteNonQuery("BEGIN TRANSACTION", False)
+                cTransactionOpen = True
 
                 cReturn = GetDataConnection_MDB.ExecuteNonQuery(cCmd, False)
 
@@ -514,8 +534,15 @@ Namespace ARP_Module
                     '-- Transaktion zurücksetzen
                     GetDataConnection_MDB.ExecuteNonQuery("ROLLBACK TRANSACTION", False)
                 End If
+                cTransactionOpen = False
 
             Catch ex As Exception
+                If cTransactionOpen Then
+                    Try
+                        GetDataConnection_MDB.ExecuteNonQuery("ROLLBACK TRANSACTION", False)
+                    Catch
+                    End Try
+                End If
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.ApplicationModal, "Hinweis")
             End Try
 
