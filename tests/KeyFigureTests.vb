@@ -65,6 +65,11 @@ Public Class KeyFigureTests
         Dim xWert = xModul.GetKeyFigureValue("kosten", Details(), Constraints(2014, "F1"), "kw", xEinheit)
         Assert.Equal(12000.0 * 100 / 440, CDbl(xWert), 9)
         Assert.Equal("Cent / kW", xEinheit)
+        'Kostenträger mit Wert 0: der absolute Wert
+        Dim xNull As New keyfigure("null", "null", "kW", "System.Double", "", Nothing, Nothing, Nothing)
+        xNull.Add_Adapter_GetValue_DerivatedValue("###ixsatra_kw_ixsatra###-440")
+        xModul.Add_KeyFigure(xNull)
+        Assert.Equal(12000.0, xModul.GetKeyFigureValue("kosten", Details(), Constraints(2014, "F1"), "null", xEinheit))
         'ohne Kostenträger der absolute Wert über die Report-Hilfe (S1)
         Dim xDT As New DataTable
         xDT.Columns.Add("wert", GetType(Object))
