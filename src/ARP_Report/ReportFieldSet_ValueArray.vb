@@ -157,7 +157,6 @@ Namespace ARP_Report
                                                            ByRef yARP_ModuleObject As ARP_Module.ARP_Module, _
                                                            ByRef yCalcDetails As ARP_KeyFigure.keyfigure_CalculationDetails, _
                                                            ByRef yCalcConstraints As ARP_KeyFigure.keyfigureConstraintList)
-            MsgBox("halt")
 
         End Sub
     End Class
