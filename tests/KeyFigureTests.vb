@@ -43,6 +43,11 @@ Public Class KeyFigureTests
         Assert.Equal(440.0 * 12000 / 2, xModul.GetKeyFigureValue("kwh", Details(), Constraints(2014, "F1")))
         Assert.Equal(7.0, Parser.Term.Split("10-(5-2)").Value())
         Assert.Equal(2.5, Parser.Term.Split("1,5+1").Value())
+        'negative Klammer, zwei Minus, zwei Geteilt, großes Klammerergebnis (Exponentenschreibweise)
+        Assert.Equal(-4.0, Parser.Term.Split("2*(1-3)").Value())
+        Assert.Equal(5.0, Parser.Term.Split("10-2-3").Value())
+        Assert.Equal(1.0, Parser.Term.Split("8/4/2").Value())
+        Assert.Equal(1.0E+17, Parser.Term.Split("(100000000*100000000)*10").Value())
     End Sub
 
     <Fact>
