@@ -374,6 +374,18 @@ Public Class DataLayerTests
             Array.ForEach(xDateien, AddressOf File.Delete)
         End Try
         Assert.Equal("Hof Alt", Tabelle(xDCO, "SELECT bga_firma FROM mandant WHERE idfarm='" & xZiel & "'").Rows(0)(0))
+        'eine Datei ohne Betrieb, auch beim zweiten Lesen: der Import schlägt fehl, statt Betrieb "" im Jahr 1 anzubieten
+        Using xOrdner As New TempFolder
+            Dim xLeer = xOrdner.Datei("leer.britelor"), xAngeboten As Boolean = False
+            File.WriteAllText(xLeer, "<NewDataSet />")
+            xM = Antworten(DialogResult.Yes, Sub() xForm.ToolStripSplitButton_Import.PerformButtonClick(), xLeer,
+                           Mit(Of EvdeRa.EvdeRa_00031)(Sub(x)
+                                                           xAngeboten = True
+                                                           x.Button_Abbrechen.PerformClick()
+                                                       End Sub))
+            Assert.False(xAngeboten)
+            Assert.StartsWith("Hinweis: Der Import schlug fehl", xM.Last)
+        End Using
     End Sub
 
     'Leere Datei: DataModel_Check meldet das Fehlen, DataModel_Update legt jede Tabelle der Definitionen mit Spalten,
