@@ -10,7 +10,7 @@ Partial Public Class EvdeRa_00001
     ''' <summary>
     ''' If yOnlyCheckMessage is True, the up-to-date notice, the missing-connection notice and error
     ''' messages are suppressed. The outdated-schema notice is shown only in this mode. The success
-    ''' message after an update always appears.
+    ''' or failure message after an update always appears.
     ''' </summary>
     Private Sub Aktion_CheckAndUpdateDataModel(ByVal yOnlyCheckMessage As Boolean)
         Cursor = Cursors.WaitCursor
@@ -31,8 +31,13 @@ Partial Public Class EvdeRa_00001
                     End If
                     ' The update takes its table definitions from the module object and records
                     ' the current user name.
+                    _Message = String.Empty
                     ARP_ModuleObject.GetDataConnection_MDB.DataModel_Update(ARP_ModuleObject.GetDataTableDefinition, _Message, ARP_CurrentUser.GetUserName)
-                    MsgBox("Das Datenmodell wurde erfolgreich aktualisiert! Die neue Version ist: " & Format(ARP_ModuleObject.GetVersion_DataModel, "yyyyMMdd"), vbInformation, title:="Aktualisierung abgeschlossen")
+                    If String.IsNullOrEmpty(_Message) Then
+                        MsgBox("Das Datenmodell wurde erfolgreich aktualisiert! Die neue Version ist: " & Format(ARP_ModuleObject.GetVersion_DataModel, "yyyyMMdd"), vbInformation, title:="Aktualisierung abgeschlossen")
+                    Else
+                        MsgBox("Das Datenmodell konnte nicht aktualisiert werden! " & _Message, MsgBoxStyle.Exclamation, title:="Hinweis")
+                    End If
                 End If
             Else
                 If yOnlyCheckMessage = False Then
