@@ -190,6 +190,7 @@ Public Class SecurityTests
                 Assert.Equal({"0", "mandant1", "pw1", "DE-090000000001"}, {yMandant.GetUserRight, yMandant.GetUserName, yMandant.GetUserPW, yMandant.GetMandantenEinschraenkung})
                 Assert.Single(Directory.GetFiles(yMandanten, "lflbja_keyfile_DE-090000000001_*.xml"))
                 Assert.Single(Directory.GetFiles(yPaket, "lflbja_keyfile*"))
+                Assert.True(Directory.Exists(EvdeRa_00001.Aktion_Mandantenordner_verfuegbar(yMaske.GetWorkingPathApplication, "DE-090000000001", "mandant1")))
                 For Each yDatei In {"EvdeRa.ico", "Listen/lflbja_list_substrat.xml", "Listen/lflbja_help.xml", "Vorlagen/EvdeRa_Handbuch.pdf", "Vorlagen/EvdeRa_Lizenztext.rtf"}
                     Assert.True(File.Exists(Path.Combine(yPaket, yDatei)), yDatei)
                 Next
