@@ -117,10 +117,9 @@ Namespace ARP_Conn
 
 
         ''' <summary>
-        ''' The string is converted to Date with the current culture, so it must read as
-        ''' day.month.year.
+        ''' The date is 1 July 2011 and does not depend on the current culture's date order.
         ''' </summary>
-        Private Shared vRequiredVersionDataModel As Date = "01.07.2011"
+        Private Shared vRequiredVersionDataModel As Date = New Date(2011, 7, 1)
         ''' <summary> Versionsdatum, AB dem die Update-Aktion auszuführen ist  </summary>
         Friend Overrides ReadOnly Property GetRequiredVersionDataModel As Date
             Get
