@@ -327,7 +327,7 @@ Namespace ARP_KeyFigure
 
                 Dim DaysPerYear As Integer = 365
 
-                If DateTime.IsLeapYear(tmpBewertungsEndDatum.Year) = True Then
+                If tmpBewertungsEndDatum.Subtract(tmpBewertungsEndDatum.AddYears(-1)).Days = 366 Then
                     DaysPerYear = 366
                 End If
 
@@ -640,7 +640,7 @@ Namespace ARP_KeyFigure
 
                 Dim DaysPerYear As Integer = 365
 
-                If DateTime.IsLeapYear(tmpBewertungsEndDatum.Year) = True Then
+                If tmpBewertungsEndDatum.Subtract(tmpBewertungsEndDatum.AddYears(-1)).Days = 366 Then
                     DaysPerYear = 366
                 End If
 
