@@ -343,7 +343,6 @@ Namespace ARP_Report
 												   ByRef yCalcDetails As ARP_KeyFigure.keyfigure_CalculationDetails, _
 												   ByRef yCalcConstraints As ARP_KeyFigure.keyfigureConstraintList)
 
-			MsgBox("halt")
 
 		End Sub
 
