@@ -67,7 +67,7 @@ Partial Public Class EvdeRa_00020
     End Sub
 #End Region
 
-    Private Sub Eventhandler_ToolStripButton_Exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_Exit.Click
+    Private Sub Eventhandler_ToolStripButton_Exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
             ' The caller always receives OK when the form is closed with this button.
             Me.DialogResult = Windows.Forms.DialogResult.OK
