@@ -218,6 +218,8 @@ Partial Public Class EvdeRa_00700
             '###############################################################################
             ' Erstellen der Eventhandler
             ' ##### ToolStrip
+            ' The Handles clause already binds the Exit handler, so it is detached first.
+            RemoveHandler ToolStripButton_Exit.Click, AddressOf Eventhandler_ToolStripButton_Exit_Click
             AddHandler ToolStripButton_Exit.Click, AddressOf Eventhandler_ToolStripButton_Exit_Click
             ' All four view buttons share one handler, which receives the clicked button as
             ' sender.
