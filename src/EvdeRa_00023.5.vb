@@ -226,9 +226,11 @@ Partial Public Class EvdeRa_00023
 
             TabControl_Gruppe_Vergleichswert.SelectedTab = TabPage_Vergleichswert
 
-            ' An empty id loads all benchmark groups, so the one just created shows up in the
-            ' list.
-            ARP_ModuleObject.GetGroup_Load_DGV_Data(DataGridView_Vergleichswert, String.Empty, "grouptype_import", String.Empty)
+            ' An empty id loads all benchmark groups that the "only own" option lets through; the
+            ' one just created is the current user's, so it shows up in the list.
+            Dim yUser As String = String.Empty
+            If RadioButton_Vergleichswert_nurEigene.Checked AndAlso ARP_ModuleObject.GetCurrentUser IsNot Nothing Then yUser = ARP_ModuleObject.GetCurrentUser.GetUserName
+            ARP_ModuleObject.GetGroup_Load_DGV_Data(DataGridView_Vergleichswert, yUser, "grouptype_import", String.Empty)
 
             LoadCurrentVergleichsWert_ByID(yGroupId)
             CurrentVergleichswertgruppeId = yGroupId
