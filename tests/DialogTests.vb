@@ -158,6 +158,7 @@ Public Class DialogTests
                 Next
                 .Rows.Add("G7", "0", "lorrefen1001", "12,5", "standard", "3")
                 .Rows.Add("G7", "0", "lorrefen1002", "4", "standard", "3")
+                .Rows.Add("7", "0", "lorrefen1001", "2", "standard", "1") 'Gruppe 7: "G7(0)," enthält "7(0),"
             End With
             AlsBerater(xModul, "Berater J31",
                 Sub()
@@ -172,8 +173,8 @@ Public Class DialogTests
                                                                                    d.TextBox_Bezeichnung.Text = xName
                                                                                    d.Button_Import.PerformClick()
                                                                                End Sub))
-                        Assert.Equal("G7 / 0", xListe)
-                        Assert.Equal({"Open: " & xOrdner.Datei("kennwerte.xml"), "Hinweis: Die Vergleichswerte wurden erfolgreich gespeichert!"}, xMeldungen)
+                        Assert.Equal("G7 / 0,7 / 0", xListe)
+                        Assert.Equal({"Open: " & xOrdner.Datei("kennwerte.xml"), "Hinweis: Die Vergleichswerte wurden erfolgreich gespeichert!", "Hinweis: Die Vergleichswerte wurden erfolgreich gespeichert!"}, xMeldungen)
                     End Using
                 End Sub)
             Dim xGruppe As String = Skalar(xModul, "SELECT id FROM gruppe WHERE bezeichnung='" & xName & " [G7 / 0]' AND grouptype='grouptype_import' AND sys_insertuser='Berater J31'")
