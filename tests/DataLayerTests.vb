@@ -149,14 +149,17 @@ Public Class DataLayerTests
         Dim xBetrieb As String = Nr(9)
         Anlegen(xDCO, xBetrieb, "2014")
         xForm.ARP_ModuleObject.SetGV_CurrentFarmKey = xBetrieb 'der geöffnete Betrieb
+        Dim xStart As Date
         Dim xM = Betriebsverwaltung(xForm, Sub(d)
                                                Waehlen(d, xBetrieb)
+                                               xStart = d.DateTimePicker_Startdatum_Bewertung.Value
                                                d.TextBox_Allgemein_BGA_Firma.Text = "Hof O'Neu"
                                                d.Button1.PerformClick()
                                                d.DateTimePicker_Startdatum_Bewertung.Value = #1/1/2014#
                                                d.Button1.PerformClick()
                                            End Sub)
         Assert.Empty(xM)
+        Assert.Equal(New Date(Now.Year, 7, 1), xStart.Date) 'gespeichert 20140701: Monat und Tag im laufenden Jahr
         Dim xRow = Tabelle(xDCO, "SELECT * FROM mandant WHERE idfarm='" & xBetrieb & "'").Rows(0)
         Assert.Equal("Hof O'Neu", xRow("bga_firma"))
         Assert.Equal("20140101", xRow("bilanzjahrstartdatum"))
