@@ -286,6 +286,7 @@ Partial Class EvdeRa_00037
     Try
 
       ' This subscription is paired with the RemoveHandler in the Disposed handler.
+      RemoveHandler Me.ToolStripButton_Exit.Click, AddressOf Eventhandler_ToolStripButton_Exit_Click
       AddHandler Me.ToolStripButton_Exit.Click, AddressOf Eventhandler_ToolStripButton_Exit_Click
 
       Me.LoadReportData()

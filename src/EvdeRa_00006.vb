@@ -74,6 +74,7 @@ Partial Public Class EvdeRa_00006
     ''' <param name="e">Ereignisdaten</param>
     Private Sub EvdeRa_00006_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
+            RemoveHandler ToolStripButton_Exit.Click, AddressOf Eventhandler_ToolStripButton_Exit_Click
             AddHandler ToolStripButton_Exit.Click, AddressOf Eventhandler_ToolStripButton_Exit_Click
 
 

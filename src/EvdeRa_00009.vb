@@ -37,6 +37,7 @@ Public Class EvdeRa_00009
         Dim xSqlString As String
 
         Try
+            RemoveHandler ToolStripButton_Exit.Click, AddressOf Eventhandler_ToolStripButton_Exit_Click
             AddHandler ToolStripButton_Exit.Click, AddressOf Eventhandler_ToolStripButton_Exit_Click
 
             xTable = "DataTable10001"

@@ -97,6 +97,7 @@ Public Class EvdeRa_00010
 			'---------------------------------------------------------------------------------------------
 			'Schaltfläche Werkzeugleiste Zurück Handle
 			'---------------------------------------------------------------------------------------------
+			RemoveHandler ToolStripButton_Exit.Click, AddressOf Eventhandler_ToolStripButton_Exit_Click
 			AddHandler ToolStripButton_Exit.Click, AddressOf Eventhandler_ToolStripButton_Exit_Click
 
 			'---------------------------------------------------------------------------------------------

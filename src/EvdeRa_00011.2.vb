@@ -177,6 +177,7 @@ Partial Public Class EvdeRa_00011
             Eventhandler_RadioButton_Report_CheckedChanged(RadioButton_Report_BZABiogas, Nothing)
 
             'Functions
+            RemoveHandler ToolStripButton_Exit.Click, AddressOf Eventhandler_ToolStripButton_Exit_Click
             AddHandler ToolStripButton_Exit.Click, AddressOf Eventhandler_ToolStripButton_Exit_Click
             AddHandler ToolStripButton_BerichteLaden.Click, AddressOf Eventhandler_ToolStripButton_BerichteLaden_Click
             AddHandler RadioButton_Report_BZABiogas.CheckedChanged, AddressOf Eventhandler_RadioButton_Report_CheckedChanged

@@ -75,6 +75,7 @@ Public Class EvdeRa_00013
         '-----------------------------------------------------------------------------
         Try
             'Parameterliste - Sender bedienen
+            RemoveHandler ToolStripButton_Exit.Click, AddressOf Eventhandler_ToolStripButton_Exit_Click
             AddHandler ToolStripButton_Exit.Click, AddressOf Eventhandler_ToolStripButton_Exit_Click
             '-----------------------------------------------------------------------------
 

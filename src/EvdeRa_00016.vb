@@ -141,6 +141,7 @@ Public Class EvdeRa_00016
 
     Private Sub EvdeRa_Report_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
+            RemoveHandler ToolStripButton_Exit.Click, AddressOf Eventhandler_ToolStripButton_Exit_Click
             AddHandler ToolStripButton_Exit.Click, AddressOf Eventhandler_ToolStripButton_Exit_Click
 
             ' The tables have to be filled before RefreshReport, because the viewer renders

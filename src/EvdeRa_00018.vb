@@ -57,6 +57,7 @@ Public Class EvdeRa_00018
     ''' </summary>
     Private Sub EvdeRa_00014_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
+            RemoveHandler ToolStripButton_Exit.Click, AddressOf Me.Eventhandler_ToolStripButton_Exit_Click
             AddHandler ToolStripButton_Exit.Click, AddressOf Me.Eventhandler_ToolStripButton_Exit_Click
 
             Dim mySql As String = String.Empty

@@ -223,6 +223,7 @@ Public Class EvdeRa_00019
 
     Private Sub EvdeRa_Report_Load(sender As Object, e As System.EventArgs) Handles Me.Load
         Try
+            RemoveHandler ToolStripButton_Exit.Click, AddressOf Eventhandler_ToolStripButton_Exit_Click
             AddHandler ToolStripButton_Exit.Click, AddressOf Eventhandler_ToolStripButton_Exit_Click
             ' LoadReportData catches its own errors and returns normally. The refresh below
             ' therefore runs even when loading stopped at a guard or on an exception.

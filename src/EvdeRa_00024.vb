@@ -104,6 +104,7 @@ Public Class EvdeRa_00024
         Try
 
             '.....anmelden....
+            RemoveHandler ToolStripButton_Exit.Click, AddressOf Eventhandler_ToolStripButton_Exit_Click
             AddHandler ToolStripButton_Exit.Click, AddressOf Eventhandler_ToolStripButton_Exit_Click
             Dim strFilter As String = String.Empty
             Dim TabName As String = String.Empty

@@ -273,6 +273,7 @@ Public Class EvdeRa_00033
         Try
             'Events dem Control zuweisen
 
+            RemoveHandler ToolStripButton_Exit.Click, AddressOf Eventhandler_ToolStripButton_Exit_Click
             AddHandler ToolStripButton_Exit.Click, AddressOf Eventhandler_ToolStripButton_Exit_Click
 
 

@@ -94,6 +94,7 @@ Partial Public Class EvdeRa_00701
             Load_GUI_DGV_Ergebnis(Me.DataGridView_Berechnung_Ergebnis)
 
             'GUI-Handles
+            RemoveHandler Me.ToolStripButton_Exit.Click, AddressOf Eventhandler_ToolStripButton_Exit_Click
             AddHandler Me.ToolStripButton_Exit.Click, AddressOf Eventhandler_ToolStripButton_Exit_Click
             AddHandler Me.ToolStripButton_KF_Alle.Click, AddressOf Eventhandler_ToolStripButton_KF_Alle_Click
             AddHandler Me.ToolStripButton_KF_keine.Click, AddressOf Eventhandler_ToolStripButton_KF_keine_Click
