@@ -149,7 +149,7 @@ Partial Public Class EvdeRa_00001
                 yARP_ModuleObject.Add_KeyFigure(kf)
             Next
 
-            ' Hint panels of the inventory tab (EvdeRa_00001.21.vb).
+            ' Hint panels of the inventory tab (EvdeRa_00001.Ribbon.vb).
             kf = New keyfigure("lorrefen30001", "Summe der Anschaffungskosten (zum letzten Tag des Betrachtungszeitraums)", "EUR", GetType(Double).FullName, String.Empty, Nothing, Nothing, Nothing)
             kf.Add_Adapter_GetValue_MeasuredValue("inventar", "anschaffungskosten", "anschaffungskosten", cSumme, Nothing)
             kf.Add_Adapter_GUI(True, 0, "Inventar", 2, String.Empty, "Inventar")
@@ -170,7 +170,7 @@ Partial Public Class EvdeRa_00001
             kf.Add_Adapter_GUI(True, 0, "Substrat-Einsatz", 2, String.Empty, "Substrat-Einsatz")
             yARP_ModuleObject.Add_KeyFigure(kf)
 
-            ' Cash-flow from financing (EvdeRa_00001.23.vb): each box's label names the finanzierung column;
+            ' Cash-flow from financing (EvdeRa_00001.Eventhandler_Spezialfunktionen_Tabs.vb): each box's label names the finanzierung column;
             ' the +/-/= signs beside the boxes give lorrefen100022.
             kf = New keyfigure("lorrefen120000", "Auszahlung Darlehen", "EUR", GetType(Double).FullName, String.Empty, Nothing, Nothing, Nothing)
             kf.Add_Adapter_GetValue_MeasuredValue("finanzierung", "auszahlung", "auszahlung", cSumme, Nothing)

@@ -215,7 +215,7 @@ Public Class SecurityTests
             Dim yDatei = yOrdner.Datei("lflbja_list_substrat.xml")
             Assert.DoesNotContain("list_substrat", File.ReadAllText(yDatei))
 
-            ' read as the next start reads it (EvdeRa_00001.20.vb)
+            ' read as the next start reads it (EvdeRa_00001.Berechtigung.vb)
             Dim yDS As New DataSet
             Dim yDefinition = yMaske.ARP_ModuleObject.GetDataTableDefinition
             ARP_Data.functions.Add_DataTable(yDefinition, "list_substrat", yDS, True, False, True)
@@ -287,7 +287,7 @@ Public Class SecurityTests
     End Sub
 
     ''' <summary>A wrong security code: the tool disposes itself without a box, so the refusal that the caller's ShowDialog
-    ''' (EvdeRa_00001.13.vb:355) then shows is the only one. (ShowDialog itself is not called: under Mono it leaves the disposed
+    ''' (EvdeRa_00001.Eventhandler_GUI.vb:355) then shows is the only one. (ShowDialog itself is not called: under Mono it leaves the disposed
     ''' form as the thread's main form.)</summary>
     <Fact>
     Public Sub Admintool_falscher_Sicherheitscode_wird_abgewiesen()

@@ -20,7 +20,7 @@ Namespace ARP_KeyFigure
         Public Sub New()
         End Sub
         ''' <summary>
-        ''' The flags in the order the callers set them everywhere else (EvdeRa_00011.3.vb).
+        ''' The flags in the order the callers set them everywhere else (EvdeRa_00011.BerichteLaden.vb).
         ''' </summary>
         Public Sub New(ByVal yAllowRekursivCalculatioIfValueIsNothing As Boolean, ByVal yEnforceNewCalculation As Boolean, _
                        ByVal yTryGetDataFromDataSet As Boolean, ByVal yTryGetDataFromDataConnbySQL As Boolean, _
