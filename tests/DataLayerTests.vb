@@ -58,9 +58,9 @@ Public Class DataLayerTests
         yDCO.ExecuteNonQuery("INSERT INTO bhkw (fkfarm, bezugsjahr, id, bezeichnung, leistungelektrisch) VALUES ('" & yBetrieb & "', '" & yJahr & "', '1', 'BHKW 1', 250)")
     End Sub
 
-    'J6: Neuen Betrieb anfügen (Nummer im Dialog EvdeRa_00027) zeigt ihn in der Liste und legt mandant und das Vorjahr in bearbeitungstatus an
+    'Neuen Betrieb anfügen (Nummer im Dialog EvdeRa_00027) zeigt ihn in der Liste und legt mandant und das Vorjahr in bearbeitungstatus an
     <Fact>
-    Public Sub J06_Betrieb_anlegen()
+    Public Sub Betrieb_anlegen()
         Dim xForm As EvdeRa.EvdeRa_00001 = Nothing
         Dim xDCO = Start(xForm)
         Dim xBetrieb As String = Nr(6), xNummer As String = xBetrieb
@@ -84,9 +84,9 @@ Public Class DataLayerTests
         Assert.Equal({Nr(60)}, xAuswahl) 'ein weiterer ist danach allein gewählt
     End Sub
 
-    'J5: Betrieb und Jahr öffnen lädt die Tabellen des Jahres in das DataSet und füllt die Maske
+    'Betrieb und Jahr öffnen lädt die Tabellen des Jahres in das DataSet und füllt die Maske
     <Fact>
-    Public Sub J05_Betrieb_oeffnen()
+    Public Sub Betrieb_oeffnen()
         Dim xForm As EvdeRa.EvdeRa_00001 = Nothing
         Dim xDCO = Start(xForm)
         Dim xBetrieb As String = Nr(5)
@@ -102,9 +102,9 @@ Public Class DataLayerTests
         Assert.Equal("250", xForm.ARP_ModuleObject.GetDataSet.Tables("bhkw").Rows(0)("leistungelektrisch").ToString)
     End Sub
 
-    'J7: Neues Abrechnungsjahr anfügen schlägt das Jahr nach dem letzten vor und legt es in bearbeitungstatus an
+    'Neues Abrechnungsjahr anfügen schlägt das Jahr nach dem letzten vor und legt es in bearbeitungstatus an
     <Fact>
-    Public Sub J07_Jahr_anfuegen()
+    Public Sub Jahr_anfuegen()
         Dim xForm As EvdeRa.EvdeRa_00001 = Nothing
         Dim xDCO = Start(xForm)
         Dim xBetrieb As String = Nr(7)
@@ -124,9 +124,9 @@ Public Class DataLayerTests
         Return True
     End Function
 
-    'J8: Betrieb entfernen löscht ihn aus allen Tabellen
+    'Betrieb entfernen löscht ihn aus allen Tabellen
     <Fact>
-    Public Sub J08_Betrieb_entfernen()
+    Public Sub Betrieb_entfernen()
         Dim xForm As EvdeRa.EvdeRa_00001 = Nothing
         Dim xDCO = Start(xForm)
         Dim xBetrieb As String = Nr(8)
@@ -141,9 +141,9 @@ Public Class DataLayerTests
         Next
     End Sub
 
-    'J9: Stammdaten und Beginn des Abrechnungsjahres ändern schreibt mandant und den Betrieb im Speicher
+    'Stammdaten und Beginn des Abrechnungsjahres ändern schreibt mandant und den Betrieb im Speicher
     <Fact>
-    Public Sub J09_Stammdaten_aendern()
+    Public Sub Stammdaten_aendern()
         Dim xForm As EvdeRa.EvdeRa_00001 = Nothing
         Dim xDCO = Start(xForm)
         Dim xBetrieb As String = Nr(9)
@@ -166,10 +166,10 @@ Public Class DataLayerTests
         Assert.Equal(1, xForm.ARP_ModuleObject.GetCurrentFarm.GetBilanzZeitraum_StartDatum_Monat)
     End Sub
 
-    'J10: Gruppenzuordnung speichern (Berater, Recht 10) ersetzt die Zuordnungen des Betriebs; der Benutzer nimmt den Haken
+    'Gruppenzuordnung speichern (Berater, Recht 10) ersetzt die Zuordnungen des Betriebs; der Benutzer nimmt den Haken
     'der gespeicherten Gruppe G1 ("-1", oben angezeigt) mit der Maus heraus und setzt den von G2
     <Fact>
-    Public Sub J10_Gruppenzuordnung()
+    Public Sub Gruppenzuordnung()
         Dim xForm As EvdeRa.EvdeRa_00001 = Nothing
         Dim xDCO = Start(xForm)
         Dim xBetrieb As String = Nr(10)
@@ -197,7 +197,7 @@ Public Class DataLayerTests
         End Sub)
     End Sub
 
-    ''' <summary>Betrieb und Jahr über die Betriebsverwaltung öffnen (wie J5)</summary>
+    ''' <summary>Betrieb und Jahr über die Betriebsverwaltung öffnen</summary>
     Private Shared Function Oeffnen(yForm As EvdeRa.EvdeRa_00001, yBetrieb As String, yJahr As String) As List(Of String)
         Return Betriebsverwaltung(yForm, Sub(d)
                                              Waehlen(d, yBetrieb, yJahr)
@@ -205,9 +205,9 @@ Public Class DataLayerTests
                                          End Sub)
     End Function
 
-    'J12, J24: Eingaben in der Maske in der Datenbank speichern und wieder öffnen
+    'Eingaben in der Maske in der Datenbank speichern und wieder öffnen
     <Fact>
-    Public Sub J24_Speichern_und_wieder_oeffnen()
+    Public Sub Speichern_und_wieder_oeffnen()
         Dim xForm As EvdeRa.EvdeRa_00001 = Nothing
         Dim xDCO = Start(xForm)
         Dim xBetrieb As String = Nr(24)
@@ -223,9 +223,9 @@ Public Class DataLayerTests
         Assert.Equal("300", Tabelle(xDCO, "SELECT leistungelektrisch FROM bhkw WHERE fkfarm='" & xBetrieb & "' AND bezugsjahr='2014'").Rows(0)(0).ToString)
     End Sub
 
-    'J25: Daten auf Folgejahr speichern legt die Zeilen des Jahres unter dem nächsten Jahr ab
+    'Daten auf Folgejahr speichern legt die Zeilen des Jahres unter dem nächsten Jahr ab
     <Fact>
-    Public Sub J25_Folgejahr_speichern()
+    Public Sub Folgejahr_speichern()
         Dim xForm As EvdeRa.EvdeRa_00001 = Nothing
         Dim xDCO = Start(xForm)
         Dim xBetrieb As String = Nr(25)
@@ -238,9 +238,9 @@ Public Class DataLayerTests
         Assert.Equal(2014, xForm.ARP_ModuleObject.GetCurrentBezugsjahr)
     End Sub
 
-    'J18: F5 in einem Feld öffnet den Anmerkungs-Assistenten; die Anmerkung wird in anmerkung gespeichert und angezeigt
+    'F5 in einem Feld öffnet den Anmerkungs-Assistenten; die Anmerkung wird in anmerkung gespeichert und angezeigt
     <Fact>
-    Public Sub J18_Anmerkung()
+    Public Sub Anmerkung()
         Dim xForm As EvdeRa.EvdeRa_00001 = Nothing
         Dim xDCO = Start(xForm)
         Dim xBetrieb As String = Nr(18)
@@ -258,9 +258,9 @@ Public Class DataLayerTests
         Assert.Contains("Firma seit 2010", xForm.RichTextBox_Anmerkung.Text)
     End Sub
 
-    'J20: Überprüfe Datentyp meldet die Bereiche mit ungültigen Eingaben
+    'Überprüfe Datentyp meldet die Bereiche mit ungültigen Eingaben
     <Fact>
-    Public Sub J20_Datentyp_pruefen()
+    Public Sub Datentyp_pruefen()
         Dim xForm As EvdeRa.EvdeRa_00001 = Nothing
         Dim xDCO = Start(xForm)
         Dim xBetrieb As String = Nr(20)
@@ -273,9 +273,9 @@ Public Class DataLayerTests
         Assert.Empty(Antworten(DialogResult.Yes, Sub() xForm.ToolStripMenuItem_Extras_UeberprüfeDatentyp.PerformClick()))
     End Sub
 
-    'J21: Veraltete Personalkosten und -zeiten (betriebskosten k2003 ...) werden in die Personalliste übernommen
+    'Veraltete Personalkosten und -zeiten (betriebskosten k2003 ...) werden in die Personalliste übernommen
     <Fact>
-    Public Sub J21_Personal_uebernehmen()
+    Public Sub Personal_uebernehmen()
         Dim xForm As EvdeRa.EvdeRa_00001 = Nothing
         Dim xDCO = Start(xForm)
         Dim xBetrieb As String = Nr(21)
@@ -288,9 +288,9 @@ Public Class DataLayerTests
         Assert.All(xPersonal.Rows.Cast(Of DataRow), Sub(r) Assert.False(r.IsNull("nummer")))
     End Sub
 
-    'J35: Datenbank-Sicherungskopie im gewählten Ordner
+    'Datenbank-Sicherungskopie im gewählten Ordner
     <Fact>
-    Public Sub J35_Sicherungskopie()
+    Public Sub Sicherungskopie()
         Dim xForm As EvdeRa.EvdeRa_00001 = Nothing
         Start(xForm)
         Using xOrdner As New TempFolder
@@ -320,9 +320,9 @@ Public Class DataLayerTests
         Return Path.Combine(ExeFolder, "Daten", "BZABiogas_" & yBetrieb & "_2014" & If(yAES, "e", "") & ".britelor")
     End Function
 
-    'J27: Export einer Betriebsdatei, unverschlüsselt und mit AES (ARP_Security.Encryption)
+    'Export einer Betriebsdatei, unverschlüsselt und mit AES (ARP_Security.Encryption)
     <Fact>
-    Public Sub J27_Export()
+    Public Sub Export()
         Dim xForm As EvdeRa.EvdeRa_00001 = Nothing
         Dim xDCO = Start(xForm)
         Dim xBetrieb As String = Nr(27)
@@ -344,10 +344,10 @@ Public Class DataLayerTests
         Next
     End Sub
 
-    'J26: Import einer Betriebsdatei (unverschlüsselt / Import verschlüsselte Datei): der Dialog bietet Betrieb und Jahr der Datei an,
+    'Import einer Betriebsdatei (unverschlüsselt / Import verschlüsselte Datei): der Dialog bietet Betrieb und Jahr der Datei an,
     'sie wird unter einem anderen Betrieb und Jahr gespeichert und geöffnet; die verschlüsselte zuerst, in einen neuen Betrieb mit dem Startdatum der Datei
     <Fact>
-    Public Sub J26_Import()
+    Public Sub Import()
         Dim xForm As EvdeRa.EvdeRa_00001 = Nothing
         Dim xDCO = Start(xForm)
         Dim xQuelle As String = Nr(26), xZiel As String = Nr(28)

@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports Xunit
 
-''' <summary>The jobs behind the dialogs (J17, J23, J31, J32), each from its caller, and the rules of the dialogs.</summary>
+''' <summary>The jobs behind the dialogs, each from its caller, and the rules of the dialogs.</summary>
 Public Class DialogTests
 
     Private Const yBF As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
@@ -52,10 +52,10 @@ Public Class DialogTests
         Assert.Equal("OK DE-0912", xPruefen(True, "DE-0912"))
     End Sub
 
-    'J17: F1 in einem Eingabefeld zeigt den Hilfetext seiner Hilfe-ID aus der Hilfeliste, Extras > Hilfe-Assistent den zu "0";
+    'F1 in einem Eingabefeld zeigt den Hilfetext seiner Hilfe-ID aus der Hilfeliste, Extras > Hilfe-Assistent den zu "0";
     'eine ID ohne Eintrag sagt, dass es keinen Hilfetext gibt. Die Hilfeliste (AES wie ausgeliefert) trägt dafür zwei Einträge.
     <Fact>
-    Public Sub J17_Feldhilfe()
+    Public Sub Feldhilfe()
         Dim xForm = Hauptmaske()
         Dim xDatei As String = ExeFolder & "\Listen\lflbja_help.xml"
         Dim xAlt() As Byte = File.ReadAllBytes(xDatei)
@@ -90,10 +90,10 @@ Public Class DialogTests
         End Using
     End Sub
 
-    'J23: Inventar > Import liest eine CSV-Datei (Spaltenköpfe: Überschrift, Schlüssel oder Synonym) in die Tabelle inventar
+    'Inventar > Import liest eine CSV-Datei (Spaltenköpfe: Überschrift, Schlüssel oder Synonym) in die Tabelle inventar
     'und zeigt sie; fehlt eine Pflichtspalte, meldet der Dialog sie und übernimmt nichts
     <Fact>
-    Public Sub J23_Inventar_aus_Datei_importieren()
+    Public Sub Inventar_aus_Datei_importieren()
         Dim xForm = Hauptmaske()
         Using xOrdner As New TempFolder
             Dim xGut As String = xOrdner.Datei("inventar.csv")
@@ -144,12 +144,12 @@ Public Class DialogTests
         Assert.Equal({"5", "Silo", "5000", "20140201"}, {"nummer", "bezeichnung", "anschaffungskosten", "datum"}.Select(Function(c) xZiel.Rows(1)(c).ToString))
     End Sub
 
-    'J31: Betriebsvergleich > Gespeicherte Vergleichswerte (der Reiter öffnet ohne Meldung) > Import legt aus einer Kennwert-Datei
+    'Betriebsvergleich > Gespeicherte Vergleichswerte (der Reiter öffnet ohne Meldung) > Import legt aus einer Kennwert-Datei
     'je Gruppe/Jahr eine Vergleichswertgruppe (grouptype_import) an und speichert ihre Werte
     <Fact>
-    Public Sub J31_Vergleichswerte_importieren()
+    Public Sub Vergleichswerte_importieren()
         Dim xModul = Hauptmaske().ARP_ModuleObject
-        Dim xName As String = "J31 " & DateTime.Now.Ticks.ToString
+        Dim xName As String = "Import " & DateTime.Now.Ticks.ToString
         Try
             Dim xDS As New DataSet(xModul.GetKey)
             With xDS.Tables.Add("kennwert")
@@ -160,7 +160,7 @@ Public Class DialogTests
                 .Rows.Add("G7", "0", "lorrefen1002", "4", "standard", "3")
                 .Rows.Add("7", "0", "lorrefen1001", "2", "standard", "1") 'Gruppe 7: "G7(0)," enthält "7(0),"
             End With
-            AlsBerater(xModul, "Berater J31",
+            AlsBerater(xModul, "Berater Import",
                 Sub()
                     Using xOrdner As New TempFolder, xVergleich As New EvdeRa.EvdeRa_00023(xModul)
                         xDS.WriteXml(xOrdner.Datei("kennwerte.xml"))
@@ -177,18 +177,18 @@ Public Class DialogTests
                         Assert.Equal({"Open: " & xOrdner.Datei("kennwerte.xml"), "Hinweis: Die Vergleichswerte wurden erfolgreich gespeichert!", "Hinweis: Die Vergleichswerte wurden erfolgreich gespeichert!"}, xMeldungen)
                     End Using
                 End Sub)
-            Dim xGruppe As String = Skalar(xModul, "SELECT id FROM gruppe WHERE bezeichnung='" & xName & " [G7 / 0]' AND grouptype='grouptype_import' AND sys_insertuser='Berater J31'")
+            Dim xGruppe As String = Skalar(xModul, "SELECT id FROM gruppe WHERE bezeichnung='" & xName & " [G7 / 0]' AND grouptype='grouptype_import' AND sys_insertuser='Berater Import'")
             Dim xWerte As New DataTable
             xModul.GetDataConnection_MDB.FillDataTable(xWerte, "SELECT keyfigure, wert, bezugsjahr FROM kennwert WHERE fkgruppe='" & xGruppe & "' ORDER BY keyfigure", False)
             Assert.Equal({"lorrefen1001|12,5|0", "lorrefen1002|4|0"}, xWerte.Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)))
         Finally
-            Entfernen(xModul, {}, "SELECT id FROM gruppe WHERE sys_insertuser='Berater J31'")
+            Entfernen(xModul, {}, "SELECT id FROM gruppe WHERE sys_insertuser='Berater Import'")
         End Try
     End Sub
 
-    'J32: Extras > Ihre Beraterdetails zeigt die vom angemeldeten Berater bearbeiteten Betriebsjahre und seine Gruppen
+    'Extras > Ihre Beraterdetails zeigt die vom angemeldeten Berater bearbeiteten Betriebsjahre und seine Gruppen
     <Fact>
-    Public Sub J32_Beraterdetails()
+    Public Sub Beraterdetails()
         Dim xForm = Hauptmaske()
         Dim xModul = xForm.ARP_ModuleObject
         Dim xBerater As String = "Berater " & DateTime.Now.Ticks.ToString

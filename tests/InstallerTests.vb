@@ -1,14 +1,14 @@
 Imports Xunit
 
-''' <summary>J36: the installation assistant (installer/) copies the program's files into its target, then starts the program.</summary>
+''' <summary>The installation assistant (installer/) copies the program's files into its target, then starts the program.</summary>
 Public Class InstallerTests
 
-    ''' <summary>J36 as the assistant's start joins it, on a temp folder laid out as the installer's build lays out its own
+    ''' <summary>The installation as the assistant's start joins it, on a temp folder laid out as the installer's build lays out its own
     ''' (the program in EvdeRa\, the files of its subfolders flat in install\) and with the target set in the list: opening
     ''' the assistant copies every file by its local-copy path. Without a key file the individual configuration fails, so
     ''' the assistant stops before it starts the program.</summary>
     <Fact>
-    Public Sub J36_Installation_kopiert_die_Programmdateien()
+    Public Sub Installation_kopiert_die_Programmdateien()
         Dim yVorher = Directory.GetCurrentDirectory()
         Using yOrdner As New TempFolder
             Dim yQuelle = yOrdner.Datei("EvdeRa"), yZiel = yOrdner.Datei("Ziel")

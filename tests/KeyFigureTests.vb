@@ -75,7 +75,7 @@ Public Class KeyFigureTests
         xNull.Add_Adapter_GetValue_DerivatedValue("###ixsatra_kw_ixsatra###-440")
         xModul.Add_KeyFigure(xNull)
         Assert.Equal(12000.0, xModul.GetKeyFigureValue("kosten", Details(), Constraints(2014, "F1"), "null", xEinheit))
-        'ohne Kostenträger der absolute Wert über die Report-Hilfe (S1)
+        'ohne Kostenträger der absolute Wert über die Report-Hilfe
         Dim xDT As New DataTable
         xDT.Columns.Add("wert", GetType(Object))
         Dim xZeile(0) As Object
@@ -119,10 +119,10 @@ Public Class KeyFigureTests
 
 
 
-    'J14: Reiter Betriebskosten füllt den kalkulatorischen Zinsansatz aus seiner Kenngröße, eine manuelle Eingabe bleibt.
+    'Reiter Betriebskosten füllt den kalkulatorischen Zinsansatz aus seiner Kenngröße, eine manuelle Eingabe bleibt.
     'arp6359899 fehlt im Katalog (Quelle im Code nicht gezeigt): hier 6 % Zins auf 50 % der durchschnittlichen Buchwerte
     <Fact>
-    Public Sub J14_Kalkulatorischer_Zinsansatz()
+    Public Sub Kalkulatorischer_Zinsansatz()
         Using xTmp As New TempFolder
             Dim xMaske = HofOeffnen(xTmp)
             Dim xKF As New keyfigure("arp6359899", "Zinsansatz Eigenkapital", "€", "System.Double", "", Nothing, Nothing, Nothing)
@@ -144,9 +144,9 @@ Public Class KeyFigureTests
         End Using
     End Sub
 
-    'J15: Hinweise im Reiter Inventar: Anschaffungskosten und durchschnittlicher Buchwert im Bilanzjahr 1.7.2014-30.6.2015
+    'Hinweise im Reiter Inventar: Anschaffungskosten und durchschnittlicher Buchwert im Bilanzjahr 1.7.2014-30.6.2015
     <Fact>
-    Public Sub J15_Plausibilitaet_und_Buchwert()
+    Public Sub Plausibilitaet_und_Buchwert()
         Using xTmp As New TempFolder
             Dim xMaske = HofOeffnen(xTmp)
             Antworten(DialogResult.OK, Sub()
@@ -164,9 +164,9 @@ Public Class KeyFigureTests
         End Using
     End Sub
 
-    'J16: Reiter Cash-flow aus Finanzierung, Inventar und Einlagen
+    'Reiter Cash-flow aus Finanzierung, Inventar und Einlagen
     <Fact>
-    Public Sub J16_Cashflow()
+    Public Sub Cashflow()
         Using xTmp As New TempFolder
             Dim xMaske = HofOeffnen(xTmp)
             Antworten(DialogResult.OK, Sub()
@@ -187,9 +187,9 @@ Public Class KeyFigureTests
         End Using
     End Sub
 
-    'J16, Anlagenzugang im Bilanzjahr 1.2.2015-31.1.2016: ein Kauf am 31.1.2015 gehört ins Vorjahr
+    'Anlagenzugang im Bilanzjahr 1.2.2015-31.1.2016: ein Kauf am 31.1.2015 gehört ins Vorjahr
     <Fact>
-    Public Sub J16_Investitionen_im_Bilanzjahr_bis_Januar()
+    Public Sub Investitionen_im_Bilanzjahr_bis_Januar()
         Dim xModul = Modul()
         xModul.GetFarms.Add("F3", New ARP_Farm.Farm("F3", "Hof Drei", #2/1/2015#, #1/1/2010#))
         xModul.SetGV_CurrentFarmKey = "F3"
@@ -204,9 +204,9 @@ Public Class KeyFigureTests
         Assert.Equal(500.0, xModul.GetKeyFigureValue("inv", Details(), xJahr))
     End Sub
 
-    'J30: Kenngrößen-Maske für einen Berater (Recht 10 aus einer Schlüsseldatei): Wert aus der Datenbank, XML-Export
+    'Kenngrößen-Maske für einen Berater (Recht 10 aus einer Schlüsseldatei): Wert aus der Datenbank, XML-Export
     <Fact>
-    Public Sub J30_Kenngroessen_und_XML_Export()
+    Public Sub Kenngroessen_und_XML_Export()
         Using xTmp As New TempFolder
             Dim xMaske = HofOeffnen(xTmp, Tabelle("leistungen", "fkfarm,bezugsjahr,k1001_sum", cHof & "|2014|1000,5", cHof & "|2013|7"))
             Dim xModul = xMaske.ARP_ModuleObject

@@ -2,7 +2,7 @@
 ''' reads it: substrate standard values and methane hint, DLG book value, field help.</summary>
 Public Class ListenTests
 
-    'J19/J15: Maissilage in der Substrat-Spalte aus der Auswahl wählen wie der Benutzer (die Auswahl beginnt beim Eintrag der
+    'Maissilage in der Substrat-Spalte aus der Auswahl wählen wie der Benutzer (die Auswahl beginnt beim Eintrag der
     'Zelle, "keine Angabe"; die Zelle erhält die id der Liste und zeigt den Namen): mit
     'AutoWert (Programmeinstellungen, voreingestellt an) füllt die Wahl allein TM, oTM, Gasertrag, Methangehalt (nach der
     'Rückfrage, da die neue Zeile Nullen hat); der Hinweis zeigt den Methanertrag daraus: 1000 t x 33 % x 95 % x 638 Nl/kg oTM
@@ -41,7 +41,7 @@ Public Class ListenTests
         End Using
     End Sub
 
-    'J15: Inventar mit DLG-Kategorie BHKW (10 Jahre): Ø-Buchwert nach DLG im Bilanzjahr 1.7.2014-30.6.2015
+    'Inventar mit DLG-Kategorie BHKW (10 Jahre): Ø-Buchwert nach DLG im Bilanzjahr 1.7.2014-30.6.2015
     <Fact>
     Public Sub Inventar_mit_DLG_Kategorie_hat_Buchwert_nach_DLG()
         Using xTmp As New TempFolder

@@ -2,7 +2,7 @@ Imports System.ComponentModel
 Imports System.Reflection
 Imports EvdeRa.ARP_Data
 
-''' <summary>The start and the main window's own jobs (J2, J12, J13, J19, J22, J33, J34), each through the window's controls.</summary>
+''' <summary>The start and the main window's own jobs, each through the window's controls.</summary>
 Public Class MainWindowTests
 
     ''' <summary>A new main window, shown as the program starts it (constructor, Load). Returns it and the boxes it showed.
@@ -50,7 +50,7 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub J2_Schliessen_fragt_bei_geaenderten_Daten()
+    Public Sub Schliessen_fragt_bei_geaenderten_Daten()
         Dim xForm = Hauptfenster()
         Dim xMeldungen As List(Of String) = Nothing
         Verlassen(xForm.TextBox_L_Strom_EUR_1001, "1500", xMeldungen)
@@ -64,7 +64,7 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub J12_Eingabe_mit_Typpruefung_Status_und_Tabellenzeilen()
+    Public Sub Eingabe_mit_Typpruefung_Status_und_Tabellenzeilen()
         Dim xForm = Hauptfenster()
         Dim xMeldungen As List(Of String) = Nothing
         Assert.True(Verlassen(xForm.TextBox_L_Strom_EUR_1001, "zwölf", xMeldungen))
@@ -113,7 +113,7 @@ Public Class MainWindowTests
     <InlineData("System.UInt16", "7:30", True, "07:30:00")>
     <InlineData("System.String", "frei", True, "frei")>
     <InlineData("System.Boolean", "ja", False, "ja")>
-    Public Sub J12_Typpruefung_nach_Datentyp(xTyp As String, xText As String, xGueltig As Boolean, xDanach As String)
+    Public Sub Typpruefung_nach_Datentyp(xTyp As String, xText As String, xGueltig As Boolean, xDanach As String)
         Deutsch()
         Dim xAntwort As String = String.Empty
         Assert.Equal(xGueltig, functions.ValidateText_by_DataType(xText, xTyp, xAntwort, True))
@@ -122,7 +122,7 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub J13_Rechenhilfen_Strompreis_und_Assistenten()
+    Public Sub Rechenhilfen_Strompreis_und_Assistenten()
         Dim xForm = Hauptfenster()
         xForm.TextBox_L_Strom_EUR_1001.Text = "1500"
         xForm.TextBox_L_Strom_kWh_1001.Text = "10000,4"
@@ -156,7 +156,7 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub J19_Substrat_Standardwerte_nur_in_leere_Zellen()
+    Public Sub Substrat_Standardwerte_nur_in_leere_Zellen()
         Dim xForm = Hauptfenster()
         Dim xListe = xForm.ARP_ModuleObject.GetDataSet.Tables("list_substrat")
         Dim xZeile = xListe.NewRow()
@@ -195,7 +195,7 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub J22_Tabelle_als_CSV_exportieren()
+    Public Sub Tabelle_als_CSV_exportieren()
         Dim xForm = Hauptfenster()
         Using xOrdner As New TempFolder
             Dim xDatei = xOrdner.Datei("behaelter.csv")
@@ -216,10 +216,10 @@ Public Class MainWindowTests
         Schliessen(xForm)
     End Sub
 
-    'J12 (Behälter): ein gespeicherter Haken "direkt beschickt?" ("-1") bleibt, wenn die Zelle ohne Klick auf das Kästchen
+    'Behälter: ein gespeicherter Haken "direkt beschickt?" ("-1") bleibt, wenn die Zelle ohne Klick auf das Kästchen
     'bearbeitet wird (Klick neben das Kästchen, F2); nach einem mit Escape verworfenen Klick nimmt der nächste Klick ihn heraus
     <Fact>
-    Public Sub J12_Haken_bei_Bearbeiten_ohne_Klick_und_Escape()
+    Public Sub Haken_bei_Bearbeiten_ohne_Klick_und_Escape()
         Dim xForm = Hauptfenster()
         Antworten(DialogResult.OK, Sub() xForm.TabControl_Dateneingabe.SelectedTab = xForm.TabPage_Behaelter)
         xForm.ToolStripButton_Tab_Behaelter_Neu.PerformClick()
@@ -237,9 +237,9 @@ Public Class MainWindowTests
         Schliessen(xForm)
     End Sub
 
-    'J33: das sichtbare "Abbrechen" übernimmt nichts; ein mit der Maus gesetzter Haken der Vorauswahl ist beim nächsten Öffnen gesetzt
+    'das sichtbare "Abbrechen" übernimmt nichts; ein mit der Maus gesetzter Haken der Vorauswahl ist beim nächsten Öffnen gesetzt
     <Fact>
-    Public Sub J33_Einstellungen_Abbrechen_und_Vorauswahl()
+    Public Sub Einstellungen_Abbrechen_und_Vorauswahl()
         Dim xForm = Hauptfenster()
         Using xOrdner As New TempFolder
             GetType(EvdeRa.EvdeRa_00001).GetField("xWorkingPath_List", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(xForm, xOrdner.Pfad)
@@ -265,7 +265,7 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub J34_Handbuch_und_Links_mit_dem_Standardprogramm()
+    Public Sub Handbuch_und_Links_mit_dem_Standardprogramm()
         Dim xForm = Hauptfenster()
         Dim xPath = Environment.GetEnvironmentVariable("PATH")
         Using xOrdner As New TempFolder

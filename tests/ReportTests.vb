@@ -3,7 +3,7 @@ Imports Xunit
 
 Public Class ReportTests
 
-    'J28: der BZA-Bericht (EvdeRa_00019) füllt beim Laden seine Berichtstabellen aus den Kenngrößen des Betriebs und Jahres
+    'der BZA-Bericht (EvdeRa_00019) füllt beim Laden seine Berichtstabellen aus den Kenngrößen des Betriebs und Jahres
     <Fact>
     Public Sub BZA_Bericht_zeigt_die_Werte_des_Betriebs()
         Deutsch()
@@ -40,7 +40,7 @@ Public Class ReportTests
         End Using
     End Sub
 
-    'J29: der horizontale Vergleich über eine Betriebsliste lässt Betriebe ohne Wert für lorrefen10021 weg (nach Rückfrage);
+    'der horizontale Vergleich über eine Betriebsliste lässt Betriebe ohne Wert für lorrefen10021 weg (nach Rückfrage);
     'der Vergleichsbericht (EvdeRa_00020) mittelt dann über die übrigen
     <Fact>
     Public Sub Vergleich_laesst_Betriebe_ohne_eingespeisten_Strom_weg()

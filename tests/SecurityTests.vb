@@ -1,7 +1,7 @@
 Imports EvdeRa.ARP_Security
 Imports EvdeRa.ARP_User
 
-''' <summary>Benutzer, Schlüsseldateien, Verschlüsselung, Anmeldung, Admin-Tool, Mandantenpaket, Einstellungen (J1, J3, J4, J11, J33).</summary>
+''' <summary>Benutzer, Schlüsseldateien, Verschlüsselung, Anmeldung, Admin-Tool, Mandantenpaket, Einstellungen.</summary>
 Public Class SecurityTests
 
     Private Const yBF = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance
@@ -78,7 +78,7 @@ Public Class SecurityTests
     End Function
 
     <Fact>
-    Public Sub J1_Start_ohne_Schluesseldatei_als_Standardbenutzer()
+    Public Sub Start_ohne_Schluesseldatei_als_Standardbenutzer()
         Deutsch()
         Assert.False(File.Exists(Path.Combine(ExeFolder, Konstanten.myConstFileName_KeyFile_dlgbja)))
         Using yMaske As New EvdeRa_00001
@@ -96,7 +96,7 @@ Public Class SecurityTests
     <InlineData("geheim", False, False)>
     <InlineData("falsch", False, True)>
     <InlineData(Nothing, True, False)>
-    Public Sub J1_Anmeldung_mit_Schluesseldatei(xPasswort As String, xAnonym As Boolean, xBeendet As Boolean)
+    Public Sub Anmeldung_mit_Schluesseldatei(xPasswort As String, xAnonym As Boolean, xBeendet As Boolean)
         Deutsch()
         Using yOrdner As New TempFolder, yMaske As New EvdeRa_00001
             Dim yDatei = Schluesseldatei(yOrdner.Pfad, "10")
@@ -123,7 +123,7 @@ Public Class SecurityTests
     End Sub
 
     <Fact>
-    Public Sub J3_Eigene_Rechte_anzeigen()
+    Public Sub Eigene_Rechte_anzeigen()
         Deutsch()
         Using yOrdner As New TempFolder, yMaske As New EvdeRa_00001
             yMaske.ARP_ModuleObject.ChangeCurrentUser(Benutzer(Schluesseldatei(yOrdner.Pfad, "10")))
@@ -135,7 +135,7 @@ Public Class SecurityTests
     End Sub
 
     <Fact>
-    Public Sub J4_Admintool_Schluesseldatei_und_Verschluesselung()
+    Public Sub Admintool_Schluesseldatei_und_Verschluesselung()
         Deutsch()
         Using yOrdner As New TempFolder
             Using yTool = Admintool(yOrdner.Pfad, "20", String.Empty)
@@ -170,7 +170,7 @@ Public Class SecurityTests
     End Sub
 
     <Fact>
-    Public Sub J11_Mandanten_Programmpaket()
+    Public Sub Mandanten_Programmpaket()
         Deutsch()
         Dim yMaske = EvdeRa.My.MyProject.Forms.EvdeRa_00001
         Dim yMandanten = Path.Combine(ExeFolder, "Mandanten")
@@ -202,7 +202,7 @@ Public Class SecurityTests
     End Sub
 
     <Fact>
-    Public Sub J33_Einstellungen_Substratliste_wird_mit_AES_geschrieben_und_wieder_gelesen()
+    Public Sub Einstellungen_Substratliste_wird_mit_AES_geschrieben_und_wieder_gelesen()
         Deutsch()
         Using yOrdner As New TempFolder, yMaske As New EvdeRa_00001
             Antworten(DialogResult.OK, Sub() Aufruf(yMaske, "Action_StarteAnwendung_MitNeuemBenutzerrecht", "", ""))
