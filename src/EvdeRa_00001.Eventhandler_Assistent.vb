@@ -253,7 +253,7 @@ Partial Public Class EvdeRa_00001
 
     End Sub
 
-    Private Sub Eventhandler_TabControl1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Eventhandler_TabControl_Dateneingabe_SelectedIndexChanged_Hinweise(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         Try
 

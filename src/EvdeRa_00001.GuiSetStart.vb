@@ -274,7 +274,7 @@ Partial Public Class EvdeRa_00001
             ' events raised while the rows are removed do not reach them. Each RemoveHandler is
             ' paired with an AddHandler. Without the removal, every reset would attach the handler
             ' once more and it would run several times per event.
-            RemoveHandler TabControl_Dateneingabe.SelectedIndexChanged, AddressOf Eventhandler_TabControl1_SelectedIndexChanged
+            RemoveHandler TabControl_Dateneingabe.SelectedIndexChanged, AddressOf Eventhandler_TabControl_Dateneingabe_SelectedIndexChanged_Hinweise
             RemoveHandler ToolStripButton_Inventar_Hinweis_Sichtbarkeit.Click, AddressOf Eventhandler_ToolStripButton_Hinweis_Sichtbarkeit_Click
             RemoveHandler ToolStripButton_Inventar_Assistent.Click, AddressOf Eventhandler_ToolStripButton_Inventar_Assistent_Click
             RemoveHandler DataGridView_Inventar.RowValidated, AddressOf Eventhandler_DataGridView_Inventar_RowValidated
@@ -284,7 +284,7 @@ Partial Public Class EvdeRa_00001
             AddHandler ToolStripButton_Inventar_Hinweis_Sichtbarkeit.Click, AddressOf Eventhandler_ToolStripButton_Hinweis_Sichtbarkeit_Click
             AddHandler ToolStripButton_Inventar_Assistent.Click, AddressOf Eventhandler_ToolStripButton_Inventar_Assistent_Click
             AddHandler DataGridView_Inventar.RowValidated, AddressOf Eventhandler_DataGridView_Inventar_RowValidated
-            AddHandler TabControl_Dateneingabe.SelectedIndexChanged, AddressOf Eventhandler_TabControl1_SelectedIndexChanged
+            AddHandler TabControl_Dateneingabe.SelectedIndexChanged, AddressOf Eventhandler_TabControl_Dateneingabe_SelectedIndexChanged_Hinweise
 
             ' The hint panel and the book value overview start hidden, and their buttons start
             ' unchecked, so panel and button agree. Setting Checked in code does not raise Click,

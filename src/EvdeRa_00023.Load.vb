@@ -5,7 +5,7 @@ Partial Public Class EvdeRa_00023
     ''' This detaches only the Exit click, the Gruppenzuordnung SelectionChanged and the Berechnen
     ''' click handlers. An error here is shown in a message box rather than thrown from Dispose.
     ''' </summary>
-    Private Sub EvdeRa_00007_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+    Private Sub EvdeRa_00023_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
         Try
             RemoveHandler ToolStripButton_Exit.Click, AddressOf Eventhandler_ToolStripButton_Exit_Click
             RemoveHandler DataGridView_Gruppenzuordnung.SelectionChanged, AddressOf Eventhandler_DataGridView_Gruppenzuordnung_SelectionChanged

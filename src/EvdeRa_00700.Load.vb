@@ -160,7 +160,7 @@ Partial Public Class EvdeRa_00700
 #End Region
 
 #Region "Form Load"
-    Private Sub EvdeRa_00026_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub EvdeRa_00700_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Try
             '###############################################################################
             ' Form vorbereitung

@@ -121,7 +121,7 @@ Partial Public Class EvdeRa_00700
 
     End Sub
 
-    Private Sub EvdeRa_00026_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+    Private Sub EvdeRa_00700_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
 
         Try
 

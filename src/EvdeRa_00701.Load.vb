@@ -32,7 +32,7 @@ Partial Public Class EvdeRa_00701
     ''' This detaches handlers that Load attached with AddHandler, so the controls no longer
     ''' reference these methods after disposal.
     ''' </summary>
-    Private Sub EvdeRa_00026_Disposed(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Disposed
+    Private Sub EvdeRa_00701_Disposed(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Disposed
         Try
             RemoveHandler DataGridView_Kenngroessenliste.SelectionChanged, AddressOf Eventhandler_DataGridView_Kenngroessenliste_SelectionChanged
             RemoveHandler ToolStripButton_Exit.Click, AddressOf Eventhandler_ToolStripButton_Exit_Click
@@ -45,7 +45,7 @@ Partial Public Class EvdeRa_00701
 
     End Sub
 
-    Private Sub EvdeRa_00026_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+    Private Sub EvdeRa_00701_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         Try
             'form
             Me.SplitContainer1.Panel1Collapsed = False
