@@ -3,7 +3,7 @@ Partial Class EvdeRa_00001
 
     Friend WithEvents ToolStripMenuItem_Substrat_Assistent_SubstratStandardwerte As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem_Sonderfunktion_FehlendeSubstratGasertraege As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button_Addin_Beispiel As System.Windows.Forms.Button
     Friend WithEvents TabPage_extra_liquiditaet As System.Windows.Forms.TabPage
     Friend WithEvents Label175 As System.Windows.Forms.Label
     Friend WithEvents Label193 As System.Windows.Forms.Label

@@ -11,7 +11,7 @@ Partial Class EvdeRa_00001
         Me.TextBox_BK_70207 = New System.Windows.Forms.TextBox
         Me.TableLayoutPanel_Main = New System.Windows.Forms.TableLayoutPanel
         Me.Panel1 = New System.Windows.Forms.Panel
-        Me.Button1 = New System.Windows.Forms.Button
+        Me.Button_Addin_Beispiel = New System.Windows.Forms.Button
         Me.Label_Hinweis_Start = New System.Windows.Forms.Label
         Me.PictureBox2 = New System.Windows.Forms.PictureBox
         Me.Label_Dialog_Name = New System.Windows.Forms.Label

@@ -119,7 +119,7 @@ Partial Public Class EvdeRa_00001
         Return objToReturn
     End Function
 
-    Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button_Addin_Beispiel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_Addin_Beispiel.Click
         Dim addinReader As New LoadAddinDLLReader()
         addinReader.Example_toLoad_DLLS()
     End Sub

@@ -144,7 +144,7 @@ Partial Class EvdeRa_00001
         'Panel1
         '
         Me.Panel1.BackColor = System.Drawing.Color.White
-        Me.Panel1.Controls.Add(Me.Button1)
+        Me.Panel1.Controls.Add(Me.Button_Addin_Beispiel)
         Me.Panel1.Controls.Add(Me.Label_Hinweis_Start)
         Me.Panel1.Controls.Add(Me.PictureBox2)
         Me.Panel1.Controls.Add(Me.Label_Dialog_Name)
@@ -155,15 +155,15 @@ Partial Class EvdeRa_00001
         Me.Panel1.Size = New System.Drawing.Size(1193, 57)
         Me.Panel1.TabIndex = 0
         '
-        'Button1
+        'Button_Addin_Beispiel
         '
-        Me.Button1.Location = New System.Drawing.Point(473, 11)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(75, 23)
-        Me.Button1.TabIndex = 14
-        Me.Button1.Text = "Button1"
-        Me.Button1.UseVisualStyleBackColor = True
-        Me.Button1.Visible = False
+        Me.Button_Addin_Beispiel.Location = New System.Drawing.Point(473, 11)
+        Me.Button_Addin_Beispiel.Name = "Button_Addin_Beispiel"
+        Me.Button_Addin_Beispiel.Size = New System.Drawing.Size(75, 23)
+        Me.Button_Addin_Beispiel.TabIndex = 14
+        Me.Button_Addin_Beispiel.Text = "Button1"
+        Me.Button_Addin_Beispiel.UseVisualStyleBackColor = True
+        Me.Button_Addin_Beispiel.Visible = False
         '
         'Label_Hinweis_Start
         '
