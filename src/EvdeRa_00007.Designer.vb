@@ -51,7 +51,7 @@ Partial Class EvdeRa_00007
         Me.ToolStripSeparator5 = New System.Windows.Forms.ToolStripSeparator
         Me.Panel2 = New System.Windows.Forms.Panel
         Me.GroupBox4 = New System.Windows.Forms.GroupBox
-        Me.Button1 = New System.Windows.Forms.Button
+        Me.Button_Startdatum_Aendern = New System.Windows.Forms.Button
         Me.DateTimePicker_Startdatum_Bewertung = New System.Windows.Forms.DateTimePicker
         Me.Label8 = New System.Windows.Forms.Label
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
@@ -550,7 +550,7 @@ Partial Class EvdeRa_00007
         '
         'GroupBox4
         '
-        Me.GroupBox4.Controls.Add(Me.Button1)
+        Me.GroupBox4.Controls.Add(Me.Button_Startdatum_Aendern)
         Me.GroupBox4.Controls.Add(Me.DateTimePicker_Startdatum_Bewertung)
         Me.GroupBox4.Controls.Add(Me.Label8)
         Me.GroupBox4.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -561,14 +561,14 @@ Partial Class EvdeRa_00007
         Me.GroupBox4.TabStop = False
         Me.GroupBox4.Text = "Bewertungs-Zeitraum"
         '
-        'Button1
+        'Button_Startdatum_Aendern
         '
-        Me.Button1.Location = New System.Drawing.Point(233, 19)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(75, 23)
-        Me.Button1.TabIndex = 18
-        Me.Button1.Text = "ändern"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.Button_Startdatum_Aendern.Location = New System.Drawing.Point(233, 19)
+        Me.Button_Startdatum_Aendern.Name = "Button_Startdatum_Aendern"
+        Me.Button_Startdatum_Aendern.Size = New System.Drawing.Size(75, 23)
+        Me.Button_Startdatum_Aendern.TabIndex = 18
+        Me.Button_Startdatum_Aendern.Text = "ändern"
+        Me.Button_Startdatum_Aendern.UseVisualStyleBackColor = True
         '
         'DateTimePicker_Startdatum_Bewertung
         '

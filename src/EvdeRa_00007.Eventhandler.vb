@@ -30,7 +30,7 @@ Partial Public Class EvdeRa_00007
                         .Enabled = True
                     End With
 
-                    ' The picker is disabled in both branches. It is unlocked only by Button1 in
+                    ' The picker is disabled in both branches. It is unlocked only by Button_Startdatum_Aendern in
                     ' its "ändern" state.
                     DateTimePicker_Startdatum_Bewertung.Enabled = False
 
@@ -178,7 +178,7 @@ Partial Public Class EvdeRa_00007
             ' Reached after either outcome of the update, but not when the handler left early (no
             ' connection, 29 February declined) or threw.
             Me.DateTimePicker_Startdatum_Bewertung.Enabled = False
-            Me.Button1.Enabled = True
+            Me.Button_Startdatum_Aendern.Enabled = True
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Hinweis")
@@ -496,15 +496,15 @@ Partial Public Class EvdeRa_00007
 
 #Region "Erweiterung der User-Interaktion"
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button_Startdatum_Aendern_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Startdatum_Aendern.Click
         Try
             ' Erweiterung der Bedinung zur Änderung von Mandantendaten:
 
             ' Rahmen für die Eingabe der Mandantendaten verschaffen
-            If Me.Button1.Text = "ändern" Then
+            If Me.Button_Startdatum_Aendern.Text = "ändern" Then
                 ' Schreibrechte öffnen:
                 Me.DateTimePicker_Startdatum_Bewertung.Enabled = True
-                Me.Button1.Text = "speichern"
+                Me.Button_Startdatum_Aendern.Text = "speichern"
 
             Else    ' .Text = speichern
                 ' The handler uses neither sender nor e, so passing Nothing for e is harmless. The
@@ -512,7 +512,7 @@ Partial Public Class EvdeRa_00007
                 ' therefore always returns to "ändern" with the picker locked.
                 Me.Eventhandler_ToolStripButton_Mandantendaten_Uebernehmen_MDB_Click(Me.ToolStripButton_Mandantendaten_uebernehmen, Nothing)
                 Me.DateTimePicker_Startdatum_Bewertung.Enabled = False
-                Me.Button1.Text = "ändern"
+                Me.Button_Startdatum_Aendern.Text = "ändern"
 
             End If
 

@@ -64,7 +64,7 @@ Partial Public Class EvdeRa_00007
     Friend WithEvents ToolStripButton_Gruppe_Markierung_Selektieren As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripSeparator18 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripStatusLabel_GUI_code As System.Windows.Forms.ToolStripStatusLabel
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button_Startdatum_Aendern As System.Windows.Forms.Button
     Friend WithEvents TextBox_Allgemein_BGA_Rechtsform As System.Windows.Forms.TextBox
     Friend WithEvents Label2 As System.Windows.Forms.Label
     ''' <summary>

@@ -154,9 +154,9 @@ Public Class DataLayerTests
                                                Waehlen(d, xBetrieb)
                                                xStart = d.DateTimePicker_Startdatum_Bewertung.Value
                                                d.TextBox_Allgemein_BGA_Firma.Text = "Hof O'Neu"
-                                               d.Button1.PerformClick()
+                                               d.Button_Startdatum_Aendern.PerformClick()
                                                d.DateTimePicker_Startdatum_Bewertung.Value = #1/1/2014#
-                                               d.Button1.PerformClick()
+                                               d.Button_Startdatum_Aendern.PerformClick()
                                            End Sub)
         Assert.Empty(xM)
         Assert.Equal(New Date(Now.Year, 7, 1), xStart.Date) 'gespeichert 20140701: Monat und Tag im laufenden Jahr
