@@ -105,10 +105,10 @@ Partial Public Class EvdeRa_00001
             ' This is the same order as in SaveData_byXMLFile.
             SaveData_Load_DataSet_by_GUI_Spezialbehandlung()
             SaveData_Load_DataSet_by_GUI(ARP_ModuleObject.GetDataTableDefinition, ARP_ModuleObject.GetDataSet, ARP_ModuleObject.GetCurrentSqlParamCollection)
-            ' The target year is the current reference year + 1, while the start date is computed
-            ' from the current reference year. The farm number is checked inside
+            ' The target year is the current reference year + 1, and the start date is computed
+            ' from that year, as in SaveData_byXMLFile. The farm number is checked inside
             ' SaveData_byMDBFile.
-            SaveData_byMDBFile(ARP_ModuleObject.GetDataSet, ARP_ModuleObject.GetDataTableDefinition, ARP_ModuleObject.GetDataConnection_MDB, ARP_ModuleObject.GetCurrentSqlParamCollection, ARP_ModuleObject.GetGV_CurrentBezugsjahr + 1, ARP_ModuleObject.GetCurrentFarmKey, ARP_CurrentUser.GetMandantenEinschraenkung, ARP_ModuleObject.GetCurrentBezugsjahr_Startdatum(ARP_ModuleObject.GetGV_CurrentBezugsjahr))
+            SaveData_byMDBFile(ARP_ModuleObject.GetDataSet, ARP_ModuleObject.GetDataTableDefinition, ARP_ModuleObject.GetDataConnection_MDB, ARP_ModuleObject.GetCurrentSqlParamCollection, ARP_ModuleObject.GetGV_CurrentBezugsjahr + 1, ARP_ModuleObject.GetCurrentFarmKey, ARP_CurrentUser.GetMandantenEinschraenkung, ARP_ModuleObject.GetCurrentBezugsjahr_Startdatum(ARP_ModuleObject.GetGV_CurrentBezugsjahr + 1))
 
             ' This is cleared regardless of the outcome, because SaveData_byMDBFile reports its
             ' own errors and returns no result.

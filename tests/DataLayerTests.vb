@@ -235,6 +235,7 @@ Public Class DataLayerTests
         Assert.Equal({"Hinweis: Daten erfolgreich in der Datenbank gespeichert!"}, xM)
         Assert.Equal(1, Tabelle(xDCO, "SELECT * FROM bhkw WHERE fkfarm='" & xBetrieb & "' AND bezugsjahr='2015'").Rows.Count)
         Assert.Equal(1, Tabelle(xDCO, "SELECT * FROM bhkw WHERE fkfarm='" & xBetrieb & "' AND bezugsjahr='2014'").Rows.Count)
+        Assert.Equal("20150701", Tabelle(xDCO, "SELECT bilanzjahrstartdatum FROM mandant WHERE idfarm='" & xBetrieb & "'").Rows(0)(0)) 'Beginn des Folgejahres
         Assert.Equal(2014, xForm.ARP_ModuleObject.GetCurrentBezugsjahr)
     End Sub
 
