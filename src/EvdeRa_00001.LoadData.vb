@@ -271,13 +271,14 @@ Partial Public Class EvdeRa_00001
         Try
             ' The order matters: special fields first, then the general transfer from the GUI into
             ' the DataSet, then the save and the farm update. The change flag is reset only after
-            ' all of them succeed, so an exception keeps the unsaved-data prompt active.
+            ' all of them succeed and the save reported no error, so a failure keeps the
+            ' unsaved-data prompt active.
             SaveData_Load_DataSet_by_GUI_Spezialbehandlung()
             SaveData_Load_DataSet_by_GUI(ARP_ModuleObject.GetDataTableDefinition, ARP_ModuleObject.GetDataSet, ARP_ModuleObject.GetCurrentSqlParamCollection)
-            SaveData_byMDBFile(ARP_ModuleObject.GetDataSet, ARP_ModuleObject.GetDataTableDefinition, ARP_ModuleObject.GetDataConnection_MDB, ARP_ModuleObject.GetCurrentSqlParamCollection, ARP_ModuleObject.GetGV_CurrentBezugsjahr, ARP_ModuleObject.GetCurrentFarmKey, ARP_CurrentUser.GetMandantenEinschraenkung, ARP_ModuleObject.GetCurrentBezugsjahr_Startdatum(ARP_ModuleObject.GetGV_CurrentBezugsjahr))
+            Dim mySaved As Boolean = SaveData_byMDBFile(ARP_ModuleObject.GetDataSet, ARP_ModuleObject.GetDataTableDefinition, ARP_ModuleObject.GetDataConnection_MDB, ARP_ModuleObject.GetCurrentSqlParamCollection, ARP_ModuleObject.GetGV_CurrentBezugsjahr, ARP_ModuleObject.GetCurrentFarmKey, ARP_CurrentUser.GetMandantenEinschraenkung, ARP_ModuleObject.GetCurrentBezugsjahr_Startdatum(ARP_ModuleObject.GetGV_CurrentBezugsjahr))
             ARP_ModuleObject.GetFarm_Update_bySQL(ARP_ModuleObject.GetCurrentFarmKey)
             ARP_ModuleObject.SetGV_CurrentFarmKey = ARP_ModuleObject.GetCurrentFarmKey
-            myGUIChangedValues = False
+            If mySaved Then myGUIChangedValues = False
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Hinweis")
         End Try

@@ -108,11 +108,9 @@ Partial Public Class EvdeRa_00001
             ' The target year is the current reference year + 1, and the start date is computed
             ' from that year, as in SaveData_byXMLFile. The farm number is checked inside
             ' SaveData_byMDBFile.
-            SaveData_byMDBFile(ARP_ModuleObject.GetDataSet, ARP_ModuleObject.GetDataTableDefinition, ARP_ModuleObject.GetDataConnection_MDB, ARP_ModuleObject.GetCurrentSqlParamCollection, ARP_ModuleObject.GetGV_CurrentBezugsjahr + 1, ARP_ModuleObject.GetCurrentFarmKey, ARP_CurrentUser.GetMandantenEinschraenkung, ARP_ModuleObject.GetCurrentBezugsjahr_Startdatum(ARP_ModuleObject.GetGV_CurrentBezugsjahr + 1))
-
-            ' This is cleared regardless of the outcome, because SaveData_byMDBFile reports its
-            ' own errors and returns no result.
-            myGUIChangedValues = False
+            ' The flag is cleared only when SaveData_byMDBFile reports a save without errors. It
+            ' shows its own messages.
+            If SaveData_byMDBFile(ARP_ModuleObject.GetDataSet, ARP_ModuleObject.GetDataTableDefinition, ARP_ModuleObject.GetDataConnection_MDB, ARP_ModuleObject.GetCurrentSqlParamCollection, ARP_ModuleObject.GetGV_CurrentBezugsjahr + 1, ARP_ModuleObject.GetCurrentFarmKey, ARP_CurrentUser.GetMandantenEinschraenkung, ARP_ModuleObject.GetCurrentBezugsjahr_Startdatum(ARP_ModuleObject.GetGV_CurrentBezugsjahr + 1)) Then myGUIChangedValues = False
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Hinweis")
         End Try
@@ -160,14 +158,14 @@ Partial Public Class EvdeRa_00001
         End Try
     End Sub
     ''' <summary>
-    ''' Saves data by MDB File
+    ''' Saves data by MDB File. Returns True when the data were saved without errors
     ''' </summary>
-    Friend Shared Sub SaveData_byMDBFile(ByRef myDS As DataSet, ByRef myDTD_List As SortedList(Of String, ARP_Data.DataTableDefinition), ByRef ARP_Conn As EvdeRa.ARP_Conn.DCO, ByRef ySqlParam As ARP_SQL.SqlParamColl, ByVal yIndividuellesBilanzjahr As Integer, ByVal yMandantNummer As String, ByVal yMandantenEinschraenkung As String, ByVal yBilanzStartDatum As DateTime)
+    Friend Shared Function SaveData_byMDBFile(ByRef myDS As DataSet, ByRef myDTD_List As SortedList(Of String, ARP_Data.DataTableDefinition), ByRef ARP_Conn As EvdeRa.ARP_Conn.DCO, ByRef ySqlParam As ARP_SQL.SqlParamColl, ByVal yIndividuellesBilanzjahr As Integer, ByVal yMandantNummer As String, ByVal yMandantenEinschraenkung As String, ByVal yBilanzStartDatum As DateTime) As Boolean
         Try
             ' Keys with the group prefix skip the number check. All others must pass it, or the
-            ' sub returns without saving and without a message of its own.
+            ' function returns False without saving and without a message of its own.
             If Not yMandantNummer.StartsWith("lflbayern_bzabiogas_gruppe_") Then
-                If ARP_Data.functions.Check_MandantenNr(yMandantNummer, yMandantenEinschraenkung, True) = False Then Exit Sub
+                If ARP_Data.functions.Check_MandantenNr(yMandantNummer, yMandantenEinschraenkung, True) = False Then Exit Function
             End If
 
             ' Each parameter is removed and added again, so a value left in the shared collection
@@ -181,8 +179,8 @@ Partial Public Class EvdeRa_00001
             If ySqlParam.ContainsKey("bilanzjahrstartdatum") Then ySqlParam.Remove("bilanzjahrstartdatum")
             ySqlParam.Add("bilanzjahrstartdatum", New ARP_SQL.SqlParameter("###bilanzjahrstartdatum###", myBilanzjahrstartdatum))
 
-            ' Only an Access connection is saved. Any other connection type does nothing and shows
-            ' no message.
+            ' Only an Access connection is saved. Any other connection type does nothing, shows
+            ' no message and returns False.
             If TypeOf ARP_Conn Is EvdeRa.ARP_Conn.DCO_access_mdb Then
                 Dim myErrorCount As Integer = 0
                 Dim myErrorText As String = String.Empty
@@ -192,6 +190,7 @@ Partial Public Class EvdeRa_00001
                 ' The error count from SaveFarm decides the message, and the error text is shown
                 ' only on request.
                 If myErrorCount = 0 Then
+                    SaveData_byMDBFile = True
                     MsgBox("Daten erfolgreich in der Datenbank gespeichert!", MsgBoxStyle.Information, "Hinweis")
                 Else
                     If MsgBox("Mindestens ein Fehler! Daten nicht vollständig in der MDB-Datei gespeichert!" & vbCrLf & "Wollen Sie Details zum Fehler sehen?", MsgBoxStyle.YesNo, "Hinweis") = MsgBoxResult.Yes Then
@@ -202,7 +201,7 @@ Partial Public Class EvdeRa_00001
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Hinweis")
         End Try
-    End Sub
+    End Function
     ''' <summary>
     ''' Saves data by XML File. Returns path and file name
     ''' </summary>

@@ -215,12 +215,23 @@ Public Class DataLayerTests
         Assert.Empty(Oeffnen(xForm, xBetrieb, "2014"))
         xForm.TextBox_Allgemein_BGA_Firma.Text = "Hof Neu"
         xForm.DGV_BHKW.Rows(0).Cells("DGV_BHKW_leistungelektrisch").Value = 300
+        Ausloesen(xForm.TextBox_Allgemein_BGA_Firma, "OnValidating", New ComponentModel.CancelEventArgs) 'eine Eingabe
         Dim xM = Antworten(DialogResult.Yes, Sub() xForm.ToolStripSplitButton_Speichern_MDB.PerformButtonClick())
         Assert.Equal({"Hinweis: Daten erfolgreich in der Datenbank gespeichert!"}, xM)
         xForm.TextBox_Allgemein_BGA_Firma.Text = String.Empty
         Assert.Empty(Oeffnen(xForm, xBetrieb, "2014"))
         Assert.Equal("Hof Neu", xForm.TextBox_Allgemein_BGA_Firma.Text)
         Assert.Equal("300", Tabelle(xDCO, "SELECT leistungelektrisch FROM bhkw WHERE fkfarm='" & xBetrieb & "' AND bezugsjahr='2014'").Rows(0)(0).ToString)
+
+        'nimmt die Datenbank nichts an (schreibgeschützt), bleibt die Eingabe als ungespeichert markiert
+        Ausloesen(xForm.TextBox_Allgemein_BGA_Firma, "OnValidating", New ComponentModel.CancelEventArgs)
+        xDCO.ExecuteNonQuery("PRAGMA query_only = ON")
+        xM = Antworten(DialogResult.No, Sub() xForm.ToolStripSplitButton_Speichern_MDB.PerformButtonClick())
+        xDCO.ExecuteNonQuery("PRAGMA query_only = OFF")
+        Assert.StartsWith("Hinweis: Mindestens ein Fehler! Daten nicht vollständig in der MDB-Datei gespeichert!", xM.Single())
+        Assert.StartsWith("Hinweis: Wahrscheinlich sind noch nicht alle aktuell geöffneten Daten gespeichert", Oeffnen(xForm, xBetrieb, "2014").First())
+        Assert.Equal({"Hinweis: Daten erfolgreich in der Datenbank gespeichert!"}, Antworten(DialogResult.Yes, Sub() xForm.ToolStripSplitButton_Speichern_MDB.PerformButtonClick()))
+        Assert.Empty(Oeffnen(xForm, xBetrieb, "2014"))
     End Sub
 
     'Daten auf Folgejahr speichern legt die Zeilen des Jahres unter dem nächsten Jahr ab
@@ -231,12 +242,24 @@ Public Class DataLayerTests
         Dim xBetrieb As String = Nr(25)
         Anlegen(xDCO, xBetrieb, "2014")
         Assert.Empty(Oeffnen(xForm, xBetrieb, "2014"))
+        Ausloesen(xForm.TextBox_Allgemein_BGA_Firma, "OnValidating", New ComponentModel.CancelEventArgs) 'eine Eingabe
         Dim xM = Antworten(DialogResult.Yes, Sub() xForm.ToolStripMenuItem_MDB_Daten_Folgejahr_Speichern.PerformClick())
         Assert.Equal({"Hinweis: Daten erfolgreich in der Datenbank gespeichert!"}, xM)
         Assert.Equal(1, Tabelle(xDCO, "SELECT * FROM bhkw WHERE fkfarm='" & xBetrieb & "' AND bezugsjahr='2015'").Rows.Count)
         Assert.Equal(1, Tabelle(xDCO, "SELECT * FROM bhkw WHERE fkfarm='" & xBetrieb & "' AND bezugsjahr='2014'").Rows.Count)
         Assert.Equal("20150701", Tabelle(xDCO, "SELECT bilanzjahrstartdatum FROM mandant WHERE idfarm='" & xBetrieb & "'").Rows(0)(0)) 'Beginn des Folgejahres
         Assert.Equal(2014, xForm.ARP_ModuleObject.GetCurrentBezugsjahr)
+        Assert.Empty(Oeffnen(xForm, xBetrieb, "2014")) 'gespeichert: kein Hinweis auf ungespeicherte Daten
+
+        'nimmt die Datenbank nichts an (schreibgeschützt), bleibt die Eingabe als ungespeichert markiert
+        Ausloesen(xForm.TextBox_Allgemein_BGA_Firma, "OnValidating", New ComponentModel.CancelEventArgs)
+        xDCO.ExecuteNonQuery("PRAGMA query_only = ON")
+        xM = Antworten(DialogResult.No, Sub() xForm.ToolStripMenuItem_MDB_Daten_Folgejahr_Speichern.PerformClick())
+        xDCO.ExecuteNonQuery("PRAGMA query_only = OFF")
+        Assert.StartsWith("Hinweis: Mindestens ein Fehler! Daten nicht vollständig in der MDB-Datei gespeichert!", xM.Single())
+        Assert.StartsWith("Hinweis: Wahrscheinlich sind noch nicht alle aktuell geöffneten Daten gespeichert", Oeffnen(xForm, xBetrieb, "2014").First())
+        Assert.Equal({"Hinweis: Daten erfolgreich in der Datenbank gespeichert!"}, Antworten(DialogResult.Yes, Sub() xForm.ToolStripSplitButton_Speichern_MDB.PerformButtonClick()))
+        Assert.Empty(Oeffnen(xForm, xBetrieb, "2014"))
     End Sub
 
     'F5 in einem Feld öffnet den Anmerkungs-Assistenten; die Anmerkung wird in anmerkung gespeichert und angezeigt
