@@ -92,8 +92,8 @@ Partial Public Class EvdeRa_00001
             dtd.Add_DataValueObject("idfarm", New DVO_SqlParam(strDataTableName, False, False, False, 1, "fkfarm", GetType(String), GetType(String), True, False, "0"), True)
 
             dtd.Add_DataValueObject("bilanzjahrstartdatum", New DVO_SqlParam(strDataTableName, False, False, False, 2, "bilanzjahrstartdatum", GetType(String), GetType(String), False, False, "0"), True)
-            ' Each master-data field passes its text box, a note button and a code. Label and
-            ' label texts are Nothing and empty here.
+            ' Each master-data field passes its text box, a note button (the remark has none on
+            ' the form) and a code. Label and label texts are Nothing and empty here.
             dtd.Add_DataValueObject("bga_firma", New DVO_Control(strDataTableName, True, True, True, False, 3, TextBox_Allgemein_BGA_Firma, GetType(String), GetType(String), False, False, "1", Button_bga_firma_Note, Nothing, "", ""), True)
             dtd.Add_DataValueObject("bga_strasse_hausnummer", New DVO_Control(strDataTableName, True, True, True, False, 4, TextBox_Allgemein_BGA_Strasse_Hausnummer, GetType(String), GetType(String), False, False, "3", Button_bga_hausnummer_Note, Nothing, "", ""), True)
             dtd.Add_DataValueObject("bga_plz", New DVO_Control(strDataTableName, True, True, True, False, 5, TextBox_Allgemein_BGA_PLZ, GetType(String), GetType(String), False, False, "4", Button_bga_plz_Note, Nothing, "", ""), True)
@@ -111,8 +111,8 @@ Partial Public Class EvdeRa_00001
             dtd.Add_DataValueObject("kontakt_ort", New DVO_Control(strDataTableName, True, True, True, False, 14, TextBox_Allgemein_Kontakt_Ort, GetType(String), GetType(String), False, False, "25", Button_kontakt_ort_Note, Nothing, "", ""), True)
             dtd.Add_DataValueObject("kontakt_tel", New DVO_Control(strDataTableName, True, True, True, False, 15, TextBox_Allgemein_Kontakt_Tel, GetType(String), GetType(String), False, False, "26", Button_kontakt_telefon_Note, Nothing, "", ""), True)
             dtd.Add_DataValueObject("kontakt_fax", New DVO_Control(strDataTableName, True, True, True, False, 16, TextBox_Allgemein_Kontakt_Fax, GetType(String), GetType(String), False, False, "27", Button_kontakt_fax_Note, Nothing, "", ""), True)
-            dtd.Add_DataValueObject("kontakt_mobil", New DVO_Control(strDataTableName, True, True, True, False, 17, TextBox_Allgemein_Kontakt_Mobil, GetType(String), GetType(String), False, False, "28", Button_kontakt_fax_Note, Nothing, "", ""), True)
-            dtd.Add_DataValueObject("anmerkung", New DVO_Control(strDataTableName, True, True, True, False, 18, TextBox_Allgemein_Anmerkung, GetType(String), GetType(String), False, False, "29", Button_kontakt_mobil_Note, Nothing, "", ""), True)
+            dtd.Add_DataValueObject("kontakt_mobil", New DVO_Control(strDataTableName, True, True, True, False, 17, TextBox_Allgemein_Kontakt_Mobil, GetType(String), GetType(String), False, False, "28", Button_kontakt_mobil_Note, Nothing, "", ""), True)
+            dtd.Add_DataValueObject("anmerkung", New DVO_Control(strDataTableName, True, True, True, False, 18, TextBox_Allgemein_Anmerkung, GetType(String), GetType(String), False, False, "29", Nothing, Nothing, "", ""), True)
 
             ' The commissioning date is bound to a date picker with String types and no note
             ' button.

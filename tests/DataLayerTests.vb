@@ -280,6 +280,15 @@ Public Class DataLayerTests
         Assert.Empty(xM)
         Assert.Equal("Firma seit 2010", Tabelle(xDCO, "SELECT anmerkung FROM anmerkung WHERE fkfarm='" & xBetrieb & "' AND bezugsjahr='2014' AND id='mandant-bga_firma'").Rows(0)(0))
         Assert.Contains("Firma seit 2010", xForm.RichTextBox_Anmerkung.Text)
+        'eine Anmerkung zur Bemerkung (sie hat keine Schaltfläche) zeigt keine Schaltfläche, eine zur Mobilnummer deren eigene
+        For Each xFeld In {xForm.TextBox_Allgemein_Anmerkung, xForm.TextBox_Allgemein_Kontakt_Mobil}
+            Antworten(DialogResult.Yes, Sub() xTaste.Invoke(xFeld, {New KeyEventArgs(Keys.F5)}),
+                      xBediener:=Mit(Of EvdeRa.EvdeRa_00022)(Sub(x)
+                                                                 x.TextBox_Anmerkung.Text = "Notiz"
+                                                                 x.ToolStripButton_Exit.PerformClick()
+                                                             End Sub))
+            Assert.Equal({False, xFeld Is xForm.TextBox_Allgemein_Kontakt_Mobil}, {xForm.Button_kontakt_fax_Note.Visible, xForm.Button_kontakt_mobil_Note.Visible})
+        Next
     End Sub
 
     'Überprüfe Datentyp meldet die Bereiche mit ungültigen Eingaben
