@@ -303,11 +303,9 @@ Partial Public Class EvdeRa_00001
 
             'Daten für den Import sichern
             If MsgBox("Wollen Sie vor dem Import die vorhandenen Daten in der Datenbank speichern?", MsgBoxStyle.YesNo, "Daten vor Import sichern?") = MsgBoxResult.Yes Then
-                ' The flag is reset only when the user agrees to save. Answering No keeps the
-                ' unsaved state marked.
-                SaveData_byMDBFile(Me.ARP_ModuleObject.GetDataSet, Me.ARP_ModuleObject.GetDataTableDefinition, Me.ARP_ModuleObject.GetDataConnection_MDB, Me.ARP_ModuleObject.GetCurrentSqlParamCollection, Me.ARP_ModuleObject.GetGV_CurrentBezugsjahr, Me.ARP_ModuleObject.GetCurrentFarmKey, Me.ARP_CurrentUser.GetMandantenEinschraenkung, Me.ARP_ModuleObject(Me.ARP_ModuleObject.GetGV_CurrentBezugsjahr))
-
-                myGUIChangedValues = False
+                ' The flag is reset only when the user agrees to save and the save succeeds. Answering
+                ' No or a failed save keeps the unsaved state marked.
+                If SaveData_byMDBFile(Me.ARP_ModuleObject.GetDataSet, Me.ARP_ModuleObject.GetDataTableDefinition, Me.ARP_ModuleObject.GetDataConnection_MDB, Me.ARP_ModuleObject.GetCurrentSqlParamCollection, Me.ARP_ModuleObject.GetGV_CurrentBezugsjahr, Me.ARP_ModuleObject.GetCurrentFarmKey, Me.ARP_CurrentUser.GetMandantenEinschraenkung, Me.ARP_ModuleObject(Me.ARP_ModuleObject.GetGV_CurrentBezugsjahr)) Then myGUIChangedValues = False
             End If
 
             ' The importer writes into the module's DataSet itself. The GUI data therefore has to

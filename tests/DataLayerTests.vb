@@ -232,6 +232,15 @@ Public Class DataLayerTests
         Assert.StartsWith("Hinweis: Wahrscheinlich sind noch nicht alle aktuell geöffneten Daten gespeichert", Oeffnen(xForm, xBetrieb, "2014").First())
         Assert.Equal({"Hinweis: Daten erfolgreich in der Datenbank gespeichert!"}, Antworten(DialogResult.Yes, Sub() xForm.ToolStripSplitButton_Speichern_MDB.PerformButtonClick()))
         Assert.Empty(Oeffnen(xForm, xBetrieb, "2014"))
+
+        'ebenso, wenn die Sicherung vor dem Inventar-Import scheitert
+        Ausloesen(xForm.TextBox_Allgemein_BGA_Firma, "OnValidating", New ComponentModel.CancelEventArgs)
+        xDCO.ExecuteNonQuery("PRAGMA query_only = ON")
+        xM = Antworten(DialogResult.Yes, Sub() xForm.ToolStripButton_Inventar_Import.PerformClick())
+        xDCO.ExecuteNonQuery("PRAGMA query_only = OFF")
+        Assert.Contains("Hinweis: Mindestens ein Fehler! Daten nicht vollständig in der MDB-Datei gespeichert!" & vbCrLf & "Wollen Sie Details zum Fehler sehen?", xM)
+        Assert.StartsWith("Hinweis: Wahrscheinlich sind noch nicht alle aktuell geöffneten Daten gespeichert", Oeffnen(xForm, xBetrieb, "2014").First())
+        Antworten(DialogResult.Yes, Sub() xForm.ToolStripSplitButton_Speichern_MDB.PerformButtonClick())
     End Sub
 
     'Daten auf Folgejahr speichern legt die Zeilen des Jahres unter dem nächsten Jahr ab
