@@ -232,6 +232,12 @@ Public Class KeyFigureTests
             Assert.Equal(cHof & "|2014|lorrefen1001|Grundvergütung|1000,5|€",
                          String.Join("|", {"fkfarm", "bezugsjahr", "keyfigure", "bezeichnung", "wert", "einheit"}.Select(Function(x) xWert(x))))
             xKenngroessen.Close()
+
+            'Bewertungsansätze der gewählten Kenngröße: Grundvergütung nur "standard", nicht "dlg" des Buchwerts
+            Dim xAnsaetze As New CheckedListBox
+            xModul.GetKeyFigureBewertungStandards_ListeKeys_CheckedListBox_Load(xAnsaetze)
+            xModul.GetKeyFigureBewertungStandards_ListeKeys_CheckedListBox_SetCheckboxes("lorrefen1001", xAnsaetze)
+            Assert.Equal({"standard (" & Bewertungsansatz.Bewertungsansatz_Standard.vName & ")"}, xAnsaetze.CheckedItems.Cast(Of String)())
             Schliessen(xMaske)
         End Using
     End Sub

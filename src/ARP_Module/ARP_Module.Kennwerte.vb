@@ -558,7 +558,7 @@ Namespace ARP_Module
 
         ''' <summary>
         ''' Unchecks all entries, then checks every entry found for the approach keys of all
-        ''' adapters of all key figures.
+        ''' adapters of the given key figure.
         ''' </summary>
         Friend Sub GetKeyFigureBewertungStandards_ListeKeys_CheckedListBox_SetCheckboxes(ByVal yKeyFigureKey As String, _
                                                                                          ByRef yCLB As CheckedListBox)
@@ -571,6 +571,7 @@ Namespace ARP_Module
                 Next
 
                 For Each vKeyFigure As keyfigure In Me.GetKeyFigures.Values
+                    If vKeyFigure.GetKey <> yKeyFigureKey Then Continue For
                     For Each vKeyFigureAdapter As keyfigureAdapterGetValue In vKeyFigure.GetAdapterGetValue.Values
                         ' FindString matches the start of the item text without regard to case and
                         ' returns only the first match. Entries are "key (name)", so the approach
