@@ -200,9 +200,9 @@ Partial Public Class EvdeRa_00701
                     If myObj.ToString = yARP_ModuleObject.GetCurrentBezugsjahr.ToString Then Exit For
                 Next
                 ' Setting SelectedItem raises SelectedIndexChanged. During Load that handler is
-                ' not attached yet, so the stored year is not touched. myObj stays Nothing only
-                ' when the list is empty.
-                If Not myObj Is Nothing Then yLB.SelectedItem = myObj
+                ' not attached yet, so the stored year is not touched. Without a match myObj holds
+                ' the last item (or Nothing for an empty list), and no year is selected.
+                If Not myObj Is Nothing AndAlso myObj.ToString = yARP_ModuleObject.GetCurrentBezugsjahr.ToString Then yLB.SelectedItem = myObj
             End If
 
         Catch ex As Exception

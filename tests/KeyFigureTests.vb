@@ -214,6 +214,7 @@ Public Class KeyFigureTests
 
             Dim xKenngroessen As New EvdeRa.EvdeRa_00701(xModul)
             Antworten(DialogResult.OK, Sub() xKenngroessen.Show())
+            Assert.Equal("2014", xKenngroessen.CheckedListBox_Detail_Jahr.SelectedItem)
             Dim xListe = xKenngroessen.DataGridView_Kenngroessenliste
             Dim xZeile = xListe.Rows.Cast(Of DataGridViewRow).First(Function(x) CStr(x.Cells("key").Value) = "lorrefen1001")
             xListe.CurrentCell = xZeile.Cells("key")
@@ -238,6 +239,14 @@ Public Class KeyFigureTests
             xModul.GetKeyFigureBewertungStandards_ListeKeys_CheckedListBox_Load(xAnsaetze)
             xModul.GetKeyFigureBewertungStandards_ListeKeys_CheckedListBox_SetCheckboxes("lorrefen1001", xAnsaetze)
             Assert.Equal({"standard (" & Bewertungsansatz.Bewertungsansatz_Standard.vName & ")"}, xAnsaetze.CheckedItems.Cast(Of String)())
+
+            'Bezugsjahr 2015 ist noch nicht in der Datenbank: kein Jahr der Liste ist gewählt
+            xModul.SetGV_CurrentBezugsjahr = 2015
+            xKenngroessen = New EvdeRa.EvdeRa_00701(xModul)
+            Antworten(DialogResult.OK, Sub() xKenngroessen.Show())
+            Assert.Equal({"2014"}, xKenngroessen.CheckedListBox_Detail_Jahr.Items.Cast(Of String)())
+            Assert.Null(xKenngroessen.CheckedListBox_Detail_Jahr.SelectedItem)
+            xKenngroessen.Close()
             Schliessen(xMaske)
         End Using
     End Sub
