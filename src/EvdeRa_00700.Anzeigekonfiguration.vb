@@ -9,9 +9,9 @@ Partial Public Class EvdeRa_00700
 #Region "Aktion - Anzeigekonfiguration"
     ''' <summary>
     ''' Switches to the group-value view. The values area is shown, the criteria panel is collapsed,
-    ''' the grouping selection is open and the detail selection is collapsed. This is the only view
-    ''' that sets all three split containers and the Visible state of every detail checkbox, so its
-    ''' result does not depend on the view shown before.
+    ''' the grouping selection is open and the detail selection is collapsed. This view sets all
+    ''' three split containers and the Visible state of every detail checkbox, so its result does
+    ''' not depend on the view shown before.
     ''' </summary>
     Private Sub Aktion_Load_GUI_Gruppenwert()
         ' All twelve CheckedChanged handlers are detached before any Checked value is assigned.
@@ -42,9 +42,8 @@ Partial Public Class EvdeRa_00700
             SplitContainer1.Panel2Collapsed = False                                             'Panel2 Werte einblenden
             SplitContainer2.Panel1Collapsed = True                                              'Panel1 Kenngrößengruppen ausblenden
             SplitContainer2.Panel2Collapsed = False                                             'Panel2 Kenngroesssen einblenden
-            ' SplitContainer3 is set only in this view. The export and description views leave it
-            ' unchanged, so after switching from here the grouping half stays open and the detail
-            ' half stays collapsed.
+            ' The description view leaves SplitContainer3 unchanged, so after switching from here
+            ' the grouping half stays open and the detail half stays collapsed.
             SplitContainer3.Panel1Collapsed = False                                             'Panel1 Gruppierung einblenden
             SplitContainer3.Panel2Collapsed = True                                              'Panel2 Detaillierung ausblenden
             '----------------------------------------
@@ -200,9 +199,9 @@ Partial Public Class EvdeRa_00700
             SplitContainer1.Panel1Collapsed = True                                              'Panel1 Kriterien ausblenden
             SplitContainer1.Panel2Collapsed = False                                             'Panel2 Werte einblenden
             SplitContainer2.Panel1Collapsed = False                                             'Panel1 Kenngrößengruppen einblenden
-            ' SplitContainer3 is not set here, so its two halves stay as the previous view left
-            ' them.
             SplitContainer2.Panel2Collapsed = True                                             'Panel2 Kenngroesssen ausblenden
+            SplitContainer3.Panel1Collapsed = True                                              'Panel1 Gruppierung ausblenden
+            SplitContainer3.Panel2Collapsed = False                                             'Panel2 Detaillierung einblenden
             '---------------------------------------
             'CheckBox Standarddetaillierung
             CheckBox_Detail_Betrieb.Checked = True                                             'Detaillierung (Betrieb) Checked = True
