@@ -205,10 +205,9 @@ Partial Public Class EvdeRa_00700
             '---------------------------------------
             'CheckBox Standarddetaillierung
             CheckBox_Detail_Betrieb.Checked = True                                             'Detaillierung (Betrieb) Checked = True
-            ' The Visible state of the four detail checkboxes is not assigned in this view, so it
-            ' carries over from the previous view. After the group-value view, the year, valuation
-            ' approach and cost unit detail checkboxes stay hidden. After the description view,
-            ' the farm and year detail checkboxes stay hidden.
+            ' The Visible state of the farm and year detail checkboxes is not assigned in this
+            ' view, so it carries over from the previous view. After the group-value view, the
+            ' year detail checkbox stays hidden. After the description view, both stay hidden.
             CheckBox_Detail_Betrieb.Enabled = False                                             '                        Enabled = False
             ' Farm and year detail are ticked and disabled, so an export is always detailed by
             ' farm and year. The farm text box and the year list are shown to match.
@@ -222,10 +221,12 @@ Partial Public Class EvdeRa_00700
             ' Valuation approach and cost unit detail start unticked but enabled, so the user may
             ' add them. Their lists are hidden to match the unticked state.
             CheckBox_Detail_BewertungsAnsatz.Enabled = True                                    '                                 Enabled = True
+            CheckBox_Detail_BewertungsAnsatz.Visible = True                                    '                                 Sichtbar = True
             CheckedListBox_Detail_BewertungsAnsatz.Visible = False                               'Detaillierung (BewertungsAnsatz) CheckedListBox Sichtbar = False
             '----------------------------------------
             CheckBox_Detail_Kostentraeger.Checked = False                                       'Detaillierung (Kostentraeger) Checked = False
             CheckBox_Detail_Kostentraeger.Enabled = True                                       '                              Enabled = True
+            CheckBox_Detail_Kostentraeger.Visible = True                                       '                              Sichtbar = True
             CheckedListBox_Detail_Kostentraeger.Visible = False                                 'Detaillierung (Kostentraeger) CheckedListBox Sichtbar = False
             '----------------------------------------
             'CheckBox Standard Berechnung Werte
