@@ -64,6 +64,8 @@ Public Class EvdeRa_80000
     Private xState_Installation_Konfiguration_Download_Successfull As Boolean = False
     Private xState_Installation_Konfiguration_Insgesamt_Successfull As Boolean = False
 
+    Private xState_Installation_Abgebrochen As Boolean = False
+
 
 #End Region 'Global Members & Properties
 
@@ -372,6 +374,11 @@ Public Class EvdeRa_80000
                     End While
                     Me.Action_ProgressBar_StopRunning()
 
+                    'Abbruch durch Benutzer: keine weiteren Downloads
+                    If xState_Installation_Abgebrochen Then
+                        Return False
+                    End If
+
                     If Not GetCurrentDownloadFile.GetState_Successfull Then
                         xErrorCount += 1
                     End If
@@ -570,10 +577,11 @@ Public Class EvdeRa_80000
 
             Me.ToolStripButton_InstallationAbbrechen.Enabled = True
             Me.ToolStripButton_InstallationManuellStarten.Enabled = False
+            xState_Installation_Abgebrochen = False
 
             'Grundinstallation...
             If Not Me.Action_Install_Application_Grundinstallation() Then
-                If MsgBox("Bei der Grund-Installation der Anwendung trat ein Fehler auf." & vbCrLf & "Wollen Sie dennoch mit der Installation fortfahren?", MsgBoxStyle.YesNo, "Installation") = MsgBoxResult.No Then
+                If xState_Installation_Abgebrochen OrElse MsgBox("Bei der Grund-Installation der Anwendung trat ein Fehler auf." & vbCrLf & "Wollen Sie dennoch mit der Installation fortfahren?", MsgBoxStyle.YesNo, "Installation") = MsgBoxResult.No Then
                     Me.ToolStripButton_InstallationAbbrechen.Enabled = False
                     Me.ToolStripButton_InstallationManuellStarten.Enabled = True
                     Exit Sub
@@ -849,6 +857,7 @@ ErrorExit:
             If GetBackgroundWorker_InstallApplication_Download.IsBusy Then
                 GetBackgroundWorker_InstallApplication_Download.CancelAsync()
             End If
+            xState_Installation_Abgebrochen = True
 
             MsgBox("Installation wurde durch Benutzer abgebrochen!", MsgBoxStyle.Exclamation Or MsgBoxStyle.OkOnly, "Installation abgebrochen")
             Me.ToolStripButton_InstallationAbbrechen.Enabled = False
