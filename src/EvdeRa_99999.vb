@@ -4,6 +4,7 @@ Public Class EvdeRa_99999
     Private xMandantenEinschraenkung As String = String.Empty
     Private xBerater As String = String.Empty
     Private xWorkingPathData As String = String.Empty
+    Private xSicherheitscodeFalsch As Boolean = False
 
     Private ReadOnly Property myWorkingPathData() As String
         Get
@@ -28,6 +29,11 @@ Public Class EvdeRa_99999
 
     Private Sub EvdeRa_00003_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         Try
+            'falscher Sicherheitscode: der Dialog schließt sich sofort wieder
+            If xSicherheitscodeFalsch Then
+                DialogResult = Windows.Forms.DialogResult.Cancel
+                Exit Sub
+            End If
 
             AddHandler ToolStripButton_Exit.Click, AddressOf Eventhanlder_ToolStripButton_Exit_Click
             AddHandler ToolStripButton_KeyFile_Load.Click, AddressOf Eventhandler_ToolStripButton_KeyFile_Load_Click
@@ -93,7 +99,7 @@ Public Class EvdeRa_99999
 
 
         Else
-            Me.Dispose()
+            xSicherheitscodeFalsch = True
         End If
 
     End Sub

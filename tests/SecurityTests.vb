@@ -286,13 +286,19 @@ Public Class SecurityTests
         End Using
     End Sub
 
-    ''' <summary>A wrong security code: the tool disposes itself without a box, so the refusal that the caller's ShowDialog
-    ''' (EvdeRa_00001.Eventhandler_GUI.vb:355) then shows is the only one. (ShowDialog itself is not called: under Mono it leaves the disposed
-    ''' form as the thread's main form.)</summary>
+    ''' <summary>A wrong security code: shown as the main window shows it (EvdeRa_00001.Eventhandler_GUI.vb:357), the tool closes
+    ''' at once with Cancel, without a box and without filling its pages; the main window stays enabled.</summary>
     <Fact>
     Public Sub Admintool_falscher_Sicherheitscode_wird_abgewiesen()
         Dim yMeldungen As New List(Of String)
-        Assert.True(Admintool(String.Empty, "20", String.Empty, "falsch", yMeldungen).IsDisposed)
+        Dim yHaupt = Hauptmaske()
+        Using yTool = Admintool(String.Empty, "20", String.Empty, "falsch", yMeldungen)
+            Dim yErgebnis = DialogResult.None
+            yMeldungen.AddRange(Antworten(DialogResult.OK, Sub() yErgebnis = yTool.ShowDialog()))
+            Assert.Equal(DialogResult.Cancel, yErgebnis)
+            Assert.Empty(yTool.ComboBox_Set_XMLRootElement.Items)
+        End Using
+        Assert.True(yHaupt.Enabled)
         Assert.Empty(yMeldungen)
     End Sub
 
