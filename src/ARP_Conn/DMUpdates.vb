@@ -373,6 +373,9 @@ Namespace ARP_Conn
                         Dim myFK_Bereich As String
                         Dim myAnmerkung As String
 
+                        ' The inserts of one farm run in one transaction, so a failing insert
+                        ' leaves the farm without '0' rows and the check still finds it.
+                        CType(yDCO, DCO_access_mdb).ExecuteNonQuery("BEGIN TRANSACTION", False)
                         'Insert-Statement bzw. auswertungs-loop
                         For Each yDataRow As DataRow In myDataTable.Rows
 
@@ -574,14 +577,17 @@ Namespace ARP_Conn
                                 ' result dialog.
                                 yCountUpdates += CType(yDCO, DCO_access_mdb).ExecuteNonQuery(mySql, False)
                             Catch ex As Exception
-                                ' The first failing insert ends the whole action with False and no
-                                ' dialog. Inserts made before it are not removed here.
+                                ' The first failing insert ends the whole action with False and its
+                                ' message. The farm's inserts made before it are rolled back.
+                                CType(yDCO, DCO_access_mdb).ExecuteNonQuery("ROLLBACK TRANSACTION", False)
+                                MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Hinweis")
                                 DoUpdateAction = False
                                 Exit Function
                             End Try
 
 
                         Next
+                        CType(yDCO, DCO_access_mdb).ExecuteNonQuery("COMMIT TRANSACTION", False)
 
                     Next
 
