@@ -64,10 +64,12 @@ Partial Public Class EvdeRa_00700
             ' Checkbox auf unchecked, enabled und Auswahlfeld invisible
             CheckBox_Detail_BewertungsAnsatz.Checked = False
             CheckBox_Detail_BewertungsAnsatz.Enabled = True
+            CheckBox_Detail_BewertungsAnsatz.Visible = True
             CheckedListBox_Detail_BewertungsAnsatz.Visible = False
             ' ##### Kostentraeger
             CheckBox_Detail_Kostentraeger.Checked = False
             CheckBox_Detail_Kostentraeger.Enabled = True
+            CheckBox_Detail_Kostentraeger.Visible = True
             CheckedListBox_Detail_Kostentraeger.Visible = False
             ' ##### Ergebnis 
             ' Checkbox auf checked, disabled und ergebnis invisible
