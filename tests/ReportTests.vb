@@ -77,4 +77,26 @@ Public Class ReportTests
         End Using
     End Sub
 
+    'der Einzelwert-Feldsatz (wie im Matrixbericht EvdeRa_00034) schreibt je Betrieb und Jahr den Betriebsnamen in "farm"
+    <Fact>
+    Public Sub Einzelwert_Feldsatz_fuellt_Name_und_feste_Werte()
+        Deutsch()
+        Using xOrdner As New TempFolder, xMaske As New EvdeRa.EvdeRa_00001
+            Dim xModul As EvdeRa.ARP_Module.ARP_Module = xMaske.ARP_ModuleObject
+            File.Copy(Path.Combine(ExeFolder, "Daten", "LfLBJA.mdb"), xOrdner.Datei("LfLBJA.mdb"))
+            Dim xDB As New EvdeRa.ARP_Conn.DCO_access_mdb(xOrdner.Datei("LfLBJA.mdb"), xModul.GetVersion_DataModel)
+            xModul.ChangeCurrentUser(New EvdeRa.ARP_User.User)
+            xModul.ChangeDataConnection_MDB = xDB
+            xDB.ExecuteNonQuery("INSERT INTO mandant (idfarm, bilanzjahrstartdatum, bga_firma) VALUES ('DE-000000000001', '01.01.2014', 'Hof Eins')")
+
+            Dim xFeldsatz As New EvdeRa.ARP_Report.ReportFieldSet_SingleValue("ReportFieldSet1", "DataTable10008")
+            xFeldsatz.Add_ReportField_FarmId_Year_Kombination("DE-000000000001", 2014)
+            xFeldsatz.Add_ReportField("kw", 150, Drawing.Color.White)
+            Dim xDS As New EvdeRa.DataSet_BriteLor_LORREFEN
+            Assert.Empty(Antworten(DialogResult.OK, Sub() xFeldsatz.DataTableReport_Fill(xDS, xModul, New keyfigure_CalculationDetails, Nothing)))
+            Dim xWerte As DataRow = xDS.DataTable10008.Rows(0)
+            Assert.Equal("Hof Eins", xWerte("farm"))
+        End Using
+    End Sub
+
 End Class

@@ -303,7 +303,10 @@ Namespace ARP_Report
 					ARP_KeyFigure.keyfigure.Aktion_FillReportDataTable_byValue(myColName_Report, myDataRow, myDT, myFarmId)
 					myColName_Intern = xDT_Intern_ColName_Farm
 					myColName_Report = xDT_Report_ColName_Farm
-					ARP_KeyFigure.keyfigure.Aktion_FillReportDataTable_byValue(myColName_Report, myDataRow, myDT, myFarmId)
+					' The plant name comes from the internal rows of this plant; a plant that could not be
+					' loaded has none and leaves the name empty.
+					Dim myFarmRows() As DataRow = GetDataTableIntern.Select(xDT_Intern_ColName_FarmId & "='" & myFarmId.Replace("'", "''") & "'")
+					If myFarmRows.Length > 0 Then ARP_KeyFigure.keyfigure.Aktion_FillReportDataTable_byValue(myColName_Report, myDataRow, myDT, myFarmRows(0).Item(myColName_Intern))
 					myColName_Intern = xDT_Intern_ColName_Year
 					myColName_Report = xDT_Report_ColName_Year
 					ARP_KeyFigure.keyfigure.Aktion_FillReportDataTable_byValue(myColName_Report, myDataRow, myDT, myYear)
