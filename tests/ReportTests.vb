@@ -78,6 +78,7 @@ Public Class ReportTests
     End Sub
 
     'der Einzelwert-Feldsatz (wie im Matrixbericht EvdeRa_00034) schreibt je Betrieb und Jahr den Betriebsnamen in "farm"
+    'und jeden festen Wert in die Berichtsspalte seines Feldes
     <Fact>
     Public Sub Einzelwert_Feldsatz_fuellt_Name_und_feste_Werte()
         Deutsch()
@@ -92,10 +93,13 @@ Public Class ReportTests
             Dim xFeldsatz As New EvdeRa.ARP_Report.ReportFieldSet_SingleValue("ReportFieldSet1", "DataTable10008")
             xFeldsatz.Add_ReportField_FarmId_Year_Kombination("DE-000000000001", 2014)
             xFeldsatz.Add_ReportField("kw", 150, Drawing.Color.White)
+            xFeldsatz.Add_ReportField("kwh", 400000, Drawing.Color.White)
             Dim xDS As New EvdeRa.DataSet_BriteLor_LORREFEN
             Assert.Empty(Antworten(DialogResult.OK, Sub() xFeldsatz.DataTableReport_Fill(xDS, xModul, New keyfigure_CalculationDetails, Nothing)))
             Dim xWerte As DataRow = xDS.DataTable10008.Rows(0)
             Assert.Equal("Hof Eins", xWerte("farm"))
+            Assert.Equal(150.0, CDbl(xWerte("kw")))
+            Assert.Equal(400000.0, CDbl(xWerte("kwh")))
         End Using
     End Sub
 

@@ -145,10 +145,9 @@ Namespace ARP_Report
 								'ReportField_DefaultValue
 								'
 								myKeyFigureValue = DirectCast(myReportField, ReportField_DefaultValue).GetValue
-								' The value name later selects the report column. All constant
-								' fields share this name, so they all target the same report
-								' column.
-								myKeyFigureValueName = "Konstante"
+								' The value name later selects the report column: the field's own
+								' column name.
+								myKeyFigureValueName = myReportField.GetDataTableColumnName
 								'
 							ElseIf TypeOf (myReportField) Is ReportField_KeyFigureValue Then
 								'
