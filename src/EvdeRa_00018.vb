@@ -152,7 +152,7 @@ Public Class EvdeRa_00018
             mySql += " FROM list_berater"
             ' The adviser key is quoted the same way, with single quotes doubled.
             mySql += " AS b WHERE id='" & Replace(xBeraterKey, "'", "''") & "';"
-            vDataTable.Columns.Clear()
+            vDataTable.Reset()
             xMdbConn.FillDataTable(vDataTable, mySql, False, mySqlParamColl, False)
             For Each xrow As System.Data.DataRow In vDataTable.Rows
                 ' Positional row for DataTable10000, indexes 0 to 13. The order follows that
@@ -300,7 +300,7 @@ Public Class EvdeRa_00018
             ' together with mySqlParamColl. This form never sets them itself.
             mySql += " WHERE fkfarm='###fkfarm###' AND bezugsjahr='###bezugsjahr###';"
 
-            vDataTable.Columns.Clear()
+            vDataTable.Reset()
             xMdbConn.FillDataTable(vDataTable, mySql, False, mySqlParamColl, False)
             For Each xrow As System.Data.DataRow In vDataTable.Rows
                 ' Every value that is present but not numeric, or whose column is missing,
@@ -315,7 +315,7 @@ Public Class EvdeRa_00018
             mySql += "  FROM leistungen"
             mySql += " WHERE fkfarm='###fkfarm###' AND bezugsjahr='###bezugsjahr###';"
 
-            vDataTable.Columns.Clear()
+            vDataTable.Reset()
             xMdbConn.FillDataTable(vDataTable, mySql, False, mySqlParamColl, False)
             For Each xrow As System.Data.DataRow In vDataTable.Rows
                 If Me.Read_DataRowItem_ToDouble(xRow:=xrow, xColName:="k1001_sum_kwh", myDbl:=vdbl1001_kwh) Then
@@ -333,7 +333,7 @@ Public Class EvdeRa_00018
             mySql += " WHERE fkfarm='###fkfarm###' AND bezugsjahr='###bezugsjahr###'"
             mySql += " GROUP BY fkfarm, bezugsjahr"
             mySql += " ) as sq;"
-            vDataTable.Columns.Clear()
+            vDataTable.Reset()
             Me.xMdbConn.FillDataTable(vDataTable, mySql, False, mySqlParamColl, True)
             For Each xrow As System.Data.DataRow In vDataTable.Rows
                 If Me.Read_DataRowItem_ToDouble(xRow:=xrow, xColName:="kennwert", myDbl:=vdblKwh_bhkw) Then
@@ -353,7 +353,7 @@ Public Class EvdeRa_00018
             mySql += " WHERE fkfarm='###fkfarm###' AND bezugsjahr='###bezugsjahr###'"
             mySql += " GROUP BY fkfarm, bezugsjahr;"
             '###################################################################################################################################################################
-            vDataTable.Columns.Clear()
+            vDataTable.Reset()
             Me.xMdbConn.FillDataTable(vDataTable, mySql, False, mySqlParamColl, False)
             For Each xrow As System.Data.DataRow In vDataTable.Rows
                 If Me.Read_DataRowItem_ToDouble(xRow:=xrow, xColName:="sum_anschaffungskosten", myDbl:=vdblDieselmotor) Then
@@ -369,7 +369,7 @@ Public Class EvdeRa_00018
             mySql += " WHERE x.fkfarm='###fkfarm###' AND x.bezugsjahr='###bezugsjahr###'"
             mySql += ";"
             '###################################################################################################################################################################
-            vDataTable.Columns.Clear()
+            vDataTable.Reset()
             Me.xMdbConn.FillDataTable(vDataTable, mySql, False, mySqlParamColl, False)
             ' Only the first betriebskosten row for the farm and year is read. If no row exists,
             ' all 2xxx values stay 0.
@@ -462,7 +462,7 @@ Public Class EvdeRa_00018
             mySql += " WHERE x.fkfarm='###fkfarm###' AND x.bezugsjahr='###bezugsjahr###'"
             mySql += ";"
             '###################################################################################################################################################################
-            vDataTable.Columns.Clear()
+            vDataTable.Reset()
             Me.xMdbConn.FillDataTable(vDataTable, mySql, False, mySqlParamColl, False)
             ' Only the first leistungen row is read. If no row exists, all 1xxx values stay 0.
             For Each xrow As System.Data.DataRow In vDataTable.Rows
@@ -525,7 +525,7 @@ Public Class EvdeRa_00018
             mySql += " WHERE fkfarm='###fkfarm###' AND bezugsjahr='###bezugsjahr###'"
             mySql += " GROUP BY fkfarm, bezugsjahr"
             mySql += " ) as sq;"
-            vDataTable.Columns.Clear()
+            vDataTable.Reset()
             Me.xMdbConn.FillDataTable(vDataTable, mySql, False, mySqlParamColl, True)
             ' Interest and fees are summed over all financing rows of the farm and year.
             For Each xrow As System.Data.DataRow In vDataTable.Rows
@@ -551,7 +551,7 @@ Public Class EvdeRa_00018
             '###################################################################################################################################################################
             Dim vAfa As Double = 0
             Dim vBgabereich As Double = 0
-            vDataTable.Columns.Clear()
+            vDataTable.Reset()
             Me.myMdbConn.FillDataTable(vDataTable, mySql, False, mySqlParamColl, True)
             For Each xrow As System.Data.DataRow In vDataTable.Rows
                 ' Reset on every row because Read_DataRowItem_ToDouble leaves the target unchanged

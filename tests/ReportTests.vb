@@ -103,4 +103,28 @@ Public Class ReportTests
         End Using
     End Sub
 
+    'das Abrechnungsschema aus der Datenbank (EvdeRa_00018) liest jede Abfrage für sich (ergaenzungsdaten, dann leistungen);
+    'list_berater, die es abfragt, legt das Datenmodell nicht an
+    <Fact>
+    Public Sub Abrechnungsschema_aus_der_Datenbank()
+        Deutsch()
+        Using xOrdner As New TempFolder
+            File.Copy(Path.Combine(ExeFolder, "Daten", "LfLBJA.mdb"), xOrdner.Datei("LfLBJA.mdb"))
+            Dim xDB As New EvdeRa.ARP_Conn.DCO_access_mdb(xOrdner.Datei("LfLBJA.mdb"), Hauptmaske().ARP_ModuleObject.GetVersion_DataModel)
+            xDB.ExecuteNonQuery("CREATE TABLE list_berater (id TEXT(255), bezeichnung TEXT(255), tel TEXT(255), fax TEXT(255), email TEXT(255), strasse TEXT(255), hausnummer TEXT(255), plz TEXT(255), ort TEXT(255), website TEXT(255), nachricht TEXT(255), firma TEXT(255))")
+            xDB.ExecuteNonQuery("INSERT INTO mandant (idfarm, bilanzjahrstartdatum, bga_firma) VALUES ('DE-000000000001', '01.03.2014', 'Hof Eins')")
+            xDB.ExecuteNonQuery("INSERT INTO ergaenzungsdaten (fkfarm, bezugsjahr, kg10022) VALUES ('DE-000000000001', '2014', '1500')")
+            xDB.ExecuteNonQuery("INSERT INTO leistungen (fkfarm, bezugsjahr, k1001_sum_kwh) VALUES ('DE-000000000001', '2014', '400000')")
+            Dim xParameter As New EvdeRa.ARP_SQL.SqlParamColl
+            xParameter.Add("fkfarm", New EvdeRa.ARP_SQL.SqlParameter("###fkfarm###", "DE-000000000001"))
+            xParameter.Add("bezugsjahr", New EvdeRa.ARP_SQL.SqlParameter("###bezugsjahr###", "2014"))
+            Using xBericht As New EvdeRa.EvdeRa_00018(xDB, xParameter, "B1", #3/1/2014#)
+                Assert.Empty(Antworten(DialogResult.OK, Sub() xBericht.Show()))
+                Dim xZeile As DataRow = xBericht.DataSet_BriteLor_LORREFEN.DataTable10007.Rows(0)
+                Assert.Equal(1500.0, CDbl(xZeile("kWh_th")))
+                Assert.Equal(400000.0, CDbl(xZeile("kWh")))
+            End Using
+        End Using
+    End Sub
+
 End Class
