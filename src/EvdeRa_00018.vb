@@ -236,7 +236,8 @@ Public Class EvdeRa_00018
             '###########################################################################################################################
             '########################################################
             ' GENERIERUNG
-            Dim vintBezugsjahr As Integer = 0
+            ' The reference year of the queries' ###bezugsjahr### parameter.
+            Dim vintBezugsjahr As Integer = CInt(mySqlParamColl("bezugsjahr").ValueString)
             Dim vdblKwh_bhkw As Double = 0
             Dim vdbl1001_kwh As Double = 0
 
@@ -339,8 +340,8 @@ Public Class EvdeRa_00018
                 If Me.Read_DataRowItem_ToDouble(xRow:=xrow, xColName:="kennwert", myDbl:=vdblKwh_bhkw) Then
                 Else : vintAnzahlAusgangswerteMiteinander += 1
                 End If
-                ' The reference year comes only from the BHKW aggregate. The value is read as a
-                ' Double and stored back into the Integer variable.
+                ' The BHKW aggregate's year is the queries' year. The value is read as a Double and
+                ' stored back into the Integer variable.
                 If Me.Read_DataRowItem_ToDouble(xRow:=xrow, xColName:="bezugsjahr", myDbl:=vintBezugsjahr) Then
                 Else : vintAnzahlAusgangswerteMiteinander += 1
                 End If
@@ -594,9 +595,8 @@ Public Class EvdeRa_00018
             Dim vdblM7 As Double = vdbl2501_sum + vdbl2502_sum + vdbl2503_sum + vdbl2504_sum + vdbl2505_sum + vdbl2506_sum
             Dim vdblM8 As Double = vdbl2001_sum + vdbl2020_sum + vdbl2021_sum + vdbl2022_sum + vdbl2023_sum
 
-            ' Builds a day and month from the start date plus the year read from the BHKW query,
-            ' parsed as dd.MM.yyyy under the current culture. If no BHKW row exists,
-            ' vintBezugsjahr is still 0 here.
+            ' Builds a day and month from the start date plus the reference year, parsed as
+            ' dd.MM.yyyy under the current culture.
             Dim xBezugsjahresende As Date = System.DateTime.Parse(Format(xBezugsjahrStartdatum, "dd.MM.") & vintBezugsjahr.ToString)
             ' The period label runs from the start day and month to the day before that day and
             ' month. A start on the first of a month therefore ends on the last day of the

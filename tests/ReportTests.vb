@@ -103,8 +103,8 @@ Public Class ReportTests
         End Using
     End Sub
 
-    'das Abrechnungsschema aus der Datenbank (EvdeRa_00018) liest jede Abfrage für sich (ergaenzungsdaten, dann leistungen);
-    'list_berater, die es abfragt, legt das Datenmodell nicht an
+    'das Abrechnungsschema aus der Datenbank (EvdeRa_00018) liest jede Abfrage für sich (ergaenzungsdaten, dann leistungen)
+    'und zeigt das Bezugsjahr seiner Abfragen, auch ohne BHKW-Zeile; list_berater, die es abfragt, legt das Datenmodell nicht an
     <Fact>
     Public Sub Abrechnungsschema_aus_der_Datenbank()
         Deutsch()
@@ -123,6 +123,8 @@ Public Class ReportTests
                 Dim xZeile As DataRow = xBericht.DataSet_BriteLor_LORREFEN.DataTable10007.Rows(0)
                 Assert.Equal(1500.0, CDbl(xZeile("kWh_th")))
                 Assert.Equal(400000.0, CDbl(xZeile("kWh")))
+                Assert.Equal(2014.0, CDbl(xZeile("bezugsjahr")))
+                Assert.Equal("01.03. - 28.02.", xZeile("bilanzzeitraum"))
             End Using
         End Using
     End Sub
