@@ -805,7 +805,7 @@ Public Class EvdeRa_00024
             my_DfL_B = my_Leistungen_B - my_Direktkosten_B
             ' Group 1 already contains the direct costs, so Ergebnis_A is revenue minus all four
             ' groups, not DfL minus the groups.
-            my_Kosten1_A = my_Direktkosten_A + k2003_sum + k2004_sum + k2005_sum + k2006_sum + k2009_sum + k2016_sum
+            my_Kosten1_A = my_Direktkosten_A + k2003_sum + k2004_sum + k2005_sum + k2006_sum + k2009_sum
             my_Kosten1_B = my_Direktkosten_B + k2501_sum + k2506_sum
             ' Depreciation enters the A groups by rate (rate 3 here; rates 1, 2 and 4 in group 3)
             ' and by area only for area 0 in group 4.
