@@ -807,13 +807,13 @@ Public Class EvdeRa_00024
             ' groups, not DfL minus the groups.
             my_Kosten1_A = my_Direktkosten_A + k2003_sum + k2004_sum + k2005_sum + k2006_sum + k2009_sum
             my_Kosten1_B = my_Direktkosten_B + k2501_sum + k2506_sum
-            ' Depreciation enters the A groups by rate (rate 3 here; rates 1, 2 and 4 in group 3)
-            ' and by area only for area 0 in group 4.
+            ' Depreciation enters the A groups by rate: rate 3 here, rates 1, 2 and 4 in group 3
+            ' and rate 0 in group 4.
             my_Kosten2_A = z_afa_satz3 + k2007_sum + k2011_sum
             my_Kosten2_B = k2502_sum
             my_Kosten3_A = z_afa_satz2 + z_afa_satz1 + z_afa_satz4 + k2002_sum + k2008_sum + k2010_sum
             my_Kosten3_B = 0.0R
-            my_Kosten4_A = z_afa_bga0 + k2012_sum + k2013_sum + k2014_sum + k2015_sum + z_finanzierungskosten + k2016_sum
+            my_Kosten4_A = z_afa_satz0 + k2012_sum + k2013_sum + k2014_sum + k2015_sum + z_finanzierungskosten + k2016_sum
             my_Kosten4_B = k2503_sum + k2504_sum
             my_Kosten_A = my_Kosten1_A + my_Kosten2_A + my_Kosten3_A + my_Kosten4_A
             my_Kosten_B = my_Kosten1_B + my_Kosten2_B + my_Kosten3_B + my_Kosten4_B
