@@ -205,6 +205,15 @@ Public Class DataLayerTests
                                          End Sub)
     End Function
 
+    ''' <summary>eine Eingabe, dann yAktion bei schreibgeschützter Datenbank; gibt die beantworteten Meldungen zurück</summary>
+    Private Shared Function Schreibgeschuetzt(yForm As EvdeRa.EvdeRa_00001, yDCO As DCO_access_mdb, yAntwort As DialogResult, yAktion As Action) As List(Of String)
+        Ausloesen(yForm.TextBox_Allgemein_BGA_Firma, "OnValidating", New ComponentModel.CancelEventArgs)
+        yDCO.ExecuteNonQuery("PRAGMA query_only = ON")
+        Dim xM = Antworten(yAntwort, yAktion)
+        yDCO.ExecuteNonQuery("PRAGMA query_only = OFF")
+        Return xM
+    End Function
+
     'Eingaben in der Maske in der Datenbank speichern und wieder öffnen
     <Fact>
     Public Sub Speichern_und_wieder_oeffnen()
@@ -224,20 +233,14 @@ Public Class DataLayerTests
         Assert.Equal("300", Tabelle(xDCO, "SELECT leistungelektrisch FROM bhkw WHERE fkfarm='" & xBetrieb & "' AND bezugsjahr='2014'").Rows(0)(0).ToString)
 
         'nimmt die Datenbank nichts an (schreibgeschützt), bleibt die Eingabe als ungespeichert markiert
-        Ausloesen(xForm.TextBox_Allgemein_BGA_Firma, "OnValidating", New ComponentModel.CancelEventArgs)
-        xDCO.ExecuteNonQuery("PRAGMA query_only = ON")
-        xM = Antworten(DialogResult.No, Sub() xForm.ToolStripSplitButton_Speichern_MDB.PerformButtonClick())
-        xDCO.ExecuteNonQuery("PRAGMA query_only = OFF")
+        xM = Schreibgeschuetzt(xForm, xDCO, DialogResult.No, Sub() xForm.ToolStripSplitButton_Speichern_MDB.PerformButtonClick())
         Assert.StartsWith("Hinweis: Mindestens ein Fehler! Daten nicht vollständig in der MDB-Datei gespeichert!", xM.Single())
         Assert.StartsWith("Hinweis: Wahrscheinlich sind noch nicht alle aktuell geöffneten Daten gespeichert", Oeffnen(xForm, xBetrieb, "2014").First())
         Assert.Equal({"Hinweis: Daten erfolgreich in der Datenbank gespeichert!"}, Antworten(DialogResult.Yes, Sub() xForm.ToolStripSplitButton_Speichern_MDB.PerformButtonClick()))
         Assert.Empty(Oeffnen(xForm, xBetrieb, "2014"))
 
         'ebenso, wenn die Sicherung vor dem Inventar-Import scheitert
-        Ausloesen(xForm.TextBox_Allgemein_BGA_Firma, "OnValidating", New ComponentModel.CancelEventArgs)
-        xDCO.ExecuteNonQuery("PRAGMA query_only = ON")
-        xM = Antworten(DialogResult.Yes, Sub() xForm.ToolStripButton_Inventar_Import.PerformClick())
-        xDCO.ExecuteNonQuery("PRAGMA query_only = OFF")
+        xM = Schreibgeschuetzt(xForm, xDCO, DialogResult.Yes, Sub() xForm.ToolStripButton_Inventar_Import.PerformClick())
         Assert.Contains("Hinweis: Mindestens ein Fehler! Daten nicht vollständig in der MDB-Datei gespeichert!" & vbCrLf & "Wollen Sie Details zum Fehler sehen?", xM)
         Assert.StartsWith("Hinweis: Wahrscheinlich sind noch nicht alle aktuell geöffneten Daten gespeichert", Oeffnen(xForm, xBetrieb, "2014").First())
         Antworten(DialogResult.Yes, Sub() xForm.ToolStripSplitButton_Speichern_MDB.PerformButtonClick())
@@ -261,10 +264,7 @@ Public Class DataLayerTests
         Assert.Empty(Oeffnen(xForm, xBetrieb, "2014")) 'gespeichert: kein Hinweis auf ungespeicherte Daten
 
         'nimmt die Datenbank nichts an (schreibgeschützt), bleibt die Eingabe als ungespeichert markiert
-        Ausloesen(xForm.TextBox_Allgemein_BGA_Firma, "OnValidating", New ComponentModel.CancelEventArgs)
-        xDCO.ExecuteNonQuery("PRAGMA query_only = ON")
-        xM = Antworten(DialogResult.No, Sub() xForm.ToolStripMenuItem_MDB_Daten_Folgejahr_Speichern.PerformClick())
-        xDCO.ExecuteNonQuery("PRAGMA query_only = OFF")
+        xM = Schreibgeschuetzt(xForm, xDCO, DialogResult.No, Sub() xForm.ToolStripMenuItem_MDB_Daten_Folgejahr_Speichern.PerformClick())
         Assert.StartsWith("Hinweis: Mindestens ein Fehler! Daten nicht vollständig in der MDB-Datei gespeichert!", xM.Single())
         Assert.StartsWith("Hinweis: Wahrscheinlich sind noch nicht alle aktuell geöffneten Daten gespeichert", Oeffnen(xForm, xBetrieb, "2014").First())
         Assert.Equal({"Hinweis: Daten erfolgreich in der Datenbank gespeichert!"}, Antworten(DialogResult.Yes, Sub() xForm.ToolStripSplitButton_Speichern_MDB.PerformButtonClick()))
